@@ -1,0 +1,56 @@
+Partial Class FrmPrincipale
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents txtStore03 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStore00 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStore02 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStore01 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblStore26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore01 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore00 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore05 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore02 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cboStore00 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblStore08 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cboStore01 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblStore09 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cboStore04 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblStore07 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore04 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore06 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore03 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents fraMecanique01 As System.Windows.Forms.GroupBox
+    Public WithEvents cboEpaisseurDeLame02 As System.Windows.Forms.ComboBox
+    Public WithEvents cboFabricant01 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblStore18 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents lblStore21 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents fraMecanique05 As DevComponents.DotNetBar.Controls.GroupPanel
+    Public WithEvents LblObstacles26 As System.Windows.Forms.Label
+    Friend WithEvents lblMecanique21 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents chkMecanique10 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Check_Disposition As DevComponents.DotNetBar.Controls.CheckBoxX
+    Public WithEvents lblDisposition06 As System.Windows.Forms.Label
+    Friend WithEvents fraThermique10 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents GroupPanel_exposition As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents fraObstacle03 As DevComponents.DotNetBar.Controls.GroupPanel
+    Public WithEvents chkObstacles03 As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdModifier_Resis_Term_Obstacle05 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents TxtHauteurObstacle04 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdModifier_Resis_Term_Obstacle04 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents TxtHauteurObstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents chkObstacles04 As System.Windows.Forms.CheckBox
+    Public WithEvents txtLargeurObstacle04 As System.Windows.Forms.TextBox
+    Public WithEvents txtLargeurObstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtRe_obstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtDistanceObstacle04 As System.Windows.Forms.TextBox
+    Public WithEvents txtTe_obstacle04 As System.Windows.Forms.TextBox
+    Public WithEvents txtDistanceObstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtTe_obstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_HautObstacle04 As System.Windows.Forms.TextBox
+    Public WithEvents txtEm_obstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_HautObstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtRe_obstacle04 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_BasObstacle04 As System.Windows.Forms.TextBox
+    Public WithEvents txtEm_obstacle04 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmPrincipale
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Public WithEvents chkMecanique13 As System.Windows.Forms.CheckBox
+    Public WithEvents chkMecanique11 As System.Windows.Forms.CheckBox
+    Public WithEvents cboMecanique02 As System.Windows.Forms.ComboBox
+    Public WithEvents lblMecanique22 As System.Windows.Forms.Label
+    Public WithEvents lblMecanique20 As System.Windows.Forms.Label
+    Public WithEvents lblMecanique19 As System.Windows.Forms.Label
+    Friend WithEvents Tab_ventDU As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel_Obstacleshorizon As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents fraObstacle02 As DevComponents.DotNetBar.Controls.GroupPanel
+    Public WithEvents LblObstacles08 As System.Windows.Forms.Label
+    Public WithEvents LblObstacles07 As System.Windows.Forms.Label
+    Public WithEvents LblObstacles06 As System.Windows.Forms.Label
+    Public WithEvents LblObstacles03 As System.Windows.Forms.Label
+    Public WithEvents LblObstacles04 As System.Windows.Forms.Label
+    Public WithEvents LblObstacles02 As System.Windows.Forms.Label
+    Friend WithEvents cmdModifier_Resis_Term_Obstacle03 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdModifier_Resis_Term_Obstacle02 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdModifier_Resis_Term_Obstacle01 As DevComponents.DotNetBar.ButtonX
+    Public WithEvents chkObstacles02 As System.Windows.Forms.CheckBox
+    Public WithEvents chkObstacles01 As System.Windows.Forms.CheckBox
+    Public WithEvents chkObstacles00 As System.Windows.Forms.CheckBox
+    Public WithEvents txtEm_obstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtRe_obstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtTe_obstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents CboMateriau02 As System.Windows.Forms.ComboBox
+    Public WithEvents CboObstacles02 As System.Windows.Forms.ComboBox
+    Public WithEvents txtRe_obstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtEm_obstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtTe_obstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents CboMateriau01 As System.Windows.Forms.ComboBox
+    Public WithEvents CboObstacles01 As System.Windows.Forms.ComboBox
+    Public WithEvents txtEm_obstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents txtRe_obstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents txtTe_obstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents CboMateriau00 As System.Windows.Forms.ComboBox
+    Public WithEvents CboObstacles00 As System.Windows.Forms.ComboBox
+    Public WithEvents txtResist_ThermObstacle03 As System.Windows.Forms.TextBox
+    Public WithEvents txtResist_ThermObstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtResist_ThermObstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_LatObstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_LatObstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_LatObstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_BasObstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_BasObstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_BasObstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_HautObstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_HautObstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtEspace_HautObstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents txtDistanceObstacle02 As System.Windows.Forms.TextBox
+    Public WithEvents txtDistanceObstacle01 As System.Windows.Forms.TextBox
+    Public WithEvents txtDistanceObstacle00 As System.Windows.Forms.TextBox
+    Public WithEvents txtLargeurObstacle01 As System.Windows.Forms.TextBox
+End Class

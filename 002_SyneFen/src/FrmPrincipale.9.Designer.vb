@@ -1,0 +1,65 @@
+Partial Class FrmPrincipale
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents DockContainerItem1 As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents DockContainerItem3 As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents txtInformations01 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtInformations00 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtMecanique12 As DevComponents.DotNetBar.Controls.TextBoxX
+    Public WithEvents lblMecanique16 As System.Windows.Forms.Label
+    Public WithEvents lblMecanique17 As System.Windows.Forms.Label
+    Public WithEvents lblMecanique18 As System.Windows.Forms.Label
+    Public WithEvents lblMecanique15 As System.Windows.Forms.Label
+    Public WithEvents txtDisposition01 As System.Windows.Forms.TextBox
+    Public WithEvents txtDisposition00 As System.Windows.Forms.TextBox
+    Public WithEvents lblDisposition05 As System.Windows.Forms.Label
+    Public WithEvents lblDisposition01 As System.Windows.Forms.Label
+    Public WithEvents lblDisposition00 As System.Windows.Forms.Label
+    Friend WithEvents txtLocalisation03 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents fraDisposition02 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents lblDisposition15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtDisposition05 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtDisposition04 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblDisposition14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cboDisposition03 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblDisposition24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtDisposition08 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cboDisposition05 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cboDisposition08 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cboDisposition04 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cboDisposition11 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblDisposition23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition08 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblDisposition11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkDisposition06 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents fraThermique01 As System.Windows.Forms.GroupBox
+    Friend WithEvents fraObstacle00 As System.Windows.Forms.GroupBox
+    Friend WithEvents ChkPresence_Obst As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents TabControlPanel_Atelierverre As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents Tab_Atelierverre As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel_resultats As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents Tab_resultats As DevComponents.DotNetBar.TabItem
+    Friend WithEvents Check_Remplacer As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Check_Modifierlepaisseurdesverres_dunfeuillete As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Check_collerunecouche As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Check_Utiliser As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Check_Modifierlepaisseur_dunverreconnu As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Button_Run As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Check_DAT As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents Check_Graphic As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents cboNbVerre As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtStore12 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStore04 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStore10 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents fraMecanique00 As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents TabControlPanel_dispositiondustore As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents Tap_DispositionduStore As DevComponents.DotNetBar.TabItem
+    Friend WithEvents chkStore00 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents fraStore00 As DevComponents.DotNetBar.Controls.GroupPanel
+
+End Class

@@ -1,0 +1,105 @@
+Partial Public Class frmMapWorldDownload
+
+#Region " Variables "
+
+    Private WithEvents Downloader As WebFileDownloader
+    Private count_Timer As Integer = 0
+    Private sLocation As String = System.IO.Path.GetTempPath & "VD_Weather_Database.exe"
+    Private sLink As String = "http://updates.example/files/Mapworld/VD_Weather_Database.exe"
+
+#End Region
+
+#Region " Methods "
+
+    Private Shared Sub Main()
+        Application.EnableVisualStyles()
+        Application.DoEvents()
+        Application.Run(New frmMapWorldDownload)
+        Application.Exit()
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = TradText444
+        btnClose.Text = TradText445
+
+        Me.LabelProgress.Text = String.Empty
+
+        Timer1.Interval = 500
+        Timer1.Enabled = True
+
+        Me.Downloader = New WebFileDownloader
+        Me.Show()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        count_Timer += 1
+        If count_Timer = 1 Then
+            DownLoad()
+            Timer1.Enabled = False
+
+        End If
+    End Sub
+
+    Private Sub DownLoad()
+
+        Try
+
+
+            Me.Downloader.DownloadFileWithProgress(Me.sLink, Me.sLocation)
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub Downloader_FileDownloadSizeObtained(ByVal lFileSize As Long) Handles Downloader.FileDownloadSizeObtained
+
+        Me.ProgressBar1.Value = 0
+        Me.ProgressBar1.Maximum = Convert.ToInt32(lFileSize)
+
+    End Sub
+
+    Private Sub Downloader_FileDownloadComplete() Handles Downloader.FileDownloadComplete
+
+        Me.ProgressBar1.Value = Me.ProgressBar1.Minimum
+
+        MessageBox.Show(TradText448)
+
+        Me.Close()
+        Process.Start(Me.sLocation)
+
+    End Sub
+
+    Private Sub Downloader_FileDownloadFailed(ByVal ex As System.Exception) Handles Downloader.FileDownloadFailed
+
+        MessageBox.Show(TradText449)
+
+    End Sub
+
+    Private Sub Downloader_AmountDownloadChanged(ByVal lNewProgress As Long) Handles Downloader.AmountDownloadedChanged
+
+        Me.ProgressBar1.Value = Convert.ToInt32(lNewProgress)
+
+        Me.LabelProgress.Text = WebFileDownloader.FormatFileSize(lNewProgress) & "/ " & WebFileDownloader.FormatFileSize(Me.ProgressBar1.Maximum)
+
+        Application.DoEvents()
+
+    End Sub
+
+#End Region
+
+    Private Sub frmMapWorldDownload_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            Me.Downloader.BoolCancelDownload = True
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub btnClose_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Downloader.BoolCancelDownload = True
+
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,10 @@
+Partial Class frmSaisieDuVitrage_XPP50
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents lblSaisieDuVitrage23 As System.Windows.Forms.Label
+	Public WithEvents lblSaisieDuVitrage24 As System.Windows.Forms.Label
+	Public WithEvents Label21 As System.Windows.Forms.Label
+	Public WithEvents lblSaisieDuVitrage29 As System.Windows.Forms.Label
+	Public WithEvents fraSaisieDuVitrage01 As System.Windows.Forms.GroupBox
+#End Region
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmXPP50
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_ProtectionMobile_DistanceStoreVitrage As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents gbr_ProtectionMobile_Lame As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents cbo_ProtectionMobile_TeinteDesLames As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lbl_ProtectionMobile_TeinteDesLames As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chk_ProtectionMobile_CaracteristiquesMatrices As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk_ProtectionMobile_CaracteristiquesDonne As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txt_ProtectionMobile_LargeurLame As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txt_ProtectionMobile_DistanceAxes As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_ProtectionMobile_LargeurLame As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lbl_ProtectionMobile_DistanceAxes As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cbo_ProtectionMobile_InclinaisonDesLames As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem5 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem6 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem7 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem8 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem9 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem10 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem11 As DevComponents.Editors.ComboItem
+    Friend WithEvents lbl_ProtectionMobile_AngleDeProfilreel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cbo_ProtectionMobile_AngleDeProfilreel As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem12 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem13 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem14 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem15 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem16 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem17 As DevComponents.Editors.ComboItem
+    Friend WithEvents lbl_ProtectionMobile_InclinaisonDesLames As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lbl_ProtectionMobile_CoefficientDouverture As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lbl_ProtectionMobile_DistanceStoreVitrage As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtStore04 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStore10 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cboStore03 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cboStore02 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblStore13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblStore10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cbo_ProtectionMobile_Possition As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents gbr_ProtectionMobile_Espaces As DevComponents.DotNetBar.Controls.GroupPanel
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_ProtectionMobile_Bas As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lbl_ProtectionMobile_Bas As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txt_ProtectionMobile_Lateraux As DevComponents.DotNetBar.Controls.TextBoxX
+End Class
