@@ -15,7 +15,6 @@ Partial Public Class FrmPrincipale
 
     '*******************************************************************************************
     'déclaration Bridge BMP vers JPG
-    Declare Function ConvertBMP2JPG Lib "BMP2JPG" (ByVal sourcePath As String, ByVal targetPath As String, ByVal quality As Short) As Short
     '******************************************************************************************
     'Conversion BMP vers JPG
     Public Function Conversion_Bmp2Jpg(ByVal MyPath As String)

@@ -2,6 +2,7 @@ Imports DevComponents.DotNetBar
 Imports DevComponents.DotNetBar.Controls
 Imports System.Globalization
 Imports VB = Microsoft.VisualBasic
+Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 
 Partial Public Class FrmPrincipale
     Inherits Office2007Form
@@ -200,7 +201,7 @@ Partial Public Class FrmPrincipale
             For Posit0 = 0 To UBound(MsgInfo03) - 1
                 ' Each line needs at least three tab-separated fields. With fewer, indexing throws
                 ' and ends the handler. Fields a, b, c show as "a-b-c".
-                Call SetItemString(cboDisposition05, Posit0, MsgInfo03(Posit0)(0) + "-" + MsgInfo03(Posit0)(1) + "-" + MsgInfo03(Posit0)(2))
+                Call VB6.SetItemString(cboDisposition05, Posit0, MsgInfo03(Posit0)(0) + "-" + MsgInfo03(Posit0)(1) + "-" + MsgInfo03(Posit0)(2))
             Next Posit0
 
             If optThermique01.Checked = True Then
@@ -255,8 +256,8 @@ Partial Public Class FrmPrincipale
             End Try
 
             For iTeinte = 0 To UBound(MsgInf002) - 1
-                Call SetItemString(CboTeinte, iTeinte, MsgInf002(iTeinte))
-                Call SetItemString(cboStore05, iTeinte, MsgInf002(iTeinte))
+                Call VB6.SetItemString(CboTeinte, iTeinte, MsgInf002(iTeinte))
+                Call VB6.SetItemString(cboStore05, iTeinte, MsgInf002(iTeinte))
             Next iTeinte
 
             ' Defaults to the third tint, so the file must yield at least three entries. Otherwise
@@ -309,15 +310,15 @@ Partial Public Class FrmPrincipale
                 For iCombo = 0 To 4
                     Select Case iCombo
                         Case 0
-                            Call SetItemString(CboMateriau00, iMateriau, tabMsgInf003dep(iMateriau))
+                            Call VB6.SetItemString(CboMateriau00, iMateriau, tabMsgInf003dep(iMateriau))
                         Case 1
-                            Call SetItemString(CboMateriau01, iMateriau, tabMsgInf003dep(iMateriau))
+                            Call VB6.SetItemString(CboMateriau01, iMateriau, tabMsgInf003dep(iMateriau))
                         Case 2
-                            Call SetItemString(CboMateriau02, iMateriau, tabMsgInf003dep(iMateriau))
+                            Call VB6.SetItemString(CboMateriau02, iMateriau, tabMsgInf003dep(iMateriau))
                         Case 3
-                            Call SetItemString(CboMateriau03, iMateriau, tabMsgInf003dep(iMateriau))
+                            Call VB6.SetItemString(CboMateriau03, iMateriau, tabMsgInf003dep(iMateriau))
                         Case 4
-                            Call SetItemString(CboMateriau04, iMateriau, tabMsgInf003dep(iMateriau))
+                            Call VB6.SetItemString(CboMateriau04, iMateriau, tabMsgInf003dep(iMateriau))
                     End Select
                 Next iCombo
             Next iMateriau

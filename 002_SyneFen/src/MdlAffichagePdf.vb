@@ -17,7 +17,7 @@ Module MdlAffichagePdf
     Private Const SE_ERR_NOASSOC As Byte = 31
     Private Const SE_ERR_DLLNOTFOUND As Byte = 32
 
-    Private Const SW_SHOWNORMAL As Short = 1
+    Public Const SW_SHOWNORMAL As Short = 1
     Private Const SW_SHOW As Short = 5
     Private Const SW_SHOWDEFAULT As Short = 10
 
@@ -39,11 +39,7 @@ Module MdlAffichagePdf
         Public hProcess As Integer
     End Structure
 
-    Private Declare Function ShellExecuteEx Lib "shell32.dll" (ByRef SEI As SHELLEXECUTEINFO) As Integer
 
-    Private Declare Function CloseHandle Lib "Kernel32" (ByVal hObject As Integer) As Integer
-    Private Declare Function TerminateProcess Lib "Kernel32" (ByVal hProcess As Integer, ByVal uExitCode As Integer) As Integer
-    Private Declare Sub Sleep Lib "Kernel32" (ByVal dwMilliseconds As Integer)
 
     'Fonction ouvrant/activant un programme, passe en paramètre le
     'nom et le chemin du fichier à lancer, ainsi que le handle

@@ -17,11 +17,9 @@ Module MdlEnCours
     ''' The caller must pass a string already padded to nSize characters; only the first
     ''' returned-count characters hold the value, the rest is padding.
     ''' </summary>
-    Declare Function GetPrivateProfileString Lib "Kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     ''' <summary>
     ''' Returns zero when the write fails.
     ''' </summary>
-    Declare Function WritePrivateProfileString Lib "Kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
     'Emplacement du fichier de traduction
 
     Public translation As New Collection

@@ -6,18 +6,6 @@ Module MdlScreenshotCapture
     Private m_PrintBitmap As Bitmap
 
     ' This gives the API access to call up the BitBlt function.
-    <DllImport("gdi32.dll",
-        CharSet:=CharSet.Auto, SetLastError:=True)>
-    Private Function BitBlt(ByVal hdcDest As IntPtr,
-        ByVal nXDest As Integer,
-        ByVal nYDest As Integer,
-        ByVal nWidth As Integer,
-        ByVal nHeight As Integer,
-        ByVal hdcSrc As IntPtr,
-        ByVal nXSrc As Integer,
-        ByVal nYSrc As Integer,
-        ByVal dwRop As Integer) As Boolean
-    End Function
 
     ''' <summary>
     ''' to capture screen to picture from given Form

@@ -8,8 +8,6 @@ Partial Module MdlTranduction
     ''' The ANSI entry points convert strings to the system code page, so characters outside it do
     ''' not round-trip.
     ''' </summary>
-    Public Declare Function GetPrivateProfileString Lib "Kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Int32, ByVal lpFileName As String) As Int32
-    Public Declare Function WritePrivateProfileString Lib "Kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Int32
 
     Public Sub SaveTranslation(ByVal aForm As System.Windows.Forms.Form, ByVal Filename As String)
         ' Saves Translation of Properties - used for Translation stuff

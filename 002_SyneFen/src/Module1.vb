@@ -19,7 +19,8 @@ Partial Module Récup_Enregistrement_Params
     Public N_verre As Byte
     Public Function UTI_SetComboNbLignesVisibles(ByRef Cbo As ComboBox, ByRef NbLi As Short) As Boolean
         On Error GoTo ErrHandle
-
+        Cbo.MaxDropDownItems = NbLi
+        UTI_SetComboNbLignesVisibles = True
         Exit Function
 ErrHandle:
         UTI_SetComboNbLignesVisibles = False

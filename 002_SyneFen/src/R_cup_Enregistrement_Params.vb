@@ -284,22 +284,15 @@ Partial Module Récup_Enregistrement_Params
 	Public Tab_Fourni() As String
 	Public NomFic_Import As String
 	'--------------------------------------Identifie la largeur de l'ecran-------
-	<System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="GetDC")> _
-	Public Function GetDC(ByVal hWnd As System.Runtime.InteropServices.HandleRef) As System.IntPtr
-	End Function
 	''' <summary>
 	''' nIndex selects which capability is read from the context returned by GetDC, such as its
 	''' horizontal resolution in pixels.
 	''' </summary>
-	<System.Runtime.InteropServices.DllImport("gdi32.dll", EntryPoint:="GetDeviceCaps")> _
-	Public Function GetDeviceCaps(ByVal hDC As System.IntPtr, ByVal nIndex As Integer) As Integer
-	End Function
 	
 	''' <summary>
 	''' Private, so only code in this module can call it. Positions and sizes are in pixels,
 	''' relative to the screen for a top-level window and to the parent's client area for a child
 	''' window; a nonzero bRepaint repaints the window after the move.
 	''' </summary>
-	Private Declare Function MoveWindow Lib "user32" (ByVal hWnd As Integer, ByVal x As Integer, ByVal Y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal bRepaint As Integer) As Integer
 	
 End Module

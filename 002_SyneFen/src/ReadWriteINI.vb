@@ -5,8 +5,6 @@ Module ReadWriteINI
     Public mName As String
 
     'Fonction d'ecriture Ini
-    Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
     Private Declare Function WritePrivateProfileSection Lib "kernel32" Alias "WritePrivateProfileSectionA" (ByVal lpAppName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     'Cette fonction retourne le contenu d’une variable dans un fichier ini.
@@ -16,7 +14,7 @@ Module ReadWriteINI
         Fichier = IIf(Fichier = "", My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".ini", Fichier)
         ' The buffer holds 255 characters, so any longer value comes back cut short.
         temp = New String(Chr(0), 255)
-        nbCar = MdlEnCours.GetPrivateProfileString(Entete, Variable, "", temp, Len(temp), Fichier)
+        nbCar = GetPrivateProfileString(Entete, Variable, "", temp, Len(temp), Fichier)
         ' The returned count trims off the unused part of the buffer.
         temp = Left(temp, nbCar)
         INIRead = temp
@@ -45,7 +43,7 @@ Module ReadWriteINI
     Function INIWrite(ByRef Entete As String, ByRef Variable As String, ByRef Valeur As String, Optional ByRef Fichier As String = "") As String
         Dim Retour
         Fichier = IIf(Fichier = "", My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".ini", Fichier)
-        Retour = MdlEnCours.WritePrivateProfileString(Entete, Variable, Valeur, Fichier)
+        Retour = WritePrivateProfileString(Entete, Variable, Valeur, Fichier)
     End Function
 
 End Module

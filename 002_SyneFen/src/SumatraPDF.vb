@@ -30,22 +30,8 @@ Public Class SumatraPDF
     ByVal wParam As Integer, _
     ByVal lParam As Integer) As Long
 
-    Declare Function EnumChildWindows Lib "user32" ( _
-    ByVal hwnd As IntPtr, _
-    ByVal x As EnumWindowProcCallback, _
-    ByVal y As Integer) As Integer
-    Declare Function GetClassName Lib "user32" Alias "GetClassNameA" ( _
-      ByVal hWnd As Integer, _
-    ByVal lpClassName As String, _
-    ByVal nMaxCount As Integer) As Integer
 
-    Declare Function GetWindowText Lib "user32" Alias "GetWindowTextW" ( _
-ByVal hwnd As Integer, _
-ByVal lpString As String, _
-ByVal cch As Integer) As Integer
 
-    Declare Function GetWindowTextLength Lib "user32" Alias "GetWindowTextLengthW" ( _
-ByVal hwnd As Integer) As Integer
 
     Declare Function SendMessage Lib "user32" Alias "SendMessageW" ( _
 ByVal hWnd As Integer, _
@@ -53,13 +39,6 @@ ByVal wMsg As Integer, _
 ByVal wParam As Integer, _
 ByVal lParam As Integer) As Integer
 
-    Declare Function MoveWindow Lib "user32" ( _
-ByVal hwnd As Integer, _
-ByVal x As Integer, _
-ByVal y As Integer, _
-ByVal nWidth As Integer, _
-ByVal nHeight As Integer, _
-ByVal bRepaint As Integer) As Integer
 
     Public Delegate Function EnumWindowProcCallback( _
 ByVal hWnd As Integer, _

@@ -65,7 +65,6 @@ Partial Public Class frmCompositionVitrage
     ''' The strings are passed ByRef, so the native call receives ANSI buffers. Its Short result is
     ''' kept in retour.
     ''' </summary>
-    Private Declare Function ConvertBMP2JPG Lib "BMP2JPG" (ByRef a As String, ByRef b As String, ByVal c As Short) As Short
     Private retour As Short
 
     ''' <summary>
@@ -156,12 +155,7 @@ Partial Public Class frmCompositionVitrage
     ''' <summary>
     ''' BitBlt returns False when the copy fails.
     ''' </summary>
-    Private Declare Auto Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, _
-        ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, _
-        ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, _
-        ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
 
-    Private Declare Sub SetWindowPos Lib "user32" Alias "SetWindowPos" (ByVal hWnd As Integer, ByVal hWndInsertAfter As Integer, ByVal x As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer)
 
     Private Pente As Double
 	Private Larg As Double

@@ -6,16 +6,6 @@ Public Class frmCompositionVitrage3D
     ''' This raster operation is passed as dwRop so that BitBlt copies the source pixels unchanged.
     ''' </summary>
     Const SRCCOPY As Integer = &HCC0020 '13369376
-    Private Declare Auto Function BitBlt Lib "gdi32.dll" _
-      (ByVal hdcDest As IntPtr, _
-      ByVal nXDest As Integer, _
-      ByVal nYDest As Integer, _
-      ByVal nWidth As Integer, _
-      ByVal nHeight As Integer, _
-      ByVal hdcSrc As IntPtr, _
-      ByVal nXSrc As Integer, _
-      ByVal nYSrc As Integer, _
-      ByVal dwRop As Integer) As Boolean
     Dim retour As Short 'variable permettant de fixer la réusssite ou non de l'opération de conversion
     Dim midleMouseX As Integer
     Dim midleMouseY As Integer
@@ -23,7 +13,6 @@ Public Class frmCompositionVitrage3D
     Dim diffX As Integer
     Dim diffY As Integer
     Dim bIsLoadComplete As Boolean = False
-    Private Declare Function ConvertBMP2JPG Lib "BMP2JPG" Alias "ConvertBMP2JPG" (ByVal a As String, ByVal b As String, ByVal c As Short) As Short
     Public Sub New()
         MyBase.New()
         InitializeComponent()

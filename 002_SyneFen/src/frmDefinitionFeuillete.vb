@@ -264,7 +264,7 @@ Friend Class frmDefinitionFeuillete
         Exit Sub
 bye:
 
-        MsgBox(CStr(Err.Number) & " - " & Err.Description, , saveVersion)
+        MsgBox(CStr(Err.Number) & " - " & Err.Description, , textVersion)
 
 
     End Sub

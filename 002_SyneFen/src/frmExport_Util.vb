@@ -4,6 +4,7 @@ Option Explicit On
 ''' Lists files in the user-database folder and passes the selected names to the export step.
 ''' </summary>
 Friend Class frmExport_Util
+    Inherits System.Windows.Forms.Form
 
     Private Sub DirImport3_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DirImport3.Change
         ' Keeps the file list on the folder just chosen.

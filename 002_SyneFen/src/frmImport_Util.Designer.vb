@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Friend Class frmImport_Util
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class frmImport_Util
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()

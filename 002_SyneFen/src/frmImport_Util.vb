@@ -4,6 +4,7 @@ Option Explicit On
 ''' Picks a drive, folder and file, then opens the import step with the full path.
 ''' </summary>
 Friend Class frmImport_Util
+    Inherits System.Windows.Forms.Form
    
     Private Sub cmdImport00_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdImport00.Click
         Dim FSO As Scripting.FileSystemObject

@@ -175,7 +175,7 @@ Partial Friend Class frmSaisieDuStoreToile
                 Call writeFile_Spectral_Energy(dgvDesDataSpectral, rbnMicromet)
                 ' Shell starts the tool with a hidden window and returns at once, without waiting
                 ' for it to exit. The quotes keep a path with spaces as one command.
-                Call Shell(Chr(34) + Cam3d + Chr(34), 0)
+                Call Shell(Chr(34) + Cam3d + Chr(34), 0, True)
                 Call InputEnergyLight()
 
             Else

@@ -136,7 +136,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
                 DrawSpectral.writeFile_Spectral_Energy(dgvDesDataSpectral, rbnMicromet)
                 ' The quotes keep the path as one argument when the application folder contains
                 ' spaces.
-                Call Shell(ControlChars.Quote & ExecVDModuleFile & ControlChars.Quote, AppWinStyle.Hide)
+                Call Shell(ControlChars.Quote & ExecVDModuleFile & ControlChars.Quote, AppWinStyle.Hide, True)
                 InputEnergyLight()
             Else
                 MsgBox(TradText440)

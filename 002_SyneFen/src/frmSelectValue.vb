@@ -266,7 +266,7 @@ Public Class frmSelectValue
         'execute calculation with Climato.exe
         fichierExe = My.Application.Info.DirectoryPath + "\Climato.exe"
         ' Climato.exe is expected next to the application's own executable.
-        Shell(fichierExe, AppWinStyle.NormalFocus)
+        Shell(fichierExe, AppWinStyle.NormalFocus, True)
         readFileMateo()
 
         'save data 
@@ -743,7 +743,7 @@ Public Class frmSelectValue
         FileClose(FichierNum)
         'execute calculation with Climato.exe
         fichierExe = My.Application.Info.DirectoryPath + "\Climato.exe"
-        Shell(fichierExe, AppWinStyle.NormalFocus)
+        Shell(fichierExe, AppWinStyle.NormalFocus, True)
         readFileMateo()
     End Sub
 End Class

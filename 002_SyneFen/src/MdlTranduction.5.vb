@@ -1,0 +1,38 @@
+Option Strict Off
+Option Explicit On
+
+Partial Module MdlTranduction
+
+    ''' <summary>
+    ''' Captions of a form's controls from the resource SyneFen.language, key
+    ''' &lt;FormName&gt;_&lt;ControlName&gt;, through all containers. A control with no key keeps its
+    ''' text (GetString gives Nothing). A combo box with a key &lt;FormName&gt;_&lt;ComboName&gt;_Items gets
+    ''' those items, separated by "|", and keeps its selected index.
+    ''' </summary>
+    Public Sub LoadTanslation(ByVal aForm As Form, ByVal culture As System.Globalization.CultureInfo)
+        Dim aResourceManager As New System.Resources.ResourceManager("SyneFen.language", GetType(MdlTranduction).Assembly)
+        Try
+            TranslateControls(aResourceManager, aForm.Name, aForm.Controls, culture)
+        Catch excep As Exception
+        End Try
+    End Sub
+
+    Private Sub TranslateControls(ByVal rm As System.Resources.ResourceManager, ByVal formName As String, ByVal controls As Control.ControlCollection, ByVal culture As System.Globalization.CultureInfo)
+        For Each c As Control In controls
+            Dim s As String = rm.GetString(formName & "_" & c.Name, culture)
+            If s IsNot Nothing Then c.Text = s
+            If TypeOf c Is ComboBox Then
+                Dim items As String = rm.GetString(formName & "_" & c.Name & "_Items", culture)
+                If items IsNot Nothing Then
+                    Dim cbo As ComboBox = CType(c, ComboBox)
+                    Dim idx As Integer = cbo.SelectedIndex
+                    cbo.Items.Clear()
+                    cbo.Items.AddRange(items.Split("|"c))
+                    If idx >= 0 And idx < cbo.Items.Count Then cbo.SelectedIndex = idx
+                End If
+            End If
+            TranslateControls(rm, formName, c.Controls, culture)
+        Next
+    End Sub
+
+End Module

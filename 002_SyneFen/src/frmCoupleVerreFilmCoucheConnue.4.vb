@@ -1,0 +1,60 @@
+Option Strict Off
+Option Explicit On
+
+Partial Friend Class frmCoupleVerreFilmCoucheConnue
+
+    ''' <summary>
+    ''' Annuler: closes both entry forms and this one, as frmModifEpaisseurVerre does.
+    ''' </summary>
+    Private Sub cmdVerreFilm01_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm01.Click
+        frmSaisieDuVitrage.Close()
+        frmSaisieDuVitrageSpectral.Close()
+        Me.Close()
+        Fenetre_Ver_Film = False
+    End Sub
+
+    ''' <summary>
+    ''' OK: when a calculation has filled the result grids, the new glass goes to the entry form of
+    ''' the current mode, as cmdVerreFilm05_Click of frmCoupleVerreFilmRemplacerVerre does (energy
+    ''' cells 2 to 8 to fields 00 to 06, light cells 0 to 4 to fields 07 to 11, cell 1 the
+    ''' thickness, cell 0 the designation); then this form closes.
+    ''' </summary>
+    Private Sub cmdVerreFilm02_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm02.Click
+        Try
+            If T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value <> "" Then
+                Dim frm As Object
+                If FrmPrincipale.chkTypesDeCalculs13.CheckState = CheckState.Checked Then
+                    frm = frmSaisieDuVitrageSpectral
+                    frmSaisieDuVitrageSpectral.Flag_Module_Call = True
+                Else
+                    frm = frmSaisieDuVitrage
+                    frmSaisieDuVitrage.Flag_Module_Call = True
+                End If
+                frm.Show()
+                For i As Integer = 0 To 6
+                    frm.Controls.Find("txtSaisie_Vitrage" & i.ToString("00"), True)(0).Text = T_grdVitrageInitEnrg05.Rows(0).Cells(i + 2).Value
+                Next
+                For i As Integer = 0 To 4
+                    frm.Controls.Find("txtSaisie_Vitrage" & (i + 7).ToString("00"), True)(0).Text = T_grdVitrageInitLum05.Rows(0).Cells(i).Value
+                Next
+                frm.cboEpaisseur.Text = T_grdVitrageInitEnrg05.Rows(0).Cells(1).Value
+                frm.cboDesignation.Text = T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value
+                frm.txtComposition.Text = TradText081
+                frm.cboEpaisseur.Enabled = False
+                pathCalculSpectral = PATHTEMP & "\Temp\Spectral_Collage_couche_Energy_Final.out"
+                If FrmPrincipale.chkTypesDeCalculs13.CheckState = CheckState.Checked Then
+                    frmSaisieDuVitrageSpectral.rbnMicromet.Enabled = False
+                    frmSaisieDuVitrageSpectral.rbnNanomet.Checked = True
+                    LoadDataSpectral1(pathCalculSpectral)
+                Else
+                    frmSaisieDuVitrage.cmdSaisieDuVitrage04.Visible = Test_saisie_du_vitrage
+                    frmSaisieDuVitrage.cmdSaisieDuVitrage05.Visible = Not Test_saisie_du_vitrage
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+        Me.Close()
+        Fenetre_Ver_Film = False
+    End Sub
+
+End Class

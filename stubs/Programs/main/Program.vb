@@ -1,0 +1,276 @@
+' Stand-in for main.exe, the maker's calculation engine of SyneFen (not available). It reads PATHTEMP\VD.Tmp
+' (written by Récup_Enregistrement_Params.Init) and Cdt_Clim_Specifiques\Cdt_Clim_Ut.Tmp, computes the glazing's
+' characteristics with plain textbook formulas and writes the reports of Donnees_Resultats (text with the
+' section markers the readers parse, and the PDFs Run_pdf1 waits for).
+Imports System.IO
+
+Module Programme
+
+    Const Rse As Double = 0.04, Rsi As Double = 0.13, LambdaVerre As Double = 1.0, Sigma As Double = 0.0000000567
+
+    Dim Recs As List(Of String())
+    Dim N As Integer
+    Dim Verres As New List(Of Double())
+    Dim Ep As New List(Of Double)
+    Dim Noms As New List(Of String)
+    Dim RLame As New List(Of Double)
+    Dim Lignes As New List(Of String)
+
+    Sub Main()
+        Recs = Enregistrements(Fichier("VD.Tmp"))
+        Dim Clim As List(Of String()) = Enregistrements(Fichier("Cdt_Clim_Specifiques", "Cdt_Clim_Ut.Tmp"))
+        N = CInt(Valeur(Recs, "Nombre de vitrages"))
+        For K As Integer = 1 To N
+            Dim E() As Double = Valeurs(Recs, "Energie verre" & K)
+            Dim L() As Double = Valeurs(Recs, "Lumiere verre" & K)
+            If E.Length < 7 Or L.Length < 5 Then Exit For
+            Verres.Add(E.Concat(L).ToArray)
+            Ep.Add(Valeur(Recs, "Epaisseur verre" & K))
+            Noms.Add(Texte(Recs, "Verre" & K, 2))
+        Next
+        N = Verres.Count
+
+        ' Ensemble des verres en série
+        Dim Tot() As Double = If(N > 0, Verres(0), Vitre(0, 0, 0, 84, 84, 0, 0, 0))
+        For K As Integer = 1 To N - 1
+            Tot = Combiner(Tot, Verres(K))
+        Next
+
+        ' Coefficient Ug : surfaces, verres et lames (conduction du gaz + rayonnement entre faces)
+        Dim ROut As New List(Of Double)
+        Dim R As Double = Rse
+        For K As Integer = 0 To N - 1
+            ROut.Add(R + Ep(K) / 1000 / LambdaVerre / 2)
+            R += Ep(K) / 1000 / LambdaVerre
+            If K < N - 1 Then
+                Dim S As Double = Valeur(Recs, "Lame" & (K + 1)) / 1000
+                Dim Hg As Double = If(S > 0, LambdaGaz(Texte(Recs, "Lame" & (K + 1), 2), Texte(Recs, "Remplissage lame" & (K + 1), 1)) / S, 0)
+                Dim E1 As Double = Math.Max(Verres(K)(6), 1) / 100, E2 As Double = Math.Max(Verres(K + 1)(3), 1) / 100
+                Dim Hr As Double = 4 * Sigma * Math.Pow(283, 3) / (1 / E1 + 1 / E2 - 1)
+                RLame.Add(1 / (Hg + Hr))
+                R += RLame(K)
+            End If
+        Next
+        R += Rsi
+        Dim Ug As Double = 1 / R
+
+        ' Energie absorbée par chaque verre et part réémise vers l'intérieur : g = Te + somme(Aj.Rout/Rtot)
+        Dim Abs As New List(Of Double)
+        Dim Entree As Double = 100
+        Dim G As Double = Tot(0)
+        For K As Integer = 0 To N - 1
+            Abs.Add(Entree * Verres(K)(2) / 100)
+            Entree = Entree * Verres(K)(0) / 100
+            G += Abs(K) * ROut(K) / R
+        Next
+
+        ' Conditions : ensoleillement et températures (fichier des conditions spécifiques s'il en donne)
+        Dim Flux As Double = 750, TeEte As Double = 30, TeHiver As Double = -10, TiEte As Double = 25, TiHiver As Double = 20
+        For Each C As String() In Clim
+            If C.Length >= 7 AndAlso Num(C(1)) > Flux Then Flux = Num(C(1))
+            If C.Length >= 7 AndAlso C(0).Contains("_") Then
+                If Num(C(4)) > TeEte Then TeEte = Num(C(4))
+                If C(4).Trim <> "" AndAlso Num(C(4)) < TeHiver Then TeHiver = Num(C(4))
+            End If
+        Next
+
+        Dim H As Double = Valeur(Recs, "Hauteur"), Lg As Double = Valeur(Recs, "Largeur")
+        Dim Petit As Double = Math.Max(1, Math.Min(H, Lg)) / 1000, Grand As Double = Math.Max(1, Math.Max(H, Lg)) / 1000
+        Dim StorePresent As Boolean = Texte(Recs, "Store present", 1).Contains("TRUE")
+
+        ' ----- Rapport -----
+        Lignes.Add("SyneFen - Note de calcul")
+        Lignes.Add("Projet : " & Texte(Recs, "Projet/RéférenceN"))
+        Lignes.Add("Vitrage : " & Texte(Recs, "Vitrage"))
+        Lignes.Add("Description : " & Texte(Recs, "Description"))
+        Lignes.Add("Dimensions : " & Txt(H) & " x " & Txt(Lg) & " mm, inclinaison " & Txt(Valeur(Recs, "Inclinaison")))
+        For K As Integer = 0 To N - 1
+            Lignes.Add("Verre " & (K + 1) & " : " & Noms(K) & " (" & Texte(Recs, "Verre" & (K + 1), 1) & "), épaisseur " & Txt(Ep(K)) & " mm")
+            If K < N - 1 Then Lignes.Add("Lame " & (K + 1) & " : " & Txt(Valeur(Recs, "Lame" & (K + 1))) & " mm, " & Texte(Recs, "Lame" & (K + 1), 2) & " " & Texte(Recs, "Remplissage lame" & (K + 1)))
+        Next
+        Dim Donnees As New List(Of String)(Lignes)
+        Lignes.Clear()
+
+        Section("I_Carac_energ", "Caractéristiques énergétiques du vitrage (%)", {
+            vbTab & "Transmission énergétique Te" & vbTab & Txt(Tot(0)),
+            vbTab & "Réflexion énergétique extérieure Re" & vbTab & Txt(Tot(1)),
+            vbTab & "Réflexion énergétique intérieure Re'" & vbTab & Txt(Tot(4)),
+            vbTab & "Absorption énergétique Ae" & vbTab & Txt(Tot(2))})
+        Section("Mod_Carac_lum", "Caractéristiques lumineuses du vitrage (%)", {
+            vbTab & "Transmission lumineuse TL" & vbTab & Txt(Tot(7)),
+            vbTab & "Réflexion lumineuse extérieure RL" & vbTab & Txt(Tot(8)),
+            vbTab & "Réflexion lumineuse intérieure RL'" & vbTab & Txt(Tot(10))})
+        Section("Mod_Fs_Vit", "Facteur solaire du vitrage", {
+            vbTab & "Facteur solaire g" & vbTab & Txt(G / 100)})
+
+        ' Facteur solaire de baie : sans store, puis avec store (le store filtre le rayonnement entrant)
+        Dim Baie As New List(Of String)
+        Baie.AddRange(BlocBaie("Sans store", G, Tot(7), Tot(0), Ug, H, Lg))
+        If StorePresent Then
+            Dim S() As Double = Valeurs(Recs, "Energie store"), SL() As Double = Valeurs(Recs, "Lumiere store")
+            If S.Length >= 3 And SL.Length >= 1 Then
+                Dim F As Double = (S(0) + 0.2 * S(2)) / 100
+                Baie.AddRange(BlocBaie("Avec store", G * F, Tot(7) * SL(0) / 100, Tot(0) * S(0) / 100, 1 / (1 / Ug + 0.08), H, Lg))
+            End If
+        End If
+        Section("Mod_Fs_Baie", "Facteur solaire de baie", Baie.ToArray)
+
+        Section("Mod_Coeff_U", "Coefficient U du vitrage", {
+            vbTab & "Ug (W/m².K)" & vbTab & Txt(Ug),
+            vbTab & "Résistance thermique totale (m².K/W)" & vbTab & Txt(R)})
+
+        ' Casse thermique : écart centre/bord dû à l'absorption, contrainte = 0,5.E.alpha.DeltaT
+        Dim Casse As New List(Of String)
+        For Each Saison As String In {"Eté", "Hiver"}
+            Dim Fl As Double = If(Saison = "Eté", Flux, Flux * 0.6)
+            For K As Integer = 0 To N - 1
+                Dim DT As Double = Abs(K) / 100 * Fl / (1 / Rse + 1 / Rsi)
+                Dim Sig As Double = 0.5 * 70000 * 0.000009 * DT
+                Casse.AddRange({Saison, "Verre " & (K + 1), Txt(DT), Txt(Sig), "20", If(Sig <= 20, "OK", "Trempe nécessaire")})
+            Next
+        Next
+        For K As Integer = 0 To N - 1
+            Casse.Add("Verre " & (K + 1) & " : " & Noms(K))
+        Next
+        Section("Mod_Casse_Therm", "Casse thermique (écart de température K, contrainte MPa, admissible MPa)", Casse.ToArray)
+
+        ' Températures des verres : source de chaleur absorbée à chaque verre + écart intérieur/extérieur
+        Dim Tmax As New List(Of String)
+        Tmax.Add("Store")
+        For K As Integer = 0 To N - 1
+            Tmax.Add("Verre " & (K + 1) & " face ext (°C)")
+            Tmax.Add("Verre " & (K + 1) & " face int (°C)")
+        Next
+        Dim TLame As New List(Of Double)
+        For Each Saison As String In {"Eté", "Hiver"}
+            Dim Tex As Double = If(Saison = "Eté", TeEte, TeHiver), Tin As Double = If(Saison = "Eté", TiEte, TiHiver)
+            Dim Fl As Double = If(Saison = "Eté", Flux, 0)
+            Tmax.Add(Saison)
+            Tmax.Add(If(StorePresent, Txt(Tex + Fl * 0.3 * Rse * 2), "-"))
+            Dim Tv As New List(Of Double)
+            For K As Integer = 0 To N - 1
+                Dim T As Double = Tex + (Tin - Tex) * ROut(K) / R
+                For J As Integer = 0 To N - 1
+                    Dim Q As Double = Abs(J) / 100 * Fl
+                    T += Q * If(K <= J, ROut(K) * (R - ROut(J)), ROut(J) * (R - ROut(K))) / R
+                Next
+                Tv.Add(T)
+                Tmax.Add(Txt(T + Ep(K) / 2000))
+                Tmax.Add(Txt(T - Ep(K) / 2000))
+            Next
+            If Saison = "Eté" Then
+                For K As Integer = 0 To N - 2
+                    TLame.Add((Tv(K) + Tv(K + 1)) / 2)
+                Next
+            End If
+        Next
+        For K As Integer = 0 To N - 1
+            Tmax.Add("Verre " & (K + 1) & " : " & Noms(K))
+        Next
+        Tmax.Add("Existance_chassis_coul")
+        Tmax.Add("Coefficient d'absorption du châssis : " & Txt(Valeur(Recs, "Absorption chassis")))
+        Tmax.Add("Existance_chassis_coul")
+        Section("Mod_Tmax", "Températures maximales des verres", Tmax.ToArray)
+
+        ' Joint de scellement : surpression des lames (gaz parfait à volume constant + altitude), charge linéique
+        Dim Joint As New List(Of String)
+        Dim Alt As Double = Valeur(Recs, "Altitude")
+        For K As Integer = 0 To TLame.Count - 1
+            Dim DP As Double = 101325 * (TLame(K) - 20) / 293 + 12 * Alt
+            Joint.AddRange({"Eté", "Lame " & (K + 1), Txt(TLame(K)), Txt(DP), Txt(DP * Petit / 4 / 1000), If(Math.Abs(DP * Petit / 4 / 1000) <= 2, "OK", "A vérifier")})
+        Next
+        Joint.Add("Valeurs : lame, température (°C), surpression (Pa), effort sur le joint (daN/cm), verdict")
+        Section("Mod_Joint_scellmt", "Joint de scellement", Joint.ToArray)
+
+        ' Collage VEC : hauteur de joint = pression de vent x demi petit côté / contrainte admissible 0,14 MPa
+        Dim Pv As Double = Valeur(Recs, "Pression de vent normale"), PvX As Double = Valeur(Recs, "Pression de vent extreme")
+        Dim Vec As New List(Of String)
+        Vec.AddRange({"Eté", "Hauteur de collage (mm)", Txt(Math.Max(6, PvX * Petit / 2 / 140000 * 1000)), "Epaisseur (mm)", "6", Txt(TeEte)})
+        Vec.Add("Effort au vent normal (daN/cm)" & vbTab & Txt(Pv * Petit / 2 / 1000))
+        Section("Mod_Joint_Scellm_Collage_VEC", "Collage VEC", Vec.ToArray)
+
+        ' Contraintes et flèches : plaque rectangulaire appuyée, charge partagée selon e³
+        Dim Fl3 As New List(Of String)
+        Fl3.AddRange({"Type de verre", "CD", "LD"})
+        For K As Integer = 0 To 3
+            If K < N Then Fl3.AddRange({"Verre " & (K + 1), "50", "20"}) Else Fl3.AddRange({"", "", ""})
+        Next
+        Dim Rap As Double = Petit / Grand
+        Dim Beta As Double = 0.75 / (1 + 1.61 * Rap ^ 3), Alpha As Double = 0.142 / (1 + 2.21 * Rap ^ 3)
+        Dim SommeE3 As Double = Ep.Sum(Function(X) X ^ 3)
+        Dim Neige As Double = Valeur(Recs, "Charge de neige normale") * 10
+        For Each Cas As String() In {New String() {"Vent normal", Txt(Pv)}, New String() {"Vent extrême", Txt(PvX)}, New String() {"Neige", Txt(Neige)}}
+            Dim P As Double = Num(Cas(1))
+            Fl3.Add("Cas de charge") : Fl3.Add("Type") : Fl3.Add("Pression (Pa)")
+            For K As Integer = 0 To N - 1
+                Fl3.Add("Contrainte verre " & (K + 1) & " (MPa)")
+                If K < 3 Then Fl3.Add("Flèche verre " & (K + 1)) : Fl3.Add("(mm)") Else Fl3.Add("Flèche verre " & (K + 1) & " (mm)")
+            Next
+            Fl3.AddRange({Cas(0), "ELU", Cas(1)})
+            Dim Fleche As New List(Of Double)
+            For K As Integer = 0 To N - 1
+                Dim Pk As Double = If(SommeE3 > 0, P * Ep(K) ^ 3 / SommeE3, 0)
+                Dim T As Double = Math.Max(Ep(K), 1) / 1000
+                Fl3.Add(Txt(Beta * Pk * Petit ^ 2 / T ^ 2 / 1000000))
+                Fleche.Add(Alpha * Pk * Petit ^ 4 / (70000000000.0 * T ^ 3) * 1000)
+                Fl3.Add(Txt(Fleche(K)))
+            Next
+            Fl3.AddRange({Cas(0), "ELS", Cas(1), Txt(If(N > 0, Fleche(0), 0)), Txt(If(N > 0, Fleche(N - 1), 0))})
+        Next
+        Fl3.Add("Flèche admissible (mm) : " & Txt(Petit * 1000 / 60))
+        Section("Mod_Contr_Fleche", "Contraintes et flèches", Fl3.ToArray)
+
+        ' ----- Fichiers -----
+        Dim Dossier As String = Fichier("Donnees_Resultats")
+        Directory.CreateDirectory(Dossier)
+        Dim Tout As New List(Of String)(Donnees)
+        Tout.AddRange(Lignes)
+        File.WriteAllLines(Path.Combine(Dossier, "Donnees_et_Resultats_detail.txt"), Tout)
+        File.WriteAllLines(Path.Combine(Dossier, "Note_Calc.txt"), Tout)
+        File.WriteAllLines(Path.Combine(Dossier, "Resultats_Simple.txt"), Lignes)
+        Dim Resultats As List(Of String) = (From L In Lignes Where Not L.StartsWith("Mod_") And Not L.StartsWith("I_Carac") And L <> "Existance_chassis_coul" Select L).ToList
+        EcrirePdf(Path.Combine(Dossier, "Donnees1.pdf"), Donnees)
+        EcrirePdf(Path.Combine(Dossier, "Resultats_detail1.pdf"), Resultats)
+        EcrirePdf(Path.Combine(Dossier, "Resultats_Simple1.pdf"), Resultats)
+        EcrirePdf(Path.Combine(Dossier, "Note_Calc1.pdf"), Donnees.Concat(Resultats).ToList)
+        EcrirePdf(Path.Combine(Dossier, "Donnees_et_Resultats_detail1.pdf"), Donnees.Concat(Resultats).ToList)
+    End Sub
+
+    ''' <summary>A section: marker, title, lines (one value each), a blank line, marker again.</summary>
+    Sub Section(ByVal Marque As String, ByVal Titre As String, ByVal Contenu() As String)
+        Lignes.Add(Marque)
+        Lignes.Add(Titre)
+        Lignes.AddRange(Contenu)
+        Lignes.Add("")
+        Lignes.Add(Marque)
+    End Sub
+
+    ''' <summary>20 cells of the bay grid: 4 rows of 3 cells, then 4 rows of 2 cells, then a separating line.</summary>
+    Function BlocBaie(ByVal Cas As String, ByVal G As Double, ByVal Tl As Double, ByVal Te As Double, ByVal U As Double, ByVal H As Double, ByVal L As Double) As String()
+        Return {Cas, "Facteur solaire g", Txt(G / 100),
+                "", "Transmission lumineuse TL (%)", Txt(Tl),
+                "", "Transmission énergétique Te (%)", Txt(Te),
+                "", "Coefficient U (W/m².K)", Txt(U),
+                "Apports solaires été (W/m²)", Txt(G / 100 * 750),
+                "Apports solaires hiver (W/m²)", Txt(G / 100 * 300),
+                "Surface vitrée (m²)", Txt(H * L / 1000000),
+                "Dimensions (mm)", Txt(H) & " x " & Txt(L), ""}
+    End Function
+
+    ''' <summary>Conductivity of the gap's gas (W/m.K), mixed by the percentages of the filling text when it gives them.</summary>
+    Function LambdaGaz(ByVal Gaz As String, ByVal Remplissage As String) As Double
+        Dim Noms() As String = {"Air", "Argon", "Krypton", "X"}
+        Dim Lambdas() As Double = {0.025, 0.0168, 0.009, 0.0054}
+        Dim Somme As Double = 0, Part As Double = 0
+        For I As Integer = 0 To 3
+            Dim M As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(Remplissage, Noms(I) & "\D*?(\d+)\s*%", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If M.Success Then Somme += Num(M.Groups(1).Value) * Lambdas(I) : Part += Num(M.Groups(1).Value)
+        Next
+        If Part > 0 Then Return Somme / Part
+        For I As Integer = 1 To 3
+            If Gaz.IndexOf(Noms(I), StringComparison.OrdinalIgnoreCase) >= 0 Then Return Lambdas(I)
+        Next
+        Return Lambdas(0)
+    End Function
+
+End Module
