@@ -10,7 +10,7 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
     ''' Copies the computed energy and light values, the designation, the thickness and the
     ''' composition into the open entry window, then closes this window.
     ''' </summary>
-    Private Sub cmdVerreFilm02_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdVerreFilm02_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm02.Click
 
         ' Nothing is transferred unless Test_saisie_du_vitrage is True. The window is closed and
         ' Fenetre_Ver_Film is cleared in every case.
@@ -71,7 +71,7 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
         Fenetre_Ver_Film = False
     End Sub
 
-    Private Sub cmdVerreFilm03_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdVerreFilm03_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm03.Click
 
     End Sub
 
@@ -79,7 +79,7 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
     ''' Checks the entries, writes the spectral input file and the standard input file, runs the
     ''' calculation, and enables the spectral views when the output file exists.
     ''' </summary>
-    Private Sub cmdVerreFilm04_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdVerreFilm04_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm04.Click
 
         ' Both entry windows are closed before validation, so they stay closed even when an entry
         ' is rejected.
@@ -147,7 +147,7 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
     ''' Opens the entry window that matches the calculation type, fills it with the computed
     ''' results, and closes this window.
     ''' </summary>
-    Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm05.Click
 
         ' Any exception in the transfer is caught and ignored, so a failure part way through
         ' leaves the fields filled up to that point and this window open.

@@ -342,7 +342,7 @@ Public Class FormatData
     ''' </summary>
     Private Sub TabLine_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabLine.Paint
         '' Dessing du ligne Line
-        e.Graphics.DrawLine(Declarations.the_pen_line, gbxLineSample.Location.X * 4, gbxLineSample.Location.Y + gbxLineSample.Height / 2, gbxLineSample.Width - 2 * gbxLineSample.Location.X, gbxLineSample.Location.Y + gbxLineSample.Height / 2)
+        e.Graphics.DrawLine(Declarations.the_pen_line, gbxLineSample.Location.X * 4, CSng(gbxLineSample.Location.Y + gbxLineSample.Height / 2), gbxLineSample.Width - 2 * gbxLineSample.Location.X, CSng(gbxLineSample.Location.Y + gbxLineSample.Height / 2))
     End Sub
 
     ''' <summary>
@@ -496,9 +496,9 @@ Public Class FormatData
     ''' </summary>
     Private Sub TabAxis_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabAxis.Paint
         '' dessin du ligne Axis X
-        e.Graphics.DrawLine(Declarations.thePen_AxisX, gbxAxisXSample.Location.X * 4, gbxAxisXSample.Location.Y + gbxAxisXSample.Height / 2, gbxAxisXSample.Width - 2 * gbxAxisXSample.Location.X, gbxAxisXSample.Location.Y + gbxAxisXSample.Height / 2)
+        e.Graphics.DrawLine(Declarations.thePen_AxisX, gbxAxisXSample.Location.X * 4, CSng(gbxAxisXSample.Location.Y + gbxAxisXSample.Height / 2), gbxAxisXSample.Width - 2 * gbxAxisXSample.Location.X, CSng(gbxAxisXSample.Location.Y + gbxAxisXSample.Height / 2))
         '' Dessing du ligne Axis Y
-        e.Graphics.DrawLine(Declarations.thePen_AxisY, gbxAxisYSample.Location.X + gbxAxisYSample.Width / 2, gbxAxisYSample.Location.Y + 10, gbxAxisYSample.Location.X + gbxAxisYSample.Width / 2, gbxAxisYSample.Location.Y + gbxAxisYSample.Height - 5)
+        e.Graphics.DrawLine(Declarations.thePen_AxisY, CSng(gbxAxisYSample.Location.X + gbxAxisYSample.Width / 2), gbxAxisYSample.Location.Y + 10, CSng(gbxAxisYSample.Location.X + gbxAxisYSample.Width / 2), gbxAxisYSample.Location.Y + gbxAxisYSample.Height - 5)
     End Sub
 
     ''' <summary>

@@ -147,7 +147,7 @@ Partial Public Class frmCompositionVitrage
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         TabControl_Graphic_PDF_DAT.SelectedTab = Tabpage_Graphic
         Tabpage_Graphic.Visible = False

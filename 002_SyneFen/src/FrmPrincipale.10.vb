@@ -393,7 +393,7 @@ Partial Public Class FrmPrincipale
             frmChooseStore.ControlStore.TypeOfSeach = 0
             frmChooseStore.ControlStore.StringPath = My.Application.Info.DirectoryPath & "\Base VD_Stores\"
             frmChooseStore.Show()
-            frmChooseVerre.Activate()
+            frmChooseStore.Activate()
             frmChooseStore.Tag = cboStore03.Text
             frmChooseStore.Text = TradText108
         End If

@@ -555,6 +555,7 @@ Partial Class FrmPrincipale
         Me.Node_resultats.Expanded = True
         Me.Node_resultats.Image = CType(resources.GetObject("Node_resultats.Image"), System.Drawing.Image)
         Me.Node_resultats.Name = "Node_resultats"
+        Me.Node_resultats.Nodes.AddRange(New DevComponents.AdvTree.Node() {Me.Node_resultats_Energetiques, Me.Node_resultats_CoefficientUVitrage, Me.Node_resultats_Lumineuses, Me.Node_resultats_FacteurSolaireVitrage, Me.Node_resultats_FacteurSolairedeBaie, Me.Node_resultats_ContraintesetFlechesNV65, Me.Node_resultats_Jointdescellement, Me.Node_resultats_CollageVEC, Me.Node_Thermique_TemperatureMaximales, Me.Node_resultats_CasseThermique, Me.Node_thermique_Diagnostic})
         Me.Node_resultats.Text = "<b> résultats  </b>"
         '
         'No_Outils

@@ -100,9 +100,9 @@ Partial Public Class FrmPrincipale
 
             Dim k As Short
             Dim i As Short
-            For i = 1 To T_grdMecanique00.RowCount - 1 'pour les lignes du grid
+            For i = 0 To T_grdMecanique00.RowCount - 1 'pour les lignes du grid
                 For k = 0 To T_grdMecanique00.ColumnCount - 1 'pour les colonnes du grid
-                    T_grdMecanique00.Rows(0).Cells(k).Value = "" 'Efface les coefficients de sécurité 2 A
+                    T_grdMecanique00.Rows(i).Cells(k).Value = "" 'Efface les coefficients de sécurité 2 A
                 Next k
             Next i
 

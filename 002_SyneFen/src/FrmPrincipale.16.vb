@@ -413,7 +413,7 @@ Partial Public Class FrmPrincipale
 
             If Inclinaison_projet <= 50 Then
                 ' Column 0 shows the normal and extreme coefficient, not the accidental one.
-                T_grdMecanique01.Rows(4).Cells(0).Value = VB6.Format(cpn20Ce02, "# ##0")
+                T_grdMecanique01.Rows(4).Cells(0).Value = VB6.Format(cpn20Ce02, "0.0")
                 T_grdMecanique01.Rows(4).Cells(1).Value = VB6.Format(Pe_2010_3_0_2, "# ##0")
                 T_grdMecanique01.Rows(4).Cells(2).Value = VB6.Format(Pe_2010_3_0, "# ##0")
                 T_grdMecanique01.Rows(4).Cells(3).Value = VB6.Format(Pa_2010_3_0, "# ##0")

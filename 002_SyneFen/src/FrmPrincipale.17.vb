@@ -176,7 +176,7 @@ Partial Public Class FrmPrincipale
             '------------------------------------------------------------------------------------------------------------------
             If Inclinaison_projet <= 75 Then
                 'Pressions normales et extrêmes
-                T_grdMecanique01.Rows(5).Cells(0).Value = Format(d_pondération_q_Normale, "# ##0")
+                T_grdMecanique01.Rows(5).Cells(0).Value = Format(d_pondération_q_Normale, "0.0")
 
                 ' The "# ##0" format rounds to whole numbers, so a factor of 0.75 in cell 0 above
                 ' shows as 1.
@@ -337,7 +337,7 @@ Partial Public Class FrmPrincipale
             'REMPLISSAGE DU tableau avec les charges calculées
             '------------------------------------------------------------------------------------------------------------------
             'Pressions normales et extrêmes
-            T_grdMecanique01.Rows(6).Cells(0).Value = Format(d_pondération_q_Normale, "# ##0")
+            T_grdMecanique01.Rows(6).Cells(0).Value = Format(d_pondération_q_Normale, "0.0")
 
             T_grdMecanique01.Rows(6).Cells(1).Value = Format(Pn_normale_pondérée, "# ##0")
             T_grdMecanique01.Rows(6).Cells(2).Value = Format(Pn_extrême_pondérée, "# ##0")

@@ -282,9 +282,9 @@ Partial Public Class FrmPrincipale
             txtResist_ThermObstacle02.Enabled = False
             cmdModifier_Resis_Term_Obstacle02.Enabled = False
             CboMateriau01.Enabled = False
-            txtTe_obstacle00.Enabled = False
-            txtRe_obstacle00.Enabled = False
-            txtEm_obstacle00.Enabled = False
+            txtTe_obstacle01.Enabled = False
+            txtRe_obstacle01.Enabled = False
+            txtEm_obstacle01.Enabled = False
         End If
         ' The combo handler runs before the redraw, as for the first obstacle.
         CboObstacles01_SelectedIndexChanged(CboObstacles01, New System.EventArgs()) '28/10/2019
@@ -321,9 +321,9 @@ Partial Public Class FrmPrincipale
             txtResist_ThermObstacle03.Enabled = False
             cmdModifier_Resis_Term_Obstacle03.Enabled = False
             CboMateriau02.Enabled = False
-            txtTe_obstacle00.Enabled = False
-            txtRe_obstacle00.Enabled = False
-            txtEm_obstacle00.Enabled = False
+            txtTe_obstacle02.Enabled = False
+            txtRe_obstacle02.Enabled = False
+            txtEm_obstacle02.Enabled = False
         End If
         CboObstacles02_SelectedIndexChanged(CboObstacles02, New System.EventArgs())          '06/06/2013
         Draw_frmCompositionVitrage_Obstacle()
@@ -364,9 +364,9 @@ Partial Public Class FrmPrincipale
             txtResist_ThermObstacle04.Enabled = False
             cmdModifier_Resis_Term_Obstacle04.Enabled = False
             CboMateriau03.Enabled = False
-            txtTe_obstacle00.Enabled = False
-            txtRe_obstacle00.Enabled = False
-            txtEm_obstacle00.Enabled = False
+            txtTe_obstacle03.Enabled = False
+            txtRe_obstacle03.Enabled = False
+            txtEm_obstacle03.Enabled = False
         End If
         Draw_frmCompositionVitrage_Obstacle()
     End Sub
@@ -400,9 +400,9 @@ Partial Public Class FrmPrincipale
             txtResist_ThermObstacle05.Enabled = False
             cmdModifier_Resis_Term_Obstacle05.Enabled = False
             CboMateriau04.Enabled = False
-            txtTe_obstacle00.Enabled = False
-            txtRe_obstacle00.Enabled = False
-            txtEm_obstacle00.Enabled = False
+            txtTe_obstacle04.Enabled = False
+            txtRe_obstacle04.Enabled = False
+            txtEm_obstacle04.Enabled = False
         End If
         Draw_frmCompositionVitrage_Obstacle()
     End Sub

@@ -73,7 +73,7 @@ Partial Public Class FrmPrincipale
     ''' Ticking 08 clears and disables boxes 00 to 07 and shows lblInconnu instead of the city
     ''' label. Clearing 08 re-enables them, all still unchecked.
     ''' </summary>
-    Private Sub chkThermique08_CheckValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub chkThermique08_CheckValueChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkThermique08.CheckValueChanged
         If chkThermique08.CheckState = CheckState.Checked Then
             ' Rajout 07072009
             lblThermique08.Visible = True
@@ -364,18 +364,27 @@ Partial Public Class FrmPrincipale
     'Menu Outils
     Public Sub mnuAcoustique_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAcoustique.Click
     End Sub
+    Private Sub mnuAproposeVD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAproposeVD.Click
+        frmAPropoDeSyneFen.Show()
+    End Sub
+    Private Sub mnuVue2D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVue2D.Click
+        Call Draw_frmCompositionVitrage_Virtage()
+    End Sub
+    Private Sub mnuVue3D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVue3D.Click
+        Call Draw_frmCompositionVitrage_Virtage3D()
+    End Sub
     Public Sub mnuAssistance_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAssistance.Click
         FrmChoixMessagerie.Show()
     End Sub
 
-    Public Sub mnuAtelier_Verre_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAtelierVerre.Click
+    Public Sub mnuAtelier_Verre_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAtelierVerre.Click, Tbar04_AtelierVerre.Click
         ' Test_saisie_du_vitrage is cleared before the glass workshop tool is opened through its
         ' node handler.
         Test_saisie_du_vitrage = False
         no_Outils_Atelierverre_NodeClick(eventSender, eventArgs)
     End Sub
 
-    Public Sub mnuCoordonnees_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCoordonnees.Click
+    Public Sub mnuCoordonnees_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuCoordonnees.Click, Tbar05_Coordonnees.Click
         frmCoordonnees.ShowDialog()
     End Sub
 
@@ -395,7 +404,7 @@ ErrorMsg:
         End If
     End Sub
 
-    Public Sub mnuEnregistrerlogo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEnregistrerLogo.Click
+    Public Sub mnuEnregistrerlogo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEnregistrerLogo.Click, Tbar05_EnregistrerLogo.Click
         Enregistrerlogo()
     End Sub
 
@@ -573,7 +582,7 @@ ErrorMsg:
 
     End Sub
 
-    Public Sub mnuEpaisseurDTU39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEpaisseurdtu3.Click
+    Public Sub mnuEpaisseurDTU39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEpaisseurdtu3.Click, Tbar04_EpaisseurDTU39.Click
         no_Outils_EpaisseurDTU39_NodeClick(sender, e)
     End Sub
 
@@ -585,7 +594,7 @@ ErrorMsg:
 
 
 
-    Public Sub mnuGestiondesmodules_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuGestiondesModules.Click
+    Public Sub mnuGestiondesmodules_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuGestiondesModules.Click, Tbar05_GestiondesModules.Click
         ' The path is wrapped in quotes so an install directory containing spaces still launches
         ' InfoVD.exe.
         Shell("""" & My.Application.Info.DirectoryPath & "\InfoVD.exe""", AppWinStyle.NormalFocus)

@@ -14,7 +14,7 @@ Partial Public Class FrmPrincipale
     ''' Starts the updater in the current interface language, or signals an updater that is already
     ''' running. Shell returns without waiting, so this menu click never blocks on the update.
     ''' </summary>
-    Public Sub mnuMiseajour_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuMiseaJour.Click
+    Public Sub mnuMiseajour_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuMiseaJour.Click, Tbar05_MiseaJour.Click
 
         Dim sCmdLine As String
         Dim Fichier As String
@@ -57,7 +57,7 @@ Partial Public Class FrmPrincipale
 
 
     End Sub
-    Public Sub mnuOptionImpression_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOptionsImpression.Click
+    Public Sub mnuOptionImpression_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOptionsImpression.Click, Tbar05_OptionImpression.Click
         ' Uses the form's default instance and shows it modeless. While it is open, further clicks
         ' act on that same instance instead of creating a new one.
         frmOptionsImpression.Show()

@@ -196,7 +196,7 @@ Partial Public Class FrmPrincipale
 					txtEspace_BasObstacle02.Text = ""
 					txtEspace_LatObstacle02.Text = ""
 					txtResist_ThermObstacle03.Text = ""
-					CboMateriau01.SelectedIndex = -1
+					CboMateriau02.SelectedIndex = -1
 					txtTe_obstacle02.Text = ""
 					txtRe_obstacle02.Text = ""
 					txtEm_obstacle02.Text = ""
@@ -380,7 +380,7 @@ Partial Public Class FrmPrincipale
 					txtEspace_BasObstacle02.Text = ""
 					txtEspace_LatObstacle02.Text = ""
 					txtResist_ThermObstacle03.Text = ""
-					CboMateriau01.SelectedIndex = -1
+					CboMateriau02.SelectedIndex = -1
 					txtTe_obstacle02.Text = ""
 					txtRe_obstacle02.Text = ""
 					txtEm_obstacle02.Text = ""
@@ -471,7 +471,7 @@ Partial Public Class FrmPrincipale
 	''' Saves straight to the current project path when one is known. Otherwise it asks for a path
 	''' and keeps it in sPathSave, so later saves skip the dialog.
 	''' </summary>
-	Public Sub mnuEnregistrer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEnregistrer.Click
+	Public Sub mnuEnregistrer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuEnregistrer.Click, Tbar02_Enregistrer.Click
 		Dim PathFileOpen_File_Log As String
 		Dim fent As Short
 		Dim reponse As Short

@@ -156,4 +156,65 @@ Partial Public Class FrmPrincipale
 
 		Call Test_Allege_Obst()
 	End Sub
+
+	' Gap 00 (the third gap of a 4-pane unit), as cboGaz01 and cboGaz02.
+	Private Sub cboGaz00_SelectedIndexChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles cboGaz00.SelectedIndexChanged
+
+		If Encoursdechargement = True Then Exit Sub
+
+		If cboStore00.Items.Count > 2 And cboStore00.SelectedIndex > 0 And cboStore00.SelectedIndex < cboStore00.Items.Count - 1 Then
+			If cboGaz00.SelectedIndex = 2 Or cboGaz01.SelectedIndex = 2 Or cboGaz02.SelectedIndex = 2 Then
+				cboStore04.Visible = True
+				cboStore04.Items.Clear()
+				cboStore04.Items.Add(TradText102)
+				cboStore04.Items.Add(TradText103)
+				cboStore04.SelectedIndex = 0
+			Else
+				cboStore04.Visible = False
+			End If
+		Else
+			cboStore04.Visible = False
+		End If
+
+		If cboGaz00.Text = TradText162 Or cboGaz01.Text = TradText162 Or cboGaz02.Text = TradText162 Then
+			chkDisposition04.Enabled = False
+		Else
+			Call Test_Chassis_Coulissant()
+		End If
+
+		A_index = 0
+
+		Dim tagIndex As Short = -1
+		Select Case cboGaz00.SelectedIndex
+			Case 0
+				lblPourcentageDAire00.Text = TradText002
+				Call Draw_frmCompositionVitrage_Virtage()
+				D_LameDaireVentile = False
+				Index_cboGaz00 = 0
+			Case 1
+				tagIndex = 0
+				frmRemplissageLameDAir.Tag = tagIndex
+				If flagGaz00 = True Then frmRemplissageLameDAir.Show()
+				Index_cboGaz00 = 1
+			Case 2
+				If cboGaz01.SelectedIndex <> 2 And cboGaz02.SelectedIndex <> 2 Then
+					If flagGaz00 = True Then frmLameDAireVentile.Show()
+					frmLameDAireVentile.Tag = 0
+					Index_Lame_Ventile = 0
+					Index_cboGaz00 = 2
+				Else
+					MsgBox(TradText199)
+					cboGaz00.SelectedIndex = 0
+				End If
+		End Select
+
+		If cboGaz00.Text = TradText162 Or cboGaz01.Text = TradText162 Or cboGaz02.Text = TradText162 Then
+			chkDisposition04.CheckState = CheckState.Unchecked
+			chkDisposition04.Enabled = False
+		Else
+			Call Test_Chassis_Coulissant()
+		End If
+
+		Call Test_Allege_Obst()
+	End Sub
 End Class

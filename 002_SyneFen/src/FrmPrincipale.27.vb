@@ -21,7 +21,7 @@ Partial Public Class FrmPrincipale
 
         Dim name_categ As String
         Dim iriv As Object
-        Dim line, ligneStoreVerre, lignemateriau As String
+        Dim line, ligneStoreVerre, ligneMat As String
         Dim LineVerre() As Object
         Dim nxfile, N_file_verre, N_file_mat As Object
         Dim Cpt, CptLigneStoreVerre, CptLigneMateriau As Short
@@ -348,15 +348,15 @@ Partial Public Class FrmPrincipale
                 CptLigneMateriau = CptLigneMateriau + 1
                 ReDim Preserve materiau(CptLigneMateriau)
                 ReDim Preserve LigneMateriau(CptLigneMateriau)
-                lignemateriau = LineInput(N_file_mat)
+                ligneMat = LineInput(N_file_mat)
 
                 xstart = 1
-                ixList = InStr(lignemateriau, Chr(9))
+                ixList = InStr(ligneMat, Chr(9))
                 ' Same split as for the tints: the material name is the text before the first tab,
                 ' and the rest of the line goes to LigneMateriau.
-                materiau(CptLigneMateriau - 1) = Mid(lignemateriau, xstart, ixList - xstart)
+                materiau(CptLigneMateriau - 1) = Mid(ligneMat, xstart, ixList - xstart)
                 xstart = ixList
-                LigneMateriau(CptLigneMateriau - 1) = Microsoft.VisualBasic.Right(lignemateriau, Microsoft.VisualBasic.Len(lignemateriau) - xstart)
+                LigneMateriau(CptLigneMateriau - 1) = Microsoft.VisualBasic.Right(ligneMat, Microsoft.VisualBasic.Len(ligneMat) - xstart)
 
             Loop
             FileClose(N_file_mat)

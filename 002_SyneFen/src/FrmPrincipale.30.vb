@@ -23,7 +23,7 @@ Partial Public Class FrmPrincipale
 	'---------------------------------------------------------
 	'Sub mnuNouveau_Click()
 	'---------------------------------------------------------
-	Public Sub mnuNouveau_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuNouveau.Click
+	Public Sub mnuNouveau_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuNouveau.Click, Tbar02_Nouveau.Click
 		' The flag stays False for the whole reset and is set back only after Nouveau returns.
 		Declarations.isVDLoaded = False
 		Call Nouveau()
@@ -200,7 +200,7 @@ Partial Public Class FrmPrincipale
 	'---------------------------------------------------------
 	'Public Sub mnuouvrir_Click()
 	'---------------------------------------------------------
-	Public Sub mnuouvrir_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOuvrir.Click
+	Public Sub mnuouvrir_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuOuvrir.Click, Tbar02_Ouvrir.Click
 		
 		Dim sFileNameLog, sLog, MyInstDirOpen As String
 		

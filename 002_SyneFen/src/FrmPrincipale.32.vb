@@ -551,7 +551,7 @@ Partial Public Class FrmPrincipale
     End Sub
 
 
-    Private Sub txtDisposition04_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub txtDisposition04_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtDisposition04.TextChanged
 
         If Not IsNumeric(Replace(Me.txtDisposition11.Text, ".", ",")) Then
             Me.txtDisposition11.Text = "90"
@@ -584,7 +584,7 @@ Partial Public Class FrmPrincipale
     End Sub
 
 
-    Private Sub txtDisposition05_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub txtDisposition05_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtDisposition05.TextChanged
 
         If Not IsNumeric(Replace(Me.txtDisposition11.Text, ".", ",")) Then
             ' Unlike most dimension handlers, this one warns with a message box before restoring
@@ -689,7 +689,7 @@ Partial Public Class FrmPrincipale
 
 
 
-    Private Sub txtDisposition08_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub txtDisposition08_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtDisposition08.TextChanged
 
         If Not IsNumeric(Replace(Me.txtDisposition11.Text, ".", ",")) Then
             ' Also warns with a message box before restoring "90".

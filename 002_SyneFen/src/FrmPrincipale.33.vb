@@ -222,7 +222,7 @@ Partial Public Class FrmPrincipale
 		' Widths are copied to obstacles 00 to 02 and heights to obstacles 03 and 04, each only
 		' when that obstacle is ticked and its type index matches.
 		If OptObstacle01.Checked = True Then 
-			If chkObstacles00.CheckState = System.Windows.Forms.CheckState.Checked And CboObstacles00.SelectedIndex <> 0 Then 
+			If chkObstacles00.CheckState = System.Windows.Forms.CheckState.Checked And CboObstacles00.SelectedIndex = 0 Then 
 				txtLargeurObstacle00.Text = txtDisposition00.Text 
 			End If 
 			
@@ -259,7 +259,7 @@ Partial Public Class FrmPrincipale
 		
 		If OptObstacle01.Checked = True Then 
 			
-			If chkObstacles00.CheckState = System.Windows.Forms.CheckState.Checked And CboObstacles00.SelectedIndex <> 0 Then 
+			If chkObstacles00.CheckState = System.Windows.Forms.CheckState.Checked And CboObstacles00.SelectedIndex = 0 Then 
 				txtLargeurObstacle00.Text = txtDisposition00.Text 
 			End If 
 			
@@ -483,13 +483,13 @@ Partial Public Class FrmPrincipale
 	End Sub
 	
 	
-	Private Sub txtEm_obstacle03_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEm_obstacle03_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEm_obstacle03.TextChanged
 		txtEm_obstacle03.Text = getNum(txtEm_obstacle03.Text)
 		txtEm_obstacle03.SelectionStart = Len(txtEm_obstacle03.Text)
 		If IsNumeric(Replace(txtEm_obstacle03.Text, ".", ",")) = False AndAlso txtEm_obstacle03.Text <> "" Then MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
 	End Sub
 	
-	Private Sub txtEm_obstacle04_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtEm_obstacle04_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtEm_obstacle04.TextChanged
 		txtEm_obstacle04.Text = getNum(txtEm_obstacle04.Text)
 		txtEm_obstacle04.SelectionStart = Len(txtEm_obstacle04.Text)
 		If IsNumeric(Replace(txtEm_obstacle04.Text, ".", ",")) = False AndAlso txtEm_obstacle04.Text <> "" Then MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)

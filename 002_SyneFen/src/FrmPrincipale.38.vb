@@ -152,10 +152,10 @@ Partial Public Class FrmPrincipale
             If Val(getNum(txtStore00.Text)) < Val(getNum(txtStore01.Text)) Then
                 txtStore01.Text = getNum(txtStore00.Text)
             End If
-            If Val(txtStore00.Text) < Val(txtStore02.Text) Then
+            If Val(getNum(txtStore00.Text)) < Val(getNum(txtStore02.Text)) Then
                 txtStore02.Text = getNum(txtStore00.Text)
             End If
-            If Val(txtStore00.Text) < Val(txtStore03.Text) Then
+            If Val(getNum(txtStore00.Text)) < Val(getNum(txtStore03.Text)) Then
                 txtStore03.Text = getNum(txtStore00.Text)
             End If
         End If

@@ -176,4 +176,20 @@ Partial Public Class FrmPrincipale
         ' Show is modeless, so this method returns while the dialog is still open.
         frmCondRemplissage.Show()
     End Function
+
+    ''' <summary>
+    ''' A click on a condition row opens its group in frmCondRemplissage: rows 0 to 2 alone, rows
+    ''' 3 and 4 together, then blocks of four (Index = first row + 1, as ConnaitreDebut gives).
+    ''' </summary>
+    Private Sub T_MSFlexGridCondition_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles T_MSFlexGridCondition.Click
+        If T_MSFlexGridCondition.CurrentRow Is Nothing Then Exit Sub
+        Dim Ligne As Short = T_MSFlexGridCondition.CurrentRow.Index
+        If Ligne <= 2 Then
+            RecupCondition(1, Ligne)
+        ElseIf Ligne <= 4 Then
+            RecupCondition(2, Ligne)
+        Else
+            RecupCondition(4, ConnaitreDebut(Ligne + 1))
+        End If
+    End Sub
 End Class

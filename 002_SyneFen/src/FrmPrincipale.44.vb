@@ -186,6 +186,35 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
+    ''' <summary>
+    ''' Each result node selects its own tab of TabControl_Resultats (casse thermique of 4 panes on Tab_Verre4).
+    ''' </summary>
+    Private Sub Node_resultats_Tab_NodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Node_resultats_Energetiques.NodeClick, Node_resultats_CoefficientUVitrage.NodeClick, Node_resultats_Lumineuses.NodeClick, Node_resultats_FacteurSolaireVitrage.NodeClick, Node_resultats_FacteurSolairedeBaie.NodeClick, Node_resultats_ContraintesetFlechesNV65.NodeClick, Node_resultats_Jointdescellement.NodeClick, Node_resultats_CollageVEC.NodeClick, Node_Thermique_TemperatureMaximales.NodeClick, Node_resultats_CasseThermique.NodeClick, Node_thermique_Diagnostic.NodeClick
+        If sender Is Node_resultats_Energetiques Then
+            TabControl_Resultats.SelectedTab = Tab_Energetiques
+        ElseIf sender Is Node_resultats_CoefficientUVitrage Then
+            TabControl_Resultats.SelectedTab = Tab_CoefficientUVitrage
+        ElseIf sender Is Node_resultats_Lumineuses Then
+            TabControl_Resultats.SelectedTab = Tab_Lumineuses
+        ElseIf sender Is Node_resultats_FacteurSolaireVitrage Then
+            TabControl_Resultats.SelectedTab = Tab_FacteurSolaireVitrage
+        ElseIf sender Is Node_resultats_FacteurSolairedeBaie Then
+            TabControl_Resultats.SelectedTab = Tab_FacteurSolairedeBaie
+        ElseIf sender Is Node_resultats_ContraintesetFlechesNV65 Then
+            TabControl_Resultats.SelectedTab = Tab_ContraintesetFlechesNV65
+        ElseIf sender Is Node_resultats_Jointdescellement Then
+            TabControl_Resultats.SelectedTab = Tab_Jointdescellement
+        ElseIf sender Is Node_resultats_CollageVEC Then
+            TabControl_Resultats.SelectedTab = Tab_CollageVEC
+        ElseIf sender Is Node_Thermique_TemperatureMaximales Then
+            TabControl_Resultats.SelectedTab = Tab_TemperaturesMaximales
+        ElseIf sender Is Node_resultats_CasseThermique Then
+            If Val(cboNbVerre.Text) = 4 Then TabControl_Resultats.SelectedTab = Tab_Verre4 Else TabControl_Resultats.SelectedTab = Tab_CasseThermique
+        ElseIf sender Is Node_thermique_Diagnostic Then
+            TabControl_Resultats.SelectedTab = Tab_DTU39P3
+        End If
+    End Sub
+
     Private Sub No_Projet_NodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles No_Projet.NodeClick
         count5 = count5 + 1
 

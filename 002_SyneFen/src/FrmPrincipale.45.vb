@@ -155,9 +155,9 @@ Partial Public Class FrmPrincipale
             Next nRow
 
             'Second case : check if coefs thermiques are filled
-            If (chkTypesDeCalculs01.Checked Or chkTypesDeCalculs01.Checked Or chkTypesDeCalculs02.Checked) Then
+            If (chkTypesDeCalculs00.Checked Or chkTypesDeCalculs01.Checked Or chkTypesDeCalculs02.Checked) Then
                 ' Rows 0 to 4, columns 3 to 7, hold the thermal coefficients. They are checked
-                ' only when calculation type 01 or 02 is selected.
+                ' only when calculation type 00, 01 or 02 is selected.
                 For nRow = 0 To 4
                     For nCol = 3 To 7
                         If (T_MSFlexGridCondition.Rows(nRow).Cells(nCol).Value = " ") Then
@@ -270,7 +270,7 @@ Partial Public Class FrmPrincipale
     ''' <summary>
     ''' Steps the bar once per tick. When it reaches Maximum, the timer stops and the bar is hidden.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         prgLongProcess.PerformStep()
 
         If prgLongProcess.Value >= prgLongProcess.Maximum Then
@@ -297,7 +297,7 @@ Partial Public Class FrmPrincipale
     ''' The PDF tab is prepared only when results were clicked before and no run has happened yet.
     ''' Otherwise the tabulated data view is shown.
     ''' </summary>
-    Private Sub Check_PDF_CheckValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Check_PDF_CheckValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check_PDF.CheckedChanged
         'If pdf reporting is checked and data already get then data disapear
 
         If (count_click_result <> 0 And count_run = 0) Then
@@ -309,6 +309,17 @@ Partial Public Class FrmPrincipale
             TabControl_Resultats.SelectedTab = Tab_PDF
         Else
             Check_ShowTab.show_Tab_Data()
+        End If
+    End Sub
+
+    Private Sub Check_Disposition_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check_Disposition.CheckedChanged
+        ' Same exclusion as Check_Graphic and Check_DAT.
+        If Check_Disposition.Checked Then
+            Check_Graphic.Enabled = False
+            Check_DAT.Enabled = False
+        Else
+            Check_Graphic.Enabled = True
+            Check_DAT.Enabled = True
         End If
     End Sub
 

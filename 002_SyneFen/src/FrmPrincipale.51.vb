@@ -169,7 +169,7 @@ Partial Public Class FrmPrincipale
         End If
     End Sub
 
-    Private Sub FrmPrincipale_ReSize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub FrmPrincipale_ReSize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize, DockSite01_Proprietes.Resize, DockSite02_Proprietes.Resize
         ' Layout is skipped while the total thickness label is empty or the window is 170 px wide
         ' or less.
         If Not lblEpaisseurTotal.Text = "" And Me.Width > 170 Then
@@ -205,13 +205,13 @@ Partial Public Class FrmPrincipale
         flagGaz00 = True
     End Sub
 
-    Private Sub chkAtelierVerre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkAtelierVerre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAtelierVerre.CheckedChanged
         If chkAtelierVerre.CheckState = CheckState.Checked Then
             Call no_Outils_Atelierverre_NodeClick(sender, e)
         End If
     End Sub
 
-    Private Sub chkEpaisseurDTU39_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkEpaisseurDTU39_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEpaisseurDTU39.CheckedChanged
         Call no_Outils_EpaisseurDTU39_NodeClick(sender, e)
     End Sub
 
@@ -299,7 +299,7 @@ Partial Public Class FrmPrincipale
         ShowForm(frmExport_Util, 1)
     End Sub
 
-    Private Sub Check_SpectralGlobal_CheckValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Check_SpectralGlobal_CheckValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check_SpectralGlobal.CheckedChanged
         If Check_SpectralGlobal.Checked = True Then
             TradText406 = "Abs" : TradText407 = "Ref"
             flagSpectraGlobal = True

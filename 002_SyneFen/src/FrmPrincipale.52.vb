@@ -22,7 +22,7 @@ Partial Public Class FrmPrincipale
 
     '''''Check the check button of vitrage type calcul with spectra''
     '''''
-    Private Sub chkTypesDeCalculs13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkTypesDeCalculs13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkTypesDeCalculs13.CheckedChanged
 
         ' Runs before either branch, so it applies both when spectral mode turns on and when it
         ' turns off.
@@ -176,7 +176,7 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
-    Private Sub btnSpectral03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSpectral03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpectral03.Click
 
         ' Each spectral button does the same steps for its own pane, ID, labels and inverse slot.
         Declarations.flagSpectraGlobal = 0 'This variable is use to show unique spectra
@@ -206,7 +206,7 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
-    Private Sub btnSpectral02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSpectral02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpectral02.Click
 
         Declarations.flagSpectraGlobal = 0 'This variable is use to show unique spectra
 
@@ -226,7 +226,7 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
-    Private Sub btnSpectral01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSpectral01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpectral01.Click
 
         Declarations.flagSpectraGlobal = 0 'This variable is use to show unique spectra
 
@@ -245,7 +245,7 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
-    Private Sub btnSpectral00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSpectral00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpectral00.Click
 
         Declarations.flagSpectraGlobal = 0 'This variable is use to show unique spectra
 
@@ -280,16 +280,16 @@ Partial Public Class FrmPrincipale
         End If
 
     End Sub
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         ' Both exit paths go through mnuQuitter_Click, so quitting is handled in one place.
         Call mnuQuitter_Click(sender, e)
     End Sub
 
-    Private Sub noExit_NodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub noExit_NodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles noExit.NodeClick
         Call mnuQuitter_Click(sender, e)
     End Sub
 
-    Private Sub Check_GlassAssembly_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Check_GlassAssembly_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Check_GlassAssembly.CheckedChanged
         'set the strNameTableSQL to spectral_energy to get the glass in the good place
         If Check_GlassAssembly.CheckState = System.Windows.Forms.CheckState.Checked Then
             strNameTableSQL = "spectral_energy"
@@ -304,7 +304,7 @@ Partial Public Class FrmPrincipale
     End Sub
 
 #End Region
-    Private Sub mnuRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRestore.Click
         Dim iRep As Short
         Dim strFrom As String
         Dim strTo As String
@@ -351,7 +351,7 @@ DefaultExist:
     End Sub
 
 #Region "Form"
-    Private Sub cmdProjet02_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdProjet02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdProjet02.Click
 
         Dim strHelp As String
 
@@ -384,7 +384,7 @@ DefaultExist:
 
     End Sub
 
-    Private Sub btnAttention_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAttention_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAttention.Click
 
         'Open instruction 5.71
         Dim strHelpPdf As String

@@ -167,7 +167,7 @@ Partial Public Class FrmPrincipale
         checkInputTextbox(txtRadiateur04)
     End Sub
 
-    Private Sub btnShowObstacle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnShowObstacle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowObstacle.Click
         ' MsgBox returns a MsgBoxResult, compared with vbYes. Choosing No changes nothing.
         Dim rep_Inst As Short = MsgBox(TradText441, vbYesNo + vbCritical + vbQuestion, textVersion)
         If rep_Inst = vbYes Then
@@ -186,7 +186,7 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
-    Private Sub cmdThermiqueToDifine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdThermiqueToDifine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdThermiqueToDifine.Click
         frmMapWorld.Show()
 
     End Sub
@@ -236,11 +236,6 @@ Partial Public Class FrmPrincipale
             Write_File_Log(Log_File, MyDoc)
             Load_Menu_File_Opened()
             Draw_frmCompositionVitrage_Virtage()
-
-            ' If openDialogOpen is Nothing at this point, Dispose throws and the empty Catch skips
-            ' every step below, including the checkbox replays and Grisage_Clef.
-            openDialogOpen.Dispose()
-            openDialogOpen = Nothing
 
             ' Loading values raises no CheckValueChanged event for a box whose state does not
             ' change, so each unchecked box's handler is called directly. This brings its

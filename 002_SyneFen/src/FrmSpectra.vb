@@ -393,7 +393,7 @@ Public Class FrmSpectra
 
 
             For i = 0 To 10 Step 1
-                e.Graphics.DrawLine(thePen_AxisX, LastX_Spectra * WSpace, (HInterval * i + 50) * HSpace, (CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace, (HInterval * i + 50) * HSpace)
+                e.Graphics.DrawLine(thePen_AxisX, CSng(LastX_Spectra * WSpace), CSng((HInterval * i + 50) * HSpace), CSng((CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace), CSng((HInterval * i + 50) * HSpace))
                 e.Graphics.DrawString(100 - i * 10, Glazing_font, brushText, (LastX_Spectra - 30) * WSpace, (HInterval * i + 45) * HSpace)
             Next
 
@@ -404,10 +404,10 @@ Public Class FrmSpectra
             ' 180, … 580.
             Dim WInterval As Integer = Pict_Spectra_Width / 5
 
-            e.Graphics.DrawLine(thePen_AxisY, LastX_Spectra * WSpace, 50 * HSpace, LastX_Spectra * WSpace, (Pict_Spectra_Height + 50) * HSpace)
+            e.Graphics.DrawLine(thePen_AxisY, CSng(LastX_Spectra * WSpace), CSng(50 * HSpace), CSng(LastX_Spectra * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
             e.Graphics.DrawString((iPoint(1)) * 5, Glazing_font, brushText, (LastX_Spectra - 10) * WSpace, (HInterval * 10 + 60) * HSpace)
             For i = 1 To 5 Step 1
-                e.Graphics.DrawLine(thePen_AxisY, (WInterval * i + LastX_Spectra) * WSpace, 50 * HSpace, (WInterval * i + LastX_Spectra) * WSpace, (Pict_Spectra_Height + 50) * HSpace)
+                e.Graphics.DrawLine(thePen_AxisY, CSng((WInterval * i + LastX_Spectra) * WSpace), CSng(50 * HSpace), CSng((WInterval * i + LastX_Spectra) * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
                 ' iPoint holds wavelength / 5, so i times the iPoint span equals one fifth of the
                 ' real span per tick. Example: 300 to 2500 nm gives iPoint 60 and 500, and tick 1
                 ' reads 440 + 300 = 740.
@@ -421,12 +421,12 @@ Public Class FrmSpectra
             rtbTitleSpectra.Width = CSng((CSng(((Pict_Spectra_Width + LastX_Spectra - 2) * WSpace)) - CSng((LastX_Spectra * WSpace))))
             rtbTitleSpectra.Location = New Point(CSng((LastX_Spectra * WSpace)), CSng(CSng(50 * HSpace - 1.2 * HInterval) - CSng((12))))
 
-            e.Graphics.DrawLine(thePen_Coordinate, LastX_Spectra * WSpace, (HInterval * 10 + 50) * HSpace, (CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace, (HInterval * 10 + 50) * HSpace)
-            e.Graphics.DrawLine(thePen_Coordinate, LastX_Spectra * WSpace, 50 * HSpace, LastX_Spectra * WSpace, (Pict_Spectra_Height + 50) * HSpace)
+            e.Graphics.DrawLine(thePen_Coordinate, CSng(LastX_Spectra * WSpace), CSng((HInterval * 10 + 50) * HSpace), CSng((CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace), CSng((HInterval * 10 + 50) * HSpace))
+            e.Graphics.DrawLine(thePen_Coordinate, CSng(LastX_Spectra * WSpace), CSng(50 * HSpace), CSng(LastX_Spectra * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
         Else
 
             For i = 0 To 10 Step 1
-                e.Graphics.DrawLine(thePen_AxisX, LastX_Spectra * WSpace, (HInterval * i + 50) * HSpace, (CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace, (HInterval * i + 50) * HSpace)
+                e.Graphics.DrawLine(thePen_AxisX, CSng(LastX_Spectra * WSpace), CSng((HInterval * i + 50) * HSpace), CSng((CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace), CSng((HInterval * i + 50) * HSpace))
                 e.Graphics.DrawString(100 - i * 10, Glazing_font, brushText, (LastX_Spectra - 30) * WSpace, (HInterval * i + 45) * HSpace)
             Next
 
@@ -435,11 +435,11 @@ Public Class FrmSpectra
             txtAXisX.Font = New Font(Me.Font.Name, CInt(Me.Font.Size * HSpace), FontStyle.Bold)
             Dim WInterval As Integer = Pict_Spectra_Width / 5
 
-            e.Graphics.DrawLine(thePen_AxisY, LastX_Spectra * WSpace, 50 * HSpace, LastX_Spectra * WSpace, (Pict_Spectra_Height + 50) * HSpace)
+            e.Graphics.DrawLine(thePen_AxisY, CSng(LastX_Spectra * WSpace), CSng(50 * HSpace), CSng(LastX_Spectra * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
             e.Graphics.DrawString((iPoint(1) * 5), Glazing_font, brushText, (LastX_Spectra - 10) * WSpace, (HInterval * 10 + 60) * HSpace)
 
             For i = 1 To 5 Step 1
-                e.Graphics.DrawLine(thePen_AxisY, (WInterval * i + LastX_Spectra) * WSpace, 50 * HSpace, (WInterval * i + LastX_Spectra) * WSpace, (Pict_Spectra_Height + 50) * HSpace)
+                e.Graphics.DrawLine(thePen_AxisY, CSng((WInterval * i + LastX_Spectra) * WSpace), CSng(50 * HSpace), CSng((WInterval * i + LastX_Spectra) * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
                 e.Graphics.DrawString((i * (iPoint(numRow - 2) - iPoint(1)) + iPoint(1) * 5), Glazing_font, brushText, (WInterval * i + LastX_Spectra - 10) * WSpace, (HInterval * 10 + 60) * HSpace)
             Next
 
@@ -450,8 +450,8 @@ Public Class FrmSpectra
             rtbTitleSpectra.Width = CSng((CSng(((Pict_Spectra_Width + LastX_Spectra - 2) * WSpace)) - CSng((LastX_Spectra * WSpace))))
             rtbTitleSpectra.Location = New Point(CSng((LastX_Spectra * WSpace)), CSng(CSng(50 * HSpace - 1.2 * HInterval) - CSng((12))))
 
-            e.Graphics.DrawLine(thePen_Coordinate, LastX_Spectra * WSpace, (HInterval * 10 + 50) * HSpace, (CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace, (HInterval * 10 + 50) * HSpace)
-            e.Graphics.DrawLine(thePen_Coordinate, LastX_Spectra * WSpace, 50 * HSpace, LastX_Spectra * WSpace, (Pict_Spectra_Height + 50) * HSpace)
+            e.Graphics.DrawLine(thePen_Coordinate, CSng(LastX_Spectra * WSpace), CSng((HInterval * 10 + 50) * HSpace), CSng((CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace), CSng((HInterval * 10 + 50) * HSpace))
+            e.Graphics.DrawLine(thePen_Coordinate, CSng(LastX_Spectra * WSpace), CSng(50 * HSpace), CSng(LastX_Spectra * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
         End If
     End Sub
 

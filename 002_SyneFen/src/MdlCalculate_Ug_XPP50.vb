@@ -1648,6 +1648,7 @@ CELANOUS:
         FI = PYB(1)
         HE = PYB(2)
         HI = PYB(3)
+        Hi_lu = HI
         TE = PYB(4)
         TI = PYB(5)
         ' The spectral switch is read only for this file name. Other inputs leave SpectralIndex at

@@ -77,7 +77,7 @@ Partial Module MdlEnCours
         WriteIniFile(Filename, "FrmPrincipale", "Charge_neige_base01.Text", (FrmPrincipale.Charge_neige_base01.Text))
         WriteIniFile(Filename, "FrmPrincipale", "Charge_neige_base00.Text", (FrmPrincipale.Charge_neige_base00.Text))
 
-        WriteIniFile(Filename, "FrmPrincipale", "cboMecanique04.Text", (FrmPrincipale.lblEpaisseurDeVerre02.Text))
+        WriteIniFile(Filename, "FrmPrincipale", "cboMecanique04.Text", (FrmPrincipale.cboMecanique04.Text))
         WriteIniFile(Filename, "FrmPrincipale", "txtMecanique00.Text", (FrmPrincipale.txtMecanique00.Text))
 
         WriteIniFile(Filename, "FrmPrincipale", "cboFabricant02.Text", (FrmPrincipale.cboFabricant02.Text))

@@ -101,7 +101,7 @@ Module Recherche_Dans_Base_Vitrages_GlassAssembly
                     ' Tabs are stripped from the list text because a field produced by splitting
                     ' on tabs can never contain one.
                     If Enreg(18) = Replace(frmRechercheVerre_GlassAssemblyUtil.ListRechercheFournisseur.SelectedItem.ToString, vbTab, "") And _
-                        Enreg(1) = Replace(frmRechercheVerre_XPP50.ListRechercheVerre.SelectedItem.ToString, vbTab, "") Then
+                        Enreg(1) = Replace(frmRechercheVerre_GlassAssemblyUtil.ListRechercheVerre.SelectedItem.ToString, vbTab, "") Then
 
                         ' The composition is built the same way in both modes. Only the field 19
                         ' filter differs.

@@ -39,7 +39,7 @@ Module Recherche_Dans_Base_Vitrages_XPP50
         NomFic = Dir(PATHTEMP + "\Base Utilisateur\Vitrages\*.vdd")
         Do While NomFic <> ""
             ' Compare mode 1 is a text comparison, so an upper-case ".VDD" also matches.
-            If InStr(NomFic, ".vdd", 1) > 0 Then
+            If InStr(NomFic, ".vdd", CompareMethod.Text) > 0 Then
 
                 Dim NomFicLoc As String
                 ' This handle stays open while RemplirTable_XPP50 opens the same file again under

@@ -205,14 +205,15 @@ Partial Module Text
         Dim Path As String = PATHTEMP & "\" & "Cdt_Clim_Specifiques"
         Dim NomFichier As String = Path & "\" & "Cdt_Clim_Ut.Tmp"
 
-        ' Any exception from here on, such as a missing VD.Tmp or Cdt_Clim_Ut.Tmp when copying, is
-        ' caught and ends the procedure with no message and no result shown.
+        ' Any exception from here on is caught and ends the procedure with no message and no
+        ' result shown.
         Try
 
             ' The snapshots must be taken before Init is handed VD.Tmp, so that the comparison
-            ' below reflects what Init wrote.
-            FileCopy(Chem, PATHTEMP & "\" & "VD_temp.Tmp")
-            FileCopy(NomFichier, Path & "\" & "Cdt_Clim_Ut_temp.Tmp")
+            ' below reflects what Init wrote. A file not yet written has no snapshot, so the
+            ' comparison fails and the full generation runs.
+            If System.IO.File.Exists(Chem) Then FileCopy(Chem, PATHTEMP & "\" & "VD_temp.Tmp")
+            If System.IO.File.Exists(NomFichier) Then FileCopy(NomFichier, Path & "\" & "Cdt_Clim_Ut_temp.Tmp")
             Récup_Enregistrement_Params.Init(Chem, [Date], Heure, Langage)
 
             ' Only when both files equal their snapshots are the existing results shown, and

@@ -281,7 +281,7 @@ Partial Public Class UserControl1
 
                 ElseIf data = "Verre 2:" Then
                     Verre2 = Verre2 + 1
-                    If Verre1 = 1 Then
+                    If Verre2 = 1 Then
                         rtbDoc.Text &= data
                         For i = 1 To 11
                             data = sr.ReadLine

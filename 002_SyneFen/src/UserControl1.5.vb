@@ -332,7 +332,7 @@ Partial Public Class UserControl1
 
                 ElseIf InputLine = "Verre 2:" Then
                     num_liste = CStr(CDbl(num_liste) + 1)
-                    If CDbl(num_list) = 1 Then
+                    If CDbl(num_liste) = 1 Then
                         rtbDoc.Text = rtbDoc.Text & InputLine
                         For i = 1 To 11
                             InputLine = strmreader.ReadLine()

@@ -146,29 +146,29 @@ Partial Public Class frmCompositionVitrage
                     If verres_air(i) = 1 Then
                         ' Evol 18/02/2009
                         ' On dessine les traits de stylo
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (200), echelle * (LastX - 100), echelle * (400))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (200)), CSng(echelle * (LastX - 100)), CSng(echelle * (400)))
                         ' Surlignage
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (600), echelle * (LastX - 100), echelle * (800))
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (1000), echelle * (LastX - 100), echelle * (1200))
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (1400), echelle * (LastX - 100), echelle * (1600))
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (1800), echelle * (LastX - 100), echelle * (2000))
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (2200), echelle * (LastX - 100), echelle * (2400))
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (2600), echelle * (LastX - 100), echelle * (2800))
-                        e.Graphics.DrawLine(Pen2, echelle * (LastX - 100), echelle * (3000), echelle * (LastX - 100), echelle * (3200))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (600)), CSng(echelle * (LastX - 100)), CSng(echelle * (800)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (1000)), CSng(echelle * (LastX - 100)), CSng(echelle * (1200)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (1400)), CSng(echelle * (LastX - 100)), CSng(echelle * (1600)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (1800)), CSng(echelle * (LastX - 100)), CSng(echelle * (2000)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (2200)), CSng(echelle * (LastX - 100)), CSng(echelle * (2400)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (2600)), CSng(echelle * (LastX - 100)), CSng(echelle * (2800)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (LastX - 100)), CSng(echelle * (3000)), CSng(echelle * (LastX - 100)), CSng(echelle * (3200)))
 
                     ElseIf verres_air(i) = 2 Then
                         ' Evol 18/02/2009
                         pt_Gauche_Droit = LastX + EpNorm * Verre_Renamed(i, 1)
                         ' On dessine les traits de stylo
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (200), echelle * (pt_Gauche_Droit + 100), echelle * (400))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (200)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (400)))
                         ' Surlignage
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (600), echelle * (pt_Gauche_Droit + 100), echelle * (800))
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (1000), echelle * (pt_Gauche_Droit + 100), echelle * (1200))
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (1400), echelle * (pt_Gauche_Droit + 100), echelle * (1600))
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (1800), echelle * (pt_Gauche_Droit + 100), echelle * (2000))
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (2200), echelle * (pt_Gauche_Droit + 100), echelle * (2400))
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (2600), echelle * (pt_Gauche_Droit + 100), echelle * (2800))
-                        e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + 100), echelle * (3000), echelle * (pt_Gauche_Droit + 100), echelle * (3200))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (600)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (800)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (1000)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (1200)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (1400)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (1600)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (1800)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (2000)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (2200)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (2400)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (2600)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (2800)))
+                        e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (3000)), CSng(echelle * (pt_Gauche_Droit + 100)), CSng(echelle * (3200)))
 
                     ElseIf verres_air(i) = 3 Then
 
@@ -183,15 +183,15 @@ Partial Public Class frmCompositionVitrage
                             ' 30, pane 4 and gap 16 give eau = 480 and pt = LastX + 120 + 240.
                             pt_Gauche_Droit = LastX + EpNorm * Verre_Renamed(i, 1) + eau / 2
                             ' On dessine les traits de stylo
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (200), echelle * (pt_Gauche_Droit), echelle * (400))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (200)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (400)))
                             ' Surlignage
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (600), echelle * (pt_Gauche_Droit), echelle * (800))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (1000), echelle * (pt_Gauche_Droit), echelle * (1200))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (1400), echelle * (pt_Gauche_Droit), echelle * (1600))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (1800), echelle * (pt_Gauche_Droit), echelle * (2000))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (2200), echelle * (pt_Gauche_Droit), echelle * (2400))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (2600), echelle * (pt_Gauche_Droit), echelle * (2800))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (3000), echelle * (pt_Gauche_Droit), echelle * (3200))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (600)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (800)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1000)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1200)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1400)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1600)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1800)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2000)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2200)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2400)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2600)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2800)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (3000)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (3200)))
 
 
                         Else
@@ -200,15 +200,15 @@ Partial Public Class frmCompositionVitrage
 
                             pt_Gauche_Droit = LastX + EpNorm * Verre_Renamed(i, 1) + eau / 2
                             ' On dessine les traits de stylo
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (200), echelle * (pt_Gauche_Droit), echelle * (400))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (200)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (400)))
                             ' Surlignage
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (600), echelle * (pt_Gauche_Droit), echelle * (800))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (1000), echelle * (pt_Gauche_Droit), echelle * (1200))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (1400), echelle * (pt_Gauche_Droit), echelle * (1600))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (1800), echelle * (pt_Gauche_Droit), echelle * (2000))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (2200), echelle * (pt_Gauche_Droit), echelle * (2400))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (2600), echelle * (pt_Gauche_Droit), echelle * (2800))
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit), echelle * (3000), echelle * (pt_Gauche_Droit), echelle * (3200))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (600)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (800)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1000)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1200)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1400)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1600)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (1800)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2000)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2200)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2400)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2600)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (2800)))
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (3000)), CSng(echelle * (pt_Gauche_Droit)), CSng(echelle * (3200)))
                         End If
 
                     End If
@@ -321,30 +321,30 @@ Partial Public Class frmCompositionVitrage
 
                             pt_Gauche_Droit = LastX + EpNorm * Verre_Renamed(i, 1) + eau / 2
                             ' On dessine les traits de stylo
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (300 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (300 + eau_S)) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (300 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (300 + eau_S))) ' 23/05/2009
                             ' Surlignage
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (700 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (700 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (1100 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (1100 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (1500 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (1500 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (1900 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (1900 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (2300 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (2300 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (2700 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (2700 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (3100 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (3100 + eau_S)) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (700 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (700 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (1100 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (1100 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (1500 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (1500 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (1900 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (1900 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (2300 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (2300 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (2700 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (2700 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (3100 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (3100 + eau_S))) ' 23/05/2009
 
                         Else
                             eau = EpNorm * Ep_Air(i)
 
                             pt_Gauche_Droit = LastX + EpNorm * Verre_Renamed(i, 1) + eau / 2
                             ' On dessine les traits de stylo
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (300 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (300 + eau_S)) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (300 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (300 + eau_S))) ' 23/05/2009
                             ' Surlignage
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (700 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (700 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (1100 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (1100 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (1500 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (1500 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (1900 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (1900 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (2300 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (2300 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (2700 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (2700 + eau_S)) ' 23/05/2009
-                            e.Graphics.DrawLine(Pen2, echelle * (pt_Gauche_Droit + appui_S), echelle * (3100 - eau_S), echelle * (pt_Gauche_Droit - appui_S), echelle * (3100 + eau_S)) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (700 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (700 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (1100 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (1100 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (1500 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (1500 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (1900 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (1900 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (2300 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (2300 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (2700 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (2700 + eau_S))) ' 23/05/2009
+                            e.Graphics.DrawLine(Pen2, CSng(echelle * (pt_Gauche_Droit + appui_S)), CSng(echelle * (3100 - eau_S)), CSng(echelle * (pt_Gauche_Droit - appui_S)), CSng(echelle * (3100 + eau_S))) ' 23/05/2009
                         End If
 
                     End If

@@ -252,9 +252,9 @@ Partial Public Class frmCompositionVitrage
                     mypen.Width = 1
                     mypen.Color = Vitrage_color
                     If boolOptLameDaire02 = False Then
-                        e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2)), (Coef_desire * 1200), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 100)), (Coef_desire * 1500))
-                        e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2)), (Coef_desire * 1200), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 100)), (Coef_desire * 1500))
-                        e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 100)), (Coef_desire * 1500), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 100)), (Coef_desire * 1500))
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2)), CSng(Coef_desire * 1200), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 100)), CSng(Coef_desire * 1500))
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2)), CSng(Coef_desire * 1200), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 100)), CSng(Coef_desire * 1500))
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 100)), CSng(Coef_desire * 1500), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 100)), CSng(Coef_desire * 1500))
 
                         Draw_Air(e, Triangle_Spacer)
                     End If
@@ -281,24 +281,24 @@ Partial Public Class frmCompositionVitrage
                             ' dessin de la lame ventilée forcée avec rejet vers ext
                             mypen.Width = 3
                             mypen.Color = Vitrage_color
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), (Coef_desire * 150))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), (Coef_desire * 250))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), (Coef_desire * 150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), (Coef_desire * 250))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), CSng(Coef_desire * 150))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), CSng(Coef_desire * 250))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 250)), CSng(Coef_desire * 150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), CSng(Coef_desire * 250))
                         Else
                             ' dessin de la lame ventilée forcée avec rejet vers int
                             mypen.Width = 3
                             mypen.Color = Vitrage_color
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), (Coef_desire * 150))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), (Coef_desire * 250))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), (Coef_desire * 150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), (Coef_desire * 250))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), CSng(Coef_desire * 150))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), CSng(Coef_desire * 250))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 250)), CSng(Coef_desire * 150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), CSng(Coef_desire * 250))
                         End If
                     Else ' dessin de la lame simple
                         mypen.Width = 4
                         If boolOptLameDaire02 = False Then
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), (Coef_desire * 1550), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), (Coef_desire * 1550))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), (Coef_desire * 1700), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), (Coef_desire * 1700))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), (Coef_desire * 1850), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), (Coef_desire * 1850))
-                            e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), (Coef_desire * 2000), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), (Coef_desire * 2000))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), CSng(Coef_desire * 1550), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), CSng(Coef_desire * 1550))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), CSng(Coef_desire * 1700), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), CSng(Coef_desire * 1700))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), CSng(Coef_desire * 1850), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), CSng(Coef_desire * 1850))
+                            e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 50)), CSng(Coef_desire * 2000), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 50)), CSng(Coef_desire * 2000))
                         End If
 
                         mypen.Color = Text_color
@@ -325,16 +325,16 @@ Partial Public Class frmCompositionVitrage
                             If LV_NatRej = 0 Then
                                 mypen.Width = 3
                                 mypen.Color = Vitrage_color
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), (Coef_desire * 150))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 350)), (Coef_desire * 250))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), (Coef_desire * 150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 350)), (Coef_desire * 250))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), CSng(Coef_desire * 150))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 350)), CSng(Coef_desire * 250))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), CSng(Coef_desire * 150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 350)), CSng(Coef_desire * 250))
                             Else
                                 ' dessin de la lame ventilée non forcée avec rejet vers int
                                 mypen.Width = 3
                                 mypen.Color = Vitrage_color
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), (Coef_desire * 150))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), (Coef_desire * 350), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 350)), (Coef_desire * 250))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), (Coef_desire * 150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 350)), (Coef_desire * 250))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), CSng(Coef_desire * 150))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), CSng(Coef_desire * 350), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 350)), CSng(Coef_desire * 250))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), CSng(Coef_desire * 150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 350)), CSng(Coef_desire * 250))
                             End If
 
                             ' The inlet arrow sits under the pane bottom (y 3850 to 4150). 0
@@ -343,16 +343,16 @@ Partial Public Class frmCompositionVitrage
                                 ' dessin de la lame non ventilée avec ventilée vers ext
                                 mypen.Width = 3
                                 mypen.Color = Vitrage_color
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), (Coef_desire * 4150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), (Coef_desire * 3850))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), (Coef_desire * 4150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), (Coef_desire * 4000))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), (Coef_desire * 3850), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), (Coef_desire * 4000))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), CSng(Coef_desire * 4150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), CSng(Coef_desire * 3850))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), CSng(Coef_desire * 4150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), CSng(Coef_desire * 4000))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 400)), CSng(Coef_desire * 3850), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 + 200)), CSng(Coef_desire * 4000))
                             Else
                                 ' dessin de la lame ventilée non forcée avec ventilation vers int
                                 mypen.Width = 3
                                 mypen.Color = Vitrage_color
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), (Coef_desire * 4150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), (Coef_desire * 4000))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), (Coef_desire * 4150), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), (Coef_desire * 3850))
-                                e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), (Coef_desire * 3850), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), (Coef_desire * 4000))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), CSng(Coef_desire * 4150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), CSng(Coef_desire * 4000))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), CSng(Coef_desire * 4150), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), CSng(Coef_desire * 3850))
+                                e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 400)), CSng(Coef_desire * 3850), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - 200)), CSng(Coef_desire * 4000))
                             End If
                         End If
                     End If
@@ -399,8 +399,8 @@ Partial Public Class frmCompositionVitrage
                     ' half the width keeps the stroke inside the 500 to 3500 pane height.
                     mypen.Width = 36
                     mypen.Color = Border_color
-                    e.Graphics.DrawLine(mypen, (Coef_desire * Height_Temp - 0.1), (Coef_desire * 500 + mypen.Width / 2), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) - 9) + 1.1), (Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
-                    e.Graphics.DrawLine(mypen, (Coef_desire * Height_Temp - 0.1), (Coef_desire * 3500 - mypen.Width / 2), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) - 9) + 1.1), (Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
+                    e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 0.1), CSng(Coef_desire * 500 + mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) - 9) + 1.1), CSng(Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
+                    e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 0.1), CSng(Coef_desire * 3500 - mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) - 9) + 1.1), CSng(Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
                     mypen.Width = 1
                     PictComp.ForeColor = System.Drawing.ColorTranslator.FromOle(16711680)
                 Else
@@ -410,14 +410,14 @@ Partial Public Class frmCompositionVitrage
                         e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 10, (Coef_desire * 1800))      ' texte jointif
                         mypen.Width = 36
                         mypen.Color = Border_color
-                        e.Graphics.DrawLine(mypen, (Coef_desire * Height_Temp - 0.1), (Coef_desire * 500 + mypen.Width / 2), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) - 9) + 1 + 0.1), (Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
-                        e.Graphics.DrawLine(mypen, (Coef_desire * Height_Temp - 0.1), (Coef_desire * 3500 - mypen.Width / 2), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) - 9) + 1 + 0.1), (Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 0.1), CSng(Coef_desire * 500 + mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) - 9) + 1 + 0.1), CSng(Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 0.1), CSng(Coef_desire * 3500 - mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) - 9) + 1 + 0.1), CSng(Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
                     Else
                         e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 1800))      ' texte jointif
                         mypen.Width = 36
                         mypen.Color = Border_color
-                        e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp)), (Coef_desire * 500 + mypen.Width / 2), (Coef_desire * (Height_Temp + (Scale_Temp * 50) - 10)), (Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
-                        e.Graphics.DrawLine(mypen, (Coef_desire * (Height_Temp)), (Coef_desire * 3500 - mypen.Width / 2), (Coef_desire * (Height_Temp + (Scale_Temp * 50) - 10)), (Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp)), CSng(Coef_desire * 500 + mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * 50) - 10)), CSng(Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
+                        e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp)), CSng(Coef_desire * 3500 - mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * 50) - 10)), CSng(Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
                     End If
                 End If
             End If
@@ -453,12 +453,12 @@ Partial Public Class frmCompositionVitrage
             If Verre_Renamed(I, 1) <> 0 Then
                 If Emn(I, 1) < 30 Then
                     ' dessine premier chassis
-                    e.Graphics.DrawLine(mypen, (Coef_desire * Height_Temp - 1), (Coef_desire * 500), (Coef_desire * Height_Temp - 1), (Coef_desire * 3500))
+                    e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 1), CSng(Coef_desire * 500), CSng(Coef_desire * Height_Temp - 1), CSng(Coef_desire * 3500))
                 End If
                 Height_Temp = Height_Temp + Scale_Temp * Verre_Renamed(I, 1)    ' face intérieure
 
                 If Emn(I, 2) < 30 Then
-                    e.Graphics.DrawLine(mypen, (Coef_desire * Height_Temp - 1), (Coef_desire * 500), (Coef_desire * Height_Temp - 1), (Coef_desire * 3500))
+                    e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 1), CSng(Coef_desire * 500), CSng(Coef_desire * Height_Temp - 1), CSng(Coef_desire * 3500))
 
                 End If
 

@@ -115,7 +115,7 @@ Partial Public Class frmCompositionVitrage
                     ' 1.5 = 34.5.
                     penVitrage.Width = penVitrage.Width / 2 - 1.5
                     myBrush.SetBlendTriangularShape(0.5F)
-                    e.Graphics.FillRectangle(myBrush, ZoomFenetre * LastX, ZoomFenetre * (200), penVitrage.Width, CSng(ZoomFenetre * (3200)) - CSng(ZoomFenetre * (200)))
+                    e.Graphics.FillRectangle(myBrush, CSng(ZoomFenetre * LastX), CSng(ZoomFenetre * (200)), penVitrage.Width, CSng(ZoomFenetre * (3200)) - CSng(ZoomFenetre * (200)))
 
                     ' The thickness label is centred under its layer at height 3500, then nudged 5
                     ' px left.
@@ -145,7 +145,7 @@ Partial Public Class frmCompositionVitrage
                 penVitrage.Width = ZoomFenetre * ObsWidth * Verre_Renamed(i, j)
 
                 myBrush.SetBlendTriangularShape(0.5F)
-                e.Graphics.FillRectangle(myBrush, ZoomFenetre * LastX, ZoomFenetre * (200), penVitrage.Width, CSng(ZoomFenetre * (3200)) - CSng(ZoomFenetre * (200)))
+                e.Graphics.FillRectangle(myBrush, CSng(ZoomFenetre * LastX), CSng(ZoomFenetre * (200)), penVitrage.Width, CSng(ZoomFenetre * (3200)) - CSng(ZoomFenetre * (200)))
 
                 LastX = LastX + ObsWidth * Verre_Renamed(i, j)
             End If
@@ -201,9 +201,9 @@ Partial Public Class frmCompositionVitrage
                     penVitrage.Color = Declarations.Vitrage_color
 
                     If boolOptLameDaire02 = False Then
-                        e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2)), ZoomFenetre * 900, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 100), ZoomFenetre * 1200)
-                        e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2)), ZoomFenetre * 900, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 100), ZoomFenetre * 1200)
-                        e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 100), ZoomFenetre * 1200, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 100), ZoomFenetre * 1200)
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2))), CSng(ZoomFenetre * 900), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 100)), CSng(ZoomFenetre * 1200))
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2))), CSng(ZoomFenetre * 900), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 100)), CSng(ZoomFenetre * 1200))
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 100)), CSng(ZoomFenetre * 1200), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 100)), CSng(ZoomFenetre * 1200))
 
 
                         'Draw Image in Air 
@@ -239,17 +239,17 @@ Partial Public Class frmCompositionVitrage
                             penVitrage.Width = 3
                             penVitrage.Color = Declarations.Vitrage_color
                             '       -Right
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250), ZoomFenetre * (150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250), ZoomFenetre * (-50))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250), ZoomFenetre * (150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 400), ZoomFenetre * (50))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250), ZoomFenetre * (-50), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 400), ZoomFenetre * (50))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250)), CSng(ZoomFenetre * (150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250)), CSng(ZoomFenetre * (-50)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250)), CSng(ZoomFenetre * (150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 400)), CSng(ZoomFenetre * (50)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 250)), CSng(ZoomFenetre * (-50)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 400)), CSng(ZoomFenetre * (50)))
                         Else
                             'Dessin Forcage
                             penVitrage.Width = 3
                             penVitrage.Color = Declarations.Vitrage_color
                             '       -Right
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250), ZoomFenetre * (150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250), ZoomFenetre * (-50))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250), ZoomFenetre * (150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 400), ZoomFenetre * (50))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250), ZoomFenetre * (-50), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 400), ZoomFenetre * (50))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250)), CSng(ZoomFenetre * (150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250)), CSng(ZoomFenetre * (-50)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250)), CSng(ZoomFenetre * (150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 400)), CSng(ZoomFenetre * (50)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 250)), CSng(ZoomFenetre * (-50)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 400)), CSng(ZoomFenetre * (50)))
                         End If
 
                     Else
@@ -258,10 +258,10 @@ Partial Public Class frmCompositionVitrage
                         ' boolOptLameDaire02 is True.
                         penVitrage.Width = 4
                         If boolOptLameDaire02 = False Then
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50), ZoomFenetre * (1350), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50), ZoomFenetre * (1350))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50), ZoomFenetre * (1500), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50), ZoomFenetre * (1500))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50), ZoomFenetre * (1650), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50), ZoomFenetre * (1650))
-                            e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50), ZoomFenetre * (1800), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50), ZoomFenetre * (1800))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50)), CSng(ZoomFenetre * (1350)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50)), CSng(ZoomFenetre * (1350)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50)), CSng(ZoomFenetre * (1500)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50)), CSng(ZoomFenetre * (1500)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50)), CSng(ZoomFenetre * (1650)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50)), CSng(ZoomFenetre * (1650)))
+                            e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 50)), CSng(ZoomFenetre * (1800)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 50)), CSng(ZoomFenetre * (1800)))
                         End If
 
                         penVitrage.Color = Declarations.Text_color
@@ -297,9 +297,9 @@ Partial Public Class frmCompositionVitrage
                                 penVitrage.Width = 3
                                 penVitrage.Color = Declarations.Vitrage_color
                                 '       -Right
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200), ZoomFenetre * (-150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200), ZoomFenetre * (-350))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200), ZoomFenetre * (-150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350), ZoomFenetre * (-250))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200), ZoomFenetre * (-350), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350), ZoomFenetre * (-250))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200)), CSng(ZoomFenetre * (-150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200)), CSng(ZoomFenetre * (-350)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200)), CSng(ZoomFenetre * (-150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350)), CSng(ZoomFenetre * (-250)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 200)), CSng(ZoomFenetre * (-350)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350)), CSng(ZoomFenetre * (-250)))
 
                             Else
 
@@ -307,9 +307,9 @@ Partial Public Class frmCompositionVitrage
                                 penVitrage.Width = 3
                                 penVitrage.Color = Declarations.Vitrage_color
                                 '       -Right
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200), ZoomFenetre * (-150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200), ZoomFenetre * (-350))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200), ZoomFenetre * (-150), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350), ZoomFenetre * (-250))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200), ZoomFenetre * (-350), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350), ZoomFenetre * (-250))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200)), CSng(ZoomFenetre * (-150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200)), CSng(ZoomFenetre * (-350)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200)), CSng(ZoomFenetre * (-150)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350)), CSng(ZoomFenetre * (-250)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 200)), CSng(ZoomFenetre * (-350)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350)), CSng(ZoomFenetre * (-250)))
 
                             End If
 
@@ -319,17 +319,17 @@ Partial Public Class frmCompositionVitrage
                                 penVitrage.Width = 3
                                 penVitrage.Color = Declarations.Vitrage_color
 
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350), ZoomFenetre * (3950), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350), ZoomFenetre * (3750))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350), ZoomFenetre * (3950), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 150), ZoomFenetre * (3850))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350), ZoomFenetre * (3750), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 150), ZoomFenetre * (3850))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350)), CSng(ZoomFenetre * (3950)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350)), CSng(ZoomFenetre * (3750)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350)), CSng(ZoomFenetre * (3950)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 150)), CSng(ZoomFenetre * (3850)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 350)), CSng(ZoomFenetre * (3750)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) + 150)), CSng(ZoomFenetre * (3850)))
                             Else
                                 'Dessin Rejet consé
                                 penVitrage.Width = 3
                                 penVitrage.Color = Declarations.Vitrage_color
                                 '       -Right
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350), ZoomFenetre * (3950), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 150), ZoomFenetre * (3850))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350), ZoomFenetre * (3950), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350), ZoomFenetre * (3750))
-                                e.Graphics.DrawLine(penVitrage, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350), ZoomFenetre * (3750), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 150), ZoomFenetre * (3850))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350)), CSng(ZoomFenetre * (3950)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 150)), CSng(ZoomFenetre * (3850)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350)), CSng(ZoomFenetre * (3950)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350)), CSng(ZoomFenetre * (3750)))
+                                e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 350)), CSng(ZoomFenetre * (3750)), CSng(ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - 150)), CSng(ZoomFenetre * (3850)))
                             End If
                         End If
 
@@ -387,8 +387,8 @@ Partial Public Class frmCompositionVitrage
                         ' The pen is 36 px wide and its line is shifted by half the width, so the
                         ' spacer bar stays inside the pane span 200 to 3200 rather than straddling
                         ' the edge.
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 200 + penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1, ZoomFenetre * (200) + penVitrage.Width / 2)
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 3200 - penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1, ZoomFenetre * (3200) - penVitrage.Width / 2)
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
 
                         e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
                     Else
@@ -396,8 +396,8 @@ Partial Public Class frmCompositionVitrage
                         penVitrage.Width = 36
                         penVitrage.Color = Declarations.Border_color
 
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 200 + penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60), ZoomFenetre * (200) + penVitrage.Width / 2)
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 3200 - penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60), ZoomFenetre * (3200) - penVitrage.Width / 2)
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60)), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60)), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
 
                         e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
                     End If
@@ -411,8 +411,8 @@ Partial Public Class frmCompositionVitrage
                         penVitrage.Width = 36
                         penVitrage.Color = Declarations.Border_color
 
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 200 + penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1, ZoomFenetre * (200) + penVitrage.Width / 2)
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 3200 - penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1, ZoomFenetre * (3200) - penVitrage.Width / 2)
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
                     Else
                         e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * 50) / 2)) - 10, ZoomFenetre * (1800))
                         e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * 50) / 2)) - 10, ZoomFenetre * (3500))
@@ -421,8 +421,8 @@ Partial Public Class frmCompositionVitrage
                         penVitrage.Width = 36
                         penVitrage.Color = Declarations.Border_color
 
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 200 + penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60), ZoomFenetre * (200) + penVitrage.Width / 2)
-                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, ZoomFenetre * 3200 - penVitrage.Width / 2, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60), ZoomFenetre * (3200) - penVitrage.Width / 2)
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60)), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
+                        e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60)), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
                     End If
                 End If
             End If

@@ -34,6 +34,7 @@ Public Class frmCompositionVitrage3D
         SliderTransparent.Location = New System.Drawing.Point(ToolStrip1.Location.X + 180, ToolStrip1.Location.Y + 5)
         SliderTransparent.Size = New Size(ToolStrip1.Width - 180, SliderTransparent.Height)
         SliderTransparent.Text = "  " & SliderTransparent.Value & "%"
+        bIsLoadComplete = True
     End Sub
     Sub frmCompositionVitrage3D_Translation()
         Me.Text = sfrmCompositionVitrage3D_Text

@@ -46,7 +46,7 @@
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim resources As System.Resources.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCoordonnees))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCoordonnees))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Coord10 = New System.Windows.Forms.TextBox
         Me.Coord09 = New System.Windows.Forms.TextBox

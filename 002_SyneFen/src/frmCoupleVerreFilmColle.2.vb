@@ -5,7 +5,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Friend Class frmCoupleVerreFilmColle
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm05.Click
         frmSaisieDuVitrage.Close()
 
         Try

@@ -399,7 +399,7 @@ Partial Friend Class frmCoupleVerreFilmColle
         End If
     End Sub
 
-    Private Sub pnlSpectral_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pnlSpectral_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles pnlSpectral.Paint
         ' heso is reset before every read, because the data is read again on each repaint.
         DrawSpectral.heso = 0
         ' Until a view button sets the flag, paints read the calculation output file. Nothing in
@@ -413,7 +413,7 @@ Partial Friend Class frmCoupleVerreFilmColle
         DrawSpectral.Draw_Trains(e, pnlSpectral, glassID)
     End Sub
 
-    Private Sub btnViewSpectral1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral1_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral1.Click
         flagDrawWithSql = True
         ' The inverse flag is set before the ID test, so it changes even when slot 0 has no glass
         ' and nothing is redrawn.
@@ -428,7 +428,7 @@ Partial Friend Class frmCoupleVerreFilmColle
         End If
     End Sub
 
-    Private Sub btnViewSpectral2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral2_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral2.Click
         flagDrawWithSql = True
         ' Same as the first view button, using slot 1.
         DrawSpectral.flagInverse_Module = arrModule3_Inverse(1)
@@ -438,7 +438,7 @@ Partial Friend Class frmCoupleVerreFilmColle
         End If
     End Sub
 
-    Private Sub btnViewSpectral3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral3_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral3.Click
         flagDrawWithSql = True
         ' Same as the first view button, using slot 2.
         DrawSpectral.flagInverse_Module = arrModule3_Inverse(2)

@@ -9,7 +9,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class frmCoupleVerreFilmColle
     Inherits System.Windows.Forms.Form
 
-	Private Sub btnViewSpectral4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnViewSpectral4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnViewSpectral4.Click
         flagDrawWithSql = True
         flagInverse_Module = CByte(arrModule3_Inverse(3))
         ' Slot 3 holds no glass when this is zero or less; the flags above stay set, but glassID
@@ -20,13 +20,13 @@ Partial Friend Class frmCoupleVerreFilmColle
         End If
     End Sub
 
-	Private Sub btnViewSpectral5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub btnViewSpectral5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnViewSpectral5.Click
         ' The flag must change before Refresh, because painting reads it.
         flagDrawWithSql = False
         Me.Refresh()
     End Sub
 
-    Private Sub btnViewSpectralGrid_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btnViewSpectralGrid_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnViewSpectralGrid.Click
 
         LoadDataSpectral(PATHTEMP & "\Temp\Spectral_Couple_Verre_Film_Energy_Final.out")
         pathCalculSpectral = PATHTEMP & "\Temp\Spectral_Couple_Verre_Film_Energy_Final.out"

@@ -394,7 +394,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
     ''' repaint is asked for only when that pane has an ID above zero. flagDrawWithSql and the
     ''' inverse flag are set in any case, so with no ID the next paint reads the previous glassID.
     ''' </summary>
-    Private Sub btnViewSpectral1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewSpectral1.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule4_Inverse(0)
         If arrGlassID_CoupleVerreFilmCoucheConnue(0) > 0 Then
@@ -403,7 +403,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
         End If
     End Sub
 
-    Private Sub btnViewSpectral2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewSpectral2.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule4_Inverse(1)
         If arrGlassID_CoupleVerreFilmCoucheConnue(1) > 0 Then
@@ -412,7 +412,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
         End If
     End Sub
 
-    Private Sub btnViewSpectral3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewSpectral3.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule4_Inverse(2)
         If arrGlassID_CoupleVerreFilmCoucheConnue(2) > 0 Then
@@ -421,7 +421,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
         End If
     End Sub
 
-    Private Sub btnViewSpectral4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewSpectral4.Click
         ' Draws from the last calculation's output file instead of the database.
         flagDrawWithSql = False
         Refresh()
@@ -431,7 +431,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
     ''' The data is read again on every repaint, so the curve always matches the current source.
     ''' heso is reset before each read.
     ''' </summary>
-    Private Sub pnlSpectral_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pnlSpectral_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlSpectral.Paint
         heso = 0
         If flagDrawWithSql Then
             ReadFile_Sql("spectral_energy", glassID)
@@ -442,7 +442,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
         ' glassID is passed even when drawing from the file.
         Draw_Trains(e, pnlSpectral, glassID)
     End Sub
-    Private Sub btnViewSpectralGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectralGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewSpectralGrid.Click
         ' Loads the same output file the panel draws from in file mode and stores its path in
         ' pathCalculSpectral.
         LoadDataSpectral(PATHTEMP & "\Temp\Spectral_Collage_couche_Energy_Final.out")

@@ -18,7 +18,7 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
     ''' cells 2 to 8 go to fields 00 to 06, light grid cells 0 to 4 go to fields 07 to 11, and
     ''' energy cell 0 gives the designation. Any exception ends the handler without a message.
     ''' </summary>
-    Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm05.Click
         Try
 
             ' Nothing is passed on unless row 0 cell 1 of the energy grid holds a value.
@@ -182,9 +182,8 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
         lblVerreFilm41.Enabled = False
         lblVerreFilm39.Enabled = False
         cboFabricant00.Enabled = False
-        ' These grids belong to the frmCoupleVerreFilmColle screen, not to this one.
-        frmCoupleVerreFilmColle.T_grdCarEne_Vitrages00.Enabled = False
-        frmCoupleVerreFilmColle.T_grdCarLum_Vitrages00.Enabled = False
+        T_grdCarEne_Vitrages00.Enabled = False
+        T_grdCarLum_Vitrages00.Enabled = False
         For ii = 0 To 3
             Titles(ii)
         Next ii

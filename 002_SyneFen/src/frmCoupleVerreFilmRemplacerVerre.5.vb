@@ -126,6 +126,11 @@ SkipForm:
         End Select
 
     End Sub
+    ' A change of the existing coating re-applies the pane choice, which reads it.
+    Private Sub CbExistCouche_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbExistCouche.SelectedIndexChanged
+        If OptVerreFilm00.Checked Then OptVerreFilm00_CheckedChanged(OptVerreFilm00, e)
+        If OptVerreFilm01.Checked Then OptVerreFilm01_CheckedChanged(OptVerreFilm01, e)
+    End Sub
     Private Sub OptVerreFilm00_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptVerreFilm00.CheckedChanged
 
         ' Setting Checked below raises CheckedChanged on the partner button. This guard makes the
@@ -320,7 +325,7 @@ SkipForm:
     ''' Data is re-read on every repaint. The source is the database entry for glassID when
     ''' flagDrawWithSql is set, otherwise the computed result file.
     ''' </summary>
-    Private Sub pnlSpectral_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pnlSpectral_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlSpectral.Paint
 
         heso = 10
         If flagDrawWithSql = True Then
@@ -336,7 +341,7 @@ SkipForm:
     ''' Shows the curve for glass slot 0 from the database. Refresh triggers the panel repaint that
     ''' draws it.
     ''' </summary>
-    Private Sub btnViewSpectral1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpectral1.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule5_Inverse(0)
 
@@ -350,7 +355,7 @@ SkipForm:
 
     End Sub
 
-    Private Sub btnViewSpectral2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpectral2.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule5_Inverse(1)
 
@@ -362,7 +367,7 @@ SkipForm:
 
     End Sub
 
-    Private Sub btnViewSpectral3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpectral3.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule5_Inverse(2)
 
@@ -374,7 +379,7 @@ SkipForm:
 
     End Sub
 
-    Private Sub btnViewSpectral4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpectral4.Click
         flagDrawWithSql = True
         flagInverse_Module = arrModule5_Inverse(3)
 
@@ -389,13 +394,13 @@ SkipForm:
     ''' <summary>
     ''' Switches the drawing back to the computed result file rather than a database glass.
     ''' </summary>
-    Private Sub btnViewSpectral5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectral5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpectral5.Click
         flagDrawWithSql = False
         Me.Refresh()
 
     End Sub
 
-    Private Sub btnViewSpectralGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewSpectralGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewSpectralGrid.Click
         LoadDataSpectral(PATHTEMP & "\Temp\Spectral_Nouv_Feuil_chgt_verre_Energy_Final.out")
         ' The path is stored only after the grid has been loaded from the same file.
         pathCalculSpectral = PATHTEMP & "\Temp\Spectral_Nouv_Feuil_chgt_verre_Energy_Final.out"

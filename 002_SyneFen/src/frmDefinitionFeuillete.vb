@@ -332,15 +332,14 @@ bye:
 			' once more.
 			cboNb_Glaces.Text = "2"
 		Else
-			' These cases compare strings, not numbers, so "10" sorts below "2" and is reset to 2.
-			Select Case cboNb_Glaces.Text
+			Select Case CDbl(cboNb_Glaces.Text)
 
-                Case Is > CStr(5)
+                Case Is > 5
                     erreur = MsgBox(TradText038, MsgBoxStyle.Exclamation, TradText034)
                     cboNb_Glaces.Text = "5"
                     cboNb_Glaces_SelectedIndexChanged(cboNb_Glaces, New System.EventArgs())
 
-                Case Is < CStr(2)
+                Case Is < 2
                     erreur = MsgBox(TradText039, MsgBoxStyle.Exclamation, TradText034)
                     cboNb_Glaces.Text = "2"
                     cboNb_Glaces_SelectedIndexChanged(cboNb_Glaces, New System.EventArgs())

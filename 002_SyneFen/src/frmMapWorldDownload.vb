@@ -11,7 +11,7 @@ Partial Public Class frmMapWorldDownload
 
 #Region " Methods "
 
-    Private Shared Sub Main()
+    Friend Shared Sub Main()
         Application.EnableVisualStyles()
         Application.DoEvents()
         Application.Run(New frmMapWorldDownload)

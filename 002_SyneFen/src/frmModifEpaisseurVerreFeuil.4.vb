@@ -289,7 +289,7 @@ Partial Class frmModifEpaisseurVerreFeuil
     End Sub
 
     '---------------------------------------------------------------------------------
-    Private Sub btnViewSpectral1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral1_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral1.Click
         ' The source flag must be set before Refresh, because the Paint handler chooses between
         ' the database and a file from it.
         flagDrawWithSql = True
@@ -305,7 +305,7 @@ Partial Class frmModifEpaisseurVerreFeuil
         End If
 
     End Sub
-    Private Sub btnViewSpectral2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral2_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral2.Click
         flagDrawWithSql = True
         DrawSpectral.flagInverse_Module = arrModule2_Inverse(1)
 
@@ -316,21 +316,21 @@ Partial Class frmModifEpaisseurVerreFeuil
 
     End Sub
 
-    Private Sub btnViewSpectral3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral3_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral3.Click
         flagDrawWithSql = False
         ' Only the file name changes here. The file itself is read again at the next paint.
         sFileName = PATHTEMP & "\Temp\Spectral_Modif_Ep_Feuil_Sym_Glass_Energy_Final.out"
         Me.Refresh()
     End Sub
 
-    Private Sub btnViewSpectral4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectral4_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectral4.Click
         flagDrawWithSql = False
         sFileName = PATHTEMP & "\Temp\Spectral_Modif_Ep_Feuil_Sym_Laminated_Energy_Final.out"
         Me.Refresh()
     End Sub
 
 
-    Private Sub btnViewSpectralGrid_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnViewSpectralGrid_Click(sender As System.Object, e As System.EventArgs) Handles btnViewSpectralGrid.Click
         ' The curve data is loaded now, and the same path is recorded for the later spectral
         ' calculation.
         Call DrawSpectral.LoadDataSpectral(PATHTEMP & "\Temp\Spectral_Modif_Ep_Feuil_Sym_Laminated_Energy_Final.out")
@@ -341,7 +341,7 @@ Partial Class frmModifEpaisseurVerreFeuil
     ''' Data is read again on every repaint, from SQL or from sFileName depending on the last button
     ''' pressed.
     ''' </summary>
-    Private Sub pnlSpectral_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pnlSpectral_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles pnlSpectral.Paint
         If flagDrawWithSql Then
             DrawSpectral.ReadFile_Sql("spectral_energy", glassID)
         Else

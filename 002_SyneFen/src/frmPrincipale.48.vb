@@ -279,7 +279,7 @@ Partial Public Class FrmPrincipale
                 Msg1 = LineInput(intNumSource3)
                 ' Each line is split on tabs. The list below joins fields 0, 1 and 2 with "-", so
                 ' every line needs at least three fields.
-                Composant(Index - 1) = Split(Msg1, Chr(9))
+                Composant(Index - 1) = VB.Split(Msg1, Chr(9))
 
             Loop
 

@@ -246,6 +246,17 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
+    ''' <summary>
+    ''' A typed gap width must be a number; the last entry (12, custom width) is text and is let through.
+    ''' </summary>
+    Private Sub cboEpaisseurDeLame_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboEpaisseurDeLame00.KeyUp, cboEpaisseurDeLame01.KeyUp, cboEpaisseurDeLame02.KeyUp
+        Dim cbo As ComboBox = sender
+        If cbo.SelectedIndex <> 12 And cbo.Text <> "" And Not IsNumeric(Replace(cbo.Text, ".", ",")) Then
+            MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
+            cbo.Text = ""
+        End If
+    End Sub
+
     Private Sub cboLocalisation_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboLocalisation.SelectedIndexChanged
         Dim cpt As Short
 

@@ -101,11 +101,9 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
     End Function
     Private Sub cboStore05_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CboStore05.SelectedIndexChanged
         ' Cases follow the item order of CboStore05, so reordering the items changes the colours.
-        ' Index 0 and 7 both give black.
         Select Case CboStore05.SelectedIndex
             Case 0
-                ' #Noir
-                SV_hexColor = "#000000"
+                SV_hexColor = "#FFFFFF"
             Case 1
                 ' #AntiqueWhite
                 SV_hexColor = "#FAEBD7"
@@ -284,11 +282,9 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
                 ' Manufacturer, range and designation are matched after trimming, and the first
                 ' matching line wins.
                 If value1.Trim = TabFileData01(0).Trim And value2.Trim = TabFileData01(1).Trim And MyTableName.Trim = TabFileData01(2).Trim Then
-                    ' These fields are only ever set here. On a match the stored colour also
-                    ' replaces SV_hexColor, so the update path uses the colour from the file.
+                    ' These fields are only ever set here. The colour picked in the form is kept.
                     id_Glass_Store = TabFileData01(19)
                     spec_Store = TabFileData01(18)
-                    SV_hexColor = TabFileData01(17)
                     FileClose(n_File)
                     Return True
                 End If

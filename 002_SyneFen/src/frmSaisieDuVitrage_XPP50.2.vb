@@ -13,7 +13,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 				frmDefinitionFeuillete_XPP50.Show()
 
 			Case -1
-				cboEpaisseur.Text = frmDefinitionFeuillete.txt_EPTotale_Verre.Text
+				cboEpaisseur.Text = frmDefinitionFeuillete_XPP50.txt_EPTotale_Verre.Text
 
 			Case Else
 				txtComposition.Text = TradText081

@@ -6,7 +6,9 @@ Friend Class frmSaisie_Valeurs_generiq
 	
 	'--> Valider la saisie
 	Private Sub cmdAnnuller_Saisie_Valeurs00_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAnnuller_Saisie_Valeurs00.Click
-		Dim valeur As Object = Me.Tag
+		' The only opener (cboMecanique03, index 2) waits for the coefficient in row 2 of T_grdMecanique05.
+		FrmPrincipale.T_grdMecanique05.Rows(2).Cells(0).Value = txt_Saisie_Valeurs.Text
+		Close()
 	End Sub
 
     '--> Annuler la saisie

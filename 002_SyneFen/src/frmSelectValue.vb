@@ -245,11 +245,11 @@ Public Class frmSelectValue
         ' For example, "Tmax",35. LoadThermal writes the same keys in the same order, so change
         ' both together.
         WriteLine(FichierNum, "Titre", lblNameTitre.Text)
-        ' The form never sets Latitude and Altitude here from the Tags, so the opener must set
-        ' them. A Nothing Tag writes 0, and text that is not numeric throws. Altitude is taken
-        ' from the Tag, not from the edited box.
+        ' The form never sets Latitude here from the Tag, so the opener must set it. A Nothing Tag
+        ' writes 0, and text that is not numeric throws. Altitude is taken from the box, as at
+        ' the second writer below.
         WriteLine(FichierNum, "Latitude", CDbl(txtLatitude.Tag))
-        WriteLine(FichierNum, "Altitude", CDbl(txtAltitude.Tag))
+        WriteLine(FichierNum, "Altitude", CDbl(txtAltitude.Text))
         ' Both combo codes are 1-based. Climate: Maritime 1 to Désertique 4. Urban zone: oui 1,
         ' non 2. If nothing is selected, 0 is written.
         WriteLine(FichierNum, "Climat", cboClimate.SelectedIndex + 1)
@@ -730,7 +730,7 @@ Public Class frmSelectValue
         FileOpen(FichierNum, path, OpenMode.Output)
         WriteLine(FichierNum, "Titre", lblNameTitre.Text)
         WriteLine(FichierNum, "Latitude", CDbl(txtLatitude.Tag))
-        ' Unlike btnOk_Click, Altitude comes from the box text here. An empty or non-numeric text
+        ' As in btnOk_Click, Altitude comes from the box text. An empty or non-numeric text
         ' makes CDbl throw before the file is complete.
         WriteLine(FichierNum, "Altitude", CDbl(txtAltitude.Text))
         WriteLine(FichierNum, "Climat", cboClimate.SelectedIndex + 1)

@@ -180,9 +180,9 @@ Partial Public Class frmXPP50
         Call WriteIniFile(Filename, "frmXPP50", "cbo_ProtectionMobile_AngleDeProfilreel.SelectedIndex", cbo_ProtectionMobile_AngleDeProfilreel.SelectedIndex)
         Call WriteIniFile(Filename, "frmXPP50", "txt_ProtectionMobile_LargeurLame.Text", txt_ProtectionMobile_LargeurLame.Text)
         Call WriteIniFile(Filename, "frmXPP50", "txt_ProtectionMobile_DistanceAxes.Text", txt_ProtectionMobile_DistanceAxes.Text)
-        ' The key string and the control name differ in spelling. The loader must use this exact
-        ' key.
-        Call WriteIniFile(Filename, "frmXPP50", "cbo_ProtectionMobile_TeinteDesLame.SelectedIndex", cbo_ProtectionMobile_TeinteDesLames.SelectedIndex)
+        ' The loader reads both keys.
+        Call WriteIniFile(Filename, "frmXPP50", "cbo_ProtectionMobile_TeinteDesLames.Text", cbo_ProtectionMobile_TeinteDesLames.Text)
+        Call WriteIniFile(Filename, "frmXPP50", "cbo_ProtectionMobile_TeinteDesLames.SelectedIndex", cbo_ProtectionMobile_TeinteDesLames.SelectedIndex)
         Call WriteIniFile(Filename, "frmXPP50", "txt_ProtectionMobile_Haut.Text", txt_ProtectionMobile_Haut.Text)
         Call WriteIniFile(Filename, "frmXPP50", "txt_ProtectionMobile_Lateraux.Text", txt_ProtectionMobile_Lateraux.Text)
         Call WriteIniFile(Filename, "frmXPP50", "txt_ProtectionMobile_Bas.Text", txt_ProtectionMobile_Bas.Text)

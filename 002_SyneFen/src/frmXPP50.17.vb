@@ -63,7 +63,7 @@ Partial Public Class frmXPP50
         ' The file is written in this order: tilt, width, height, pane count, pane lines, gap
         ' count, gap lines, blind count, boundary conditions, spectral index.
         Dim Ext01, Ext02, Ext03, Int01, Int02, Int03, Int04, Int05 As Double
-        Dim Ep_Lame01, Ep_Lame02, Ep_Lame03 As Integer
+        Dim Ep_Lame01, Ep_Lame02, Ep_Lame03 As Double
         Dim Ep_Vitre00, Ep_Vitre01, Ep_Vitre02, Ep_Vitre03 As Double
         Dim i As Integer
         ' Grid row r is stored at index 3 − r, so row 0 lands in index 3 and is written first;
@@ -95,8 +95,6 @@ Partial Public Class frmXPP50
         ElseIf nb_verre = 2 Then
             ' SelectedItem.ToString needs a selected item in every gap combo this branch reads.
             Ep_Lame_h = cboEpaisseurDeLame02.SelectedItem.ToString
-            ' Val returns a Double and Ep_Lame01 is an Integer, so a fractional thickness is
-            ' rounded to the nearest whole number, halves to even: 12.5 becomes 12.
             Ep_Lame01 = Val(getNum(Ep_Lame_h))
             Ep_Lame02 = 0
             Ep_Lame03 = 0

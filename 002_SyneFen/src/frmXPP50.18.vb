@@ -7,9 +7,9 @@ Partial Public Class frmXPP50
     ''' </summary>
     Sub Creation_Fich_Entree_Vit_Ventil_Ug(ByVal Nom_Fich_In As String)
         If Dir(PATHTEMP & "\Temp\" & Nom_Fich_In) <> "" Then Kill(PATHTEMP & "\Temp\" & Nom_Fich_In)
-        Dim ncaa As Integer, napo As Integer
+        Dim ncaa As Double, napo As Double
         Dim ns As Short, kap As Short
-        Dim nv As Integer
+        Dim nv As Double
         Dim Eps2Low As Double, Eps1Low As Double, Eps0Low As Double
         Dim EpsPos As Double
         Dim EpsLLow As Double

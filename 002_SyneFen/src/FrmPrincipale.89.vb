@@ -1,0 +1,31 @@
+Partial Public Class FrmPrincipale
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    ''' <summary>
+    ''' Fills the department list that nothing else fills (from the wind-zone data file: number and
+    ''' name of the first record of each department, then the "outside France" entry that the
+    ''' translation rewrites), translates the window as the language toolbar does, and starts a
+    ''' new project from the default file.
+    ''' </summary>
+    Private Sub FrmPrincipale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim vent As String = System.IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\Data\VENT.txt", System.Text.Encoding.Default)
+        For iDep As Integer = 0 To 94
+            cboLocalisation.Items.Add(Mid(vent, iDep * 4 * 475 + 1, 2) & " " & RTrim(Mid(vent, iDep * 4 * 475 + 3, 30)))
+        Next
+        cboLocalisation.Items.Add(TradText185)
+        Call changeCboFabricant()
+
+        Select Case Langage
+            Case "Anglais" : Call Tbar05_LangueAnglais_Click(Me, New System.EventArgs())
+            Case "Allemand" : Call Tbar05_LangueAllemand_Click(Me, New System.EventArgs())
+            Case "Espagnol" : Call Tbar05_LangueEspagnol_Click(Me, New System.EventArgs())
+            Case Else : Call Tbar05_LangueFrancais_Click(Me, New System.EventArgs())
+        End Select
+
+        Declarations.isVDLoaded = False
+        Call Nouveau()
+        Declarations.isVDLoaded = True
+        Call Load_Menu_File_Opened()
+    End Sub
+
+End Class

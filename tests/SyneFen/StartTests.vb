@@ -1,0 +1,26 @@
+' Start of SyneFen: the user profile, the globals, the language read back, and the main window.
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartLaysOutTheProfileAndSetsTheGlobals()
+        Dim profil As String = Profile.Fresh()
+        Assert.True(File.Exists(Path.Combine(profil, "Init", "Coordonnees.INI")))
+        Assert.True(File.Exists(Path.Combine(profil, "DefaultFiles", "Default_user.sv")))
+        Assert.EndsWith("SyneFen\v5.2\Profile", SyneFen.Declarations.PATHTEMP)
+        Assert.Equal("Français", SyneFen.Declarations.Langage)
+        Assert.Equal("fr-FR", SyneFen.Declarations.culture.Name)
+        Assert.False(String.IsNullOrEmpty(SyneFen.Declarations.TradText001))
+    End Sub
+
+    <Fact>
+    Public Sub TheSavedLanguageIsReadBackAtTheNextStart()
+        Dim profil As String = Profile.Fresh()
+        SyneFen.ReadWriteINI.INIWrite("LANGUE", "LangueUtilisee", "Anglais", SyneFen.Declarations.PATHTEMP & "\Init\Coordonnees.INI")
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Directory.GetParent(Directory.GetParent(Directory.GetParent(profil).FullName).FullName).FullName)
+        Dim start = GetType(SyneFen.My.MyApplication).GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        start.Invoke(New SyneFen.My.MyApplication(), New Object() {Nothing, Nothing})
+        Assert.Equal("Anglais", SyneFen.Declarations.Langage)
+        Assert.Equal("en-US", SyneFen.Declarations.culture.Name)
+    End Sub
+
+End Class
