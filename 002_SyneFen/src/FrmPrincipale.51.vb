@@ -319,7 +319,7 @@ Partial Public Class FrmPrincipale
 
         ' The helper runs hidden, and the call waits for it to exit. It is given the application's
         ' executable name.
-        Shell("""" & PATHTEMP & "\Init\KillProcess.exe """ & "SyneFen.exe" & """""", AppWinStyle.Hide, True)
+        Shell("""" & PATHTEMP & "\Init\KillProcess.exe"" """ & "SyneFen.exe" & """", AppWinStyle.Hide, True)
         End
     End Sub
 

@@ -42,7 +42,7 @@ Partial Public Class frmCompositionVitrage
 	Public Sub New()
 		InitializeComponent()
 	End Sub
-	Private Sub FrmCompositionVitrage_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+	Private Sub FrmCompositionVitrage_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 	' Runs on every activation, so the window position call and the title are applied again each
 	' time the form is activated.
 	SetWindowPos(Me.Handle.ToInt32, -1, 0, 0, 0, 0, 83)

@@ -12,12 +12,13 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         End Function
 
         ' Replaces the text of the item at Index; the item must already exist.
+        ' An index one past the last item adds the item, as the callers expect after Items.Clear().
         Public Sub SetItemString(ByVal list As ComboBox, ByVal Index As Integer, ByVal Item As String)
-            list.Items(Index) = Item
+            If Index = list.Items.Count Then list.Items.Add(Item) Else list.Items(Index) = Item
         End Sub
 
         Public Sub SetItemString(ByVal list As ListBox, ByVal Index As Integer, ByVal Item As String)
-            list.Items(Index) = Item
+            If Index = list.Items.Count Then list.Items.Add(Item) Else list.Items(Index) = Item
         End Sub
 
         ' Modal = 1 shows the form as a dialog and returns when it closes; 0 shows it and returns at once.
