@@ -211,6 +211,7 @@ Namespace DevComponents.DotNetBar.Controls
             AutoSize = False
             Maximum = 100
             TickStyle = TickStyle.None
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
     End Class
 

@@ -37,6 +37,7 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             Tabs = New TabsCollection(Me)
             Controls.Add(Header)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
         Public Property SelectedTabIndex As Integer
