@@ -14,6 +14,8 @@ Partial Public Class FrmPrincipale
         Next
         cboLocalisation.Items.Add(TradText185)
         Call changeCboFabricant()
+        ' The glass grids get their rows for the designer's pane count before anything draws them.
+        Call Nb_Verre()
 
         Select Case Langage
             Case "Anglais" : Call Tbar05_LangueAnglais_Click(Me, New System.EventArgs())
