@@ -7,6 +7,10 @@ Public Module Profile
     ' Points %APPDATA% at a new empty folder and runs the program's start (MyApplication Startup), which lays
     ' out the user profile and sets the globals. Returns the new profile folder.
     Public Function Fresh() As String
+        Messages.Clear()
+        If Watch IsNot Nothing Then Watch.Dispose()
+        Watch = New Timer With {.Interval = 200}
+        Watch.Start()
         Dim home As String = Path.Combine(Path.GetTempPath(), "sf_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(home)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
@@ -14,5 +18,36 @@ Public Module Profile
         start.Invoke(New SyneFen.My.MyApplication(), New Object() {Nothing, Nothing})
         Return Path.Combine(home, "SyneFen", "v5.2", "Profile")
     End Function
+
+    ' Texts of the message boxes (or names of the other modal windows) the program showed since Fresh. A test
+    ' has no one to answer them, so the watch closes each one (it ticks inside the window's own message loop).
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents Watch As Timer
+
+    Private Sub Watch_Tick(sender As Object, e As EventArgs) Handles Watch.Tick
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If box.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                box.Close()
+            ElseIf box.Modal Then
+                Messages.Add(box.Name)
+                box.Close()
+            End If
+        Next
+    End Sub
+
+    ' Opens a new main window as the splash screen does; its Load starts a new project from the default file.
+    Public Function MainWindow() As SyneFen.FrmPrincipale
+        SyneFen.My.MyProject.Forms.FrmPrincipale = Nothing
+        Dim f As SyneFen.FrmPrincipale = SyneFen.My.MyProject.Forms.FrmPrincipale
+        f.frmPrincipale_ChangeColor()
+        f.Show()
+        Return f
+    End Function
+
+    ' Runs a window's event handler (most are Private), as a click on its control does.
+    Public Sub Handler(ByVal window As Object, ByVal name As String, ByVal sender As Object)
+        window.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {sender, EventArgs.Empty})
+    End Sub
 
 End Module

@@ -1,0 +1,26 @@
+' Glazing: a glass picked in the catalogue chooser fills pane 1 ("Verre 1", the 03 controls) of the main window.
+Public Class GlazingTests
+
+    <Fact>
+    Public Sub GlassPickedInTheCatalogueFillsPane1()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 2
+        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+        Assert.True(choix.Visible)
+        Application.DoEvents()
+        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
+        Dim ligne As DataGridViewRow = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Float clair 6 mm")
+        grille.CurrentCell = ligne.Cells(2)
+        ligne.Selected = True
+
+        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+
+        Assert.False(choix.Visible)
+        Assert.Equal("Float clair 6 mm", f.lblDesignation03.Text)
+        Assert.Equal("6", f.lblEpaisseurDeVerre03.Text)
+        Assert.Equal("79", CStr(f.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value))
+        Assert.Equal(102, CInt(SyneFen.Declarations.glassID_Spectral03))
+    End Sub
+
+End Class

@@ -1,0 +1,18 @@
+' Languages: the language menu translates the main window and the message texts, and keeps the choice for the next start.
+Public Class LanguageTests
+
+    <Fact>
+    Public Sub EnglishMenuTranslatesAndKeepsTheChoice()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Assert.Equal("Projet / Référence :", f.lblProjet00.Text)
+        Dim francais As String = SyneFen.Declarations.TradText001
+
+        f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
+
+        Assert.Equal("Project / Reference:", f.lblProjet00.Text)
+        Assert.NotEqual(francais, SyneFen.Declarations.TradText001)
+        Assert.Equal("Anglais", SyneFen.ReadWriteINI.INIRead1(Path.Combine(profil, "Init", "Coordonnees.INI"), "LANGUE", "LangueUtilisee", ""))
+    End Sub
+
+End Class
