@@ -174,7 +174,7 @@ Module CheckSpectralFile
                         'Ajout de la possibilité de rechercher les WINDOW
                         If (Récup_Enregistrement_Params.getNum(Temp(19)) = "1") Or (Récup_Enregistrement_Params.getNum(Temp(19)) = "2") Then
                             'on affiche le fichier de simulation si tag SPECTRE ou tag WINDOW trouvé (U= 1 ou 2)
-                            DirName = Replace(DirName, My.Application.Info.DirectoryPath & "\Base VD_Vitrages\", "")
+                            DirName = IO.Path.GetFileName(DirName)
                             ' Together with the line above, this strips the folder path and the
                             ' extension, so ...\Base VD_Vitrages\A.vdd becomes A.
                             DirName = Replace(DirName, ".vdd", "")
@@ -191,7 +191,7 @@ Module CheckSpectralFile
                         If (Récup_Enregistrement_Params.getNum(Temp(19)) = "0") Or (Récup_Enregistrement_Params.getNum(Temp(19)) = "1") Then
                             'on affiche le fichier de simulation si tag SPECTRE ou tag WINDOW trouvé (U= 0 ou 1)
                             DirName = NomTableau(i).ToString
-                            DirName = Replace(DirName, My.Application.Info.DirectoryPath & "\Base VD_Vitrages\", "")
+                            DirName = IO.Path.GetFileName(DirName)
                             DirName = Replace(DirName, ".vdd", "")
 
                             cboFabricant00.Items.Add(DirName)

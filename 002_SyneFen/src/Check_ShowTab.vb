@@ -99,23 +99,30 @@ Module Check_ShowTab
     End Sub
 
     ''' <summary>
-    ''' Titles and row counts of the result grids, sized to the blocks the readers take.
+    ''' Titles and row counts of the result grids. The readers take (rows - 2) x columns lines without
+    ''' looking for the end marker, so each count matches the blocks main.exe writes: 2 rows of temperatures,
+    ''' casse thermique title row + summer + winter, 2 rows per bonding table, one row per gap and the
+    ''' closing "Valeurs maximales" row for the seal.
     ''' </summary>
     Public Sub TableDATA_show()
         With FrmPrincipale
             Title_Resultats_Temperature()
-            .Resultats_Temperature.RowCount = 8
-            .Resultats_CasseThermique1.RowCount = 10
-            .Resultats_CasseThermique2.RowCount = 10
-            .Resultats_CasseThermique3.RowCount = 10
-            .Resultats_CasseThermique4.RowCount = 9
+            .Resultats_Temperature.RowCount = 4
+            .Resultats_CasseThermique1.RowCount = 5
+            .Resultats_CasseThermique2.RowCount = 5
+            .Resultats_CasseThermique3.RowCount = 5
+            .Resultats_CasseThermique4.RowCount = 4
             .Resultats_DTU39P3.RowCount = 16
             .Resultats_DTU39P3_1.RowCount = 16
             Data_Check_visible()
+            ' The grids the readers fill are hidden in the designer until a run shows them.
+            For Each grd As DataGridView In New DataGridView() {.Resultats_Temperature, .Resultats_CasseThermique1, .Resultats_CasseThermique2, .Resultats_CasseThermique3, .Resultats_CasseThermique4, .Resultats_DTU39P3, .Data__FacteurSolairedeBaie, .Data__FacteurSolairedeBaie1, .Data_Jointdescellement, .Data_Jointdescellement1, .Data_JointdescellementCollageVEC10}
+                grd.Visible = True
+            Next
             .Data__FacteurSolairedeBaie.RowCount = 8
             .Data__FacteurSolairedeBaie1.RowCount = 8
-            .Data_Jointdescellement.RowCount = 8
-            .Data_Jointdescellement1.RowCount = 8
+            .Data_Jointdescellement.RowCount = 4
+            .Data_Jointdescellement1.RowCount = Val(.cboNbVerre.Text) + 2
             Title_Data_Jointdescellement2()
             Title_Data_ContraintesetflechesVN00()
             Title_Data_ContraintesetflechesVN10()
@@ -134,7 +141,7 @@ Module Check_ShowTab
             Title_Data_JointdescellementCollageVEC31()
             Title_Data_JointdescellementCollageVEC32()
             For Each grd As DataGridView In New DataGridView() {.Data_JointdescellementCollageVEC10, .Data_JointdescellementCollageVEC11, .Data_JointdescellementCollageVEC12, .Data_JointdescellementCollageVEC21, .Data_JointdescellementCollageVEC22, .Data_JointdescellementCollageVEC31, .Data_JointdescellementCollageVEC32}
-                grd.RowCount = 8
+                grd.RowCount = 4
             Next
         End With
     End Sub

@@ -206,7 +206,8 @@ Partial Module ConditionSpecifique
             ' untouched.
             NumLigne = CShort(frmCondRemplissage.LabelNumLigne.Text)
 
-            ' Only columns 3 to 7 are copied. Columns 0 to 2 keep the values read from the file.
+            ' Columns 3 to 7 are copied here and column 8 below. Columns 0 to 2 keep the values read
+            ' from the file.
             If NumLigne = 0 Then
                 FrmPrincipale.T_MSFlexGridCondition.Rows(0).Cells(3).Value = frmCondRemplissage.TextFlux00.Text
                 FrmPrincipale.T_MSFlexGridCondition.Rows(0).Cells(4).Value = frmCondRemplissage.TextHe00.Text

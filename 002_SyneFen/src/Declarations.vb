@@ -102,7 +102,7 @@ Public Module Declarations
     Public Existance_Couche, Existance_Couche_Feuill As Boolean
     Public Pos_film_ini, Pos_film_fin, Pos_Couche_verre_supp As Short
     Public Pos_Couche_extraite_ini, Pos_Couche_extraite_fin As Short
-    Public Pos_Feuill_ini, Pos_Couche_Feuill_verre_supp As Short
+    Public Pos_Feuill_ini, Pos_Feuill_fin, Pos_Couche_Feuill_verre_supp As Short
 
     '------------------------- Drawing -------------------------
     ' Initial colours are those of the "Default color" menu (frmCompositionVitrage.15.vb).

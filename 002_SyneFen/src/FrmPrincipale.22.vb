@@ -29,7 +29,7 @@ Partial Public Class FrmPrincipale
 
         ' The path is only built here and passed on. Whether the ini file exists is not checked
         ' before the updater starts.
-        Fichier = PATHTEMP + "\Init\Coordonnees.ini"
+        Fichier = PATHTEMP + "\Init\Coordonnees.INI"
 
         ' Langage is compared against the French language names. Any other value, including an
         ' empty one, falls through to the English arguments. The arguments are, in order: a short

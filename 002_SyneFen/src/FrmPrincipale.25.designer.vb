@@ -653,6 +653,7 @@ Partial Class FrmPrincipale
         '
         'T_grdCarEne_Vitrages
         '
+        Me.T_grdCarEne_Vitrages.AllowUserToAddRows = False
         Me.T_grdCarEne_Vitrages.BackgroundColor = System.Drawing.Color.Gray
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control

@@ -85,6 +85,7 @@ Partial Class FrmPrincipale
         '
         'T_grdCarLum_Vitrages
         '
+        Me.T_grdCarLum_Vitrages.AllowUserToAddRows = False
         Me.T_grdCarLum_Vitrages.BackgroundColor = System.Drawing.Color.Gray
         DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle11.BackColor = System.Drawing.SystemColors.Control

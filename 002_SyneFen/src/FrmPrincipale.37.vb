@@ -229,7 +229,7 @@ Partial Public Class FrmPrincipale
 			email.sMessage = ""
 			email.sPriority = 1
 			email.sName = "Coordonnees.ini"
-			email.sPJ = PATHTEMP + "\Init\Coordonnees.ini"
+			email.sPJ = PATHTEMP + "\Init\Coordonnees.INI"
 			
 			'##### Create the email file and open it
 			hFile = EmailCreate(sTmpFile)

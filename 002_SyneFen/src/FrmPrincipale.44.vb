@@ -589,7 +589,7 @@ Partial Public Class FrmPrincipale
 
         Fic_TYPEFichierLogo = PATHTEMP & "\Enregistrer_Logo.txt"
 
-        Fic_CoordUser = PATHTEMP & "\Init\Coordonnees.ini"
+        Fic_CoordUser = PATHTEMP & "\Init\Coordonnees.INI"
 
         'Récupération des informations coordonnées utilisateur
         ' 1 Récupération du "nom d'utilisateur"

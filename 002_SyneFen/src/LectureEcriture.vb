@@ -313,21 +313,21 @@ Module LectureEcriture
 				If JunkInt = 1 Then
 					FrmPrincipale.txtComposition03.Text = TradText250
 				ElseIf JunkInt = 2 Then 
-					FrmPrincipale.lblEpaisseurDeVerre02.Text = TradText250
+					FrmPrincipale.txtComposition02.Text = TradText250
 				ElseIf JunkInt = 3 Then 
-					FrmPrincipale.lblEpaisseurDeVerre01.Text = TradText250
+					FrmPrincipale.txtComposition01.Text = TradText250
 				ElseIf JunkInt = 4 Then 
-					FrmPrincipale.lblEpaisseurDeVerre00.Text = TradText250
+					FrmPrincipale.txtComposition00.Text = TradText250
 				End If
 			Else
 				If JunkInt = 1 Then
 					FrmPrincipale.txtComposition03.Text = StrTmp
 				ElseIf JunkInt = 2 Then 
-					FrmPrincipale.lblEpaisseurDeVerre02.Text = StrTmp
+					FrmPrincipale.txtComposition02.Text = StrTmp
 				ElseIf JunkInt = 3 Then 
-					FrmPrincipale.lblEpaisseurDeVerre01.Text = StrTmp
+					FrmPrincipale.txtComposition01.Text = StrTmp
 				ElseIf JunkInt = 4 Then 
-					FrmPrincipale.lblEpaisseurDeVerre00.Text = StrTmp
+					FrmPrincipale.txtComposition00.Text = StrTmp
 				End If
 			End If
 			JunkInt = JunkInt + 1

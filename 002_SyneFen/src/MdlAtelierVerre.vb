@@ -910,7 +910,7 @@ Module MdlAtelierVerre
                          Val(frmCoupleVerreFilmRemplacerVerre.T_grdCarLum_Vitrages02.Rows(0).Cells(3).Value), _
                          Val(frmCoupleVerreFilmRemplacerVerre.T_grdCarLum_Vitrages02.Rows(0).Cells(4).Value)}, 13)
         flag = Write_in(Declarations.PATHTEMP + "\Temp\" + Nom_Fich_In, New Object() {"Position_verre_extrait_cons_initiale", Pos_Feuill_ini}, 2)
-        flag = Write_in(Declarations.PATHTEMP + "\Temp\" + Nom_Fich_In, New Object() {"Position_verre_extrait_cons_finale", Pos_Feuill_ini}, 2)
+        flag = Write_in(Declarations.PATHTEMP + "\Temp\" + Nom_Fich_In, New Object() {"Position_verre_extrait_cons_finale", Pos_Feuill_fin}, 2)
         flag = Write_in(Declarations.PATHTEMP + "\Temp\" + Nom_Fich_In, New Object() {"Existance_couche_verre_support", Existance_Couche_Feuill}, 2)
         flag = Write_in(Declarations.PATHTEMP + "\Temp\" + Nom_Fich_In, New Object() {"Position_couche_verre_support", Pos_Couche_Feuill_verre_supp}, 2)
         flag = Write_in(Declarations.PATHTEMP + "\Temp\" + Nom_Fich_In, New Object() {"Verre_support_final", _

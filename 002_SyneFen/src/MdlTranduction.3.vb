@@ -142,7 +142,7 @@ Partial Module MdlTranduction
                 ' Only the file name is shown. For example, "<app folder>\Base
                 ' VD_Vitrages\Exemple.vdd" becomes "Exemple" after both replacements. A file with
                 ' another extension is listed with its extension still on.
-                listeBase = Replace(listeBase, My.Application.Info.DirectoryPath & "\Base VD_Vitrages\", "")
+                listeBase = IO.Path.GetFileName(listeBase)
                 listeBase = Replace(listeBase, ".vdd", "")
                 FrmPrincipale.cboFabricant00.Items.Add(listeBase)
                 FrmPrincipale.cboFabricant01.Items.Add(listeBase)

@@ -313,7 +313,7 @@ suitTraEsp5:
                 ' Strips the folder and the .vdd extension, for example "<folder>\Base
                 ' VD_Vitrages\Maker.vdd" becomes "Maker". Files with other extensions keep their
                 ' extension, and .vdd is removed wherever it appears in the name.
-                filename = Replace(filename, My.Application.Info.DirectoryPath & "\Base VD_Vitrages\", "")
+                filename = IO.Path.GetFileName(filename)
                 filename = Replace(filename, ".vdd", "")
                 FrmPrincipale.cboFabricant00.Items.Add(filename)
                 FrmPrincipale.cboFabricant01.Items.Add(filename)

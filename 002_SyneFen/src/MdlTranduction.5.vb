@@ -31,7 +31,26 @@ Partial Module MdlTranduction
                     If idx >= 0 And idx < cbo.Items.Count Then cbo.SelectedIndex = idx
                 End If
             End If
+            If TypeOf c Is DevComponents.DotNetBar.Bar Then TranslateItems(rm, formName, CType(c, DevComponents.DotNetBar.Bar).Items, culture)
+            If TypeOf c Is DevComponents.DotNetBar.ExplorerBar Then TranslateItems(rm, formName, CType(c, DevComponents.DotNetBar.ExplorerBar).Groups, culture)
+            If TypeOf c Is DevComponents.DotNetBar.TabControl Then TranslateItems(rm, formName, CType(c, DevComponents.DotNetBar.TabControl).Tabs, culture)
+            If TypeOf c Is DevComponents.AdvTree.AdvTree Then TranslateItems(rm, formName, CType(c, DevComponents.AdvTree.AdvTree).Nodes, culture)
             TranslateControls(rm, formName, c.Controls, culture)
+        Next
+    End Sub
+
+    ' Menu and toolbar items with their sub-items, explorer bar groups, tabs and tree nodes with their nodes,
+    ' key <FormName>_<ItemName>, as for the controls.
+    Private Sub TranslateItems(ByVal rm As System.Resources.ResourceManager, ByVal formName As String, ByVal items As IEnumerable, ByVal culture As System.Globalization.CultureInfo)
+        For Each it As Object In items
+            Dim s As String = rm.GetString(formName & "_" & it.Name, culture)
+            If TypeOf it Is DevComponents.AdvTree.Node Then
+                If s IsNot Nothing Then CType(it, DevComponents.AdvTree.Node).Text = s
+                TranslateItems(rm, formName, CType(it, DevComponents.AdvTree.Node).Nodes, culture)
+            Else
+                If s IsNot Nothing Then it.Text = s
+                If TypeOf it Is DevComponents.DotNetBar.BaseItem Then TranslateItems(rm, formName, CType(it, DevComponents.DotNetBar.BaseItem).SubItems, culture)
+            End If
         Next
     End Sub
 

@@ -493,19 +493,19 @@ Module MemoireVitrage
                 FrmPrincipale.txtComposition02.Text = Memoire.Memo2.V2.v.Composition
                 FrmPrincipale.lblTypeRech02.Text = Memoire.Memo2.V2.v.Base
 
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo2.V2.v.Energetique.Tr
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo2.V2.v.Energetique.Re1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo2.V2.v.Energetique.Ab1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo2.V2.v.Energetique.Emn1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(5).Value = Memoire.Memo2.V2.v.Energetique.Re2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(6).Value = Memoire.Memo2.V2.v.Energetique.Ab2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(7).Value = Memoire.Memo2.V2.v.Energetique.Emn2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(1).Value = Memoire.Memo2.V2.v.Energetique.Tr
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(2).Value = Memoire.Memo2.V2.v.Energetique.Re1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(3).Value = Memoire.Memo2.V2.v.Energetique.Ab1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(4).Value = Memoire.Memo2.V2.v.Energetique.Emn1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(5).Value = Memoire.Memo2.V2.v.Energetique.Re2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(6).Value = Memoire.Memo2.V2.v.Energetique.Ab2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(7).Value = Memoire.Memo2.V2.v.Energetique.Emn2
 
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value = Memoire.Memo2.V2.v.Lumineuse.Tr
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo2.V2.v.Lumineuse.Re1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo2.V2.v.Lumineuse.Ab1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo2.V2.v.Lumineuse.Re2
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo2.V2.v.Lumineuse.Ab2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(0).Value = Memoire.Memo2.V2.v.Lumineuse.Tr
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(1).Value = Memoire.Memo2.V2.v.Lumineuse.Re1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(2).Value = Memoire.Memo2.V2.v.Lumineuse.Ab1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(3).Value = Memoire.Memo2.V2.v.Lumineuse.Re2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(4).Value = Memoire.Memo2.V2.v.Lumineuse.Ab2
 
 
             ElseIf CShort(FrmPrincipale.cboNbVerre.Text) = 3 Then
@@ -544,19 +544,19 @@ Module MemoireVitrage
                 FrmPrincipale.txtComposition02.Text = Memoire.Memo3.V2.v.Composition
                 FrmPrincipale.lblTypeRech02.Text = Memoire.Memo3.V2.v.Base
 
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo3.V2.v.Energetique.Tr
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo3.V2.v.Energetique.Re1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo3.V2.v.Energetique.Ab1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo3.V2.v.Energetique.Emn1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(5).Value = Memoire.Memo3.V2.v.Energetique.Re2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(6).Value = Memoire.Memo3.V2.v.Energetique.Ab2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(7).Value = Memoire.Memo3.V2.v.Energetique.Emn2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(1).Value = Memoire.Memo3.V2.v.Energetique.Tr
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(2).Value = Memoire.Memo3.V2.v.Energetique.Re1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(3).Value = Memoire.Memo3.V2.v.Energetique.Ab1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(4).Value = Memoire.Memo3.V2.v.Energetique.Emn1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(5).Value = Memoire.Memo3.V2.v.Energetique.Re2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(6).Value = Memoire.Memo3.V2.v.Energetique.Ab2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(7).Value = Memoire.Memo3.V2.v.Energetique.Emn2
 
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value = Memoire.Memo3.V2.v.Lumineuse.Tr
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo3.V2.v.Lumineuse.Re1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo3.V2.v.Lumineuse.Ab1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo3.V2.v.Lumineuse.Re2
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo3.V2.v.Lumineuse.Ab2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(0).Value = Memoire.Memo3.V2.v.Lumineuse.Tr
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(1).Value = Memoire.Memo3.V2.v.Lumineuse.Re1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(2).Value = Memoire.Memo3.V2.v.Lumineuse.Ab1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(3).Value = Memoire.Memo3.V2.v.Lumineuse.Re2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(4).Value = Memoire.Memo3.V2.v.Lumineuse.Ab2
 
 
                 FrmPrincipale.lblLameDAir01.Text = Memoire.Memo3.L2.NomLame
@@ -571,19 +571,19 @@ Module MemoireVitrage
                 FrmPrincipale.txtComposition01.Text = Memoire.Memo3.V3.v.Composition
                 FrmPrincipale.lblTypeRech01.Text = Memoire.Memo3.V3.v.Base
 
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo3.V3.v.Energetique.Tr
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo3.V3.v.Energetique.Re1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo3.V3.v.Energetique.Ab1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo3.V3.v.Energetique.Emn1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(5).Value = Memoire.Memo3.V3.v.Energetique.Re2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(6).Value = Memoire.Memo3.V3.v.Energetique.Ab2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(7).Value = Memoire.Memo3.V3.v.Energetique.Emn2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(1).Value = Memoire.Memo3.V3.v.Energetique.Tr
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(2).Value = Memoire.Memo3.V3.v.Energetique.Re1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(3).Value = Memoire.Memo3.V3.v.Energetique.Ab1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(4).Value = Memoire.Memo3.V3.v.Energetique.Emn1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(5).Value = Memoire.Memo3.V3.v.Energetique.Re2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(6).Value = Memoire.Memo3.V3.v.Energetique.Ab2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(7).Value = Memoire.Memo3.V3.v.Energetique.Emn2
 
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value = Memoire.Memo3.V3.v.Lumineuse.Tr
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo3.V3.v.Lumineuse.Re1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo3.V3.v.Lumineuse.Ab1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo3.V3.v.Lumineuse.Re2
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo3.V3.v.Lumineuse.Ab2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(0).Value = Memoire.Memo3.V3.v.Lumineuse.Tr
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(1).Value = Memoire.Memo3.V3.v.Lumineuse.Re1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(2).Value = Memoire.Memo3.V3.v.Lumineuse.Ab1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(3).Value = Memoire.Memo3.V3.v.Lumineuse.Re2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(4).Value = Memoire.Memo3.V3.v.Lumineuse.Ab2
 
             Else
 
@@ -622,19 +622,19 @@ Module MemoireVitrage
                 FrmPrincipale.txtComposition02.Text = Memoire.Memo4.V2.v.Composition
                 FrmPrincipale.lblTypeRech02.Text = Memoire.Memo4.V2.v.Base
 
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo4.V2.v.Energetique.Tr
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo4.V2.v.Energetique.Re1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo4.V2.v.Energetique.Ab1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo4.V2.v.Energetique.Emn1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(5).Value = Memoire.Memo4.V2.v.Energetique.Re2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(6).Value = Memoire.Memo4.V2.v.Energetique.Ab2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(7).Value = Memoire.Memo4.V2.v.Energetique.Emn2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(1).Value = Memoire.Memo4.V2.v.Energetique.Tr
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(2).Value = Memoire.Memo4.V2.v.Energetique.Re1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(3).Value = Memoire.Memo4.V2.v.Energetique.Ab1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(4).Value = Memoire.Memo4.V2.v.Energetique.Emn1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(5).Value = Memoire.Memo4.V2.v.Energetique.Re2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(6).Value = Memoire.Memo4.V2.v.Energetique.Ab2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(1).Cells(7).Value = Memoire.Memo4.V2.v.Energetique.Emn2
 
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value = Memoire.Memo4.V2.v.Lumineuse.Tr
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo4.V2.v.Lumineuse.Re1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo4.V2.v.Lumineuse.Ab1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo4.V2.v.Lumineuse.Re2
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo4.V2.v.Lumineuse.Ab2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(0).Value = Memoire.Memo4.V2.v.Lumineuse.Tr
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(1).Value = Memoire.Memo4.V2.v.Lumineuse.Re1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(2).Value = Memoire.Memo4.V2.v.Lumineuse.Ab1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(3).Value = Memoire.Memo4.V2.v.Lumineuse.Re2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(1).Cells(4).Value = Memoire.Memo4.V2.v.Lumineuse.Ab2
 
 
                 FrmPrincipale.lblLameDAir01.Text = Memoire.Memo4.L2.NomLame
@@ -649,19 +649,19 @@ Module MemoireVitrage
                 FrmPrincipale.txtComposition01.Text = Memoire.Memo4.V3.v.Composition
                 FrmPrincipale.lblTypeRech01.Text = Memoire.Memo4.V3.v.Base
 
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo4.V3.v.Energetique.Tr
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo4.V3.v.Energetique.Re1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo4.V3.v.Energetique.Ab1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo4.V3.v.Energetique.Emn1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(5).Value = Memoire.Memo4.V3.v.Energetique.Re2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(6).Value = Memoire.Memo4.V3.v.Energetique.Ab2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(7).Value = Memoire.Memo4.V3.v.Energetique.Emn2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(1).Value = Memoire.Memo4.V3.v.Energetique.Tr
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(2).Value = Memoire.Memo4.V3.v.Energetique.Re1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(3).Value = Memoire.Memo4.V3.v.Energetique.Ab1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(4).Value = Memoire.Memo4.V3.v.Energetique.Emn1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(5).Value = Memoire.Memo4.V3.v.Energetique.Re2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(6).Value = Memoire.Memo4.V3.v.Energetique.Ab2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(2).Cells(7).Value = Memoire.Memo4.V3.v.Energetique.Emn2
 
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value = Memoire.Memo4.V3.v.Lumineuse.Tr
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo4.V3.v.Lumineuse.Re1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo4.V3.v.Lumineuse.Ab1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo4.V3.v.Lumineuse.Re2
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo4.V3.v.Lumineuse.Ab2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(0).Value = Memoire.Memo4.V3.v.Lumineuse.Tr
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(1).Value = Memoire.Memo4.V3.v.Lumineuse.Re1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(2).Value = Memoire.Memo4.V3.v.Lumineuse.Ab1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(3).Value = Memoire.Memo4.V3.v.Lumineuse.Re2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(2).Cells(4).Value = Memoire.Memo4.V3.v.Lumineuse.Ab2
 
                 FrmPrincipale.lblLameDAir00.Text = Memoire.Memo4.L3.NomLame
                 FrmPrincipale.cboGaz00.SelectedIndex = Memoire.Memo4.L3.Fabricant
@@ -675,19 +675,19 @@ Module MemoireVitrage
                 FrmPrincipale.txtComposition00.Text = Memoire.Memo4.V4.v.Composition
                 FrmPrincipale.lblTypeRech00.Text = Memoire.Memo4.V4.v.Base
 
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo4.V4.v.Energetique.Tr
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo4.V4.v.Energetique.Re1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo4.V4.v.Energetique.Ab1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo4.V4.v.Energetique.Emn1
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(5).Value = Memoire.Memo4.V4.v.Energetique.Re2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(6).Value = Memoire.Memo4.V4.v.Energetique.Ab2
-                FrmPrincipale.T_grdCarEne_Vitrages.Rows(0).Cells(7).Value = Memoire.Memo4.V4.v.Energetique.Emn2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(1).Value = Memoire.Memo4.V4.v.Energetique.Tr
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(2).Value = Memoire.Memo4.V4.v.Energetique.Re1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(3).Value = Memoire.Memo4.V4.v.Energetique.Ab1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(4).Value = Memoire.Memo4.V4.v.Energetique.Emn1
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(5).Value = Memoire.Memo4.V4.v.Energetique.Re2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(6).Value = Memoire.Memo4.V4.v.Energetique.Ab2
+                FrmPrincipale.T_grdCarEne_Vitrages.Rows(3).Cells(7).Value = Memoire.Memo4.V4.v.Energetique.Emn2
 
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value = Memoire.Memo4.V4.v.Lumineuse.Tr
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = Memoire.Memo4.V4.v.Lumineuse.Re1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(2).Value = Memoire.Memo4.V4.v.Lumineuse.Ab1
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(3).Value = Memoire.Memo4.V4.v.Lumineuse.Re2
-                FrmPrincipale.T_grdCarLum_Vitrages.Rows(0).Cells(4).Value = Memoire.Memo4.V4.v.Lumineuse.Ab2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(3).Cells(0).Value = Memoire.Memo4.V4.v.Lumineuse.Tr
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(3).Cells(1).Value = Memoire.Memo4.V4.v.Lumineuse.Re1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(3).Cells(2).Value = Memoire.Memo4.V4.v.Lumineuse.Ab1
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(3).Cells(3).Value = Memoire.Memo4.V4.v.Lumineuse.Re2
+                FrmPrincipale.T_grdCarLum_Vitrages.Rows(3).Cells(4).Value = Memoire.Memo4.V4.v.Lumineuse.Ab2
 
             End If
         Catch ex As Exception

@@ -4,10 +4,10 @@ Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Module Resultats
     ' Déclaration de Variables consernent les verres
     Private Structure Donnees
-        Dim Ep1 As Short
-        Dim Ep2 As Short
-        Dim Ep3 As Short
-        Dim Ep4 As Short
+        Dim Ep1 As Double
+        Dim Ep2 As Double
+        Dim Ep3 As Double
+        Dim Ep4 As Double
         Dim Lam1 As String
         Dim Lam2 As String
         Dim Lam3 As String
@@ -23,7 +23,7 @@ Module Resultats
     ' Déclarations de la variable Calcul thermique
     Private Structure CalculThermique
         Dim Type_Calcul As String
-        Dim EpTotal As Short
+        Dim EpTotal As Double
         Dim Pour_Air1 As String
         Dim Pour_Air2 As String
         Dim Pour_Air3 As String
@@ -84,6 +84,11 @@ Module Resultats
             LesDonnees.Verre2 = FrmPrincipale.lblDesignation02.Text
             LesDonnees.Verre3 = FrmPrincipale.lblDesignation01.Text
             LesDonnees.Verre4 = FrmPrincipale.lblDesignation00.Text
+            LesDonnees.Ep1 = Val(getNum(FrmPrincipale.lblEpaisseurDeVerre03.Text))
+            LesDonnees.Ep2 = Val(getNum(FrmPrincipale.lblEpaisseurDeVerre02.Text))
+            LesDonnees.Ep3 = Val(getNum(FrmPrincipale.lblEpaisseurDeVerre01.Text))
+            LesDonnees.Ep4 = Val(getNum(FrmPrincipale.lblEpaisseurDeVerre00.Text))
+            LesResultats.EpTotal = Val(getNum(FrmPrincipale.lblEpaisseurTotal.Text))
             LesResultats.Type_Calcul = FrmPrincipale.chkTypesDeCalculs00.Text
             intro = "  Calcul de notre vitrage de test"
             LesResultats.Com = intro

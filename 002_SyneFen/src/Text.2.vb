@@ -132,6 +132,7 @@ Partial Module Text
                         End If
                     Loop Until ligne = "Mod_Joint_Scellm_Collage_VEC"
                 End If
+                ligne = sr.ReadLine
             Loop
         End Using
 
@@ -249,6 +250,7 @@ Partial Module Text
                         End If
                     Loop Until ligne = "Mod_Joint_scellmt"
                 End If
+                ligne = sr.ReadLine
             Loop
 
         End Using
@@ -352,6 +354,7 @@ Partial Module Text
                         End If
                     Loop Until ligne = "Mod_Tmax"
                 End If
+                ligne = sr.ReadLine
             Loop
         End Using
 
@@ -418,6 +421,7 @@ Partial Module Text
                         End If
                     Loop Until ligne = "Mod_Fs_Baie"
                 End If
+                ligne = sr.ReadLine
             Loop
         End Using
 

@@ -221,12 +221,8 @@ Partial Public Class UserControl1
                                 If FrmPrincipale.cboNbVerre.Text = 2 Then
 
                                     For j = 0 To FrmPrincipale.cboNbVerre.Text - 1
-
-                                        If i = 5 Then
-                                            rtbDoc.Text &= StrInput & vbCrLf
-                                        Else
-                                            rtbDoc.Text &= StrInput & vbTab
-                                        End If
+                                        ' Each extra line is a line of its own, as with one pane.
+                                        rtbDoc.Text &= StrInput & vbCrLf
                                         StrInput = objReader.ReadLine()
                                     Next
                                 End If
@@ -244,11 +240,7 @@ Partial Public Class UserControl1
                                 Next
                                 ' For grid 3, the extra lines are always read: one per pane.
                                 For j = 0 To FrmPrincipale.cboNbVerre.Text - 1
-                                    If i = 5 Then
-                                        rtbDoc.Text &= StrInput & vbCrLf
-                                    Else
-                                        rtbDoc.Text &= StrInput & vbTab
-                                    End If
+                                    rtbDoc.Text &= StrInput & vbCrLf
                                     StrInput = objReader.ReadLine()
                                 Next
 

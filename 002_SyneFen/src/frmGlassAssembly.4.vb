@@ -58,6 +58,9 @@ Partial Public Class frmGlassAssembly
         Me.T_grdCarLum_Vitrages03.Columns(2).HeaderText = TradText022
         Me.T_grdCarLum_Vitrages03.Columns(3).HeaderText = TradText023
         Me.T_grdCarLum_Vitrages03.Columns(4).HeaderText = TradText024
+        ' Both grids hold the assembled glass on row 0, which Lancement_Module6 writes.
+        Me.T_grdCarEne_Vitrages03.RowCount = 1
+        Me.T_grdCarLum_Vitrages03.RowCount = 1
 
         LoadTanslation(Me, culture)
 

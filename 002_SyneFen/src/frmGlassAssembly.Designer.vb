@@ -148,6 +148,7 @@ Partial Class frmGlassAssembly
         '
         'T_grdCarEne_Vitrages03
         '
+        Me.T_grdCarEne_Vitrages03.AllowUserToAddRows = False
         Me.T_grdCarEne_Vitrages03.BackgroundColor = System.Drawing.Color.Gray
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
@@ -265,6 +266,7 @@ Partial Class frmGlassAssembly
         '
         'T_grdCarLum_Vitrages03
         '
+        Me.T_grdCarLum_Vitrages03.AllowUserToAddRows = False
         Me.T_grdCarLum_Vitrages03.BackgroundColor = System.Drawing.Color.Gray
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control

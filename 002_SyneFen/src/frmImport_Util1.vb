@@ -35,9 +35,6 @@ Partial Friend Class frmImport_Util1
 		SaveAsDialog2Open.FileName = ChemCour & "\" & FichSelect
 		
 		Try
-			''*****   on copie le fichier
-			FileCopy(SaveAsDialog2Open.FileName, dirImport2.DirList(dirImport2.DirListIndex) & "\" & FichSelect)
-
 			Fichier = dirImport2.DirList(dirImport2.DirListIndex) & "\" & FichSelect
 			NumFic = FreeFile
 			FichDest = PATHTEMP & "\" & "Base Utilisateur\Stores\Toile\"
@@ -45,12 +42,6 @@ Partial Friend Class frmImport_Util1
 			strImport = My.Application.Info.DirectoryPath & "\Base VD_Vitrages\"
 			frs = My.Application.Info.DirectoryPath & "\Base VD_Stores\Toile\"
 			ChemDest = dirImport2.DirList(dirImport2.DirListIndex) & "\"
-			
-			' The header is read from the copy in the destination folder, not from the source
-			' file.
-			FileOpen(NumFic, Fichier, OpenMode.Input)
-			chain = LineInput(NumFic)
-			NbLignes = UBound(TabFicImp)
 			
 			' The folder must match one of the four base folders exactly, ignoring case. ChemDest
 			' ends with a backslash like these paths, so subfolders are rejected.
@@ -70,6 +61,14 @@ Partial Friend Class frmImport_Util1
 				MsgBox(TradText074, MsgBoxStyle.OkOnly, textVersion)
 				Exit Sub
 			End If
+			''*****   on copie le fichier
+			FileCopy(SaveAsDialog2Open.FileName, dirImport2.DirList(dirImport2.DirListIndex) & "\" & FichSelect)
+
+			' The header is read from the copy in the destination folder, not from the source
+			' file.
+			FileOpen(NumFic, Fichier, OpenMode.Input)
+			chain = LineInput(NumFic)
+			NbLignes = UBound(TabFicImp)
 			
 			chainDebut = VB.Left(chain, Len(chainDest))
 			If chainDebut = chainDest Then

@@ -19,7 +19,7 @@ Public Class frmLicenseInfo
                 Dim folders As String() = Directory.GetDirectories(strLicense)
                 Dim strFicIniNewRoom As String
                 For Each folder As String In folders
-                    strFicIniNewRoom = folder + "\Profile\Init\" & "Coordonnees.ini"
+                    strFicIniNewRoom = folder + "\Profile\Init\" & "Coordonnees.INI"
                     If File.Exists(strFicIniNewRoom) Then
                         Dim nfile As Short = FreeFile()
                         FileOpen(nfile, strFicIniNewRoom, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
@@ -30,7 +30,7 @@ Public Class frmLicenseInfo
                         ' Mid skips the first character of the folder name, so a folder "V5" shows
                         ' as "SyneFen 5". The tab splits version and key into the two
                         ' grid cells.
-                        St_Valeur = "SyneFen " + Mid(folder, InStrRev(folder, "\") + 2) + vbTab + ReadIniFile1(strFicIniNewRoom, St_Rubrique, st_Cle, "")
+                        St_Valeur = "SyneFen " + Mid(IO.Path.GetFileName(folder), 2) + vbTab + ReadIniFile1(strFicIniNewRoom, St_Rubrique, st_Cle, "")
                         Dim longTab() As String = St_Valeur.Split(CChar(vbTab))
                         gridLicense.Rows.Add(longTab)
                         FileClose(nfile)

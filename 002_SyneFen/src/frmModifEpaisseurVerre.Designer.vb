@@ -125,6 +125,7 @@
         '
         'T_grdCarEne_Vitrages02
         '
+        Me.T_grdCarEne_Vitrages02.AllowUserToAddRows = False
         Me.T_grdCarEne_Vitrages02.AllowUserToResizeRows = False
         Me.T_grdCarEne_Vitrages02.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -249,6 +250,7 @@
         '
         'T_grdCarLum_Vitrages02
         '
+        Me.T_grdCarLum_Vitrages02.AllowUserToAddRows = False
         Me.T_grdCarLum_Vitrages02.AllowUserToResizeRows = False
         Me.T_grdCarLum_Vitrages02.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
         DataGridViewCellStyle11.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -400,6 +402,7 @@
         '
         'T_grdCarLum_Vitrages03
         '
+        Me.T_grdCarLum_Vitrages03.AllowUserToAddRows = False
         Me.T_grdCarLum_Vitrages03.AllowUserToResizeRows = False
         Me.T_grdCarLum_Vitrages03.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
         DataGridViewCellStyle13.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -514,6 +517,7 @@
         '
         'T_grdCarEne_Vitrages03
         '
+        Me.T_grdCarEne_Vitrages03.AllowUserToAddRows = False
         Me.T_grdCarEne_Vitrages03.AllowUserToResizeRows = False
         Me.T_grdCarEne_Vitrages03.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
         DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter

@@ -230,6 +230,11 @@ Friend Class frmModifEpaisseurVerre
         For x = 0 To 1
             Titles(x)
         Next x
+        ' Each grid holds one glass on row 0, which the pickers and the calculation write.
+        T_grdCarEne_Vitrages03.RowCount = 1
+        T_grdCarLum_Vitrages03.RowCount = 1
+        T_grdCarEne_Vitrages02.RowCount = 1
+        T_grdCarLum_Vitrages02.RowCount = 1
 
         ReSizeSpectral()
 

@@ -83,6 +83,7 @@ Partial Friend Class frmPanComplexe
 
         ' O_tag selects the saved array: 0 O_allege, 1 O_sup, 2 O_inter, 3 O_inf, 4 O_Poteau, 5
         ' O_RefCloison. Any other value restores nothing.
+        If O_tag >= 0 And O_tag <= 5 AndAlso O_first(O_tag) Then UpDown1.Value = nbCouches(O_tag)
         If O_tag = 0 Then
             ' Saved layers are restored only when O_first is True for this position; otherwise the
             ' layer count is reset to 1 and the fields keep their designer values.
@@ -92,9 +93,8 @@ Partial Friend Class frmPanComplexe
                 For i = 0 To nbCouches(O_tag) - 1
                     If i = 0 Then
 
-                        ' The count is written before the handler is called, so the handler runs
-                        ' with the restored count in txtNbCouches. This order is repeated for
-                        ' every row.
+                        ' UpDown1 already holds the restored count, which the handler copies to
+                        ' txtNbCouches. This order is repeated for every row.
                         txtNbCouches.Text = nbCouches(O_tag)
                         ' The handler is called directly with a new EventArgs instead of waiting
                         ' for a user change to the control.
@@ -285,7 +285,7 @@ Partial Friend Class frmPanComplexe
             If O_first(4) = True Then
                 For i = 0 To nbCouches(O_tag) - 1
                     If i = 0 Then
-
+                        txtNbCouches.Text = nbCouches(O_tag)
                         ' Position 4 reads O_Poteau with the same column layout as the other
                         ' arrays.
                         Me.UpDown1_ValueChanged(Me.UpDown1, New System.EventArgs())
@@ -294,7 +294,7 @@ Partial Friend Class frmPanComplexe
                         txtEpaisseur00.Text = O_Poteau(i, 2)
                         txtResistObstacle00.Text = O_Poteau(i, 3)
                     ElseIf i = 1 Then
-
+                        txtNbCouches.Text = nbCouches(O_tag)
                         Me.UpDown1_ValueChanged(Me.UpDown1, New System.EventArgs())
                         CboNatureObstacle01.Text = O_Poteau(i, 0)
                         txtLambda01.Text = O_Poteau(i, 1)

@@ -82,6 +82,7 @@ Partial Friend Class frmPanComplexe_XPP50
         ' O_tag selects the saved array to read: 0 O_allege, 1 O_sup, 2 O_inter, 3 O_inf, 4
         ' O_Poteau, 5 O_RefCloison. Any other value restores nothing and leaves nbCouches
         ' untouched.
+        If O_tag >= 0 And O_tag <= 5 AndAlso O_first(O_tag) Then UpDown1.Value = nbCouches(O_tag)
         If O_tag = 0 Then
             If O_first(0) Then
                 ' Columns are 0 material name, 1 lambda, 2 thickness and 3 resistance. Only k from

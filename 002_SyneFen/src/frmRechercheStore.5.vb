@@ -50,7 +50,7 @@ Partial Friend Class frmRechercheStore
 
         ' The whole file is read and later rewritten, so the line number in cell 26 must match the
         ' file's current content.
-        Dim lines As New List(Of String)(IO.File.ReadAllLines(fileVDD))
+        Dim lines As New List(Of String)(IO.File.ReadAllLines(fileVDD, System.Text.Encoding.Default))
         Dim newLines = New Object(lines.Count - 1) {}
         Dim NumLine As Integer = 1
 
@@ -65,8 +65,7 @@ Partial Friend Class frmRechercheStore
             ' Cell 26 is 1-based: a value of 5 removes lines(4). A value of 0 or one past the last
             ' line throws before the file is touched.
             lines.RemoveAt(NumLine - 1)
-            ' The file is rewritten as ASCII, so any character outside that range is saved as '?'.
-            IO.File.WriteAllLines(fileVDD, lines.ToArray(), System.Text.Encoding.ASCII)
+            IO.File.WriteAllLines(fileVDD, lines.ToArray(), System.Text.Encoding.Default)
 
             'check the spectral from database 
             Dim idstore As Integer = CInt(T_grdBaseStore.Rows(T_grdBaseStore.CurrentRow.Index).Cells(21).Value)
@@ -77,7 +76,7 @@ Partial Friend Class frmRechercheStore
         Else
             NumLine = CInt(T_grdBaseStore.Rows(T_grdBaseStore.CurrentRow.Index).Cells(26).Value)
             lines.RemoveAt(NumLine - 1)
-            IO.File.WriteAllLines(fileVDD, lines.ToArray(), System.Text.Encoding.ASCII)
+            IO.File.WriteAllLines(fileVDD, lines.ToArray(), System.Text.Encoding.Default)
         End If
         Return True
     End Function

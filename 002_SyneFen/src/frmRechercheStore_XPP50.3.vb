@@ -18,8 +18,8 @@ Partial Public Class frmRechercheStore_XPP50
 
         Dim Ts As String
 
-        ' Index 0 reads the fabric database and index 1 the venetian one. Any other index reads no
-        ' file, yet the tables are still cleared and refilled with an empty FichierSource.
+        ' Index 0 reads the fabric database, index 1 the venetian one and index 2 the roller-shutter
+        ' one.
         If SyneFen.frmXPP50.cboStore02.SelectedIndex = 0 Then
             ' ListRechercheBase must have a selection here, or SelectedItem.ToString fails.
             S = ListRechercheBase.SelectedItem.ToString
@@ -83,11 +83,11 @@ Partial Public Class frmRechercheStore_XPP50
                 '> Fin Modif Piste violation d'accès
             Loop
             FileClose(NumFichier)
-        ElseIf SyneFen.frmXPP50.cboStore02.SelectedIndex = 1 Then
+        ElseIf SyneFen.frmXPP50.cboStore02.SelectedIndex = 1 Or SyneFen.frmXPP50.cboStore02.SelectedIndex = 2 Then
             S = ListRechercheBase.SelectedItem.ToString
 
             NumFichier = FreeFile()
-            FichierSource = PATHTEMP & "\Base Utilisateur\Stores\Venitien\" & S & ".vdd"
+            FichierSource = PATHTEMP & "\Base Utilisateur\Stores\" & IIf(SyneFen.frmXPP50.cboStore02.SelectedIndex = 1, "Venitien", "Volet") & "\" & S & ".vdd"
             FileOpen(NumFichier, FichierSource, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             Do While Not EOF(NumFichier)
                 A = LineInput(NumFichier)

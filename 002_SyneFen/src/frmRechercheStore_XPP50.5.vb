@@ -222,6 +222,8 @@ Partial Public Class frmRechercheStore_XPP50
             list3 = PATHTEMP & "\Base Utilisateur\Stores\Toile\" & BaseVitrage & ".vdd"
         ElseIf frmXPP50.cboStore02.SelectedIndex = 1 Then
             list3 = PATHTEMP & "\Base Utilisateur\Stores\Venitien\" & BaseVitrage & ".vdd"
+        ElseIf frmXPP50.cboStore02.SelectedIndex = 2 Then
+            list3 = PATHTEMP & "\Base Utilisateur\Stores\Volet\" & BaseVitrage & ".vdd"
         End If
         RemplirTableStore_frmXPP50(list3, 3)
     End Sub
@@ -277,10 +279,10 @@ Partial Public Class frmRechercheStore_XPP50
 
             End While
             FileClose(nFichier)
-        ElseIf frmXPP50.cboStore02.SelectedIndex = 1 Then 'Venitien
+        ElseIf frmXPP50.cboStore02.SelectedIndex = 1 Or frmXPP50.cboStore02.SelectedIndex = 2 Then 'Venitien, Volet
             BaseVitrage = ListRechercheBase.SelectedItem.ToString
             Dim nFichier As Short = FreeFile()
-            strFile = PATHTEMP & "\Base Utilisateur\Stores\Venitien\" & BaseVitrage & ".vdd"
+            strFile = PATHTEMP & "\Base Utilisateur\Stores\" & IIf(frmXPP50.cboStore02.SelectedIndex = 1, "Venitien", "Volet") & "\" & BaseVitrage & ".vdd"
             FileOpen(nFichier, strFile, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             While (Not EOF(nFichier))
                 Line = LineInput(nFichier)

@@ -64,19 +64,8 @@ Partial Friend Class frmSaisieDuVitrage
 
                     'Changement de syntaxe pour la Composition: 2 mm.2 mm serait 2mm - etc. ...
                     If Trim(txtComposition.Text) <> Declarations.TradText081 Then
+                        ' The layers keep the typed order, as in Add: "6.12.4" gives Ep0 = 6.
                         epaisseurs = Split(txtComposition.Text, ".")
-                        epaisseursInv = Split(txtComposition.Text, ".")
-                        j = UBound(epaisseurs)
-                        k = 0
-                        ' Reverses the layer order. Example: "6.12.4" splits to {"6","12","4"} and
-                        ' becomes {"4","12","6"}, so Ep0 takes the last layer typed. The second
-                        ' Split keeps an unchanged copy to read from while this one is
-                        ' overwritten.
-                        Do While j >= 0
-                            epaisseurs(k) = epaisseursInv(j)
-                            j = j - 1
-                            k = k + 1
-                        Loop
 
                         For j = 0 To UBound(epaisseurs)
                             ' Only up to five layers are accepted. A non-numeric segment is

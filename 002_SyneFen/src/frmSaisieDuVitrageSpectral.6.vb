@@ -384,16 +384,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 			MaillonSplit = Split(txtComposition.Text, ".")
 
 			Dim i, j As Short
-			' The composition parts are reversed so that Index1(0) gets the last layer. For
-			' "6.12.4", Index1 becomes 4, 12, 6, 0, 0.
-			i = UBound(MaillonSplitText)
-			j = 0
-
-			Do While i >= 0
-				MaillonSplit(j) = MaillonSplitText(i)
-				i = i - 1
-				j = j + 1
-			Loop
+			' The layers keep the typed order, as in Add: "6.12.4" gives 6, 12, 4, 0, 0.
 
 			For i = 0 To UBound(MaillonSplitText)
 				If IsNumeric(MaillonSplit(i)) Then
@@ -416,7 +407,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 
 			' Read data
 			Try
-				Dim tabData As New List(Of String)(File.ReadAllLines(filePath))
+				Dim tabData As New List(Of String)(File.ReadAllLines(filePath, System.Text.Encoding.Default))
 				Dim k As Integer
 
 				For k = 0 To tabData.Count - 1
@@ -449,7 +440,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 							   & CStr(ID)
 						' Only the first matching line is replaced, and the whole file is
 						' rewritten.
-						File.WriteAllLines(filePath, tabData.ToArray)
+						File.WriteAllLines(filePath, tabData.ToArray, System.Text.Encoding.Default)
 						Exit For
 					End If
 				Next
@@ -462,8 +453,6 @@ Partial Public Class frmSaisieDuVitrageSpectral
 			Epaisseur = cboEpaisseur.Text
 
 			Try
-				' Unlike the other branch, this one reads and writes using
-				' System.Text.Encoding.Default.
 				Dim tabData As New List(Of String)(File.ReadAllLines(filePath, System.Text.Encoding.Default))
 				Dim i As Integer
 

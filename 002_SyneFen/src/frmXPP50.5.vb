@@ -10,6 +10,8 @@ Partial Public Class frmXPP50
         FrmPrincipale.chkSolarFactorXP50.CheckState = CheckState.Checked
 
         Call LoadTanslation(Me, culture)
+        ' The glass lists hold the two fixed entries from the resources, then the makers' catalogues.
+        CheckSpectralFile.checkSpectralFile(cboFabricant00, cboFabricant01, cboFabricant02, cboFabricant03)
 
         SetDefaultValue()
 

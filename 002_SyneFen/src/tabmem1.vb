@@ -14,17 +14,19 @@ Module tabmem1
     ' contient les entetes (label) des colonnes (VITRAGE/STORE)
     Public LineTocopy As String
     ''' <summary>
-    ''' The header comes back through LineTocopy, which is replaced rather than appended to. The
-    ''' columns are tab-separated, 19 for glass, with a blank column between Ep4 and Tl.
+    ''' The header is returned and also left in LineTocopy, which is replaced rather than appended
+    ''' to. The columns are tab-separated, 19 for glass, with a blank column between Ep4 and Tl.
     ''' </summary>
     Public Function ChargerLabelVit(ByRef LineTocopy As String) As String
         LineTocopy = "Designation" & vbTab & "Gamme" & vbTab & "Ep(mm)" & vbTab & "Ep1(mm)" & vbTab & "Ep2(mm)" & vbTab & "Ep3(mm)" & vbTab & "Ep4(mm)" & vbTab & "   " & vbTab & "Tl(%)" & vbTab & "Rl1(%)" & vbTab & "Rl2(%)" & vbTab & "Te(%)" & vbTab & "Re1(%)" & vbTab & "Emn1(%)" & vbTab & "Re2(%)" & vbTab & "Emn2(%)" & vbTab & "Support" & vbTab & "Couche" & vbTab & "Fabricant"
+        Return LineTocopy
     End Function
     '***************************************************
     Public Function ChargerLabelStore(ByRef LineTocopy As String) As String
         ' Same rule as for glass: 18 tab-separated columns, the last one blank. The order here
         ' fixes the column positions in the export.
         LineTocopy = "Fournisseur" & vbTab & "Gamme" & vbTab & "Designation" & vbTab & "Teinte" & vbTab & "Te(%)" & vbTab & "Re1(%)" & vbTab & "Emn1(%)" & vbTab & "Re2(%)" & vbTab & "Emn2(%)" & vbTab & "Tl(%)" & vbTab & "Rl1(%)" & vbTab & "Rl2(%)" & vbTab & "Ep (mm)" & vbTab & "Poids(g/m3)" & vbTab & "Porosité(%)" & vbTab & "Réaction au feu" & vbTab & "Valeurs certifiées" & vbTab & "   "
+        Return LineTocopy
     End Function
     '***************************************************
     ' CODE POUR GARDER EN MEMOIRE LES DONNEES DANS frmPrincipale (strating point en cas de MODE ALLEGE (COCHE))

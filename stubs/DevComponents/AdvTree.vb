@@ -41,21 +41,23 @@ Namespace DevComponents.AdvTree
             End Set
         End Property
 
-        ' Gives the nodes their images and opens the nodes marked expanded.
+        ' Gives the nodes their images and the tree's font, and opens the nodes marked expanded. (Mono keeps the
+        ' text widths measured before the form set its font, so the texts wrapped; with their own font they are measured again.)
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             Dim il As New ImageList With {.ColorDepth = ColorDepth.Depth32Bit}
             il.Images.Add(New Bitmap(16, 16))
-            Prepare(Nodes, il)
+            Prepare(Nodes, il, Font)
             If il.Images.Count > 1 Then ImageList = il
         End Sub
 
-        Private Shared Sub Prepare(nodes As NodeCollection, il As ImageList)
+        Private Shared Sub Prepare(nodes As NodeCollection, il As ImageList, font As Font)
             For Each n In nodes
                 If n.Image IsNot Nothing Then il.Images.Add(n.Image)
                 n.ImageIndex = If(n.Image Is Nothing, 0, il.Images.Count - 1)
                 n.SelectedImageIndex = n.ImageIndex
-                Prepare(n.Nodes, il)
+                n.NodeFont = font
+                Prepare(n.Nodes, il, font)
                 If n.Expanded Then n.Expand()
             Next
         End Sub

@@ -131,7 +131,12 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
-            If LayoutType = eLayoutType.DockContainer Then Return
+            If LayoutType = eLayoutType.DockContainer Then
+                For Each it In Items
+                    AddHandler it.Item.TextChanged, Sub(s, ev) Invalidate()
+                Next
+                Return
+            End If
             Dim menu = MenuBar OrElse BarType = eBarType.MenuBar
             If DockOrientation = eOrientation.Vertical Then Strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow
             Strip.Font = Font
@@ -234,7 +239,7 @@ Namespace DevComponents.DotNetBar
         Private m_Visible As Boolean = True
         Private m_BeginGroup As Boolean
         Private m_Icon As Icon
-        Public ReadOnly Property SubItems As SubItemsCollection
+        Private ReadOnly m_SubItems As SubItemsCollection
         Public Property Name As String
         Public Property Tag As Object
         Public Event Click As EventHandler
@@ -242,9 +247,15 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             Item = CreateItem()
             Dim m = TryCast(Item, ToolStripMenuItem)
-            SubItems = New SubItemsCollection(If(m IsNot Nothing, m.DropDownItems, New ToolStrip().Items))
+            m_SubItems = New SubItemsCollection(If(m IsNot Nothing, m.DropDownItems, New ToolStrip().Items))
             AddHandler Item.Click, Sub(s, e) OnClick()
         End Sub
+
+        Public Overridable ReadOnly Property SubItems As SubItemsCollection
+            Get
+                Return m_SubItems
+            End Get
+        End Property
 
         Friend Overridable Function CreateItem() As ToolStripItem
             Return New ToolStripMenuItem()
@@ -520,7 +531,7 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property BackStyle As New ElementStyle
         Public ReadOnly Property TitleStyle As New ElementStyle
         Public ReadOnly Property TitleHotStyle As New ElementStyle
-        Public Shadows ReadOnly Property SubItems As SubItemsCollection
+        Private ReadOnly m_Items As SubItemsCollection
         Public Property Cursor As Cursor
         Public Property ExpandBackColor As Color
         Public Property ExpandBorderColor As Color
@@ -532,9 +543,15 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             CType(Strip.LayoutSettings, FlowLayoutSettings).FlowDirection = FlowDirection.TopDown
-            SubItems = New SubItemsCollection(Strip.Items)
+            m_Items = New SubItemsCollection(Strip.Items)
             AddHandler Header.Click, Sub(s, e) Expanded = Not Expanded
         End Sub
+
+        Public Overrides ReadOnly Property SubItems As SubItemsCollection
+            Get
+                Return m_Items
+            End Get
+        End Property
 
         Public Overrides Property Text As String
             Get

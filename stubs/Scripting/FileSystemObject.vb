@@ -22,7 +22,11 @@ Namespace Scripting
 
         Public Function GetFolder(ByVal FolderPath As String) As Folder
             If Not Directory.Exists(FolderPath) Then Throw New DirectoryNotFoundException("Path not found: " & FolderPath)
-            Return New Folder(New DirectoryInfo(FolderPath).FullName)
+            ' The caller's own spelling is kept when it differs from the full path only by its
+            ' separators (Mono gives "/" where the caller wrote "\"), so paths compare as written.
+            Dim full As String = New DirectoryInfo(FolderPath).FullName
+            Dim g As String = FolderPath.TrimEnd("\"c, "/"c)
+            Return New Folder(If(g <> "" AndAlso g.Replace("\"c, "/"c) = full.TrimEnd("\"c, "/"c).Replace("\"c, "/"c), g, full))
         End Function
     End Class
 

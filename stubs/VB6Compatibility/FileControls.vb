@@ -12,6 +12,16 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             If full = Path.GetPathRoot(full) Then Return full
             Return full.TrimEnd(Path.DirectorySeparatorChar)
         End Function
+
+        ' The caller's own spelling of the folder, without trailing separators, so that paths built
+        ' from it equal the caller's strings (Mono gives "/" where the caller wrote "\"). A spelling
+        ' that differs from the full path by more than its separators gives the full path.
+        Function CallerForm(ByVal p As String) As String
+            Dim full As String = FullFolder(p)
+            Dim g As String = p.TrimEnd("\"c, "/"c)
+            If g.Replace("\"c, "/"c) = full.Replace("\"c, "/"c) Then Return g
+            Return full
+        End Function
     End Module
 
     ' As in VB6, the list shows the folders from the root down to Path, then Path's subfolders.
@@ -35,23 +45,25 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
                 Return curPath
             End Get
             Set(ByVal value As String)
+                Dim g As String = CallerForm(value)
                 Dim d As New DirectoryInfo(FullFolder(value))
                 dirs.Clear()
+                Items.Clear()
                 Dim p As DirectoryInfo = d
                 Do While p IsNot Nothing
-                    dirs.Insert(0, FullFolder(p.FullName))
+                    ' An ancestor is the start of the caller's spelling, as long as its full path.
+                    Dim f As String = FullFolder(p.FullName)
+                    dirs.Insert(0, g.Substring(0, f.Length))
+                    Items.Insert(0, If(p.Parent Is Nothing, f, p.Name))
                     p = p.Parent
                 Loop
                 top = dirs.Count
+                Dim sep As String = If(g.EndsWith("\") OrElse g.EndsWith("/"), "", If(g.Contains("\"), "\", IO.Path.DirectorySeparatorChar))
                 For Each s As DirectoryInfo In d.GetDirectories().OrderBy(Function(x) x.Name, StringComparer.OrdinalIgnoreCase)
-                    dirs.Add(s.FullName)
+                    dirs.Add(g & sep & s.Name)
+                    Items.Add(s.Name)
                 Next
                 curPath = dirs(top - 1)
-                Items.Clear()
-                For Each s As String In dirs
-                    Dim n As String = IO.Path.GetFileName(s)
-                    Items.Add(If(n = "", s, n))
-                Next
                 SelectedIndex = top - 1
                 RaiseEvent Change(Me, EventArgs.Empty)
             End Set
@@ -96,7 +108,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
                 Return curPath
             End Get
             Set(ByVal value As String)
-                curPath = FullFolder(value)
+                curPath = CallerForm(value)
                 Refill()
             End Set
         End Property

@@ -5,6 +5,10 @@ Public Class GlazingTests
     Public Sub GlassPickedInTheCatalogueFillsPane1()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        ' The maker lists hold the catalogue names alone, not their paths.
+        For Each c As ComboBox In {f.cboFabricant00, f.cboFabricant01, f.cboFabricant02, f.cboFabricant03}
+            Assert.Subset(New HashSet(Of String)(c.Items.Cast(Of Object)().Select(Function(o) CStr(o))), New HashSet(Of String)({"Generique", "VitroNord", "Solaverre"}))
+        Next
         f.cboFabricant03.SelectedIndex = 2
         Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
         Assert.True(choix.Visible)

@@ -11,6 +11,7 @@ Public Class LanguageTests
         f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
 
         Assert.Equal("Project / Reference:", f.lblProjet00.Text)
+        Assert.Equal("&Quit", f.mnuQuitter.Text)
         Assert.NotEqual(francais, SyneFen.Declarations.TradText001)
         Assert.Equal("Anglais", SyneFen.ReadWriteINI.INIRead1(Path.Combine(profil, "Init", "Coordonnees.INI"), "LANGUE", "LangueUtilisee", ""))
     End Sub

@@ -1,7 +1,7 @@
 ' Run: the Run button writes the calculation input, runs main.exe and reads back its report.
 Public Class RunTests
 
-    <Fact(Skip:="Program bug: Check_Info_Image (FrmPrincipale.44.vb:592) reads Init\Coordonnees.ini, the file is Coordonnees.INI; file names are case-sensitive here, so Run always stops at frmCoordonnees.")>
+    <Fact>
     Public Sub RunOfTheDefaultProjectWritesTheReport()
         Dim profil As String = Profile.Fresh()
         ' Run first asks for the user's details and logo (Check_Info_Image).
@@ -12,16 +12,41 @@ Public Class RunTests
         File.WriteAllText(Path.Combine(profil, "Enregistrer_Logo.txt"), "")
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.Check_Table.Checked = True
+        ' The default types (energy, U, solar factor, light) have their results in the PDF only; the result
+        ' grids belong to the maximum temperatures, the bay solar factor and the thermal breakage.
+        f.chkTypesDeCalculs03.Checked = True
+        f.chkTypesDeCalculs07.Checked = True
+        f.chkTypesDeCalculs08.Checked = True
         Profile.Messages.Clear()
 
+        ' The Run button is on the results page, opened by the tree's results node.
+        Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
         Profile.Handler(f, "Button_Run_Click", f.Button_Run)
 
         Assert.Empty(Profile.Messages)
         Dim resultats As String = Path.Combine(profil, "Donnees_Resultats")
         Assert.True(File.Exists(Path.Combine(resultats, "Resultats_Simple.txt")))
-        Dim rapport As String = File.ReadAllText(Path.Combine(resultats, "Donnees_et_Resultats_detail.txt"), Text.Encoding.Default)
+        Assert.True(File.Exists(Path.Combine(resultats, "Donnees_et_Resultats_detail1.pdf")))
+        Dim rapport As String = File.ReadAllText(Path.Combine(resultats, "Donnees_et_Resultats_detail.txt"))
         Dim ug As String = rapport.Substring(rapport.IndexOf("Ug (W/m².K)") + 11).Split(ControlChars.Lf)(0).Trim()
         Assert.InRange(Val(ug), 0.5, 3.3)
+        ' Bay solar factor grid: the U row carries the report's Ug, g is a fraction.
+        Assert.True(f.Tab_FacteurSolairedeBaie.Visible)
+        Assert.Equal("Coefficient U (W/m².K)", CStr(f.Data__FacteurSolairedeBaie.Rows(3).Cells(1).Value))
+        Assert.Equal(ug, CStr(f.Data__FacteurSolairedeBaie.Rows(3).Cells(2).Value))
+        Assert.InRange(Val(f.Data__FacteurSolairedeBaie.Rows(0).Cells(2).Value), 0.05, 0.95)
+        ' Maximum temperatures: summer row, pane 1 outside face above the outdoor 30 °C.
+        Assert.StartsWith("Température été", CStr(f.Resultats_Temperature.Rows(1).Cells(0).Value))
+        Assert.InRange(Val(f.Resultats_Temperature.Rows(1).Cells(2).Value), 30.0, 90.0)
+        ' Thermal breakage of pane 1: summer stress row.
+        Assert.Equal("Eté", CStr(f.Resultats_CasseThermique1.Rows(2).Cells(1).Value))
+        Assert.True(Val(f.Resultats_CasseThermique1.Rows(2).Cells(3).Value) > 0)
+        ' The result list offers the report the print options ask for (details, in the default profile) and
+        ' the viewer shows its PDF.
+        Assert.True(f.cboResultat.Visible)
+        Assert.Equal(1, f.cboResultat.Items.Count)
+        Assert.Equal(0, f.cboResultat.SelectedIndex)
+        Assert.Equal(Path.Combine(resultats, "Donnees_et_Resultats_detail1.pdf"), Path.GetFullPath(f.SumatraPDFControl.filePath.Replace("\", "/")))
     End Sub
 
 End Class

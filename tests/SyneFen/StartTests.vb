@@ -23,4 +23,12 @@ Public Class StartTests
         Assert.Equal("en-US", SyneFen.Declarations.culture.Name)
     End Sub
 
+    <Fact>
+    Public Sub TheMainWindowOpensOnTheDefaultProjectWithNoMessage()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Assert.Empty(Profile.Messages)
+        Assert.Equal(96, f.cboLocalisation.Items.Count)
+    End Sub
+
 End Class

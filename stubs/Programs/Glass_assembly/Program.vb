@@ -6,7 +6,12 @@ Imports System.IO
 Imports System.Data.SQLite
 
 Module Programme
+    ' Folder of this program. SyneFen starts it as "{app}\Glass_assembly.exe", and under Mono that "\" is no separator,
+    ' so System.Data.SQLite and the spectral base are looked for here, not in the application base.
+    ReadOnly Dossier As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location.Replace("\"c, Path.DirectorySeparatorChar))
+
     Sub Main()
+        AddHandler AppDomain.CurrentDomain.AssemblyResolve, Function(o, e) If(e.Name.StartsWith("System.Data.SQLite"), Reflection.Assembly.LoadFrom(Path.Combine(Dossier, "System.Data.SQLite.dll")), Nothing)
         Dim Recs As List(Of String()) = Enregistrements(Fichier("Temp", "input_Glass_assembly.in"))
         Dim N As Integer = CInt(Valeur(Recs, "Number glass"))
         Dim Inverse() As Double = Valeurs(Recs, "Inverse the face glasses")
@@ -64,7 +69,7 @@ Module Programme
     ''' <summary>Spectrum of a glass or interlayer (lambda -> T, R1, R2 in percent) from the program's or the user's database.</summary>
     Function Spectre(ByVal Id As Integer, ByVal Inverser As Boolean) As SortedDictionary(Of Double, Double())
         Dim S As New SortedDictionary(Of Double, Double())
-        Dim Base As String = If(Id >= 1000000, Fichier("Base Utilisateur", "Vitrages", "SpectralDB", "VD_Spectral_User.db"), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Base VD_Vitrages", "SpectralDB", "VD_Spectral.db"))
+        Dim Base As String = If(Id >= 1000000, Fichier("Base Utilisateur", "Vitrages", "SpectralDB", "VD_Spectral_User.db"), Path.Combine(Dossier, "Base VD_Vitrages", "SpectralDB", "VD_Spectral.db"))
         If Not File.Exists(Base) Then Return S
         Using Cnx As New SQLiteConnection("Data Source=" & Base & ";")
             Cnx.Open()

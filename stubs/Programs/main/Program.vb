@@ -119,33 +119,72 @@ Module Programme
             vbTab & "Ug (W/m².K)" & vbTab & Txt(Ug),
             vbTab & "Résistance thermique totale (m².K/W)" & vbTab & Txt(R)})
 
-        ' Casse thermique : écart centre/bord dû à l'absorption, contrainte = 0,5.E.alpha.DeltaT
+        ' Casse thermique : écart centre/bord dû à l'absorption, contrainte = 0,5.E.alpha.DeltaT. Until 3 panes one
+        ' block per pane (a title row then summer and winter), the pane names after the last one; 4 panes share one
+        ' block. Each block is followed by one line the readers skip.
+        Dim Saisons()() As Object = {New Object() {"Eté", TeEte, Flux}, New Object() {"Hiver", TeHiver, Flux * 0.6}}
         Dim Casse As New List(Of String)
-        For Each Saison As String In {"Eté", "Hiver"}
-            Dim Fl As Double = If(Saison = "Eté", Flux, Flux * 0.6)
-            For K As Integer = 0 To N - 1
-                Dim DT As Double = Abs(K) / 100 * Fl / (1 / Rse + 1 / Rsi)
-                Dim Sig As Double = 0.5 * 70000 * 0.000009 * DT
-                Casse.AddRange({Saison, "Verre " & (K + 1), Txt(DT), Txt(Sig), "20", If(Sig <= 20, "OK", "Trempe nécessaire")})
+        Dim DTv(N - 1, 1) As Double, Sigv(N - 1, 1) As Double
+        For K As Integer = 0 To N - 1
+            For S As Integer = 0 To 1
+                DTv(K, S) = Abs(K) / 100 * CDbl(Saisons(S)(2)) / (1 / Rse + 1 / Rsi)
+                Sigv(K, S) = 0.5 * 70000 * 0.000009 * DTv(K, S)
             Next
         Next
-        For K As Integer = 0 To N - 1
-            Casse.Add("Verre " & (K + 1) & " : " & Noms(K))
+        If N < 4 Then
+            For K As Integer = 0 To N - 1
+                Casse.AddRange({"Température extérieure (°C)", "Verre " & (K + 1), "Ecart centre-bord (K)", "Contrainte (MPa)", "Admissible (MPa)", "Résultat"})
+                For S As Integer = 0 To 1
+                    Casse.AddRange({Txt(CDbl(Saisons(S)(1))), CStr(Saisons(S)(0)), Txt(DTv(K, S)), Txt(Sigv(K, S)), "20", If(Sigv(K, S) <= 20, "OK", "Trempe nécessaire")})
+                Next
+                If K = N - 1 Then Casse.AddRange(NomsVerres())
+                Casse.Add("")
+            Next
+        Else
+            Casse.AddRange({"Température extérieure (°C)", "Verre 1 (MPa)", "Verre 2 (MPa)", "Verre 3 (MPa)", "Verre 4 (MPa)"})
+            For S As Integer = 0 To 1
+                Casse.Add(Txt(CDbl(Saisons(S)(1))) & " (" & CStr(Saisons(S)(0)) & ")")
+                For K As Integer = 0 To 3
+                    Casse.Add(Txt(Sigv(K, S)))
+                Next
+            Next
+            Casse.AddRange(NomsVerres())
+            Casse.Add("")
+        End If
+        ' DTU 39 P3 : 16 lignes de deux cellules
+        Casse.AddRange({"DTU 39 P3 - Choc thermique", "", "Flux solaire (W/m²)", Txt(Flux), "Température extérieure été (°C)", Txt(TeEte), "Température extérieure hiver (°C)", Txt(TeHiver)})
+        For K As Integer = 0 To 3
+            If K < N Then
+                Casse.AddRange({"Verre " & (K + 1) & " : absorption (%)", Txt(Abs(K)), "Verre " & (K + 1) & " : écart de température (K)", Txt(DTv(K, 0)), "Verre " & (K + 1) & " : contrainte (MPa)", Txt(Sigv(K, 0))})
+            Else
+                Casse.AddRange({"", "", "", "", "", ""})
+            End If
         Next
-        Section("Mod_Casse_Therm", "Casse thermique (écart de température K, contrainte MPa, admissible MPa)", Casse.ToArray)
+        Casse.Add("")
+        Section("Mod_Casse_Therm", "Casse thermique", Casse.ToArray)
 
-        ' Températures des verres : source de chaleur absorbée à chaque verre + écart intérieur/extérieur
+        ' Températures des verres : source de chaleur absorbée à chaque verre + écart intérieur/extérieur.
+        ' Column titles (the first is the blind, in the program's language), a skipped line, one row per season,
+        ' the pane names (and the ventilated gap), then the frame block.
+        Dim Langue As String = Texte(Recs, "VD5.0", 3)
+        Dim Ventilee As Boolean = False
+        For K As Integer = 1 To N - 1
+            Dim Gz As String = Texte(Recs, "Lame" & K, 2)
+            If Gz.IndexOf("ventil", StringComparison.OrdinalIgnoreCase) >= 0 Or Gz.IndexOf("belüft", StringComparison.OrdinalIgnoreCase) >= 0 Then Ventilee = True
+        Next
         Dim Tmax As New List(Of String)
-        Tmax.Add("Store")
+        Tmax.Add(If(Langue = "Anglais", "Blind", If(Langue = "Allemand", "Blende", "Store")))
         For K As Integer = 0 To N - 1
             Tmax.Add("Verre " & (K + 1) & " face ext (°C)")
             Tmax.Add("Verre " & (K + 1) & " face int (°C)")
         Next
+        If Ventilee Then Tmax.Add("Lame ventilée (°C)")
+        Tmax.Add("")
         Dim TLame As New List(Of Double)
         For Each Saison As String In {"Eté", "Hiver"}
             Dim Tex As Double = If(Saison = "Eté", TeEte, TeHiver), Tin As Double = If(Saison = "Eté", TiEte, TiHiver)
             Dim Fl As Double = If(Saison = "Eté", Flux, 0)
-            Tmax.Add(Saison)
+            Tmax.Add("Température " & If(Saison = "Eté", "été", "hiver") & " (°C)")
             Tmax.Add(If(StorePresent, Txt(Tex + Fl * 0.3 * Rse * 2), "-"))
             Dim Tv As New List(Of Double)
             For K As Integer = 0 To N - 1
@@ -158,35 +197,77 @@ Module Programme
                 Tmax.Add(Txt(T + Ep(K) / 2000))
                 Tmax.Add(Txt(T - Ep(K) / 2000))
             Next
+            If Ventilee Then Tmax.Add(Txt((Tv(0) + Tv(N - 1)) / 2))
             If Saison = "Eté" Then
                 For K As Integer = 0 To N - 2
                     TLame.Add((Tv(K) + Tv(K + 1)) / 2)
                 Next
             End If
         Next
-        For K As Integer = 0 To N - 1
-            Tmax.Add("Verre " & (K + 1) & " : " & Noms(K))
-        Next
+        Tmax.AddRange(NomsVerres())
+        If Ventilee Then Tmax.Add("Lame ventilée : température moyenne des verres qui la bordent")
         Tmax.Add("Existance_chassis_coul")
         Tmax.Add("Coefficient d'absorption du châssis : " & Txt(Valeur(Recs, "Absorption chassis")))
         Tmax.Add("Existance_chassis_coul")
-        Section("Mod_Tmax", "Températures maximales des verres", Tmax.ToArray)
+        Section("Mod_Tmax", "Tmax des verres (°C)", Tmax.ToArray)
 
-        ' Joint de scellement : surpression des lames (gaz parfait à volume constant + altitude), charge linéique
+        ' Joint de scellement : surpression des lames (gaz parfait à volume constant + altitude), charge linéique.
+        ' Conditions (2 rows of 6) and a skipped line; the gap table: 6 column titles, one row per gap, then the
+        ' "Valeurs maximales" line that ends it and opens the 4n-1 note lines; a skipped line.
         Dim Joint As New List(Of String)
         Dim Alt As Double = Valeur(Recs, "Altitude")
+        Joint.AddRange({"Température extérieure (°C)", "Eté", Txt(TeEte), Txt(TiEte), Txt(Flux), Txt(Alt)})
+        Joint.AddRange({"", "Hiver", Txt(TeHiver), Txt(TiHiver), "0", Txt(Alt)})
+        Joint.Add("")
+        Joint.AddRange({"Températures des lames (°C)", "Gaz", "T moyenne (°C)", "Surpression (Pa)", "Effort (daN/cm)", "Résultat"})
+        Dim PMax As Double = 0, FMax As Double = 0
         For K As Integer = 0 To TLame.Count - 1
             Dim DP As Double = 101325 * (TLame(K) - 20) / 293 + 12 * Alt
-            Joint.AddRange({"Eté", "Lame " & (K + 1), Txt(TLame(K)), Txt(DP), Txt(DP * Petit / 4 / 1000), If(Math.Abs(DP * Petit / 4 / 1000) <= 2, "OK", "A vérifier")})
+            Dim Fj As Double = DP * Petit / 4 / 1000
+            PMax = Math.Max(PMax, Math.Abs(DP)) : FMax = Math.Max(FMax, Math.Abs(Fj))
+            Joint.AddRange({"Lame " & (K + 1), Texte(Recs, "Lame" & (K + 1), 2), Txt(TLame(K)), Txt(DP), Txt(Fj), If(Math.Abs(Fj) <= 2, "OK", "A vérifier")})
         Next
-        Joint.Add("Valeurs : lame, température (°C), surpression (Pa), effort sur le joint (daN/cm), verdict")
+        Joint.Add("Valeurs maximales : surpression " & Txt(PMax) & " Pa, effort " & Txt(FMax) & " daN/cm")
+        For K As Integer = 0 To N - 1
+            Joint.Add("Verre " & (K + 1) & " : " & Noms(K))
+            Joint.Add("Epaisseur verre " & (K + 1) & " : " & Txt(Ep(K)) & " mm")
+        Next
+        For K As Integer = 0 To N - 2
+            Joint.Add("Lame " & (K + 1) & " : " & Txt(Valeur(Recs, "Lame" & (K + 1))) & " mm " & Texte(Recs, "Lame" & (K + 1), 2))
+            Joint.Add("Lame " & (K + 1) & " : température moyenne d'été " & Txt(TLame(K)) & " °C")
+        Next
+        Joint.Add("")
         Section("Mod_Joint_scellmt", "Joint de scellement", Joint.ToArray)
 
-        ' Collage VEC : hauteur de joint = pression de vent x demi petit côté / contrainte admissible 0,14 MPa
+        ' Collage VEC, per side (small side, long side, bottom rail under the glass weight): temperatures (2 rows
+        ' of 6, first side only), joint sizes (2 rows of 5), forces (2 rows of 3) and 9 note lines; each block
+        ' starts with a temperature label and is followed by a skipped line.
         Dim Pv As Double = Valeur(Recs, "Pression de vent normale"), PvX As Double = Valeur(Recs, "Pression de vent extreme")
+        Dim Poids As Double = 25000 * Ep.Sum / 1000 * Petit * Grand
         Dim Vec As New List(Of String)
-        Vec.AddRange({"Eté", "Hauteur de collage (mm)", Txt(Math.Max(6, PvX * Petit / 2 / 140000 * 1000)), "Epaisseur (mm)", "6", Txt(TeEte)})
-        Vec.Add("Effort au vent normal (daN/cm)" & vbTab & Txt(Pv * Petit / 2 / 1000))
+        Vec.AddRange({"Température été (°C)", Txt(TeEte), Txt(TiEte), Txt(TeEte + Flux * 0.02), Txt(TiEte + Flux * 0.01), Txt((TeEte + TiEte) / 2 + Flux * 0.015)})
+        Vec.AddRange({"Température hiver (°C)", Txt(TeHiver), Txt(TiHiver), Txt(TeHiver + 1), Txt(TiHiver - 2), Txt((TeHiver + TiHiver) / 2)})
+        Vec.Add("")
+        Dim Cotes() As String = {"petit côté", "grand côté", "traverse basse"}
+        For C As Integer = 0 To 2
+            Dim Lc As Double = If(C = 0, Petit, Grand)
+            Dim Fv As Double = If(C = 2, Poids / Grand / 1000, Pv * Petit / 2 * If(C = 0, 0.5, 1 - Petit / (2 * Grand)) / 1000)
+            Dim FvX As Double = If(C = 2, Fv, PvX * Petit / 2 * If(C = 0, 0.5, 1 - Petit / (2 * Grand)) / 1000)
+            Dim Ft As Double = FMax * Lc / Petit
+            Dim Hc As Double = Math.Max(6, (Ft + FvX) / 0.14) ' hauteur pour 0,14 MPa (1 daN/cm = 1 N/mm)
+            For S As Integer = 0 To 1
+                Vec.AddRange({"Température " & If(S = 0, "été", "hiver") & " (°C)", Txt(Hc), "6", Txt(Hc + 3), Txt(CDbl(Saisons(S)(1)))})
+            Next
+            Vec.Add("")
+            For S As Integer = 0 To 1
+                Vec.AddRange({"Température " & If(S = 0, "été", "hiver") & " (°C)", Txt(Ft * If(S = 0, 1, 0.5)), Txt(Fv)})
+            Next
+            Dim Sj As Double = (Ft + FvX) / Hc
+            Vec.AddRange({"Côté : " & Cotes(C) & " (" & Txt(Lc * 1000) & " mm)", "Pression de vent normale : " & Txt(Pv) & " Pa", "Pression de vent extrême : " & Txt(PvX) & " Pa",
+                          "Contrainte admissible du joint : 0.14 MPa", "Hauteur de collage minimale : " & Txt(Hc) & " mm", "Epaisseur du joint : 6 mm",
+                          "Effort maximal : " & Txt(Ft + FvX) & " daN/cm", "Contrainte dans le joint : " & Txt(Sj) & " MPa", "Résultat : " & If(Sj <= 0.14, "OK", "A vérifier")})
+            Vec.Add("")
+        Next
         Section("Mod_Joint_Scellm_Collage_VEC", "Collage VEC", Vec.ToArray)
 
         ' Contraintes et flèches : plaque rectangulaire appuyée, charge partagée selon e³
@@ -225,9 +306,9 @@ Module Programme
         Directory.CreateDirectory(Dossier)
         Dim Tout As New List(Of String)(Donnees)
         Tout.AddRange(Lignes)
-        File.WriteAllLines(Path.Combine(Dossier, "Donnees_et_Resultats_detail.txt"), Tout)
-        File.WriteAllLines(Path.Combine(Dossier, "Note_Calc.txt"), Tout)
-        File.WriteAllLines(Path.Combine(Dossier, "Resultats_Simple.txt"), Lignes)
+        File.WriteAllLines(Path.Combine(Dossier, "Donnees_et_Resultats_detail.txt"), Tout, Text.Encoding.Default)
+        File.WriteAllLines(Path.Combine(Dossier, "Note_Calc.txt"), Tout, Text.Encoding.Default)
+        File.WriteAllLines(Path.Combine(Dossier, "Resultats_Simple.txt"), Lignes, Text.Encoding.Default)
         Dim Resultats As List(Of String) = (From L In Lignes Where Not L.StartsWith("Mod_") And Not L.StartsWith("I_Carac") And L <> "Existance_chassis_coul" Select L).ToList
         EcrirePdf(Path.Combine(Dossier, "Donnees1.pdf"), Donnees)
         EcrirePdf(Path.Combine(Dossier, "Resultats_detail1.pdf"), Resultats)
@@ -244,6 +325,11 @@ Module Programme
         Lignes.Add("")
         Lignes.Add(Marque)
     End Sub
+
+    ''' <summary>One line per pane: "Verre k : name".</summary>
+    Function NomsVerres() As String()
+        Return (From K In Enumerable.Range(0, N) Select "Verre " & (K + 1) & " : " & Noms(K)).ToArray
+    End Function
 
     ''' <summary>20 cells of the bay grid: 4 rows of 3 cells, then 4 rows of 2 cells, then a separating line.</summary>
     Function BlocBaie(ByVal Cas As String, ByVal G As Double, ByVal Tl As Double, ByVal Te As Double, ByVal U As Double, ByVal H As Double, ByVal L As Double) As String()

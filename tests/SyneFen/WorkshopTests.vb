@@ -1,0 +1,63 @@
+' Glass workshop: the thickness change (frmModifEpaisseurVerre) runs Modif_Ep_Mono.exe and the glass assembly
+' (frmGlassAssembly) runs Glass_assembly.exe; each shows the new glass.
+Public Class WorkshopTests
+
+    <Fact>
+    Public Sub ThicknessChangeGivesTheNewGlass()
+        Profile.Fresh()
+        Profile.MainWindow()
+        Dim m As SyneFen.frmModifEpaisseurVerre = SyneFen.My.MyProject.Forms.frmModifEpaisseurVerre
+        m.Show()
+        m.cboFabricant03.SelectedIndex = 2
+        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+        Application.DoEvents()
+        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
+        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Float clair 6 mm").Cells(2)
+        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        m.TXTVerreFilm00.Text = "Float clair 8 mm"
+        m.TXTVerreFilm01.Text = "8"
+        Profile.Messages.Clear()
+
+        Profile.Handler(m, "cmdVerreFilm04_Click", m.cmdVerreFilm04)
+
+        Assert.Empty(Profile.Messages)
+        Assert.Equal("79", CStr(m.T_grdCarEne_Vitrages03.Rows(0).Cells(2).Value))
+        ' Te of the 8 mm glass (the catalogue has 76).
+        Assert.InRange(Val(m.T_grdCarEne_Vitrages02.Rows(0).Cells(0).Value), 74, 78)
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AssemblyOfTwoGlassesAndAPvbGivesTheLaminate()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.Check_GlassAssembly.Checked = True
+        Dim a As SyneFen.frmGlassAssembly = SyneFen.My.MyProject.Forms.frmGlassAssembly
+        Assert.Equal(3, CInt(a.cboNbVerre.Value))
+        Choisir(a, 0, "Generique", "Float clair 6 mm")
+        Choisir(a, 1, "Intercalaire", "PVB clair 0.76")
+        Choisir(a, 2, "Generique", "Float clair 6 mm")
+        a.TXTVerreFilm00.Text = "Feuillete 66.2"
+        Profile.Messages.Clear()
+
+        Profile.Handler(a, "cmdVerreFilm04_Click", a.cmdVerreFilm04)
+
+        Assert.Empty(Profile.Messages)
+        Assert.Equal("Feuillete 66.2", CStr(a.T_grdCarEne_Vitrages03.Rows(0).Cells(0).Value))
+        ' Te of the laminate, below the 79 of one 6 mm glass.
+        Assert.InRange(Val(a.T_grdCarEne_Vitrages03.Rows(0).Cells(2).Value), 45, 75)
+        a.Close()
+    End Sub
+
+    ' Picks a glass or interlayer of a maker file for layer n, as the user does in the layer's list and its chooser.
+    Private Sub Choisir(ByVal a As SyneFen.frmGlassAssembly, ByVal n As Integer, ByVal fichier As String, ByVal nom As String)
+        a.cboVerre_Film(n).SelectedIndex = a.cboVerre_Film(n).Items.IndexOf(fichier)
+        Dim choix As SyneFen.frmRechercheVerre_GlassAssembly = SyneFen.My.MyProject.Forms.frmRechercheVerre_GlassAssembly
+        Application.DoEvents()
+        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
+        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = nom).Cells(2)
+        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Assert.Equal(nom, a.lblDesignation(n).Text)
+    End Sub
+
+End Class

@@ -1,0 +1,39 @@
+' XP P50 wizard: the glazing tab computes the Ug of the panes and gaps set there (Tranlate_Ug).
+Public Class XPP50Tests
+
+    <Fact>
+    Public Sub UgOfADoubleGlazing()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Assert.True(x.Visible)
+        Assert.Equal(0, x.cbo_ProtectionMobile_Possition.SelectedIndex)
+        Assert.Equal(2, x.cbo_Vitrage_NombreDeVerres.SelectedIndex + 1)
+        Choisir(x.cboFabricant03, "Float clair 4 mm")
+        Choisir(x.cboFabricant02, "Float clair 4 mm")
+        x.cboGaz02.SelectedIndex = 0
+        Assert.Equal("16", x.cboEpaisseurDeLame02.Text)
+        ' 4/16/4 air, no coating.
+        Assert.InRange(Val(x.txt_Vitrage_CoefficientUgMoyen.Text), 2.7, 3.0)
+
+        ' A low-e coating on face 2.
+        Choisir(x.cboFabricant03, "VN Therm 1.1 4 mm")
+
+        Assert.InRange(Val(x.txt_Vitrage_CoefficientUgMoyen.Text), 1.1, 1.6)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
+    ' Picks a glass of a maker's catalogue for a pane, as the user does in the pane's list and the chooser.
+    Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
+        Dim fabricant As String = nom.Split(" "c)(0)
+        liste.SelectedIndex = If(fabricant = "Float", liste.Items.IndexOf("Generique"), liste.Items.IndexOf("VitroNord"))
+        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+        Application.DoEvents()
+        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
+        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = nom).Cells(2)
+        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+    End Sub
+
+End Class
