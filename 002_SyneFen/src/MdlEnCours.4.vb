@@ -187,16 +187,26 @@ Partial Module MdlEnCours
             F.Charge_neige_base00.Text = ReadIniFile1(Filename, "FrmPrincipale", "Charge_neige_base00.Text", F.Charge_neige_base00.Text)
             F.cboMecanique04.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboMecanique04.Text", F.cboMecanique04.Text)
             F.txtMecanique00.Text = ReadIniFile1(Filename, "FrmPrincipale", "txtMecanique00.Text", F.txtMecanique00.Text)
-            F.cboFabricant02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant02.Text", F.cboFabricant02.Text)
-            F.cboFabricant00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant00.Text", F.cboFabricant00.Text)
+            ' As in LoadAllName_XPP50, a maker name goes in as SelectedText on an emptied box: it is shown
+            ' without selecting the list entry, so the glass chooser does not open while the project loads.
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant02.Text", F.cboFabricant02.Text)
+            F.cboFabricant02.Text = String.Empty
+            F.cboFabricant02.SelectedText = v
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant00.Text", F.cboFabricant00.Text)
+            F.cboFabricant00.Text = String.Empty
+            F.cboFabricant00.SelectedText = v
             F.cboEpaisseurDeLame00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame00.Text", F.cboEpaisseurDeLame00.Text)
             F.cboGaz00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz00.Text", F.cboGaz00.Text)
-            F.cboFabricant01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant01.Text", F.cboFabricant01.Text)
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant01.Text", F.cboFabricant01.Text)
+            F.cboFabricant01.Text = String.Empty
+            F.cboFabricant01.SelectedText = v
             F.cboEpaisseurDeLame01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame01.Text", F.cboEpaisseurDeLame01.Text)
             F.cboGaz01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz01.Text", F.cboGaz01.Text)
             F.cboEpaisseurDeLame02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame02.Text", F.cboEpaisseurDeLame02.Text)
             F.cboGaz02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz02.Text", F.cboGaz02.Text)
-            F.cboFabricant03.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant03.Text", F.cboFabricant03.Text)
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant03.Text", F.cboFabricant03.Text)
+            F.cboFabricant03.Text = String.Empty
+            F.cboFabricant03.SelectedText = v
             F.lblTypeRech03.Text = ReadIniFile1(Filename, "FrmPrincipale", "lblTypeRech03.Text", F.lblTypeRech03.Text)
             F.lblTypeRech02.Text = ReadIniFile1(Filename, "FrmPrincipale", "lblTypeRech02.Text", F.lblTypeRech02.Text)
             F.lblTypeRech01.Text = ReadIniFile1(Filename, "FrmPrincipale", "lblTypeRech01.Text", F.lblTypeRech01.Text)
