@@ -23,7 +23,7 @@ Friend Class frmExport_Util
     Private Sub frmExport_Util_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         ' This runs before On Error is set, so a failure here does not reach Err_Gest.
-        DirImport3.Path = PATHTEMP & "\Base utilisateur\"
+        DirImport3.Path = PATHTEMP & "\Base Utilisateur\"
         On Error GoTo Err_Gest
         ' Every listed language makes the same call, and the text loaded depends on culture.
         If Langage = "Français" Then
