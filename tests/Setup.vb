@@ -16,6 +16,8 @@ Public Module Profile
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
         Dim start = GetType(SyneFen.My.MyApplication).GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         start.Invoke(New SyneFen.My.MyApplication(), New Object() {Nothing, Nothing})
+        ' A new program has not filled the climate grid yet (a climate choice in an earlier test sets this).
+        SyneFen.ConditionSpecifique.flagFirstLoad = False
         Return Path.Combine(home, "SyneFen", "v5.2", "Profile")
     End Function
 

@@ -45,9 +45,9 @@ Friend Class frmExport_Util1
             ' is compared without regard to case, and any other folder shows a message and exports
             ' nothing.
             If StrComp(UCase(tabmem1.ChemExpCour), UCase(SousDossierDesti), CompareMethod.Text) = 0 Then
-                tabmem1.LineTocopy = TradText012 & vbTab & TradText044 & vbTab & TradText045 & vbTab & TradText046 & vbTab & TradText047 & vbTab & TradText048 & vbTab & TradText049 & vbTab & "   " & vbTab & TradText050 & vbTab & TradText051 & vbTab & TradText052 & vbTab & TradText053 & vbTab & TradText054 & vbTab & TradText055 & vbTab & TradText056 & vbTab & TradText057 & vbTab & TradText058 & vbTab & TradText059 & vbTab & TradText060
+                ChargerLabelVit(tabmem1.LineTocopy)
             ElseIf StrComp(UCase(tabmem1.ChemExpCour), UCase(SousDossierToile), CompareMethod.Text) = 0 Then
-                tabmem1.LineTocopy = TradText061 & vbTab & TradText044 & vbTab & TradText012 & vbTab & TradText062 & vbTab & TradText053 & vbTab & TradText054 & vbTab & TradText055 & vbTab & TradText056 & vbTab & TradText057 & vbTab & TradText050 & vbTab & TradText051 & vbTab & TradText052 & vbTab & TradText045 & vbTab & TradText063 & vbTab & TradText064 & vbTab & TradText065 & vbTab & TradText066 & vbTab & TradText067
+                ChargerLabelStore(tabmem1.LineTocopy)
             Else
                 MsgBox(TradText068, MsgBoxStyle.OkOnly, textVersion)
                 Exit Sub

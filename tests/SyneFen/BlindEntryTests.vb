@@ -1,0 +1,51 @@
+' Blind entry by hand (the first entry of the blind's library list): Add of frmSaisieDuStore (venetian) and of
+' frmSaisieDuStoreToile (fabric) appends the blind to a user file.
+Public Class BlindEntryTests
+
+    <Fact>
+    Public Sub TypedVenetianBlindIsAddedToTheUserBase()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 1
+        f.cboStore03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuStore = SyneFen.My.MyProject.Forms.frmSaisieDuStore
+        s.cboFilename.SelectedItem = "Mes_stores"
+        s.cboFabricant.Text = "Stores Test" : s.cboGamme.Text = "Alu" : s.cboDesignation.Text = "Lame 25 blanche"
+        s.CboStore05.SelectedIndex = 1
+        Dim v() As String = {"10", "8", "60", "32", "85", "60", "32", "85", "6", "62", "32", "62", "32"}
+        Dim boites() As TextBox = {s.txtStore02, s.txtStore03, s.txtStore04, s.txtStore05, s.txtStore06, s.txtStore07, s.txtStore08, s.txtStore09, s.txtStore10, s.txtStore11, s.txtStore12, s.txtStore13, s.txtStore14}
+        For i As Integer = 0 To 12 : boites(i).Text = v(i) : Next
+        Profile.Messages.Clear()
+
+        Profile.Handler(s, "cmdSaisieDuStore00_Click", s.cmdSaisieDuStore00)
+
+        Assert.Equal({SyneFen.Declarations.TradText275}, Profile.Messages)
+        Dim ligne() As String = File.ReadAllLines(Path.Combine(profil, "Base Utilisateur", "Stores", "Venitien", "Mes_stores.vdd"), Text.Encoding.Default).Last().Split(ControlChars.Tab)
+        Assert.Equal({"Stores Test", "Alu", "Lame 25 blanche", "8", "60", "6", "10"}, {ligne(0), ligne(1), ligne(2), ligne(4), ligne(5), ligne(9), ligne(14)})
+    End Sub
+
+    <Fact>
+    Public Sub TypedFabricBlindIsAddedToTheUserBase()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 0
+        f.cboStore03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuStoreToile = SyneFen.My.MyProject.Forms.frmSaisieDuStoreToile
+        s.cboFilename.SelectedItem = "Mes_stores"
+        s.cboFabricant.Text = "Toiles Test" : s.cboGamme.Text = "Screen" : s.cboDesignation.Text = "Screen 5 gris"
+        s.CboStore05.SelectedIndex = 2 : s.ComboCertif.SelectedIndex = 0
+        Dim v() As String = {"0.6", "420", "5", "M1", "12", "30", "85", "28", "85", "10", "29", "27"}
+        Dim boites() As TextBox = {s.Text1_01, s.Text1_02, s.txtStore02, s.Text1_03, s.txtStore03, s.txtStore04, s.txtStore06, s.txtStore07, s.txtStore09, s.txtStore10, s.txtStore11, s.txtStore13}
+        For i As Integer = 0 To 11 : boites(i).Text = v(i) : Next
+        Profile.Messages.Clear()
+
+        Profile.Handler(s, "cmdSaisieDuStore00_Click", s.cmdSaisieDuStore00)
+
+        Assert.Equal({SyneFen.Declarations.TradText275}, Profile.Messages)
+        Dim ligne() As String = File.ReadAllLines(Path.Combine(profil, "Base Utilisateur", "Stores", "Toile", "Mes_stores.vdd"), Text.Encoding.Default).Last().Split(ControlChars.Tab)
+        Assert.Equal({"Toiles Test", "Screen", "Screen 5 gris", "12", "10", "0.6", "5", "0", "0"}, {ligne(0), ligne(1), ligne(2), ligne(4), ligne(9), ligne(12), ligne(14), ligne(18), ligne(19)})
+    End Sub
+
+End Class

@@ -1,0 +1,31 @@
+' Glass entry by hand (frmSaisieDuVitrage, opened by "user defined" in a pane's maker list): Add writes the glass to
+' a user file, OK puts it in the pane of the main window.
+Public Class GlassEntryTests
+
+    <Fact>
+    Public Sub TypedGlassIsAddedToTheUserBaseAndPutInThePane()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        s.cboFilename.SelectedItem = "Base util2"
+        s.cboFabricant.Text = "Verrerie Test" : s.cboGamme.Text = "Clair" : s.cboDesignation.Text = "Clair main 8"
+        s.cboEpaisseur.SelectedItem = "8"
+        ' Te, Re1, Ae1, Emn1, Re2, Ae2, Emn2, Tl, Rl1, Al1, Rl2, Al2
+        Dim v() As String = {"76", "7", "17", "84", "7", "17", "84", "87", "8", "5", "8", "5"}
+        Dim boites() As TextBox = {s.txtSaisie_Vitrage00, s.txtSaisie_Vitrage01, s.txtSaisie_Vitrage02, s.txtSaisie_Vitrage03, s.txtSaisie_Vitrage04, s.txtSaisie_Vitrage05, s.txtSaisie_Vitrage06, s.txtSaisie_Vitrage07, s.txtSaisie_Vitrage08, s.txtSaisie_Vitrage09, s.txtSaisie_Vitrage10, s.txtSaisie_Vitrage11}
+        For i As Integer = 0 To 11 : boites(i).Text = v(i) : Next
+        Profile.Messages.Clear()
+
+        Profile.Handler(s, "cmdSaisieDuVitrage01_Click", s.cmdSaisieDuVitrage01)
+        Profile.Handler(s, "cmdSaisieDuVitrage04_Click", s.cmdSaisieDuVitrage04)
+
+        Assert.Equal({SyneFen.Declarations.TradText154}, Profile.Messages)
+        Dim ligne() As String = File.ReadAllLines(Path.Combine(profil, "Base Utilisateur", "Vitrages", "Base util2.vdd"), Text.Encoding.Default).Last().Split(ControlChars.Tab)
+        Assert.Equal({"Clair main 8", "Clair", "8", "87", "76", "Verrerie Test"}, {ligne(0), ligne(1), ligne(2), ligne(8), ligne(11), ligne(18)})
+        Assert.Equal("Clair main 8", f.lblDesignation03.Text)
+        Assert.Equal("76", CStr(f.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value))
+        Assert.Equal("87", CStr(f.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value))
+    End Sub
+
+End Class
