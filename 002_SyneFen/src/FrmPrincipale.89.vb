@@ -28,6 +28,8 @@ Partial Public Class FrmPrincipale
         Call Nouveau()
         Declarations.isVDLoaded = True
         Call Load_Menu_File_Opened()
+        ' The sketch follows the inputs from now on (the calculation type handlers hold it off while they work).
+        nFlagDarw_CompositionVitrage = True
     End Sub
 
 End Class

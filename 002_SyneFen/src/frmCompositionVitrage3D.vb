@@ -88,11 +88,12 @@ Public Class frmCompositionVitrage3D
     Private Sub getStoreColor()
         Dim row As Integer
         Dim col As Integer
-        ' Index 0 reads the first row of the store grid. An index above zero takes the colour from
+        ' Index 0 reads the first row of the store grid, when a blind was chosen there (no row
+        ' before that). An index above zero takes the colour from
         ' the cboStore05 selection, not from cboStore02. An index of -1 leaves Store_color
         ' unchanged.
         If FrmPrincipale.cboStore02.SelectedIndex = 0 Then
-            If frmChooseStore.ControlStore.T_grdSelectionStore.Rows(0).Cells(4).Value <> "" Then
+            If frmChooseStore.ControlStore.T_grdSelectionStore.RowCount > 0 AndAlso frmChooseStore.ControlStore.T_grdSelectionStore.Rows(0).Cells(4).Value <> "" Then
                 Dim sdk As String
                 sdk = frmChooseStore.ControlStore.T_grdSelectionStore.Rows(0).Cells(4).Value
                 sdk = sdk.ToLower

@@ -109,6 +109,11 @@ Partial Friend Class frmCoupleVerreFilmColle
 
 
         NumForm = 3
+        ' Each grid holds one glass on row 0, which the pickers and the calculation write.
+        For Each g As DataGridView In New DataGridView() {T_grdCarEne_Vitrages00, T_grdCarLum_Vitrages00, T_grdCarEne_Vitrages01, T_grdCarLum_Vitrages01, T_grdCarEne_Vitrages02, T_grdCarLum_Vitrages02, T_grdCarEne_Vitrages03, T_grdCarLum_Vitrages03, grdVitrageInitEnrg05, grdVitrageInitLum05}
+            g.AllowUserToAddRows = False
+            g.RowCount = 1
+        Next
         ' In both option groups the first choice is checked, and the third and fourth are disabled
         ' at start.
         OptVerreFilm00.Checked = True

@@ -13,6 +13,11 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
 
 		'   '---TRADUCTION DES TITRES ET DES MESSAGES---
 		NumForm = 4
+		' Each grid holds one glass on row 0, which the pickers and the calculation write.
+		For Each g As DataGridView In New DataGridView() {T_grdCarEne_Vitrages01, T_grdCarLum_Vitrages01, T_grdCarEne_Vitrages02, T_grdCarLum_Vitrages02, T_grdCarEne_Vitrages03, T_grdCarLum_Vitrages03, T_grdVitrageInitEnrg05, T_grdVitrageInitLum05}
+			g.AllowUserToAddRows = False
+			g.RowCount = 1
+		Next
 
 		OptVerreFilm00.Checked = True
 		OptVerreFilm01.Checked = False

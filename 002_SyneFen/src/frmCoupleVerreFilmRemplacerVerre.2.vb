@@ -153,6 +153,11 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
         ' NumForm is set to 5, matching the 05 suffix on this screen's grids and the Titles(5)
         ' call below.
         NumForm = 5
+        ' Each grid holds one glass on row 0, which the pickers and the calculation write.
+        For Each g As DataGridView In New DataGridView() {T_grdCarEne_Vitrages00, T_grdCarLum_Vitrages00, T_grdCarEne_Vitrages01, T_grdCarLum_Vitrages01, T_grdCarEne_Vitrages02, T_grdCarLum_Vitrages02, T_grdCarEne_Vitrages03, T_grdCarLum_Vitrages03, T_grdVitrageInitEnrg05, T_grdVitrageInitLum05}
+            g.AllowUserToAddRows = False
+            g.RowCount = 1
+        Next
         ' By default options 00 and 04 are checked, and 02, 03 and 08 to 11 are disabled.
         OptVerreFilm00.Enabled = True
         OptVerreFilm00.Checked = True

@@ -16,6 +16,11 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
 		For x = 0 To 3
 			Titles(x)
 		Next x
+		' Each grid holds one glass on row 0, which the pickers and the calculation write.
+		For Each g As DataGridView In New DataGridView() {T_grdCarEne_Vitrages00, T_grdCarLum_Vitrages00, T_grdCarEne_Vitrages01, T_grdCarLum_Vitrages01, T_grdCarEne_Vitrages02, T_grdCarLum_Vitrages02, T_grdCarEne_Vitrages03, T_grdCarLum_Vitrages03}
+			g.AllowUserToAddRows = False
+			g.RowCount = 1
+		Next
 		
 		
 		' Runs after Titles so that the headers exist on every column before some of them are
