@@ -23,4 +23,26 @@ Partial Friend Class frmCoupleVerreFilmColle
         Fenetre_Ver_Film = False
     End Sub
 
+    ''' <summary>
+    ''' Lancer calcul, as cmdVerreFilm04_Click of frmModifEpaisseurVerreFeuil: with the glasses of grids 03,
+    ''' 02 and 01 given, writes the spectral input (glass IDs: film glass, its clear glass, support, base) and the input
+    ''' Couple_Verre_Film.in, runs Couple_Ver_Film.exe and loads Couple_Verre_Film.out into the result grids.
+    ''' </summary>
+    Private Sub cmdVerreFilm04_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm04.Click
+        frmSaisieDuVitrage.Close()
+        frmSaisieDuVitrageSpectral.Close()
+        If T_grdCarEne_Vitrages03.Rows(0).Cells(1).Value Is Nothing Or T_grdCarEne_Vitrages02.Rows(0).Cells(1).Value Is Nothing Or _
+            T_grdCarEne_Vitrages01.Rows(0).Cells(1).Value Is Nothing Then
+            MsgBox(TradText430, MsgBoxStyle.OkOnly, textVersion)
+            Exit Sub
+        End If
+        Call Creation_fich_entree_Spectral_Couple_Verre_Film("Spectral_Couple_Verre_Film.in", arrGlassID_CoupleVerreFilmColle(0), arrGlassID_CoupleVerreFilmColle(1), arrGlassID_CoupleVerreFilmColle(2), arrGlassID_CoupleVerreFilmColle(3))
+        Call Creation_fich_entree_Couple_Verre_Film("Couple_Verre_Film.in")
+        Call Lancement_Couple_Verre_Film()
+
+        flagEnableButton = Dir$(PATHTEMP & "\Temp\Spectral_Couple_Verre_Film_Energy_Final.out", vbDirectory) <> ""
+        btnViewSpectral5.Enabled = flagEnableButton
+        btnViewSpectralGrid.Enabled = flagEnableButton
+    End Sub
+
 End Class

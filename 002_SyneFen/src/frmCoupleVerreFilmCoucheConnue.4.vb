@@ -57,4 +57,26 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
         Fenetre_Ver_Film = False
     End Sub
 
+    ''' <summary>
+    ''' Lancer calcul, as cmdVerreFilm04_Click of frmModifEpaisseurVerreFeuil: with the glasses of grids 03,
+    ''' 02 and 01 given, writes the spectral input (glass IDs: coated glass, its glass, support) and the input
+    ''' Collage_couche.in, runs Collage_couche.exe and loads Collage_couche.out into the result grids.
+    ''' </summary>
+    Private Sub cmdVerreFilm04_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm04.Click
+        frmSaisieDuVitrage.Close()
+        frmSaisieDuVitrageSpectral.Close()
+        If T_grdCarEne_Vitrages03.Rows(0).Cells(1).Value Is Nothing Or T_grdCarEne_Vitrages02.Rows(0).Cells(1).Value Is Nothing Or _
+            T_grdCarEne_Vitrages01.Rows(0).Cells(1).Value Is Nothing Then
+            MsgBox(TradText430, MsgBoxStyle.OkOnly, textVersion)
+            Exit Sub
+        End If
+        Call Creation_fich_entree_Spectral_Collage_Couche("Spectral_Collage_couche.in", arrGlassID_CoupleVerreFilmCoucheConnue(0), arrGlassID_CoupleVerreFilmCoucheConnue(1), arrGlassID_CoupleVerreFilmCoucheConnue(2))
+        Call Creation_fich_entree_Collage_Couche("Collage_couche.in")
+        Call Lancement_Collage_Couche()
+
+        flagEnableButton = Dir$(PATHTEMP & "\Temp\Spectral_Collage_couche_Energy_Final.out", vbDirectory) <> ""
+        btnViewSpectral4.Enabled = flagEnableButton
+        btnViewSpectralGrid.Enabled = flagEnableButton
+    End Sub
+
 End Class

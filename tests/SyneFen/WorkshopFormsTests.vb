@@ -42,6 +42,51 @@ Public Class WorkshopFormsTests
         Assert.Empty(Profile.Messages)
     End Sub
 
+    ' Glass + film: the clear glass is the form's default (Te 87); the film glass and the support are picked. The
+    ' stand-in moves the film onto the support: Te 79 x 83 / 87.
+    <Fact>
+    Public Sub GlassAndFilmCalculationFillsTheNewGlass()
+        Dim w As SyneFen.frmCoupleVerreFilmColle = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmColle, "Float clair 4 mm", Nothing)
+        Assert.Equal({"Float clair 6 mm", "75.37"}, {CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
+        Assert.True(w.cmdVerreFilm05.Enabled)
+        w.Close()
+    End Sub
+
+    ' Known coating: coated glass and its glass are the same, so the new support keeps its own Te.
+    <Fact>
+    Public Sub KnownCoatingCalculationFillsTheNewGlass()
+        Dim w As SyneFen.frmCoupleVerreFilmCoucheConnue = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmCoucheConnue, "Float clair 4 mm", "Float clair 4 mm")
+        Assert.Equal({"Float clair 6 mm", "79"}, {CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
+        Assert.True(w.cmdVerreFilm05.Enabled)
+        w.Close()
+    End Sub
+
+    ' Glass replaced in a laminate: laminate and replaced glass are the same, so the result has the new glass's Te.
+    <Fact>
+    Public Sub GlassReplacementCalculationFillsTheNewLaminate()
+        Dim w As SyneFen.frmCoupleVerreFilmRemplacerVerre = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmRemplacerVerre, "Float clair 4 mm", "Float clair 4 mm")
+        Assert.Equal({"Float clair 6 mm", "79"}, {CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
+        Assert.True(w.cmdVerreFilm05.Enabled)
+        w.Close()
+    End Sub
+
+    ' Opens a glass and film form, picks the glasses of grids 03 and 02 (Nothing: keep the form's) and
+    ' "Float clair 6 mm" in grid 01, then clicks Lancer calcul.
+    Private Function Lancer(ByVal w As Form, ByVal verre03 As String, ByVal verre02 As String) As Form
+        Profile.Fresh()
+        Profile.MainWindow()
+        w.Show()
+        For Each p In {({"cboFabricant03", verre03}), ({"cboFabricant02", verre02}), ({"cboFabricant01", "Float clair 6 mm"})}
+            If p(1) Is Nothing Then Continue For
+            CType(w.Controls.Find(p(0), True)(0), ComboBox).SelectedIndex = 2
+            Choisir(p(1))
+        Next
+        Profile.Messages.Clear()
+        Profile.Handler(w, "cmdVerreFilm04_Click", w.Controls.Find("cmdVerreFilm04", True)(0))
+        Assert.Empty(Profile.Messages)
+        Return w
+    End Function
+
     ' Picks a glass in the catalogue chooser a maker list opened, as the user does.
     Private Sub Choisir(ByVal nom As String)
         Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
