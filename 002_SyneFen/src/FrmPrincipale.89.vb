@@ -4,8 +4,9 @@ Partial Public Class FrmPrincipale
     ''' <summary>
     ''' Fills the department list that nothing else fills (from the wind-zone data file: number and
     ''' name of the first record of each department, then the "outside France" entry that the
-    ''' translation rewrites), translates the window as the language toolbar does, and starts a
-    ''' new project from the default file.
+    ''' translation rewrites), translates the window as the language toolbar does (which also fills
+    ''' the glass maker lists, through ComboTranslation), and starts a new project from the default
+    ''' file.
     ''' </summary>
     Private Sub FrmPrincipale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim vent As String = System.IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\Data\VENT.txt", System.Text.Encoding.Default)
@@ -13,7 +14,6 @@ Partial Public Class FrmPrincipale
             cboLocalisation.Items.Add(Mid(vent, iDep * 4 * 475 + 1, 2) & " " & RTrim(Mid(vent, iDep * 4 * 475 + 3, 30)))
         Next
         cboLocalisation.Items.Add(TradText185)
-        Call changeCboFabricant()
         ' The glass grids get their rows for the designer's pane count before anything draws them.
         Call Nb_Verre()
 

@@ -140,7 +140,7 @@ Partial Module MdlTranduction
             For j1 = 0 To UBound(SavedFiles)
                 listeBase = SavedFiles(j1).ToString()
                 ' Only the file name is shown. For example, "<app folder>\Base
-                ' VD_Vitrages\Exemple.vdd" becomes "Exemple" after both replacements. A file with
+                ' VD_Vitrages\Exemple.vdd" becomes "Exemple" once the folder and the ".vdd" are taken off. A file with
                 ' another extension is listed with its extension still on.
                 listeBase = IO.Path.GetFileName(listeBase)
                 listeBase = Replace(listeBase, ".vdd", "")
