@@ -14,12 +14,17 @@ Public Module Profile
         Dim home As String = Path.Combine(Path.GetTempPath(), "sf_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(home)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", home)
-        Dim start = GetType(SyneFen.My.MyApplication).GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        start.Invoke(New SyneFen.My.MyApplication(), New Object() {Nothing, Nothing})
+        Start()
         ' A new program has not filled the climate grid yet (a climate choice in an earlier test sets this).
         SyneFen.ConditionSpecifique.flagFirstLoad = False
         Return Path.Combine(home, "SyneFen", "v5.2", "Profile")
     End Function
+
+    ' Runs the program's start (MyApplication Startup) again, in the profile of the last Fresh.
+    Public Sub Start()
+        Dim startup = GetType(SyneFen.My.MyApplication).GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        startup.Invoke(New SyneFen.My.MyApplication(), New Object() {Nothing, Nothing})
+    End Sub
 
     ' Texts of the message boxes (or names of the other modal windows) the program showed since Fresh. A test
     ' has no one to answer them, so the watch closes each one (it ticks inside the window's own message loop).

@@ -14,11 +14,9 @@ Public Class StartTests
 
     <Fact>
     Public Sub TheSavedLanguageIsReadBackAtTheNextStart()
-        Dim profil As String = Profile.Fresh()
+        Profile.Fresh()
         SyneFen.ReadWriteINI.INIWrite("LANGUE", "LangueUtilisee", "Anglais", SyneFen.Declarations.PATHTEMP & "\Init\Coordonnees.INI")
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Directory.GetParent(Directory.GetParent(Directory.GetParent(profil).FullName).FullName).FullName)
-        Dim start = GetType(SyneFen.My.MyApplication).GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        start.Invoke(New SyneFen.My.MyApplication(), New Object() {Nothing, Nothing})
+        Profile.Start()
         Assert.Equal("Anglais", SyneFen.Declarations.Langage)
         Assert.Equal("en-US", SyneFen.Declarations.culture.Name)
     End Sub
