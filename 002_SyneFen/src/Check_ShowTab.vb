@@ -100,9 +100,8 @@ Module Check_ShowTab
 
     ''' <summary>
     ''' Titles and row counts of the result grids. The readers take (rows - 2) x columns lines without
-    ''' looking for the end marker, so each count matches the blocks main.exe writes: 2 rows of temperatures,
-    ''' casse thermique title row + summer + winter, 2 rows per bonding table, one row per gap and the
-    ''' closing "Valeurs maximales" row for the seal.
+    ''' looking for the end marker, so each count follows the block main.exe writes for that grid: a
+    ''' larger count reads past the block's end marker.
     ''' </summary>
     Public Sub TableDATA_show()
         With FrmPrincipale
