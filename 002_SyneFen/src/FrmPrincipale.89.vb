@@ -4,9 +4,9 @@ Partial Public Class FrmPrincipale
     ''' <summary>
     ''' Fills the department list that nothing else fills (from the wind-zone data file: number and
     ''' name of the first record of each department, then the "outside France" entry that the
-    ''' translation rewrites), translates the window as the language toolbar does (which also fills
-    ''' the glass maker lists, through ComboTranslation), and starts a new project from the default
-    ''' file.
+    ''' translation rewrites), gives the glass and blind grids their rows, translates the window as the
+    ''' language toolbar does (which also fills the glass maker lists, through ComboTranslation), and
+    ''' starts a new project from the default file.
     ''' </summary>
     Private Sub FrmPrincipale_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim vent As String = System.IO.File.ReadAllText(My.Application.Info.DirectoryPath & "\Data\VENT.txt", System.Text.Encoding.Default)
@@ -16,6 +16,12 @@ Partial Public Class FrmPrincipale
         cboLocalisation.Items.Add(TradText185)
         ' The glass grids get their rows for the designer's pane count before anything draws them.
         Call Nb_Verre()
+        ' The blind grids get their one row the same way (the designer leaves them only the new-row
+        ' placeholder, which drops what is written to it).
+        For Each grd As DataGridView In New DataGridView() {T_grdCarEnerg_Store, T_grdCarLum_Store, T_grdCarEnergVenitVert, T_grdCarLumiVenitVert}
+            grd.AllowUserToAddRows = False
+            grd.RowCount = 1
+        Next
 
         Select Case Langage
             Case "Anglais" : Call Tbar05_LangueAnglais_Click(Me, New System.EventArgs())

@@ -1,5 +1,5 @@
 ' Blind entry by hand (the first entry of the blind's library list): Add of frmSaisieDuStore (venetian) and of
-' frmSaisieDuStoreToile (fabric) appends the blind to a user file.
+' frmSaisieDuStoreToile (fabric) appends the blind to a user file; OK fills the main window's blind grids.
 Public Class BlindEntryTests
 
     <Fact>
@@ -23,6 +23,14 @@ Public Class BlindEntryTests
         Assert.Equal({SyneFen.Declarations.TradText275}, Profile.Messages)
         Dim ligne() As String = File.ReadAllLines(Path.Combine(profil, "Base Utilisateur", "Stores", "Venitien", "Mes_stores.vdd"), Text.Encoding.Default).Last().Split(ControlChars.Tab)
         Assert.Equal({"Stores Test", "Alu", "Lame 25 blanche", "8", "60", "6", "10"}, {ligne(0), ligne(1), ligne(2), ligne(4), ligne(5), ligne(9), ligne(14)})
+
+        ' OK puts the blind's values in the main window's grids, and the calculation input carries them.
+        Profile.Handler(s, "cmdSaisieDuStore01_Click", s.cmdSaisieDuStore01)
+        Assert.Equal({"8", "60", "32", "85", "60", "32", "85"}, f.T_grdCarEnerg_Store.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray())
+        Assert.Equal({"6", "62", "32", "62", "32"}, f.T_grdCarLum_Store.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray())
+        Dim entree As String = Path.Combine(profil, "VD.Tmp")
+        SyneFen.LectureEcriture.SaveAs(entree)
+        Assert.Contains("""Energie store"",8,60,32,85,60,32,85", File.ReadAllLines(entree, Text.Encoding.Default))
     End Sub
 
     <Fact>
