@@ -7,13 +7,17 @@ Partial Module Text
 
     ''' <summary>
     ''' Appends one record of the first n values to the file, comma-separated with strings in
-    ''' quotes, so that VB Input() reads it back value by value (as lire_entrees does). False when
-    ''' the file cannot be written.
+    ''' quotes, so that VB Input() reads it back value by value (as lire_entrees does). An empty
+    ''' value (Nothing, such as an empty grid cell) is written as an empty string. False when the
+    ''' file cannot be written.
     ''' </summary>
     Public Function Write_in(ByVal path As String, ByVal values As Object(), ByVal n As Integer) As Boolean
         Dim f As Integer
         Try
             ReDim Preserve values(n - 1)
+            For i As Integer = 0 To n - 1
+                If values(i) Is Nothing Then values(i) = ""
+            Next
             f = FreeFile()
             FileOpen(f, path, OpenMode.Append)
             WriteLine(f, values)
@@ -57,11 +61,12 @@ Partial Module Text
     End Sub
 
     ''' <summary>
-    ''' Thickness of the assembled glass: the sum of the layer thicknesses given as text ("4",
-    ''' "0,76"...). Text that is not a number counts as 0.
+    ''' Thickness of the new glass: the initial glass e1, less the part taken away e2, plus the new
+    ''' support e4 (thicknesses given as text, "4", "0,76"...). Text that is not a number counts
+    ''' as 0.
     ''' </summary>
     Public Function checkEpsilon(ByVal e1 As String, ByVal e2 As String, ByVal e4 As String) As String
-        Dim total As Double = Val(getNum(e1 & "")) + Val(getNum(e2 & "")) + Val(getNum(e4 & ""))
+        Dim total As Double = Val(getNum(e1 & "")) - Val(getNum(e2 & "")) + Val(getNum(e4 & ""))
         Return getNum(CStr(total))
     End Function
 
