@@ -99,6 +99,7 @@ Public Module Declarations
     Public arrSpectral_ModifEpaisseurVerreFeuil(2) As Boolean
     Public comp_Module6(9) As String
     Public comp_Module66 As String
+    Public comp_Module5 As String
     Public Existance_Couche, Existance_Couche_Feuill As Boolean
     Public Pos_film_ini, Pos_film_fin, Pos_Couche_verre_supp As Short
     Public Pos_Couche_extraite_ini, Pos_Couche_extraite_fin As Short

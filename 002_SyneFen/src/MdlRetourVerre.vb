@@ -118,6 +118,8 @@ Module MdlRetourVerre
         If TypeOf frm Is frmCoupleVerreFilmColle Then arrModule3_Epsilon(3 - m) = r.Cells(3).Value & ""
         If TypeOf frm Is frmCoupleVerreFilmCoucheConnue Then arrModule4_Epsilon(3 - m) = r.Cells(3).Value & ""
         If TypeOf frm Is frmCoupleVerreFilmRemplacerVerre Then arrModule5_Epsilon(3 - m) = r.Cells(3).Value & ""
+        ' The laminate of the glass replacement (grid 03) keeps its layers for the new composition.
+        If TypeOf frm Is frmCoupleVerreFilmRemplacerVerre And m = 3 Then comp_Module5 = r.Cells(20).Value & ""
     End Sub
 
     ''' <summary>

@@ -357,7 +357,7 @@ Partial Friend Class frmCoupleVerreFilmColle
         If eventSender.Checked Then
             OptVerreFilm02.Checked = True
             ' Choosing 02 forces 06 on and disables 04, 05 and 07. 04 and 05 are disabled by both
-            ' 02 and 03, and nothing in this form enables them again.
+            ' 02 and 03; only CbExistCouche back on "Non" enables them again.
             OptVerreFilm04.Enabled = False
             OptVerreFilm05.Enabled = False
             OptVerreFilm06.Enabled = True
@@ -396,6 +396,34 @@ Partial Friend Class frmCoupleVerreFilmColle
         If eventSender.Checked Then
             OptVerreFilm05.Checked = True
             OptVerreFilm04.Checked = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A coating on the new support ("Oui", index 1) enables its face (02/03, 02 checked, which
+    ''' moves the film to 06), the base glass list, its labels and grids 00. "Non" (index 0) goes
+    ''' back to the Load state: film on 04 or 05.
+    ''' </summary>
+    Private Sub CbExistCouche_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CbExistCouche.SelectedIndexChanged
+        Existance_Couche = (CbExistCouche.SelectedIndex = 1)
+        OptVerreFilm02.Enabled = Existance_Couche
+        OptVerreFilm03.Enabled = Existance_Couche
+        LblVerreFilm22.Enabled = Existance_Couche
+        LblVerreFilm23.Enabled = Existance_Couche
+        LblVerreFilm24.Enabled = Existance_Couche
+        cboFabricant00.Enabled = Existance_Couche
+        T_grdCarEne_Vitrages00.Enabled = Existance_Couche
+        T_grdCarLum_Vitrages00.Enabled = Existance_Couche
+        OptVerreFilm02.Checked = Existance_Couche
+        OptVerreFilm03.Checked = False
+        If Not Existance_Couche Then
+            OptVerreFilm04.Enabled = True
+            OptVerreFilm05.Enabled = True
+            OptVerreFilm04.Checked = True
+            OptVerreFilm06.Enabled = False
+            OptVerreFilm06.Checked = False
+            OptVerreFilm07.Enabled = False
+            OptVerreFilm07.Checked = False
         End If
     End Sub
 

@@ -36,6 +36,11 @@ Partial Friend Class frmCoupleVerreFilmColle
             MsgBox(TradText430, MsgBoxStyle.OkOnly, textVersion)
             Exit Sub
         End If
+        ' Faces chosen (1 or 2): film to extract (00/01), film on the new support (04 or 07 face 1, 05 or 06 face 2)
+        ' and, with a coating, the coating on the new support (02/03).
+        Pos_film_ini = IIf(OptVerreFilm00.Checked, 1, 2)
+        Pos_film_fin = IIf(OptVerreFilm04.Checked Or OptVerreFilm07.Checked, 1, 2)
+        Pos_Couche_verre_supp = IIf(Existance_Couche, IIf(OptVerreFilm02.Checked, 1, 2), 0)
         Call Creation_fich_entree_Spectral_Couple_Verre_Film("Spectral_Couple_Verre_Film.in", arrGlassID_CoupleVerreFilmColle(0), arrGlassID_CoupleVerreFilmColle(1), arrGlassID_CoupleVerreFilmColle(2), arrGlassID_CoupleVerreFilmColle(3))
         Call Creation_fich_entree_Couple_Verre_Film("Couple_Verre_Film.in")
         Call Lancement_Couple_Verre_Film()

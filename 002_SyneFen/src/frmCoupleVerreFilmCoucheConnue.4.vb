@@ -14,12 +14,13 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
     End Sub
 
     ''' <summary>
-    ''' OK: when a calculation has filled the result grids, the new glass goes to the entry form of
-    ''' the current mode, as cmdVerreFilm05_Click of frmCoupleVerreFilmRemplacerVerre does (energy
-    ''' cells 2 to 8 to fields 00 to 06, light cells 0 to 4 to fields 07 to 11, cell 1 the
-    ''' thickness, cell 0 the designation); then this form closes.
+    ''' OK and "Enregistrement dans la base utilisateur" (cmdVerreFilm05): when a calculation has
+    ''' filled the result grids, the new glass goes to the entry form of the current mode, as
+    ''' cmdVerreFilm05_Click of frmCoupleVerreFilmRemplacerVerre does (energy cells 2 to 8 to
+    ''' fields 00 to 06, light cells 0 to 4 to fields 07 to 11, cell 1 the thickness, cell 0 the
+    ''' designation), where it is added to the user base; then this form closes.
     ''' </summary>
-    Private Sub cmdVerreFilm02_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm02.Click
+    Private Sub cmdVerreFilm02_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm02.Click, cmdVerreFilm05.Click
         Try
             If T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value <> "" Then
                 Dim frm As Object
@@ -70,6 +71,9 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
             MsgBox(TradText430, MsgBoxStyle.OkOnly, textVersion)
             Exit Sub
         End If
+        ' Faces chosen (1 or 2): coating to extract (00/01) and its final face (02/03).
+        Pos_Couche_extraite_ini = IIf(OptVerreFilm00.Checked, 1, 2)
+        Pos_Couche_extraite_fin = IIf(OptVerreFilm02.Checked, 1, 2)
         Call Creation_fich_entree_Spectral_Collage_Couche("Spectral_Collage_couche.in", arrGlassID_CoupleVerreFilmCoucheConnue(0), arrGlassID_CoupleVerreFilmCoucheConnue(1), arrGlassID_CoupleVerreFilmCoucheConnue(2))
         Call Creation_fich_entree_Collage_Couche("Collage_couche.in")
         Call Lancement_Collage_Couche()

@@ -126,8 +126,20 @@ SkipForm:
         End Select
 
     End Sub
-    ' A change of the existing coating re-applies the pane choice, which reads it.
+    ' A coating on the new support ("Oui", index 1) enables its face (02/03, 02 checked), the base
+    ' glass list, its labels and grids 00; then the pane choice, which reads it, is re-applied.
     Private Sub CbExistCouche_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbExistCouche.SelectedIndexChanged
+        Existance_Couche_Feuill = (CbExistCouche.SelectedIndex = 1)
+        OptVerreFilm02.Enabled = Existance_Couche_Feuill
+        OptVerreFilm03.Enabled = Existance_Couche_Feuill
+        lblVerreFilm20.Enabled = Existance_Couche_Feuill
+        lblVerreFilm41.Enabled = Existance_Couche_Feuill
+        lblVerreFilm39.Enabled = Existance_Couche_Feuill
+        cboFabricant00.Enabled = Existance_Couche_Feuill
+        T_grdCarEne_Vitrages00.Enabled = Existance_Couche_Feuill
+        T_grdCarLum_Vitrages00.Enabled = Existance_Couche_Feuill
+        OptVerreFilm02.Checked = Existance_Couche_Feuill
+        OptVerreFilm03.Checked = False
         If OptVerreFilm00.Checked Then OptVerreFilm00_CheckedChanged(OptVerreFilm00, e)
         If OptVerreFilm01.Checked Then OptVerreFilm01_CheckedChanged(OptVerreFilm01, e)
     End Sub

@@ -24,15 +24,15 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
     End Sub
 
     ''' <summary>
-    ''' Composition of the new assembly, written like Get_Value_CboVerre of frmGlassAssembly: the
-    ''' thicknesses of its layers joined by "." (e.g. "4.4"). Layers with no thickness are left out.
+    ''' Composition of the new laminate: the layers of the laminate of grid 03 (comp_Module5, as the
+    ''' catalogue writes them, e.g. "4.0.76.4") with the replaced glass, the outer layer opposite
+    ''' the glass kept (OptVerreFilm00: face 1 kept, the last layer goes), swapped for the new glass
+    ''' (arrModule5_Epsilon(2)): "4.0.76.6".
     ''' </summary>
     Private Function calcuCompsition() As String
-        Dim parts As New List(Of String)
-        For i As Integer = 0 To 2
-            If Val(getNum(arrModule5_Epsilon(i) & "")) > 0 Then parts.Add(getNum(arrModule5_Epsilon(i) & ""))
-        Next
-        Return String.Join(".", parts.ToArray())
+        Dim parts() As String = Split(comp_Module5 & "", ".")
+        parts(IIf(OptVerreFilm00.Checked, UBound(parts), 0)) = getNum(arrModule5_Epsilon(2) & "")
+        Return Join(parts, ".")
     End Function
 
     ''' <summary>
@@ -48,6 +48,11 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
             MsgBox(TradText430, MsgBoxStyle.OkOnly, textVersion)
             Exit Sub
         End If
+        ' Faces chosen (1 or 2): glass to keep (00/01), kept glass on the new support (04, 06, 08 or 09 face 1,
+        ' 05, 07, 10 or 11 face 2) and, with a coating, the coating on the new support (02/03).
+        Pos_Feuill_ini = IIf(OptVerreFilm00.Checked, 1, 2)
+        Pos_Feuill_fin = IIf(OptVerreFilm04.Checked Or OptVerreFilm06.Checked Or OptVerreFilm08.Checked Or OptVerreFilm09.Checked, 1, 2)
+        Pos_Couche_Feuill_verre_supp = IIf(Existance_Couche_Feuill, IIf(OptVerreFilm02.Checked, 1, 2), 0)
         Call Creation_fich_entree_Spectral_Feuil_Chgt_Verre("Spectral_Nouv_Feuil_chgt_verre.in", arrGlassID_CoupleVerreFilmRemplacerVerre(0), arrGlassID_CoupleVerreFilmRemplacerVerre(1), arrGlassID_CoupleVerreFilmRemplacerVerre(2), arrGlassID_CoupleVerreFilmRemplacerVerre(3))
         Call Creation_fich_entree_Feuil_Chgt_Verre("Nouv_Feuil_chgt_verre.in")
         Call Lancement_Feuil_Chgt_Verre()
