@@ -42,38 +42,81 @@ Public Class WorkshopFormsTests
         Assert.Empty(Profile.Messages)
     End Sub
 
-    ' Glass + film: the clear glass is the form's default (Te 87); the film glass and the support are picked. The
-    ' stand-in moves the film onto the support: Te 79 x 83 / 87.
+    ' Glass + film: the clear glass is the form's default (Te 87, 3 mm); the film glass and the support are picked. The
+    ' stand-in moves the film onto the support: Te 79 x 83 / 87. Each new thickness is e1 - e2 + e4: 4 - 3 + 6 here.
     <Fact>
     Public Sub GlassAndFilmCalculationFillsTheNewGlass()
         Dim w As SyneFen.frmCoupleVerreFilmColle = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmColle, "Float clair 4 mm", Nothing)
-        Assert.Equal({"Float clair 6 mm", "75.37"}, {CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
+        Assert.Equal({"Float clair 6 mm", "7", "75.37"}, {CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(1).Value), CStr(w.grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
         Assert.True(w.cmdVerreFilm05.Enabled)
         w.Close()
     End Sub
 
-    ' Known coating: coated glass and its glass are the same, so the new support keeps its own Te.
+    ' Known coating: coated glass and its glass are the same, so the new support keeps its own Te (and 4 - 4 + 6 mm).
     <Fact>
     Public Sub KnownCoatingCalculationFillsTheNewGlass()
         Dim w As SyneFen.frmCoupleVerreFilmCoucheConnue = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmCoucheConnue, "Float clair 4 mm", "Float clair 4 mm")
-        Assert.Equal({"Float clair 6 mm", "79"}, {CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
+        Assert.Equal({"Float clair 6 mm", "6", "79"}, {CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(1).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
         Assert.True(w.cmdVerreFilm05.Enabled)
         w.Close()
     End Sub
 
-    ' Glass replaced in a laminate: laminate and replaced glass are the same, so the result has the new glass's Te.
+    ' Glass replaced in a laminate: the 44.2 laminate (8.8 mm) with a 4 mm glass replaced by 6 mm is 10.8 mm thick;
+    ' its Te is 79 x 72 / 83.
     <Fact>
     Public Sub GlassReplacementCalculationFillsTheNewLaminate()
-        Dim w As SyneFen.frmCoupleVerreFilmRemplacerVerre = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmRemplacerVerre, "Float clair 4 mm", "Float clair 4 mm")
-        Assert.Equal({"Float clair 6 mm", "79"}, {CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
+        Dim w As SyneFen.frmCoupleVerreFilmRemplacerVerre = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmRemplacerVerre, "Feuillete 44.2 clair", "Float clair 4 mm")
+        Assert.Equal({"Float clair 6 mm", "10.8", "68.53"}, {CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(0).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(1).Value), CStr(w.T_grdVitrageInitEnrg05.Rows(0).Cells(2).Value)})
         Assert.True(w.cmdVerreFilm05.Enabled)
         w.Close()
     End Sub
+
+    ' The faces ticked and the coating on the new support reach each engine's input: first the forms' defaults (Face 1,
+    ' no coating), then Face 2 for the film, coating or glass taken out, and a coating on the new support.
+    <Fact>
+    Public Sub FaceChoicesReachTheEngineInput()
+        Dim c As SyneFen.frmCoupleVerreFilmColle = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmColle, "Float clair 4 mm", Nothing)
+        Assert.Equal("1,1,#FALSE#,0", Entree("Couple_Verre_Film.in", "Position_film_initiale", 4))
+        c.OptVerreFilm01.Checked = True
+        c.CbExistCouche.SelectedIndex = 1
+        c.OptVerreFilm03.Checked = True
+        Profile.Handler(c, "cmdVerreFilm04_Click", c.cmdVerreFilm04)
+        ' Coating on face 2 of the new support: the film goes on face 1 (OptVerreFilm07).
+        Assert.Equal("2,1,#TRUE#,2", Entree("Couple_Verre_Film.in", "Position_film_initiale", 4))
+        c.Close()
+
+        Dim k As SyneFen.frmCoupleVerreFilmCoucheConnue = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmCoucheConnue, "Float clair 4 mm", "Float clair 4 mm")
+        Assert.Equal("1,1", Entree("Collage_couche.in", "Position_couche_initiale", 2))
+        k.OptVerreFilm01.Checked = True
+        k.OptVerreFilm03.Checked = True
+        Profile.Handler(k, "cmdVerreFilm04_Click", k.cmdVerreFilm04)
+        Assert.Equal("2,2", Entree("Collage_couche.in", "Position_couche_initiale", 2))
+        k.Close()
+
+        Dim r As SyneFen.frmCoupleVerreFilmRemplacerVerre = Lancer(SyneFen.My.MyProject.Forms.frmCoupleVerreFilmRemplacerVerre, "Float clair 4 mm", "Float clair 4 mm")
+        Assert.Equal("1,1,#FALSE#,0", Entree("Nouv_Feuil_chgt_verre.in", "Position_verre_extrait_cons_initiale", 4))
+        r.OptVerreFilm01.Checked = True
+        r.CbExistCouche.SelectedIndex = 1
+        Profile.Handler(r, "cmdVerreFilm04_Click", r.cmdVerreFilm04)
+        ' Glass kept on face 2, coating on face 1 of the new support: the kept glass goes on face 2 (OptVerreFilm11).
+        Assert.Equal("2,2,#TRUE#,1", Entree("Nouv_Feuil_chgt_verre.in", "Position_verre_extrait_cons_initiale", 4))
+        r.Close()
+    End Sub
+
+    ' The values of n records of an engine input, from the one with this label on, joined by commas. No record may hold
+    ' "#ERROR 448#" (what Mono writes for an empty item, such as the name of a glass not given).
+    Private Function Entree(ByVal fichier As String, ByVal label As String, ByVal n As Integer) As String
+        Dim lignes() As String = File.ReadAllLines(Path.Combine(profil, "Temp", fichier), Text.Encoding.Default)
+        Assert.DoesNotContain(lignes, Function(l) l.Contains("#ERROR"))
+        Dim i As Integer = Array.FindIndex(lignes, Function(l) l.StartsWith("""" & label & """,", StringComparison.Ordinal))
+        Return String.Join(",", lignes.Skip(i).Take(n).Select(Function(l) l.Substring(l.IndexOf(","c) + 1)))
+    End Function
 
     ' Opens a glass and film form, picks the glasses of grids 03 and 02 (Nothing: keep the form's) and
     ' "Float clair 6 mm" in grid 01, then clicks Lancer calcul.
+    Private profil As String
     Private Function Lancer(ByVal w As Form, ByVal verre03 As String, ByVal verre02 As String) As Form
-        Profile.Fresh()
+        profil = Profile.Fresh()
         Profile.MainWindow()
         w.Show()
         For Each p In {({"cboFabricant03", verre03}), ({"cboFabricant02", verre02}), ({"cboFabricant01", "Float clair 6 mm"})}
