@@ -141,6 +141,11 @@ Namespace DevComponents.DotNetBar
             Set(value As Boolean)
                 m_Visible = value
                 Button.Visible = value
+                ' Hiding the selected tab selects the first visible tab.
+                If value OrElse Owner Is Nothing OrElse Owner.SelectedTab IsNot Me Then Return
+                For Each t In Owner.Tabs
+                    If t.m_Visible Then Owner.SelectedTab = t : Return
+                Next
             End Set
         End Property
 
