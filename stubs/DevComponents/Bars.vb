@@ -370,6 +370,10 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             AddHandler Box.CheckedChanged, Sub(s, e) RaiseEvent CheckedChanged(Me, e)
             AddHandler Box.Click, Sub(s, e) OnClick()
+            ' The box keeps the size of its text (the strip does not auto-size hosted controls).
+            Dim fit As EventHandler = Sub(s, e) Box.Size = Box.PreferredSize
+            AddHandler Box.TextChanged, fit
+            AddHandler Box.FontChanged, fit
         End Sub
 
         Private ReadOnly Property Box As CheckBox
