@@ -549,6 +549,8 @@ Namespace DevComponents.DotNetBar
             CType(Strip.LayoutSettings, FlowLayoutSettings).FlowDirection = FlowDirection.TopDown
             m_Items = New SubItemsCollection(Strip.Items)
             AddHandler Header.Click, Sub(s, e) Expanded = Not Expanded
+            ' Items shown, hidden or resized in the group move the groups below it.
+            AddHandler Strip.Layout, Sub(s, e) If Bar IsNot Nothing Then Bar.PerformLayout()
         End Sub
 
         Public Overrides ReadOnly Property SubItems As SubItemsCollection
