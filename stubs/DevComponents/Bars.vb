@@ -48,7 +48,15 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            If m_Doc Is Nothing Then Return
+            If m_Doc Is Nothing Then
+                ' Toolbars: each as wide as its items, at its offset on its dock line, after the bar before it on that line.
+                Dim ends As New Dictionary(Of Integer, Integer)
+                For Each b In Controls.OfType(Of Bar)().Where(Function(x) x.Visible AndAlso Not x.Stretch).OrderBy(Function(x) x.DockOffset)
+                    b.SetBounds(Math.Max(b.DockOffset, If(ends.ContainsKey(b.DockLine), ends(b.DockLine), 0)), b.Top, b.ItemsWidth(), b.Height)
+                    ends(b.DockLine) = b.Right + 2
+                Next
+                Return
+            End If
             Dim bars = m_Doc.Bars.FindAll(Function(b) b.Visible OrElse Not b.Created)
             Dim pos = 0
             For i = 0 To bars.Count - 1
@@ -150,7 +158,13 @@ Namespace DevComponents.DotNetBar
                 Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
             End If
             Controls.Add(Strip)
+            If TypeOf Parent Is DockSite Then Parent.PerformLayout()
         End Sub
+
+        ' The width its items need; a toolbar in a dock site takes it.
+        Friend Function ItemsWidth() As Integer
+            Return Strip.GetPreferredSize(Size.Empty).Width
+        End Function
 
         ' The enabled ButtonItem of the bars under c that has the shortcut key k.
         Friend Shared Function FindShortcut(c As Control, k As Keys) As ButtonItem
