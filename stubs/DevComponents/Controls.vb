@@ -59,6 +59,15 @@ Namespace DevComponents.DotNetBar
         Public Property ColorTable As eButtonColor
         Public Property FocusCuesEnabled As Boolean = True
         Public Property SplitButton As Boolean
+
+        ' Draws its face and its text itself, as the real ButtonX does (the WinForms button of Mono draws
+        ' no text when the text is about as tall as the button, e.g. 9 pt on 22 px).
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim over = ClientRectangle.Contains(PointToClient(MousePosition))
+            Dim state = If(Not Enabled, VisualStyles.PushButtonState.Disabled, If(over AndAlso MouseButtons = MouseButtons.Left, VisualStyles.PushButtonState.Pressed, If(over, VisualStyles.PushButtonState.Hot, VisualStyles.PushButtonState.Normal)))
+            ButtonRenderer.DrawButton(e.Graphics, ClientRectangle, Focused AndAlso FocusCuesEnabled, state)
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak)
+        End Sub
     End Class
 
     Public Class Office2007Form
