@@ -225,6 +225,8 @@ Partial Public Class FrmPrincipale
         Dim flag1 As Boolean = FileExistCondition(cheminFichier)
         If flag1 = True Then
             Try
+                ' A later Enregistrer writes to this file, as after Ouvrir.
+                sPathSave = cheminFichier
                 ' Pending window messages are processed before the load begins.
                 Application.DoEvents()
                 LoadAllName(Me, cheminFichier, True)
@@ -245,6 +247,7 @@ Partial Public Class FrmPrincipale
         Dim flag2 As Boolean = FileExistCondition(cheminFichier)
         If flag2 = True Then
             Try
+                sPathSave = cheminFichier
                 Application.DoEvents()
                 LoadAllName(Me, cheminFichier, True)
                 Write_File_Log(fileName, cheminFichier)
@@ -262,6 +265,7 @@ Partial Public Class FrmPrincipale
         Dim flag3 As Boolean = FileExistCondition(cheminFichier)
         If flag3 = True Then
             Try
+                sPathSave = cheminFichier
                 Application.DoEvents()
                 LoadAllName(Me, cheminFichier, True)
                 Write_File_Log(fileName, cheminFichier)
@@ -279,6 +283,7 @@ Partial Public Class FrmPrincipale
         Dim flag4 As Boolean = FileExistCondition(cheminFichier)
         If flag4 = True Then
             Try
+                sPathSave = cheminFichier
                 Application.DoEvents()
                 LoadAllName(Me, cheminFichier, True)
                 Write_File_Log(fileName, cheminFichier)

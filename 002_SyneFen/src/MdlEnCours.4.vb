@@ -24,7 +24,11 @@ Partial Module MdlEnCours
             v = ReadIniFile1(Filename, "FrmPrincipale", "Culture", "")
             If v <> "" Then culture = System.Globalization.CultureInfo.CreateSpecificCulture(v)
 
-            ' The glass count first: it decides the glass grid rows read further down.
+            ' The gap widths, then the glass count: a new count recomputes the total thickness from the
+            ' gaps it shows. The count decides the glass grid rows read further down.
+            F.cboEpaisseurDeLame02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame02.Text", F.cboEpaisseurDeLame02.Text)
+            F.cboEpaisseurDeLame01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame01.Text", F.cboEpaisseurDeLame01.Text)
+            F.cboEpaisseurDeLame00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame00.Text", F.cboEpaisseurDeLame00.Text)
             F.cboNbVerre.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboNbVerre.Text", F.cboNbVerre.Text)
 
             ' An INI value is one line: SaveAllName stores each line feed as the two characters \n.
@@ -195,14 +199,11 @@ Partial Module MdlEnCours
             v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant00.Text", F.cboFabricant00.Text)
             F.cboFabricant00.Text = String.Empty
             F.cboFabricant00.SelectedText = v
-            F.cboEpaisseurDeLame00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame00.Text", F.cboEpaisseurDeLame00.Text)
             F.cboGaz00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz00.Text", F.cboGaz00.Text)
             v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant01.Text", F.cboFabricant01.Text)
             F.cboFabricant01.Text = String.Empty
             F.cboFabricant01.SelectedText = v
-            F.cboEpaisseurDeLame01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame01.Text", F.cboEpaisseurDeLame01.Text)
             F.cboGaz01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz01.Text", F.cboGaz01.Text)
-            F.cboEpaisseurDeLame02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboEpaisseurDeLame02.Text", F.cboEpaisseurDeLame02.Text)
             F.cboGaz02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz02.Text", F.cboGaz02.Text)
             v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant03.Text", F.cboFabricant03.Text)
             F.cboFabricant03.Text = String.Empty
@@ -405,6 +406,9 @@ Partial Module MdlEnCours
                 Next
                 F.lblCityCountry.Text = ReadIniFile1(Filename, "Thermal", "Row_77", F.lblCityCountry.Text)
             End If
+
+            ' The header from the loaded panes and gaps (the gap handlers wait while loading).
+            F.txtProjet_Infos()
 
         Catch ex As Exception
             MsgBox(TradText438, MsgBoxStyle.OkOnly, textVersion)

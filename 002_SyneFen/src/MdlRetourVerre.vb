@@ -71,8 +71,9 @@ Module MdlRetourVerre
         Dim i As Integer
         Dim s As String = "0" & n
         frm.Controls.Find("lblTypeRech" & s, True)(0).Text = typeRech
-        frm.Controls.Find("lblDesignation" & s, True)(0).Text = r.Cells(2).Value & ""
         frm.Controls.Find("lblEpaisseurDeVerre" & s, True)(0).Text = r.Cells(3).Value & ""
+        ' The designation comes after the thickness: its TextChanged rebuilds the header from both.
+        frm.Controls.Find("lblDesignation" & s, True)(0).Text = r.Cells(2).Value & ""
         frm.Controls.Find("txtComposition" & s, True)(0).Text = r.Cells(20).Value & ""
         Dim ene As DataGridView = frm.Controls.Find("T_grdCarEne_Vitrages", True)(0)
         Dim lum As DataGridView = frm.Controls.Find("T_grdCarLum_Vitrages", True)(0)
@@ -92,6 +93,7 @@ Module MdlRetourVerre
                 Case 3 : glassID_Spectral03 = Val(r.Cells(16).Value & "")
             End Select
             arrCboFabricant_Inverse(3 - n) = inverse
+            Récup_Enregistrement_Params.Affiche_EpT()
         Else
             frmXPP50.Tranlate_Ug()
         End If

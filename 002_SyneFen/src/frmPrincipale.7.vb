@@ -214,7 +214,9 @@ Partial Public Class FrmPrincipale
     Private Sub cboEpaisseurDeLame00_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboEpaisseurDeLame00.SelectedIndexChanged
         ' Entry 12 opens the custom thickness form for pane 0. Other entries refresh the total
         ' thickness and the project summary. The two handlers below follow the same rule for panes
-        ' 1 and 2.
+        ' 1 and 2. A project being loaded sets its gaps before its pane count (LoadAllName), so
+        ' nothing is recomputed from a gap until the load is over.
+        If Encoursdechargement = True Then Exit Sub
         If cboEpaisseurDeLame00.SelectedIndex = 12 Then
             frmEpLame.SaisieEpLame(0)
             frmEpLame.Show()
@@ -225,6 +227,7 @@ Partial Public Class FrmPrincipale
 
     End Sub
     Private Sub cboEpaisseurDeLame01_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboEpaisseurDeLame01.SelectedIndexChanged
+        If Encoursdechargement = True Then Exit Sub
         If cboEpaisseurDeLame01.SelectedIndex = 12 Then
             frmEpLame.SaisieEpLame(1)
             frmEpLame.Show()
@@ -236,6 +239,7 @@ Partial Public Class FrmPrincipale
     End Sub
 
     Private Sub cboEpaisseurDeLame02_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboEpaisseurDeLame02.SelectedIndexChanged
+        If Encoursdechargement = True Then Exit Sub
         If cboEpaisseurDeLame02.SelectedIndex = 12 Then
             frmEpLame.SaisieEpLame(2)
             frmEpLame.Show()
@@ -248,12 +252,16 @@ Partial Public Class FrmPrincipale
 
     ''' <summary>
     ''' A typed gap width must be a number; the last entry (12, custom width) is text and is let through.
+    ''' A valid typed width refreshes the total thickness and the summary, as a listed choice does.
     ''' </summary>
     Private Sub cboEpaisseurDeLame_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboEpaisseurDeLame00.KeyUp, cboEpaisseurDeLame01.KeyUp, cboEpaisseurDeLame02.KeyUp
         Dim cbo As ComboBox = sender
         If cbo.SelectedIndex <> 12 And cbo.Text <> "" And Not IsNumeric(Replace(cbo.Text, ".", ",")) Then
             MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
             cbo.Text = ""
+        ElseIf cbo.SelectedIndex <> 12 And cbo.Text <> "" Then
+            Récup_Enregistrement_Params.Affiche_EpT()
+            txtProjet_Infos()
         End If
     End Sub
 
