@@ -532,7 +532,7 @@ Partial Class FrmPrincipale
         Me.txtLocalisation01.Text = "1"
         Me.txtLocalisation01.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.lblLocalisation06.BackColor = System.Drawing.Color.Transparent
-        Me.lblLocalisation06.Location = New System.Drawing.Point(13, 43)
+        Me.lblLocalisation06.Location = New System.Drawing.Point(13, 70)
         Me.lblLocalisation06.Name = "lblLocalisation06"
         Me.lblLocalisation06.Size = New System.Drawing.Size(151, 23)
         Me.lblLocalisation06.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2003
@@ -545,7 +545,7 @@ Partial Class FrmPrincipale
         Me.txtLocalisation00.TabIndex = 34
         Me.txtLocalisation00.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.lblLocalisation05.BackColor = System.Drawing.Color.Transparent
-        Me.lblLocalisation05.Location = New System.Drawing.Point(13, 70)
+        Me.lblLocalisation05.Location = New System.Drawing.Point(13, 43)
         Me.lblLocalisation05.Name = "lblLocalisation05"
         Me.lblLocalisation05.Size = New System.Drawing.Size(151, 23)
         Me.lblLocalisation05.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2003

@@ -203,6 +203,8 @@ Module Neige_Et_Vent
                     If Mid(canton_neige(k), 1, 3) = Mid(TradText252, 1, 3) Then
                         FrmPrincipale.txtLocalisation02.Text = RTrim(reg_neige(k))
                         no_liste = k
+                        ' The loads of the whole-department zone, as a click on its canton gives.
+                        Opt_Neige_Clique(k - 1)
                         If k = 1 Then
                             FrmPrincipale.OptLocalisation1_00.Visible = False
                         ElseIf k = 2 Then
@@ -232,8 +234,8 @@ Module Neige_Et_Vent
                         If FrmPrincipale.OptLocalisation1_05.Visible = True Then var = True
                     End If
                 Next k
-                ' When no snow option is visible, Opt_Neige_Clique is not called, so the snow
-                ' loads are not recomputed here.
+                ' When no snow option is visible, the loads were set above from the zone of the
+                ' whole department.
                 If var = True Then
                     Opt_Neige_Clique((6))
                 End If
@@ -267,8 +269,7 @@ Module Neige_Et_Vent
         Dim txt As String = ""
         Select Case j
             Case 1
-                ' The trailing spaces in "C1 ", "C2 ", "D " and "E " are part of the codes matched
-                ' by the Select Case statements below. Change them in all three places together.
+                ' The codes are those of reg_neige, read without trailing spaces ("D", not "D ").
                 txt = "A1"
                 no_liste = 1
             Case 2
@@ -281,16 +282,16 @@ Module Neige_Et_Vent
                 txt = "B2"
                 no_liste = 4
             Case 5
-                txt = "C1 "
+                txt = "C1"
                 no_liste = 5
             Case 6
-                txt = "C2 "
+                txt = "C2"
                 no_liste = 6
             Case 7
-                txt = "D "
+                txt = "D"
                 no_liste = 7
             Case 8
-                txt = "E "
+                txt = "E"
                 no_liste = 8
         End Select
         ' Index 6 means automatic selection: the zone is taken from the position of the last
@@ -331,28 +332,28 @@ Module Neige_Et_Vent
 
                     S0_min_N84_normale = 550
                     S0_min_N84_accidentelle = 1350
-                Case "C1 "
+                Case "C1"
                     Pno_normale = 550
                     Pno_extreme = 900
                     Pno_accidentelle = 0
 
                     S0_min_N84_normale = 650
                     S0_min_N84_accidentelle = 0
-                Case "C2 "
+                Case "C2"
                     Pno_normale = 550
                     Pno_extreme = 900
                     Pno_accidentelle = 1080
 
                     S0_min_N84_normale = 650
                     S0_min_N84_accidentelle = 1350
-                Case "D "
+                Case "D"
                     Pno_normale = 800
                     Pno_extreme = 1300
                     Pno_accidentelle = 1440
 
                     S0_min_N84_normale = 900
                     S0_min_N84_accidentelle = 1800
-                Case "E "
+                Case "E"
                     Pno_normale = 1150
                     Pno_extreme = 1900
                     Pno_accidentelle = 0
@@ -390,28 +391,28 @@ Module Neige_Et_Vent
 
                     S0_min_N84_normale = 550
                     S0_min_N84_accidentelle = 1350
-                Case "C1 "
+                Case "C1"
                     Pno_normale = 550
                     Pno_extreme = 900
                     Pno_accidentelle = 0
 
                     S0_min_N84_normale = 650
                     S0_min_N84_accidentelle = 0
-                Case "C2 "
+                Case "C2"
                     Pno_normale = 550
                     Pno_extreme = 900
                     Pno_accidentelle = 1080
 
                     S0_min_N84_normale = 650
                     S0_min_N84_accidentelle = 1350
-                Case "D "
+                Case "D"
                     Pno_normale = 800
                     Pno_extreme = 1300
                     Pno_accidentelle = 1440
 
                     S0_min_N84_normale = 900
                     S0_min_N84_accidentelle = 1800
-                Case "E "
+                Case "E"
                     Pno_normale = 1150
                     Pno_extreme = 1900
                     Pno_accidentelle = 0
