@@ -340,5 +340,5 @@ InverseVerre04=0
 InverseStore=0
 
 [Obstacle]
-zoomObstacle=0
+zoomObstacle=1
 pointY_Obstacle=0
