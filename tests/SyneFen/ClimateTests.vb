@@ -1,5 +1,6 @@
 ' Climate conditions: a city picked on the map fills frmSelectValue; its OK runs Climato.exe and copies the fluxes
-' and temperatures of Temp\Meteo.txt into the conditions grid of the main window.
+' and temperatures of Temp\Meteo.txt into the conditions grid of the main window. The snow loads follow the department
+' and the canton chosen on the Localisation page.
 Public Class ClimateTests
 
     <Fact>
@@ -27,6 +28,22 @@ Public Class ClimateTests
         Assert.Equal(meteo(2), CStr(f.T_MSFlexGridCondition.Rows(5).Cells(6).Value))
         Assert.Equal(meteo(4), CStr(f.T_MSFlexGridCondition.Rows(5).Cells(8).Value))
         Assert.Equal("Lyon - Auvergne-Rhône-Alpes - France", f.lblCityCountry.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SnowLoadsFollowTheDepartmentAndTheCanton()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim departement = Sub(no As String) f.cboLocalisation.SelectedIndex = f.cboLocalisation.Items.Cast(Of Object)().ToList().FindIndex(Function(o) CStr(o).StartsWith(no & " "))
+        Dim charges = Function() New String() {f.txtLocalisation02.Text, f.Charge_neige_base00.Text, f.Charge_neige_base01.Text, f.Charge_neige_base02.Text, f.Charge_neige_base04.Text}
+        ' Isère: its last canton (C2) is taken, then the other cantons (C1) are clicked. The site is below 200 m.
+        departement("38")
+        Assert.Equal({"C2", "550", "900", "1080", "1350"}, charges())
+        Profile.Handler(f, "OptLocalisation1_04_Click", f.OptLocalisation1_04)
+        Assert.Equal({"C1", "550", "900", "0", "0"}, charges())
+        ' Paris is zone A1 as a whole.
+        departement("75")
+        Assert.Equal({"A1", "350", "600", "0", "0"}, charges())
     End Sub
 
 End Class

@@ -1,4 +1,5 @@
-' Projects: the main window saved to a project file (SaveAllName, as Save does) and read back (LoadAllName, as Open does).
+' Projects: the main window saved to a project file (SaveAllName, as Save does) and read back (LoadAllName, as Open does);
+' a recent project reopened from the File menu, then saved; the glazing and its sketch in the main window.
 Public Class ProjectTests
 
     <Fact>
@@ -23,6 +24,69 @@ Public Class ProjectTests
         Assert.Equal(description, f.txtInformations02.Text)
         ' Its key ends with a space ("cboGaz02.SelectedIndex ") in both routines.
         Assert.Equal(0, f.cboGaz02.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub RecentProjectReopenedIsTheOneEnregistrerWrites()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim a As String = Path.Combine(profil, "Document SyneFen", "villa_dupont.sv")
+        Dim b As String = Path.Combine(profil, "Document SyneFen", "projet_b.sv")
+        SyneFen.MdlEnCours.SaveAllName(f, a, False)
+        SyneFen.MdlEnCours.SaveAllName(f, b, False)
+        ' Project A was opened last (Ouvrir keeps its path); B is the first recent file.
+        SyneFen.Declarations.sPathSave = a
+        f.GetType().GetMethod("Write_File_Log", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {SyneFen.Declarations.PATHTEMP & "\Temp\FileOpen_Log.txt", b})
+        f.Load_Menu_File_Opened()
+
+        Profile.Handler(f, "mnuFichier1_Click", f.mnuFichier1)
+        f.txtInformations00.Text = "Projet B"
+        f.mnuEnregistrer_Click(f.mnuEnregistrer, EventArgs.Empty)
+
+        Assert.Contains("txtInformations00.Text=Projet B", File.ReadAllText(b))
+        Assert.DoesNotContain("Projet B", File.ReadAllText(a))
+    End Sub
+
+    <Fact>
+    Public Sub GlassChosenForPane3GivesTheNewTotalAndHeader()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboNbVerre.Text = "3"
+        f.cboGaz01.SelectedIndex = 0
+        f.cboEpaisseurDeLame01.Text = "12"
+        f.cboFabricant01.SelectedIndex = 2
+        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+        Application.DoEvents()
+        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
+        Dim ligne As DataGridViewRow = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Float clair 6 mm")
+        grille.CurrentCell = ligne.Cells(2)
+        ligne.Selected = True
+
+        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+
+        ' 4 + 16 + 4 + 12 + 6
+        Assert.Equal("42", f.lblEpaisseurTotal.Text)
+        Assert.EndsWith("4 + 12 + Float clair 6 mm 6", f.txtInformations01.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ShippedDefaultProjectDrawsTheSketch()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuVue2D_Click", f.mnuVue2D)
+        Application.DoEvents()
+        Dim croquis As PictureBox = SyneFen.My.MyProject.Forms.frmCompositionVitrage.PictComp
+        Dim noir As Boolean = False
+        Using image As New Drawing.Bitmap(croquis.Width, croquis.Height)
+            croquis.DrawToBitmap(image, New Drawing.Rectangle(0, 0, image.Width, image.Height))
+            ' The panes have black edges; a paint that fails leaves the white background alone.
+            For x As Integer = 0 To image.Width - 1 Step 2
+                For y As Integer = 0 To image.Height - 1 Step 2
+                    If image.GetPixel(x, y).ToArgb() = Drawing.Color.Black.ToArgb() Then noir = True
+                Next
+            Next
+        End Using
+        Assert.True(noir)
     End Sub
 
 End Class
