@@ -416,11 +416,11 @@ Partial Class FrmPrincipale
         'TabControlPanel_PDF
         '
         Me.TabControlPanel_PDF.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TabControlPanel_PDF.Controls.Add(Me.cboResultat)
         Me.TabControlPanel_PDF.Controls.Add(Me.pdfSumatra)
         Me.TabControlPanel_PDF.Controls.Add(Me.rtfResultats)
         Me.TabControlPanel_PDF.Controls.Add(Me.rtfDonnees)
         Me.TabControlPanel_PDF.Controls.Add(Me.cmdResultat)
-        Me.TabControlPanel_PDF.Controls.Add(Me.cboResultat)
         Me.TabControlPanel_PDF.Controls.Add(Me.WebBrowser1)
         Me.TabControlPanel_PDF.Location = New System.Drawing.Point(0, 26)
         Me.TabControlPanel_PDF.Name = "TabControlPanel_PDF"
