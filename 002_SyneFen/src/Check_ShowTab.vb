@@ -92,7 +92,7 @@ Module Check_ShowTab
             For Each grd As DataGridView In New DataGridView() {.Resultats_Temperature, .Resultats_CasseThermique1, .Resultats_CasseThermique2, .Resultats_CasseThermique3, .Resultats_CasseThermique4, .Resultats_DTU39P3, .Resultats_DTU39P3_1, .Data__FacteurSolairedeBaie, .Data__FacteurSolairedeBaie1, .Data_Jointdescellement, .Data_Jointdescellement1, .Data_Jointdescellement2, .Data_ContraintesetflechesVN00, .Data_ContraintesetflechesVN10, .Data_ContraintesetflechesVN11, .Data_ContraintesetflechesVN20, .Data_ContraintesetflechesVN21, .Data_ContraintesetflechesVN30, .Data_ContraintesetflechesVN31, .Data_JointdescellementCollageVEC10, .Data_JointdescellementCollageVEC11, .Data_JointdescellementCollageVEC12, .Data_JointdescellementCollageVEC21, .Data_JointdescellementCollageVEC22, .Data_JointdescellementCollageVEC31, .Data_JointdescellementCollageVEC32}
                 grd.Rows.Clear()
             Next
-            For Each lbl As Label In New Label() {.Label_Resultats_Temperature, .Label_Resultats_Temperature1, .Label_CaseThermique, .Label_CasseThermique4, .Label_Jointdescellement, .Label_JointdescellementCollageVEC1, .Label_JointdescellementCollageVEC2, .Label_JointdescellementCollageVEC3, .Label_Lumineuses}
+            For Each lbl As Label In New Label() {.Label_Resultats_Temperature, .Label_Resultats_Temperature1, .Label_CaseThermique, .Label_CasseThermique4, .Label_Jointdescellement, .Label_JointdescellementCollageVEC1, .Label_JointdescellementCollageVEC2, .Label_JointdescellementCollageVEC3, .Label_Energetiques, .Label_Energetiques1, .Label_Energetiques2, .Label_ResultEnergetiques2, .Label_Energetiques3, .Label_ResultEnergetiques3, .Label_CoefficientUVitrage_Title, .Label_CoefficientUVitrage, .Label_FacteurSolaireVitrage, .Label_FacteurSolaireVitrage1, .Label_Lumineuses, .Label_Lumineuses1, .Label_Lumineuses2, .Label_ResultLumineuses2}
                 lbl.Text = ""
             Next
         End With
@@ -114,8 +114,9 @@ Module Check_ShowTab
             .Resultats_DTU39P3.RowCount = 16
             .Resultats_DTU39P3_1.RowCount = 16
             Data_Check_visible()
-            ' The grids the readers fill are hidden in the designer until a run shows them.
-            For Each grd As DataGridView In New DataGridView() {.Resultats_Temperature, .Resultats_CasseThermique1, .Resultats_CasseThermique2, .Resultats_CasseThermique3, .Resultats_CasseThermique4, .Resultats_DTU39P3, .Data__FacteurSolairedeBaie, .Data__FacteurSolairedeBaie1, .Data_Jointdescellement, .Data_Jointdescellement1, .Data_JointdescellementCollageVEC10}
+            ' The grids the readers fill, and the titles of the wind grids, are hidden in the designer until a
+            ' run shows them.
+            For Each grd As Control In New Control() {.Resultats_Temperature, .Resultats_CasseThermique1, .Resultats_CasseThermique2, .Resultats_CasseThermique3, .Resultats_CasseThermique4, .Resultats_DTU39P3, .Data__FacteurSolairedeBaie, .Data__FacteurSolairedeBaie1, .Data_Jointdescellement, .Data_Jointdescellement1, .Data_JointdescellementCollageVEC10, .Data_ContraintesetflechesVN00, .Data_ContraintesetflechesVN10, .Data_ContraintesetflechesVN11, .Data_ContraintesetflechesVN20, .Data_ContraintesetflechesVN21, .Data_ContraintesetflechesVN30, .Data_ContraintesetflechesVN31, .Label5, .Label3, .Label4}
                 grd.Visible = True
             Next
             .Data__FacteurSolairedeBaie.RowCount = 8
@@ -169,9 +170,32 @@ Module Check_ShowTab
                 If .chkTypesDeCalculs07.Checked Then Read_Text_ID_Mod_Fs_Baie(Fichier)
                 If .chkTypesDeCalculs10.Checked Then Read_Text_ID_Mod_Joint_scellmt(Fichier)
                 If .chkTypesDeCalculs11.Checked Then Read_Text_ID_Mod_Joint_Scellm_Collage_VEC(Fichier)
+                If .chkTypesDeCalculs00.Checked Then Read_Text_ID_Labels(Fichier, "I_Carac_energ", New Label() {.Label_Energetiques, .Label_Energetiques1, .Label_Energetiques2, .Label_ResultEnergetiques2, .Label_Energetiques3, .Label_ResultEnergetiques3})
+                If .chkTypesDeCalculs01.Checked Then Read_Text_ID_Labels(Fichier, "Mod_Coeff_U", New Label() {.Label_CoefficientUVitrage_Title, .Label_CoefficientUVitrage})
+                If .chkTypesDeCalculs02.Checked Then Read_Text_ID_Labels(Fichier, "Mod_Fs_Vit", New Label() {.Label_FacteurSolaireVitrage, .Label_FacteurSolaireVitrage1})
+                If .chkTypesDeCalculs05.Checked Then Read_Text_ID_Labels(Fichier, "Mod_Carac_lum", New Label() {.Label_Lumineuses, .Label_Lumineuses1, .Label_Lumineuses2, .Label_ResultLumineuses2})
+                ' The stress and deflection grids are filled by the report reader of UserControl1.
+                If .chkTypesDeCalculs09.Checked Then Call New UserControl1().Read_Text_ID232344444444444444()
             Catch ex As Exception
             End Try
         End With
+    End Sub
+
+    ''' <summary>
+    ''' Reads the first section S of the report into the labels, one block per label through
+    ''' Read_with_string: a block ends at an empty line or at the closing marker.
+    ''' </summary>
+    Public Sub Read_Text_ID_Labels(ByVal sFileName As String, ByVal S As String, ByVal labels() As Label)
+        Using sr As New StreamReader(sFileName)
+            Dim Temp As String = sr.ReadLine
+            Do Until Temp Is Nothing Or Temp = S
+                Temp = sr.ReadLine
+            Loop
+            If Temp Is Nothing Then Exit Sub
+            For Each lbl As Label In labels
+                Read_with_string(lbl, Temp, S, sr)
+            Next
+        End Using
     End Sub
 
 End Module

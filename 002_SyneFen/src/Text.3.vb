@@ -332,7 +332,7 @@ Partial Module Text
 
     End Sub
     ''' <summary>
-    ''' Appends lines to Label_Lumineuses until a line equals S or is empty. At end of file ReadLine
+    ''' Appends lines to the label until a line equals S or is empty. At end of file ReadLine
     ''' gives Nothing, which VB compares equal to "", so the loop also stops there.
     ''' </summary>
     Public Sub Read_with_string(ByVal lable As Label, ByVal Temp As String, ByVal S As String, ByVal srFileReader As StreamReader)
@@ -341,7 +341,7 @@ Partial Module Text
             Temp = srFileReader.ReadLine
             ' An empty line is still appended, as a blank line, before the loop ends.
             If Not Temp = S Then
-                FrmPrincipale.Label_Lumineuses.Text = FrmPrincipale.Label_Lumineuses.Text & Temp & vbCrLf
+                lable.Text = lable.Text & Temp & vbCrLf
             End If
         Loop While Not Temp = S And Not Temp = ""
 

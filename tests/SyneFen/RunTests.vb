@@ -12,11 +12,12 @@ Public Class RunTests
         File.WriteAllText(Path.Combine(profil, "Enregistrer_Logo.txt"), "")
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.Check_Table.Checked = True
-        ' The default types (energy, U, solar factor, light) have their results in the PDF only; the result
-        ' grids belong to the maximum temperatures, the bay solar factor and the thermal breakage.
+        ' Besides the default types (energy, U, solar factor, light): maximum temperatures, bay solar factor,
+        ' thermal breakage, stresses and deflections.
         f.chkTypesDeCalculs03.Checked = True
         f.chkTypesDeCalculs07.Checked = True
         f.chkTypesDeCalculs08.Checked = True
+        f.chkTypesDeCalculs09.Checked = True
         Profile.Messages.Clear()
 
         ' The Run button is on the results page, opened by the tree's results node.
@@ -27,14 +28,21 @@ Public Class RunTests
         Dim resultats As String = Path.Combine(profil, "Donnees_Resultats")
         Assert.True(File.Exists(Path.Combine(resultats, "Resultats_Simple.txt")))
         Assert.True(File.Exists(Path.Combine(resultats, "Donnees_et_Resultats_detail1.pdf")))
-        Dim rapport As String = File.ReadAllText(Path.Combine(resultats, "Donnees_et_Resultats_detail.txt"))
-        Dim ug As String = rapport.Substring(rapport.IndexOf("Ug (W/m².K)") + 11).Split(ControlChars.Lf)(0).Trim()
+        ' U tab: the report's Ug.
+        Dim ug As String = f.Label_CoefficientUVitrage.Text.Split(ControlChars.Lf)(0).Replace("Ug (W/m².K) : ", "").Trim()
         Assert.InRange(Val(ug), 0.5, 3.3)
+        ' Energy tab: Te, Re and Ae of the glazing add up to 100 %.
+        Dim energie() As String = f.Label_ResultEnergetiques2.Text.Split(ControlChars.Lf)
+        Assert.InRange(Val(energie(0)) + Val(energie(1)) + Val(energie(2)), 99.9, 100.1)
+        Assert.InRange(Val(energie(0)), 30.0, 90.0)
         ' Bay solar factor grid: the U row carries the report's Ug, g is a fraction.
         Assert.True(f.Tab_FacteurSolairedeBaie.Visible)
         Assert.Equal("Coefficient U (W/m².K)", CStr(f.Data__FacteurSolairedeBaie.Rows(3).Cells(1).Value))
         Assert.Equal(ug, CStr(f.Data__FacteurSolairedeBaie.Rows(3).Cells(2).Value))
         Assert.InRange(Val(f.Data__FacteurSolairedeBaie.Rows(0).Cells(2).Value), 0.05, 0.95)
+        ' Glazing solar factor and light tabs: the same g and TL as the bay grid without blind.
+        Assert.Equal("Facteur solaire g : " & CStr(f.Data__FacteurSolairedeBaie.Rows(0).Cells(2).Value), f.Label_FacteurSolaireVitrage1.Text.Split(ControlChars.Lf)(0).Trim())
+        Assert.Equal(CStr(f.Data__FacteurSolairedeBaie.Rows(1).Cells(2).Value), f.Label_ResultLumineuses2.Text.Split(ControlChars.Lf)(0).Trim())
         ' Maximum temperatures: summer row, pane 1 outside face above the outdoor 30 °C.
         Assert.StartsWith("Température été", CStr(f.Resultats_Temperature.Rows(1).Cells(0).Value))
         Assert.InRange(Val(f.Resultats_Temperature.Rows(1).Cells(2).Value), 30.0, 90.0)
@@ -47,6 +55,14 @@ Public Class RunTests
         Assert.Equal(1, f.cboResultat.Items.Count)
         Assert.Equal(0, f.cboResultat.SelectedIndex)
         Assert.Equal(Path.Combine(resultats, "Donnees_et_Resultats_detail1.pdf"), Path.GetFullPath(f.SumatraPDFControl.filePath.Replace("\", "/")))
+        ' Stresses and deflections, current part of the wall: extreme wind (ELU) stresses pane 1, normal wind (ELS)
+        ' bends it.
+        Profile.Handler(f, "Node_resultats_Tab_NodeClick", f.Node_resultats_ContraintesetFlechesNV65)
+        Assert.True(f.Data_ContraintesetflechesVN10.Visible)
+        Assert.StartsWith("Vent extrême", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
+        Assert.True(Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value) > 0)
+        Assert.Equal("ELS", CStr(f.Data_ContraintesetflechesVN11.Rows(0).Cells(1).Value))
+        Assert.True(Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(3).Value) > 0)
     End Sub
 
 End Class

@@ -91,18 +91,32 @@ Module Programme
         Dim Donnees As New List(Of String)(Lignes)
         Lignes.Clear()
 
-        Section("I_Carac_energ", "Caractéristiques énergétiques du vitrage (%)", {
-            vbTab & "Transmission énergétique Te" & vbTab & Txt(Tot(0)),
-            vbTab & "Réflexion énergétique extérieure Re" & vbTab & Txt(Tot(1)),
-            vbTab & "Réflexion énergétique intérieure Re'" & vbTab & Txt(Tot(4)),
-            vbTab & "Absorption énergétique Ae" & vbTab & Txt(Tot(2))})
-        Section("Mod_Carac_lum", "Caractéristiques lumineuses du vitrage (%)", {
-            vbTab & "Transmission lumineuse TL" & vbTab & Txt(Tot(7)),
-            vbTab & "Réflexion lumineuse extérieure RL" & vbTab & Txt(Tot(8)),
-            vbTab & "Réflexion lumineuse intérieure RL'" & vbTab & Txt(Tot(10))})
-        Section("Mod_Fs_Vit", "Facteur solaire du vitrage", {
-            vbTab & "Facteur solaire g" & vbTab & Txt(G / 100)})
-
+        ' The four sections shown in labels: blocks split by an empty line, one block per label (title, composition,
+        ' names, values, ...), as Check_ShowTab.Read_Text_ID_Labels reads them.
+        Dim Compo As New List(Of String)
+        For K As Integer = 0 To N - 1
+            Compo.Add(Txt(Ep(K)))
+            If K < N - 1 Then Compo.Add(Txt(Valeur(Recs, "Lame" & (K + 1))))
+        Next
+        Dim Composition As String = "Composition (mm) : " & String.Join(" / ", Compo)
+        Dim NomsAbs As New List(Of String), ValAbs As New List(Of String)
+        For K As Integer = 0 To N - 1
+            NomsAbs.Add("Absorption énergétique du verre " & (K + 1))
+            ValAbs.Add(Txt(Abs(K)))
+        Next
+        Section("I_Carac_energ", "Caractéristiques énergétiques du vitrage", New String() {
+            "(%, rayonnement solaire à incidence normale)", "", Composition, "",
+            "Transmission énergétique Te", "Réflexion énergétique extérieure Re", "Absorption énergétique Ae", "",
+            Txt(Tot(0)), Txt(Tot(1)), Txt(Tot(2)), ""}.Concat(NomsAbs).Concat({""}).Concat(ValAbs).ToArray)
+        Section("Mod_Carac_lum", "Caractéristiques lumineuses du vitrage", {
+            "(%, lumière du jour à incidence normale)", "", Composition, "",
+            "Transmission TL", "Réflexion ext. RL", "Réflexion int. RL'", "",
+            Txt(Tot(7)), Txt(Tot(8)), Txt(Tot(10))})
+        Section("Mod_Fs_Vit", "Facteur solaire du vitrage", {"",
+            "Facteur solaire g : " & Txt(G / 100),
+            "Transmission énergétique directe Te : " & Txt(Tot(0) / 100),
+            "Réémission vers l'intérieur qi : " & Txt((G - Tot(0)) / 100),
+            "Coefficient d'ombrage SC : " & Txt(G / 100 / 0.87)})
         ' Facteur solaire de baie : sans store, puis avec store (le store filtre le rayonnement entrant)
         Dim Baie As New List(Of String)
         Baie.AddRange(BlocBaie("Sans store", G, Tot(7), Tot(0), Ug, H, Lg))
@@ -115,9 +129,13 @@ Module Programme
         End If
         Section("Mod_Fs_Baie", "Facteur solaire de baie", Baie.ToArray)
 
-        Section("Mod_Coeff_U", "Coefficient U du vitrage", {
-            vbTab & "Ug (W/m².K)" & vbTab & Txt(Ug),
-            vbTab & "Résistance thermique totale (m².K/W)" & vbTab & Txt(R)})
+        Dim CoeffU As New List(Of String)
+        CoeffU.AddRange({"", "Ug (W/m².K) : " & Txt(Ug), "Résistance superficielle extérieure Rse : " & Txt(Rse) & " m².K/W", "Résistance des verres : " & Txt(Ep.Sum / 1000 / LambdaVerre) & " m².K/W"})
+        For K As Integer = 0 To N - 2
+            CoeffU.Add("Lame " & (K + 1) & " (" & Txt(Valeur(Recs, "Lame" & (K + 1))) & " mm " & Texte(Recs, "Lame" & (K + 1), 2) & ") : " & Txt(RLame(K)) & " m².K/W")
+        Next
+        CoeffU.AddRange({"Résistance superficielle intérieure Rsi : " & Txt(Rsi) & " m².K/W", "Résistance thermique totale : " & Txt(R) & " m².K/W"})
+        Section("Mod_Coeff_U", "Coefficient U du vitrage", CoeffU.ToArray)
 
         ' Casse thermique : écart centre/bord dû à l'absorption, contrainte = 0,5.E.alpha.DeltaT. Until 3 panes one
         ' block per pane (a title row then summer and winter), the pane names after the last one; 4 panes share one
@@ -270,7 +288,9 @@ Module Programme
         Next
         Section("Mod_Joint_Scellm_Collage_VEC", "Collage VEC", Vec.ToArray)
 
-        ' Contraintes et flèches : plaque rectangulaire appuyée, charge partagée selon e³
+        ' Contraintes et flèches, vent NV65 en partie courante (1), arête (2) et angle (3) du bâtiment (pression locale
+        ' majorée de 0, 50 et 100 %) : plaque rectangulaire appuyée, charge partagée selon e³. Per zone: the column
+        ' titles, the ELU row (extreme wind) and the ELS row (normal wind), each row followed by a line the reader skips.
         Dim Fl3 As New List(Of String)
         Fl3.AddRange({"Type de verre", "CD", "LD"})
         For K As Integer = 0 To 3
@@ -279,24 +299,32 @@ Module Programme
         Dim Rap As Double = Petit / Grand
         Dim Beta As Double = 0.75 / (1 + 1.61 * Rap ^ 3), Alpha As Double = 0.142 / (1 + 2.21 * Rap ^ 3)
         Dim SommeE3 As Double = Ep.Sum(Function(X) X ^ 3)
-        Dim Neige As Double = Valeur(Recs, "Charge de neige normale") * 10
-        For Each Cas As String() In {New String() {"Vent normal", Txt(Pv)}, New String() {"Vent extrême", Txt(PvX)}, New String() {"Neige", Txt(Neige)}}
-            Dim P As Double = Num(Cas(1))
+        Dim Zones() As String = {"partie courante (1)", "arête (2)", "angle (3)"}
+        For Z As Integer = 0 To 2
             Fl3.Add("Cas de charge") : Fl3.Add("Type") : Fl3.Add("Pression (Pa)")
             For K As Integer = 0 To N - 1
                 Fl3.Add("Contrainte verre " & (K + 1) & " (MPa)")
                 If K < 3 Then Fl3.Add("Flèche verre " & (K + 1)) : Fl3.Add("(mm)") Else Fl3.Add("Flèche verre " & (K + 1) & " (mm)")
             Next
-            Fl3.AddRange({Cas(0), "ELU", Cas(1)})
-            Dim Fleche As New List(Of Double)
-            For K As Integer = 0 To N - 1
-                Dim Pk As Double = If(SommeE3 > 0, P * Ep(K) ^ 3 / SommeE3, 0)
-                Dim T As Double = Math.Max(Ep(K), 1) / 1000
-                Fl3.Add(Txt(Beta * Pk * Petit ^ 2 / T ^ 2 / 1000000))
-                Fleche.Add(Alpha * Pk * Petit ^ 4 / (70000000000.0 * T ^ 3) * 1000)
-                Fl3.Add(Txt(Fleche(K)))
+            For Each Etat As String In {"ELU", "ELS"}
+                Dim P As Double = If(Etat = "ELU", PvX, Pv) * (1 + 0.5 * Z)
+                Dim Fleche As New List(Of Double), Contrainte As New List(Of Double)
+                For K As Integer = 0 To N - 1
+                    Dim Pk As Double = If(SommeE3 > 0, P * Ep(K) ^ 3 / SommeE3, 0)
+                    Dim T As Double = Math.Max(Ep(K), 1) / 1000
+                    Contrainte.Add(Beta * Pk * Petit ^ 2 / T ^ 2 / 1000000)
+                    Fleche.Add(Alpha * Pk * Petit ^ 4 / (70000000000.0 * T ^ 3) * 1000)
+                Next
+                If Etat = "ELU" Then
+                    Fl3.AddRange({"Vent extrême, " & Zones(Z), Etat, Txt(P)})
+                    For K As Integer = 0 To N - 1
+                        Fl3.Add(Txt(Contrainte(K))) : Fl3.Add(Txt(Fleche(K)))
+                    Next
+                Else
+                    Fl3.AddRange({"Vent normal, " & Zones(Z), Etat, Txt(P), Txt(If(N > 0, Fleche(0), 0)), Txt(If(N > 0, Fleche(N - 1), 0))})
+                End If
+                Fl3.Add("")
             Next
-            Fl3.AddRange({Cas(0), "ELS", Cas(1), Txt(If(N > 0, Fleche(0), 0)), Txt(If(N > 0, Fleche(N - 1), 0))})
         Next
         Fl3.Add("Flèche admissible (mm) : " & Txt(Petit * 1000 / 60))
         Section("Mod_Contr_Fleche", "Contraintes et flèches", Fl3.ToArray)
