@@ -199,8 +199,7 @@ Partial Public Class frmMapWorld
         Dim strCountry As String = lstCountry.SelectedItem
         Dim strState As String = cboSearchState.SelectedItem
         Dim strCity As String = cboSearchCity.SelectedItem
-        Dim idLocation As Integer = -1
-        Dim idDepartment As Object
+        Dim idDepartment As Object = Nothing
         Dim i As Integer
         Dim sqliteCommand As SQLiteCommand
         Dim sqliteDatareader As SQLiteDataReader
@@ -215,7 +214,8 @@ Partial Public Class frmMapWorld
             sqliteCommand.Parameters.AddWithValue("@city", strCity)
             sqliteDatareader = sqliteCommand.ExecuteReader()
             If sqliteDatareader.Read() Then
-                idLocation = sqliteDatareader(0)
+                ' The city's own department (none outside France).
+                idDepartment = sqliteDatareader(12)
                 frmSelectValue.txtAltitude.Tag = sqliteDatareader(5)
                 frmSelectValue.txtLatitude.Text = sqliteDatareader(8)
                 frmSelectValue.txtLongitude.Text = sqliteDatareader(9)
@@ -224,10 +224,6 @@ Partial Public Class frmMapWorld
             End If
             sqliteDatareader.Close()
 
-            sqliteCommand = sqliteConnect.CreateCommand
-            sqliteCommand.CommandText = "SELECT MIN(id) FROM tblDepartment WHERE id_location=@id"
-            sqliteCommand.Parameters.AddWithValue("@id", idLocation)
-            idDepartment = sqliteCommand.ExecuteScalar
             If idDepartment Is Nothing OrElse IsDBNull(idDepartment) Then
                 frmSelectValue.indexLocation = CStr(FrmPrincipale.cboLocalisation.Items.Count)
             Else

@@ -43,6 +43,7 @@ Public Class FormsTests
         Dim s As SyneFen.frmSelectValue = SyneFen.My.MyProject.Forms.frmSelectValue
         Assert.True(s.Visible)
         Assert.Equal("48°51'N", s.txtLatitude.Text)
+        Assert.Equal("75", s.indexLocation)
         Assert.Equal(7, CInt(s.dgvTempSelectValue.Rows(0).Cells(1).Value))
         Assert.Equal(-24, CInt(s.dgvTempSelectValue.Rows(11).Cells(4).Value))
         Profile.Handler(s, "btnCancel_Click", s.btnCancel)
