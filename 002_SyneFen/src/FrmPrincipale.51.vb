@@ -234,6 +234,7 @@ Partial Public Class FrmPrincipale
                 ' file.
                 Write_File_Log(fileName, cheminFichier)
                 Load_Menu_File_Opened()
+                Call Draw_frmCompositionVitrage_Virtage()
             Catch ex As Exception
             End Try
         Else
@@ -252,6 +253,7 @@ Partial Public Class FrmPrincipale
                 LoadAllName(Me, cheminFichier, True)
                 Write_File_Log(fileName, cheminFichier)
                 Load_Menu_File_Opened()
+                Call Draw_frmCompositionVitrage_Virtage()
             Catch ex As Exception
             End Try
         Else
@@ -270,6 +272,7 @@ Partial Public Class FrmPrincipale
                 LoadAllName(Me, cheminFichier, True)
                 Write_File_Log(fileName, cheminFichier)
                 Load_Menu_File_Opened()
+                Call Draw_frmCompositionVitrage_Virtage()
             Catch ex As Exception
             End Try
         Else
@@ -288,6 +291,7 @@ Partial Public Class FrmPrincipale
                 LoadAllName(Me, cheminFichier, True)
                 Write_File_Log(fileName, cheminFichier)
                 Load_Menu_File_Opened()
+                Call Draw_frmCompositionVitrage_Virtage()
             Catch ex As Exception
             End Try
         Else
