@@ -25,6 +25,10 @@
         Me.txtNbVantaux = New System.Windows.Forms.TextBox
         Me.txtLargeurCadre = New System.Windows.Forms.TextBox
         Me.txtLargeurMontant = New System.Windows.Forms.TextBox
+        Me.lblAssistant03 = New System.Windows.Forms.Label
+        Me.lblAssistant04 = New System.Windows.Forms.Label
+        Me.txtHauteurBaie = New System.Windows.Forms.TextBox
+        Me.txtLargeurBaie = New System.Windows.Forms.TextBox
         Me.Panel_Result = New System.Windows.Forms.Panel
         Me.lblResultLg = New System.Windows.Forms.Label
         Me.lblResultAg = New System.Windows.Forms.Label
@@ -41,9 +45,13 @@
         Me.FraAssistant00.Controls.Add(Me.txtNbVantaux)
         Me.FraAssistant00.Controls.Add(Me.txtLargeurCadre)
         Me.FraAssistant00.Controls.Add(Me.txtLargeurMontant)
+        Me.FraAssistant00.Controls.Add(Me.lblAssistant03)
+        Me.FraAssistant00.Controls.Add(Me.lblAssistant04)
+        Me.FraAssistant00.Controls.Add(Me.txtHauteurBaie)
+        Me.FraAssistant00.Controls.Add(Me.txtLargeurBaie)
         Me.FraAssistant00.Location = New System.Drawing.Point(8, 8)
         Me.FraAssistant00.Name = "FraAssistant00"
-        Me.FraAssistant00.Size = New System.Drawing.Size(300, 112)
+        Me.FraAssistant00.Size = New System.Drawing.Size(300, 172)
         Me.FraAssistant00.TabIndex = 0
         Me.FraAssistant00.TabStop = False
         Me.FraAssistant00.Text = "Menuiserie"
@@ -96,19 +104,51 @@
         Me.txtLargeurMontant.Size = New System.Drawing.Size(56, 20)
         Me.txtLargeurMontant.TabIndex = 5
         '
+        'lblAssistant03
+        '
+        Me.lblAssistant03.Location = New System.Drawing.Point(8, 112)
+        Me.lblAssistant03.Name = "lblAssistant03"
+        Me.lblAssistant03.Size = New System.Drawing.Size(220, 20)
+        Me.lblAssistant03.TabIndex = 6
+        Me.lblAssistant03.Text = "Hauteur de la baie (m) :"
+        '
+        'lblAssistant04
+        '
+        Me.lblAssistant04.Location = New System.Drawing.Point(8, 142)
+        Me.lblAssistant04.Name = "lblAssistant04"
+        Me.lblAssistant04.Size = New System.Drawing.Size(220, 20)
+        Me.lblAssistant04.TabIndex = 8
+        Me.lblAssistant04.Text = "Largeur de la baie (m) :"
+        '
+        'txtHauteurBaie
+        '
+        Me.txtHauteurBaie.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtHauteurBaie.Location = New System.Drawing.Point(232, 110)
+        Me.txtHauteurBaie.Name = "txtHauteurBaie"
+        Me.txtHauteurBaie.Size = New System.Drawing.Size(56, 20)
+        Me.txtHauteurBaie.TabIndex = 7
+        '
+        'txtLargeurBaie
+        '
+        Me.txtLargeurBaie.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtLargeurBaie.Location = New System.Drawing.Point(232, 140)
+        Me.txtLargeurBaie.Name = "txtLargeurBaie"
+        Me.txtLargeurBaie.Size = New System.Drawing.Size(56, 20)
+        Me.txtLargeurBaie.TabIndex = 9
+        '
         'Panel_Result
         '
         Me.Panel_Result.BackColor = System.Drawing.Color.White
         Me.Panel_Result.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Panel_Result.Location = New System.Drawing.Point(320, 14)
         Me.Panel_Result.Name = "Panel_Result"
-        Me.Panel_Result.Size = New System.Drawing.Size(240, 240)
+        Me.Panel_Result.Size = New System.Drawing.Size(240, 270)
         Me.Panel_Result.TabIndex = 1
         '
         'lblResultLg
         '
         Me.lblResultLg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.lblResultLg.Location = New System.Drawing.Point(8, 136)
+        Me.lblResultLg.Location = New System.Drawing.Point(8, 196)
         Me.lblResultLg.Name = "lblResultLg"
         Me.lblResultLg.Size = New System.Drawing.Size(300, 20)
         Me.lblResultLg.TabIndex = 2
@@ -117,7 +157,7 @@
         'lblResultAg
         '
         Me.lblResultAg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.lblResultAg.Location = New System.Drawing.Point(8, 162)
+        Me.lblResultAg.Location = New System.Drawing.Point(8, 222)
         Me.lblResultAg.Name = "lblResultAg"
         Me.lblResultAg.Size = New System.Drawing.Size(300, 20)
         Me.lblResultAg.TabIndex = 3
@@ -127,7 +167,7 @@
         '
         Me.cmdOk.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.cmdOk.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueWithBackground
-        Me.cmdOk.Location = New System.Drawing.Point(128, 228)
+        Me.cmdOk.Location = New System.Drawing.Point(128, 258)
         Me.cmdOk.Name = "cmdOk"
         Me.cmdOk.Size = New System.Drawing.Size(80, 26)
         Me.cmdOk.TabIndex = 4
@@ -137,7 +177,7 @@
         '
         Me.cmdAnnuler.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.cmdAnnuler.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueWithBackground
-        Me.cmdAnnuler.Location = New System.Drawing.Point(220, 228)
+        Me.cmdAnnuler.Location = New System.Drawing.Point(220, 258)
         Me.cmdAnnuler.Name = "cmdAnnuler"
         Me.cmdAnnuler.Size = New System.Drawing.Size(80, 26)
         Me.cmdAnnuler.TabIndex = 5
@@ -148,7 +188,7 @@
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(570, 266)
+        Me.ClientSize = New System.Drawing.Size(570, 296)
         Me.Controls.Add(Me.FraAssistant00)
         Me.Controls.Add(Me.Panel_Result)
         Me.Controls.Add(Me.lblResultLg)
@@ -173,6 +213,10 @@
     Public WithEvents txtNbVantaux As System.Windows.Forms.TextBox
     Public WithEvents txtLargeurCadre As System.Windows.Forms.TextBox
     Public WithEvents txtLargeurMontant As System.Windows.Forms.TextBox
+    Public WithEvents lblAssistant03 As System.Windows.Forms.Label
+    Public WithEvents lblAssistant04 As System.Windows.Forms.Label
+    Public WithEvents txtHauteurBaie As System.Windows.Forms.TextBox
+    Public WithEvents txtLargeurBaie As System.Windows.Forms.TextBox
     Public WithEvents Panel_Result As System.Windows.Forms.Panel
     Public WithEvents lblResultLg As System.Windows.Forms.Label
     Public WithEvents lblResultAg As System.Windows.Forms.Label

@@ -1,11 +1,12 @@
 ''' <summary>
-''' Edge-length assistant of frmXPP50 (Paroi vitrée tab). From the bay width and height of frmXPP50
-''' (m), the number of leaves, the visible frame width and the central mullion width (mm), it
+''' Edge-length assistant of frmXPP50 (Paroi vitrée tab). From the bay height and width (m), the
+''' number of leaves, the visible frame width and the central mullion width (mm), it
 ''' computes the glass panes and so Lg, the total visible perimeter of the glazing in mm
 ''' (Calculation_Lg; callers divide by 1000), and Ag, the glazed area in m². An opaque part, when
 ''' checked in frmXPP50, is taken as a panel across the bottom of the bay and shortens the panes.
-''' The three inputs are kept per window type (frmXPP50.typeWindow) in PATHTEMP\Assistant.ini,
-''' which the program deletes with the project.
+''' The bay size is entered here and given back to frmXPP50's two read-only boxes, which keep it
+''' in the project (.fs). The three other inputs are kept per window type (frmXPP50.typeWindow) in
+''' PATHTEMP\Assistant.ini, which the program deletes with the project.
 ''' </summary>
 Partial Public Class frmAssistant
 
@@ -22,9 +23,9 @@ Partial Public Class frmAssistant
     End Function
 
     ''' <summary>
-    ''' Puts the saved values of the current window type in the boxes, or the usual ones for that
-    ''' type: 0 sliding (2 leaves, 100/80 mm), 1 casement (2 leaves, 110/130 mm), otherwise fixed
-    ''' (1 pane, 60 mm).
+    ''' Puts the wizard's bay size and the saved values of the current window type in the boxes, or
+    ''' the usual ones for that type: 0 sliding (2 leaves, 100/80 mm), 1 casement (2 leaves,
+    ''' 110/130 mm), otherwise fixed (1 pane, 60 mm).
     ''' </summary>
     Private Sub Load_Values()
         Dim strSection As String = "Type" & frmXPP50.typeWindow
@@ -40,6 +41,8 @@ Partial Public Class frmAssistant
         txtNbVantaux.Text = ReadIniFile1(FileAssistant(), strSection, "NbVantaux", sNb)
         txtLargeurCadre.Text = ReadIniFile1(FileAssistant(), strSection, "LargeurCadre", sCadre)
         txtLargeurMontant.Text = ReadIniFile1(FileAssistant(), strSection, "LargeurMontant", sMontant)
+        txtHauteurBaie.Text = frmXPP50.txt_ParoiVitree_Hauteur.Text
+        txtLargeurBaie.Text = frmXPP50.txt_ParoiVitree_Largeur.Text
     End Sub
 
     ''' <summary>
@@ -53,8 +56,8 @@ Partial Public Class frmAssistant
         If nVantaux < 1 Then nVantaux = 1
         dCadre = Val(getNum(txtLargeurCadre.Text))
         dMontant = Val(getNum(txtLargeurMontant.Text))
-        dLargeurBaie = Val(getNum(frmXPP50.txt_ParoiVitree_Largeur.Text)) * 1000
-        dHauteurBaie = Val(getNum(frmXPP50.txt_ParoiVitree_Hauteur.Text)) * 1000
+        dLargeurBaie = Val(getNum(txtLargeurBaie.Text)) * 1000
+        dHauteurBaie = Val(getNum(txtHauteurBaie.Text)) * 1000
 
         dHauteurOpaque = 0
         If frmXPP50.chk_ParoiVitree_AvecPartieOpaque.Checked And dLargeurBaie - 2 * dCadre > 0 Then
@@ -98,11 +101,11 @@ Partial Public Class frmAssistant
         ReDraw_Panel_Result()
     End Sub
 
-    Private Sub txtAssistant_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.TextChanged, txtLargeurCadre.TextChanged, txtLargeurMontant.TextChanged
+    Private Sub txtAssistant_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.TextChanged, txtLargeurCadre.TextChanged, txtLargeurMontant.TextChanged, txtHauteurBaie.TextChanged, txtLargeurBaie.TextChanged
         ReDraw_Panel_Result()
     End Sub
 
-    Private Sub txtAssistant_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.Leave, txtLargeurCadre.Leave, txtLargeurMontant.Leave
+    Private Sub txtAssistant_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.Leave, txtLargeurCadre.Leave, txtLargeurMontant.Leave, txtHauteurBaie.Leave, txtLargeurBaie.Leave
         Call checkInputTextbox(sender)
     End Sub
 
@@ -130,8 +133,8 @@ Partial Public Class frmAssistant
     End Sub
 
     ''' <summary>
-    ''' Keeps the inputs for this window type and gives Lg (m) and Ag (m²) to frmXPP50; the frame
-    ''' area there follows from Ag.
+    ''' Keeps the inputs for this window type and gives the bay size, Lg (m) and Ag (m²) to frmXPP50;
+    ''' the bay size recomputes the surfaces there, then the frame area follows from Ag.
     ''' </summary>
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
         Dim strSection As String = "Type" & frmXPP50.typeWindow
@@ -139,6 +142,8 @@ Partial Public Class frmAssistant
         WriteIniFile(FileAssistant(), strSection, "NbVantaux", txtNbVantaux.Text)
         WriteIniFile(FileAssistant(), strSection, "LargeurCadre", txtLargeurCadre.Text)
         WriteIniFile(FileAssistant(), strSection, "LargeurMontant", txtLargeurMontant.Text)
+        frmXPP50.txt_ParoiVitree_Hauteur.Text = txtHauteurBaie.Text
+        frmXPP50.txt_ParoiVitree_Largeur.Text = txtLargeurBaie.Text
         frmXPP50.txt_Vitrage_GrandeLgSomme.Text = getNum(Format(Calculation_Lg / 1000, "0.00#"))
         frmXPP50.txt_ParoiVitree_SurfaceDeVitrage.Text = getNum(Math.Round(Calculation_Ag, 2))
         Me.Close()

@@ -25,6 +25,26 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' The bay's size is entered through the assistant: 1.5 x 1.2 m, 2 leaves of the fixed window's 60 mm
+    ' frame and mullion give panes of 660 x 1080 mm, so Lg = 6.96 m, Ag = 1.43 m² and Af = 1.8 - 1.43 m².
+    <Fact>
+    Public Sub BayEnteredThroughTheAssistant()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Profile.Handler(x, "btn_ParoiVitree_Assistant_Click", x.btn_ParoiVitree_Assistant)
+        Dim a As SyneFen.frmAssistant = SyneFen.My.MyProject.Forms.frmAssistant
+        a.txtHauteurBaie.Text = "1.2" : a.txtLargeurBaie.Text = "1.5" : a.txtNbVantaux.Text = "2"
+        Profile.Handler(a, "cmdOk_Click", a.cmdOk)
+
+        Assert.Equal({"1.2", "1.5", "6.96", "1.43", "0.37"}, {x.txt_ParoiVitree_Hauteur.Text, x.txt_ParoiVitree_Largeur.Text, x.txt_Vitrage_GrandeLgSomme.Text, x.txt_ParoiVitree_SurfaceDeVitrage.Text, x.txt_ParoiVitree_SurfaceMenuiserie.Text})
+        Profile.Handler(x, "btn_ParoiVitree_DescriptionDuVitrage_Click", x.btn_ParoiVitree_DescriptionDuVitrage)
+        Assert.Same(x.Tab_Vitrage, x.TabControlXPP50.SelectedTab)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
     ' Picks a glass of a maker's catalogue for a pane, as the user does in the pane's list and the chooser.
     Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
         Dim fabricant As String = nom.Split(" "c)(0)
