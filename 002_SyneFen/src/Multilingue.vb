@@ -1112,5 +1112,18 @@ ErrHelp:
         TradText521 = rm.GetString("FchTradText521", culture)
         TradText522 = rm.GetString("FchTradText522", culture)
         TradText523 = rm.GetString("FchTradText523", culture)
+
+        ' Messages and "Suite" captions of the XP P50 wizard.
+        TradText_AbsorptionEnergyMustBeBetween0And100 = rm.GetString("TradText_AbsorptionEnergyMustBeBetween0And100", culture)
+        TradText_ButtonText_GeneratePDF = rm.GetString("TradText_ButtonText_GeneratePDF", culture)
+        TradText_ButtonText_Next = rm.GetString("TradText_ButtonText_Next", culture)
+        TradText_InclinationBetween0And90 = rm.GetString("TradText_InclinationBetween0And90", culture)
+        TradText_LaSurfaceDeLaBaieNe = rm.GetString("TradText_LaSurfaceDeLaBaieNe", culture)
+        TradText_NumberFormatIncorrect = rm.GetString("TradText_NumberFormatIncorrect", culture)
+        TradText_PleaseSelectStore = rm.GetString("TradText_PleaseSelectStore", culture)
+        TradText_PleaseSelectVitrage = rm.GetString("TradText_PleaseSelectVitrage", culture)
+        TradText_ValueCantBeSmallOrEqualToZero = rm.GetString("TradText_ValueCantBeSmallOrEqualToZero", culture)
+        TradText_ValueCantBeSmallThanZero = rm.GetString("TradText_ValueCantBeSmallThanZero", culture)
+        TradText_ValueWidthOrHeightCantBeSmallOrEqualToZero = rm.GetString("TradText_ValueWidthOrHeightCantBeSmallOrEqualToZero", culture)
     End Sub
 End Module
