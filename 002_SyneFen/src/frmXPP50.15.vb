@@ -108,10 +108,12 @@ Partial Public Class frmXPP50
 					.cbo_Cadre_Liaison.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_Cadre_Liaison.SelectedIndex", .cbo_Cadre_Liaison.SelectedIndex)
 					.cbo_Cadre_TypeAir.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_Cadre_TypeAir.SelectedIndex", .cbo_Cadre_TypeAir.SelectedIndex)
 					.txt_Cadre_Psi.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Cadre_Psi.Text", .txt_Cadre_Psi.Text)
-					.txt_Cadre_AbsorptionConnue.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Cadre_AbsorptionConnue.Text", .txt_Cadre_AbsorptionConnue.Text)
 					.chk_Cadre_AbsorptionConnue.Checked = ReadIniFile1(MyFileName, "frmXPP50", "chk_Cadre_AbsorptionConnue.Checked", .chk_Cadre_AbsorptionConnue.Checked)
 					.chk_Cadre_AbsorptionForfaitaire.Checked = ReadIniFile1(MyFileName, "frmXPP50", "chk_Cadre_AbsorptionForfaitaire.Checked", .chk_Cadre_AbsorptionForfaitaire.Checked)
 					.cbo_Cadre_AbsorptionForfaitaire.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_Cadre_AbsorptionForfaitaire.SelectedIndex", .cbo_Cadre_AbsorptionForfaitaire.SelectedIndex)
+					' The typed absorption is read after the flat-rate choice, whose handlers copy the
+					' flat-rate value into the same box. The same holds for the opaque wall and the box.
+					.txt_Cadre_AbsorptionConnue.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Cadre_AbsorptionConnue.Text", .txt_Cadre_AbsorptionConnue.Text)
 					' The number-of-glasses index set here bounds both glass grid loops further
 					' down.
 					.cbo_Vitrage_NombreDeVerres.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_Vitrage_NombreDeVerres.SelectedIndex", .cbo_Vitrage_NombreDeVerres.SelectedIndex)
@@ -223,10 +225,10 @@ Partial Public Class frmXPP50
 					.cbo_ParoiOpaque_TypePanneau.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_ParoiOpaque_TypePanneau.SelectedIndex", .cbo_ParoiOpaque_TypePanneau.SelectedIndex)
 					.cbo_ParoiOpaque_Lamda.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_ParoiOpaque_Lamda.SelectedIndex", .cbo_ParoiOpaque_Lamda.SelectedIndex)
 					.txt_ParoiOpaque_Psi.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_ParoiOpaque_Psi.Text", .txt_ParoiOpaque_Psi.Text)
-					.txt_ParoiOpaque_AbsorptionOpaque.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_ParoiOpaque_AbsorptionOpaque.Text", .txt_ParoiOpaque_AbsorptionOpaque.Text)
 					.chk_ParoiOpaque_AbsorptionOpaque.Checked = ReadIniFile1(MyFileName, "frmXPP50", "chk_ParoiOpaque_AbsorptionOpaque.Checked", .chk_ParoiOpaque_AbsorptionOpaque.Checked)
 					.chk_ParoiOpaque_AbsorptionForfaitaire.Checked = ReadIniFile1(MyFileName, "frmXPP50", "chk_ParoiOpaque_AbsorptionForfaitaire.Checked", .chk_ParoiOpaque_AbsorptionForfaitaire.Checked)
 					.cbo_ParoiOpaque_AbsorptionForfaitaire.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_ParoiOpaque_AbsorptionForfaitaire.SelectedIndex", .cbo_ParoiOpaque_AbsorptionForfaitaire.SelectedIndex)
+					.txt_ParoiOpaque_AbsorptionOpaque.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_ParoiOpaque_AbsorptionOpaque.Text", .txt_ParoiOpaque_AbsorptionOpaque.Text)
 				End With
 				
 				
@@ -302,10 +304,10 @@ Partial Public Class frmXPP50
 				'Coffre Tab
 				txt_Coffre_SurfaceAcDuCoffre.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Coffre_SurfaceAcDuCoffre.Text", txt_Coffre_SurfaceAcDuCoffre.Text)
 				txt_Coffre_Coefficient.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Coffre_Coefficient.Text", txt_Coffre_Coefficient.Text)
-				txt_Coffre_AbsorptionCoffre.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Coffre_AbsorptionCoffre.Text", txt_Coffre_AbsorptionCoffre.Text)
 				chk_Coffre_AbsorptionCoffre.Checked = ReadIniFile1(MyFileName, "frmXPP50", "chk_Coffre_AbsorptionCoffre.Checked", chk_Coffre_AbsorptionCoffre.Checked)
 				chk_Coffre_AbsorptionForfaitaire.Checked = ReadIniFile1(MyFileName, "frmXPP50", "chk_Coffre_AbsorptionForfaitaire.Checked", chk_Coffre_AbsorptionForfaitaire.Checked)
 				cbo_Coffre_AbsorptionForfaitaire.SelectedIndex = ReadIniFile1(MyFileName, "frmXPP50", "cbo_Coffre_AbsorptionForfaitaire.SelectedIndex", cbo_Coffre_AbsorptionForfaitaire.SelectedIndex)
+				txt_Coffre_AbsorptionCoffre.Text = ReadIniFile1(MyFileName, "frmXPP50", "txt_Coffre_AbsorptionCoffre.Text", txt_Coffre_AbsorptionCoffre.Text)
 
 				' The ventilated-cavity settings are read only when at least one gas combo has
 				' index 2. The loop maps cboGaz00 to slot 2, cboGaz01 to slot 1 and cboGaz02 to
