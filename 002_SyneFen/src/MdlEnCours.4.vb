@@ -20,9 +20,8 @@ Partial Module MdlEnCours
 
         Encoursdechargement = True
         Try
-            Langage = ReadIniFile1(Filename, "FrmPrincipale", "Langage", Langage)
-            v = ReadIniFile1(Filename, "FrmPrincipale", "Culture", "")
-            If v <> "" Then culture = System.Globalization.CultureInfo.CreateSpecificCulture(v)
+            ' The language and culture the file was saved in are not read back: the window keeps the user's
+            ' language, which the texts and language folders follow.
 
             ' The gap widths, then the glass count: a new count recomputes the total thickness from the
             ' gaps it shows. The count decides the glass grid rows read further down.

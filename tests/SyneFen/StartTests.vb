@@ -19,6 +19,9 @@ Public Class StartTests
         Profile.Start()
         Assert.Equal("Anglais", SyneFen.Declarations.Langage)
         Assert.Equal("en-US", SyneFen.Declarations.culture.Name)
+        ' The main window's default project, saved in French, leaves the language as it is.
+        Assert.Equal("Project / Reference:", Profile.MainWindow().lblProjet00.Text)
+        Assert.Equal("Anglais", SyneFen.Declarations.Langage)
     End Sub
 
     <Fact>
