@@ -73,7 +73,11 @@
         ' InitializeComponent must run after the base constructor and before any of the control
         ' fields above are used, since they are Nothing until then.
         MyBase.New()
+        ' The designer's setting of UpDown1 runs UpDown1_ValueChanged, which would store 1 as the
+        ' obstacle's layer count before Load reads the saved count back.
+        Dim nbSauve As Short = nbCouches(O_tag)
         InitializeComponent()
+        nbCouches(O_tag) = nbSauve
     End Sub
 
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
