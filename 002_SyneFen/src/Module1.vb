@@ -28,8 +28,9 @@ ErrHandle:
 
     End Function
     Public Function getNum(ByRef chaine)
-        ' Val reads only a dot as the decimal mark, so "4,5" must become "4.5" first.
-        getNum = Replace(chaine, ",", ".")
+        ' Val reads only a dot as the decimal mark, so "4,5" must become "4.5" first. Replace gives
+        ' Nothing for "", and a box given Nothing for "" raises TextChanged again under Mono.
+        getNum = Replace(chaine, ",", ".") & ""
     End Function
 
     Public Function getCommon() As String
