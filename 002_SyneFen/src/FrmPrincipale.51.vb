@@ -193,15 +193,15 @@ Partial Public Class FrmPrincipale
         FrmSpectra.Show()
     End Sub
 
-    Private Sub cboGaz02_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz02.MouseClick
+    Private Sub cboGaz02_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz02.MouseClick, cboGaz02.MouseDown
         flagGaz02 = True
     End Sub
 
-    Private Sub cboGaz01_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz01.MouseClick
+    Private Sub cboGaz01_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz01.MouseClick, cboGaz01.MouseDown
         flagGaz01 = True
     End Sub
 
-    Private Sub cboGaz00_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz00.MouseClick
+    Private Sub cboGaz00_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz00.MouseClick, cboGaz00.MouseDown
         flagGaz00 = True
     End Sub
 

@@ -70,7 +70,7 @@ Partial Public Class frmXPP50
         End If
     End Sub
 
-    Private Sub cboGaz_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz00.MouseClick, cboGaz01.MouseClick, cboGaz02.MouseClick
+    Private Sub cboGaz_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz00.MouseClick, cboGaz01.MouseClick, cboGaz02.MouseClick, cboGaz00.MouseDown, cboGaz01.MouseDown, cboGaz02.MouseDown
         If sender Is cboGaz00 Then flagGaz00_XPP50 = True
         If sender Is cboGaz01 Then flagGaz01_XPP50 = True
         If sender Is cboGaz02 Then flagGaz02_XPP50 = True

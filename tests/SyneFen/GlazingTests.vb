@@ -1,4 +1,5 @@
-' Glazing: a glass picked in the catalogue chooser fills pane 1 ("Verre 1", the 03 controls) of the main window.
+' Glazing: a glass picked in the catalogue chooser fills pane 1 ("Verre 1", the 03 controls) of the main window; "Mixte"
+' chosen in a gap's gas combo opens the gas-fill dialog.
 Public Class GlazingTests
 
     <Fact>
@@ -25,6 +26,19 @@ Public Class GlazingTests
         Assert.Equal("6", f.lblEpaisseurDeVerre03.Text)
         Assert.Equal("79", CStr(f.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value))
         Assert.Equal(102, CInt(SyneFen.Declarations.glassID_Spectral03))
+    End Sub
+
+    <Fact>
+    Public Sub MixedGasChosenInTheGapComboOpensTheGasFillDialog()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        ' A click on the combo of the double glazing's gap: Mono raises MouseDown (never MouseClick), then the pick.
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cboGaz02, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0)})
+        f.cboGaz02.SelectedIndex = 1
+
+        Dim gaz As SyneFen.frmRemplissageLameDAir = SyneFen.My.MyProject.Forms.frmRemplissageLameDAir
+        Assert.True(gaz.Visible)
+        Assert.Equal(2, CInt(gaz.Tag))
     End Sub
 
 End Class
