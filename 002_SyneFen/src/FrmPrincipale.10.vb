@@ -370,14 +370,18 @@ Partial Public Class FrmPrincipale
         Call frmRechercheStore.Close()
         Call frmChooseStore.Close()
         frmChooseStore.ControlStore.TypeOfStore = typeStore
-        ' Manual entry opens the venetian form for index 1 and the fabric form for index 0.
+        ' Manual entry opens the venetian form for index 1 and the fabric form for index 0. The
+        ' choice is cleared by index as well as by text (Mono keeps the index when only the text is
+        ' cleared), so picking it again is a change; flagTextChange skips that clearing's event.
         If cboStore03.Text = TradText009 Then 'saisie caract thermique du store
             If cboStore02.SelectedIndex = 1 Then
                 Call frmSaisieDuStore.Show()
+                flagTextChange = True : cboStore03.SelectedIndex = -1
                 cboStore03.Text = ""
             ElseIf cboStore02.SelectedIndex = 0 Then
                 Call resizeFormSaisieDuStoreToile()
                 Call frmSaisieDuStoreToile.Show()
+                flagTextChange = True : cboStore03.SelectedIndex = -1
                 cboStore03.Text = ""
             End If
         ElseIf cboStore03.Text = TradText010 Then 'recherche suivant format
