@@ -51,9 +51,9 @@ Friend Class frmCoordonnees
     End Function
 
     Private Sub CmdFermer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdFermer.Click
-        ' Hiding keeps this instance, so Load does not run again on the next display and unsaved
-        ' edits stay in the boxes.
-        Me.Hide()
+        ' Ending the dialog keeps this instance, so Load does not run again on the next display and
+        ' unsaved edits stay in the boxes. (Under Mono, Hide does not end a ShowDialog.)
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
 
