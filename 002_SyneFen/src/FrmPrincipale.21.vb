@@ -545,8 +545,8 @@ ErrorMsg:
 
                 ' Example: "C:\a\b\logo.jpg" splits into four parts. The loop joins all but the
                 ' last into "\C:\a\b", and the next line strips the leading "\" and appends one,
-                ' giving "C:\a\b\".
-                logo = Split(strLogoChoisi, "\")
+                ' giving "C:\a\b\". The split is on the system's separator ("/" under Mono).
+                logo = Split(strLogoChoisi, IO.Path.DirectorySeparatorChar)
                 For i = 0 To UBound(logo) - 1
                     strlogo = strlogo & "\" & logo(i)
                 Next i

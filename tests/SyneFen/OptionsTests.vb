@@ -1,5 +1,5 @@
 ' Options: the company details (frmCoordonnees) and the print choice (frmOptionsImpression) are saved under [CLIENT]
-' of Init\Coordonnees.INI.
+' of Init\Coordonnees.INI; a logo chosen in Enregistrer logo's file dialog is registered in the profile.
 Public Class OptionsTests
 
     <Fact>
@@ -20,6 +20,42 @@ Public Class OptionsTests
         Assert.Equal("Vitrerie Martin", SyneFen.ReadWriteINI.INIRead1(ini, "CLIENT", "Entreprise", "?"))
         Assert.Equal("Lyon", SyneFen.ReadWriteINI.INIRead1(ini, "CLIENT", "Ville", "?"))
         Assert.Equal("martin@example.fr", SyneFen.ReadWriteINI.INIRead1(ini, "CLIENT", "email", "?"))
+    End Sub
+
+    <Fact>
+    Public Sub LogoChosenInTheFileDialogIsRegistered()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        ' A logo unlike the bundled one: a dark square on white.
+        Dim logo As String = Path.Combine(profil, "Mon logo.jpg")
+        Using b As New Drawing.Bitmap(64, 64)
+            Using g As Drawing.Graphics = Drawing.Graphics.FromImage(b)
+                g.Clear(Drawing.Color.White)
+                g.FillRectangle(Drawing.Brushes.Navy, 8, 8, 40, 40)
+            End Using
+            b.Save(logo, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        ' The user types the path in the file dialog and clicks Open; the watch, which would cancel the dialog, waits.
+        Dim watch As Timer = GetType(Profile).GetField("_Watch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        watch.Stop()
+        Dim champ As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim choisir As EventHandler = Sub(s, e)
+                                          For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                              If d.GetType().Name <> "DialogForm" Then Continue For
+                                              Dim dialogue As FileDialog = d.GetType().GetField("owner", champ).GetValue(d)
+                                              CType(GetType(FileDialog).GetField("fileNameComboBox", champ).GetValue(dialogue), ComboBox).Text = logo
+                                              watch.Start()
+                                              CType(GetType(FileDialog).GetField("openSaveButton", champ).GetValue(dialogue), Button).PerformClick()
+                                          Next
+                                      End Sub
+        AddHandler Application.Idle, choisir
+
+        f.mnuEnregistrerlogo_Click(f.mnuEnregistrerLogo, EventArgs.Empty)
+        RemoveHandler Application.Idle, choisir
+
+        Assert.Contains(SyneFen.Declarations.TradText154, Profile.Messages)
+        Assert.Equal(logo, File.ReadAllText(Path.Combine(profil, "Enregistrer_Logo.txt")).Trim())
+        Assert.Equal(File.ReadAllBytes(logo), File.ReadAllBytes(Path.Combine(profil, "Logo_Client.jpg")))
     End Sub
 
     <Fact>
