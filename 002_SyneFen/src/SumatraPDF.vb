@@ -99,7 +99,11 @@ ByVal lParam As Integer) As Integer
 
     Public Sub CloseSumatraPDF()
         If sumatraPID <> 0 Then
-            Shell("cmd.exe /c taskkill /pid " + sumatraPID.ToString + " /f", AppWinStyle.Hide)
+            ' As taskkill did, a viewer that has already ended is passed over.
+            Try
+                Process.GetProcessById(sumatraPID).Kill()
+            Catch ex As Exception
+            End Try
         End If
     End Sub
 
