@@ -188,11 +188,11 @@ Public Class FormatData
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_2.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_2.jpg")), reccompany)
         reccompany.Y = 30
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_3.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_3.jpg")), reccompany)
     End Sub
 
     ''' <summary>
@@ -203,9 +203,9 @@ Public Class FormatData
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_0.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_0.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
         reccompany.Y = 30
     End Sub
 
@@ -213,9 +213,9 @@ Public Class FormatData
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_0.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_0.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(My.Application.Info.DirectoryPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
         reccompany.Y = 30
     End Sub
 
