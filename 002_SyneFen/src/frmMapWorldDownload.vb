@@ -14,16 +14,7 @@ Partial Public Class frmMapWorldDownload
     Friend Shared Sub Main()
         ' The language texts are set as SyneFen's start sets them, from the user's profile.
         PATHTEMP = System.Environment.GetFolderPath(System.Environment.SpecialFolder.ApplicationData) & "\SyneFen\v" & numberVersion & "\Profile"
-        Langage = INIRead1(PATHTEMP & "\Init\Coordonnees.INI", "LANGUE", "LangueUtilisee", "Français")
-        Select Case Langage
-            Case "Anglais" : Declarations.culture = System.Globalization.CultureInfo.CreateSpecificCulture("en-US")
-            Case "Allemand" : Declarations.culture = System.Globalization.CultureInfo.CreateSpecificCulture("de-DE")
-            Case "Espagnol" : Declarations.culture = System.Globalization.CultureInfo.CreateSpecificCulture("es-ES")
-            Case Else
-                Langage = "Français"
-                Declarations.culture = System.Globalization.CultureInfo.CreateSpecificCulture("fr-FR")
-        End Select
-        Call Traduction_Divers(Declarations.culture)
+        Call My.MyApplication.Langue_Utilisateur()
         Application.EnableVisualStyles()
         Application.DoEvents()
         Application.Run(New frmMapWorldDownload)

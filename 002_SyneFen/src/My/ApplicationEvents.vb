@@ -11,7 +11,12 @@ Namespace My
             End If
             Bool64bit = System.Environment.Is64BitOperatingSystem
             ratioDPI = getDPI() / 96
+            Call Langue_Utilisateur()
+        End Sub
 
+        ' Reads the user's language back from the profile (PATHTEMP) and sets the texts; the download program's
+        ' start (frmMapWorldDownload.Main) calls it too.
+        Friend Shared Sub Langue_Utilisateur()
             Langage = INIRead1(PATHTEMP & "\Init\Coordonnees.INI", "LANGUE", "LangueUtilisee", "Français")
             Select Case Langage
                 Case "Anglais" : Declarations.culture = System.Globalization.CultureInfo.CreateSpecificCulture("en-US")
