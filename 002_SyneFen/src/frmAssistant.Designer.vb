@@ -29,6 +29,10 @@
         Me.lblAssistant04 = New System.Windows.Forms.Label
         Me.txtHauteurBaie = New System.Windows.Forms.TextBox
         Me.txtLargeurBaie = New System.Windows.Forms.TextBox
+        Me.lblAssistant05 = New System.Windows.Forms.Label
+        Me.lblAssistant06 = New System.Windows.Forms.Label
+        Me.txtHauteurOpaque = New System.Windows.Forms.TextBox
+        Me.txtHauteurCoffre = New System.Windows.Forms.TextBox
         Me.Panel_Result = New System.Windows.Forms.Panel
         Me.lblResultLg = New System.Windows.Forms.Label
         Me.lblResultAg = New System.Windows.Forms.Label
@@ -49,9 +53,13 @@
         Me.FraAssistant00.Controls.Add(Me.lblAssistant04)
         Me.FraAssistant00.Controls.Add(Me.txtHauteurBaie)
         Me.FraAssistant00.Controls.Add(Me.txtLargeurBaie)
+        Me.FraAssistant00.Controls.Add(Me.lblAssistant05)
+        Me.FraAssistant00.Controls.Add(Me.lblAssistant06)
+        Me.FraAssistant00.Controls.Add(Me.txtHauteurOpaque)
+        Me.FraAssistant00.Controls.Add(Me.txtHauteurCoffre)
         Me.FraAssistant00.Location = New System.Drawing.Point(8, 8)
         Me.FraAssistant00.Name = "FraAssistant00"
-        Me.FraAssistant00.Size = New System.Drawing.Size(300, 172)
+        Me.FraAssistant00.Size = New System.Drawing.Size(300, 232)
         Me.FraAssistant00.TabIndex = 0
         Me.FraAssistant00.TabStop = False
         Me.FraAssistant00.Text = "Menuiserie"
@@ -136,19 +144,51 @@
         Me.txtLargeurBaie.Size = New System.Drawing.Size(56, 20)
         Me.txtLargeurBaie.TabIndex = 9
         '
+        'lblAssistant05
+        '
+        Me.lblAssistant05.Location = New System.Drawing.Point(8, 172)
+        Me.lblAssistant05.Name = "lblAssistant05"
+        Me.lblAssistant05.Size = New System.Drawing.Size(220, 20)
+        Me.lblAssistant05.TabIndex = 10
+        Me.lblAssistant05.Text = "Hauteur de la partie opaque (mm) :"
+        '
+        'lblAssistant06
+        '
+        Me.lblAssistant06.Location = New System.Drawing.Point(8, 202)
+        Me.lblAssistant06.Name = "lblAssistant06"
+        Me.lblAssistant06.Size = New System.Drawing.Size(220, 20)
+        Me.lblAssistant06.TabIndex = 12
+        Me.lblAssistant06.Text = "Hauteur du coffre (mm) :"
+        '
+        'txtHauteurOpaque
+        '
+        Me.txtHauteurOpaque.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtHauteurOpaque.Location = New System.Drawing.Point(232, 170)
+        Me.txtHauteurOpaque.Name = "txtHauteurOpaque"
+        Me.txtHauteurOpaque.Size = New System.Drawing.Size(56, 20)
+        Me.txtHauteurOpaque.TabIndex = 11
+        '
+        'txtHauteurCoffre
+        '
+        Me.txtHauteurCoffre.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.txtHauteurCoffre.Location = New System.Drawing.Point(232, 200)
+        Me.txtHauteurCoffre.Name = "txtHauteurCoffre"
+        Me.txtHauteurCoffre.Size = New System.Drawing.Size(56, 20)
+        Me.txtHauteurCoffre.TabIndex = 13
+        '
         'Panel_Result
         '
         Me.Panel_Result.BackColor = System.Drawing.Color.White
         Me.Panel_Result.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Panel_Result.Location = New System.Drawing.Point(320, 14)
         Me.Panel_Result.Name = "Panel_Result"
-        Me.Panel_Result.Size = New System.Drawing.Size(240, 270)
+        Me.Panel_Result.Size = New System.Drawing.Size(240, 330)
         Me.Panel_Result.TabIndex = 1
         '
         'lblResultLg
         '
         Me.lblResultLg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.lblResultLg.Location = New System.Drawing.Point(8, 196)
+        Me.lblResultLg.Location = New System.Drawing.Point(8, 256)
         Me.lblResultLg.Name = "lblResultLg"
         Me.lblResultLg.Size = New System.Drawing.Size(300, 20)
         Me.lblResultLg.TabIndex = 2
@@ -157,7 +197,7 @@
         'lblResultAg
         '
         Me.lblResultAg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.lblResultAg.Location = New System.Drawing.Point(8, 222)
+        Me.lblResultAg.Location = New System.Drawing.Point(8, 282)
         Me.lblResultAg.Name = "lblResultAg"
         Me.lblResultAg.Size = New System.Drawing.Size(300, 20)
         Me.lblResultAg.TabIndex = 3
@@ -167,7 +207,7 @@
         '
         Me.cmdOk.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.cmdOk.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueWithBackground
-        Me.cmdOk.Location = New System.Drawing.Point(128, 258)
+        Me.cmdOk.Location = New System.Drawing.Point(128, 318)
         Me.cmdOk.Name = "cmdOk"
         Me.cmdOk.Size = New System.Drawing.Size(80, 26)
         Me.cmdOk.TabIndex = 4
@@ -177,7 +217,7 @@
         '
         Me.cmdAnnuler.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.cmdAnnuler.ColorTable = DevComponents.DotNetBar.eButtonColor.BlueWithBackground
-        Me.cmdAnnuler.Location = New System.Drawing.Point(220, 258)
+        Me.cmdAnnuler.Location = New System.Drawing.Point(220, 318)
         Me.cmdAnnuler.Name = "cmdAnnuler"
         Me.cmdAnnuler.Size = New System.Drawing.Size(80, 26)
         Me.cmdAnnuler.TabIndex = 5
@@ -188,7 +228,7 @@
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(570, 296)
+        Me.ClientSize = New System.Drawing.Size(570, 356)
         Me.Controls.Add(Me.FraAssistant00)
         Me.Controls.Add(Me.Panel_Result)
         Me.Controls.Add(Me.lblResultLg)
@@ -217,6 +257,10 @@
     Public WithEvents lblAssistant04 As System.Windows.Forms.Label
     Public WithEvents txtHauteurBaie As System.Windows.Forms.TextBox
     Public WithEvents txtLargeurBaie As System.Windows.Forms.TextBox
+    Public WithEvents lblAssistant05 As System.Windows.Forms.Label
+    Public WithEvents lblAssistant06 As System.Windows.Forms.Label
+    Public WithEvents txtHauteurOpaque As System.Windows.Forms.TextBox
+    Public WithEvents txtHauteurCoffre As System.Windows.Forms.TextBox
     Public WithEvents Panel_Result As System.Windows.Forms.Panel
     Public WithEvents lblResultLg As System.Windows.Forms.Label
     Public WithEvents lblResultAg As System.Windows.Forms.Label

@@ -3,19 +3,22 @@
 ''' number of leaves, the visible frame width and the central mullion width (mm), it
 ''' computes the glass panes and so Lg, the total visible perimeter of the glazing in mm
 ''' (Calculation_Lg; callers divide by 1000), and Ag, the glazed area in m². An opaque part, when
-''' checked in frmXPP50, is taken as a panel across the bottom of the bay and shortens the panes.
-''' The bay size is entered here and given back to frmXPP50's two read-only boxes, which keep it
-''' in the project (.fs). The three other inputs are kept per window type (frmXPP50.typeWindow) in
-''' PATHTEMP\Assistant.ini, which the program deletes with the project.
+''' checked in frmXPP50, is taken as a panel of the given height across the bottom of the bay,
+''' between the frame sides, and shortens the panes (Ap). A roller-shutter box, when checked, lies
+''' above the bay, out of H x L, over its whole width (Ac). The bay size is entered here and given
+''' back to frmXPP50's two read-only boxes, which keep it in the project (.fs). The other inputs are
+''' kept per window type (frmXPP50.typeWindow) in PATHTEMP\Assistant.ini, which the program deletes
+''' with the project.
 ''' </summary>
 Partial Public Class frmAssistant
 
     Public Calculation_Lg As Double
     Public Calculation_Ag As Double
+    Public Calculation_Ap, Calculation_Ac As Double
 
     ' Pane size and count of the last calculation, in mm, used by the drawing.
     Dim nVantaux As Integer
-    Dim dLargeurBaie, dHauteurBaie, dCadre, dMontant, dHauteurOpaque As Double
+    Dim dLargeurBaie, dHauteurBaie, dCadre, dMontant, dHauteurOpaque, dHauteurCoffre As Double
     Dim dLargeurVitre, dHauteurVitre As Double
 
     Private Function FileAssistant() As String
@@ -41,6 +44,8 @@ Partial Public Class frmAssistant
         txtNbVantaux.Text = ReadIniFile1(FileAssistant(), strSection, "NbVantaux", sNb)
         txtLargeurCadre.Text = ReadIniFile1(FileAssistant(), strSection, "LargeurCadre", sCadre)
         txtLargeurMontant.Text = ReadIniFile1(FileAssistant(), strSection, "LargeurMontant", sMontant)
+        txtHauteurOpaque.Text = ReadIniFile1(FileAssistant(), strSection, "HauteurOpaque", "0")
+        txtHauteurCoffre.Text = ReadIniFile1(FileAssistant(), strSection, "HauteurCoffre", "0")
         txtHauteurBaie.Text = frmXPP50.txt_ParoiVitree_Hauteur.Text
         txtLargeurBaie.Text = frmXPP50.txt_ParoiVitree_Largeur.Text
     End Sub
@@ -49,7 +54,7 @@ Partial Public Class frmAssistant
     ''' Each leaf holds one pane of width (L - 2 cadre - (n - 1) montant) / n and height
     ''' H - 2 cadre - opaque height. Lg = n x 2 (width + height). For example 1.5 m x 1.2 m, two
     ''' leaves, 110/130 mm: panes 575 x 980 mm, Lg = 6220 mm, Ag = 1.127 m². A pane of no size
-    ''' gives 0.
+    ''' gives 0. Ap = (L - 2 cadre) x opaque height, Ac = L x box height.
     ''' </summary>
     Private Sub Calculate()
         nVantaux = CInt(Val(getNum(txtNbVantaux.Text)))
@@ -61,8 +66,10 @@ Partial Public Class frmAssistant
 
         dHauteurOpaque = 0
         If frmXPP50.chk_ParoiVitree_AvecPartieOpaque.Checked And dLargeurBaie - 2 * dCadre > 0 Then
-            dHauteurOpaque = Val(getNum(frmXPP50.txt_ParoiVitree_SurfaceOpaque.Text)) * 1000000 / (dLargeurBaie - 2 * dCadre)
+            dHauteurOpaque = Val(getNum(txtHauteurOpaque.Text))
         End If
+        dHauteurCoffre = 0
+        If frmXPP50.chk_ParoiVitree_AvecCoffreVoletRoulant.Checked Then dHauteurCoffre = Val(getNum(txtHauteurCoffre.Text))
 
         dLargeurVitre = (dLargeurBaie - 2 * dCadre - (nVantaux - 1) * dMontant) / nVantaux
         dHauteurVitre = dHauteurBaie - 2 * dCadre - dHauteurOpaque
@@ -73,6 +80,8 @@ Partial Public Class frmAssistant
 
         Calculation_Lg = nVantaux * 2 * (dLargeurVitre + dHauteurVitre)
         Calculation_Ag = nVantaux * dLargeurVitre * dHauteurVitre / 1000000
+        Calculation_Ap = (dLargeurBaie - 2 * dCadre) * dHauteurOpaque / 1000000
+        Calculation_Ac = dLargeurBaie * dHauteurCoffre / 1000000
     End Sub
 
     Public Sub Calculate_Lg_Without_Show_Form()
@@ -101,11 +110,11 @@ Partial Public Class frmAssistant
         ReDraw_Panel_Result()
     End Sub
 
-    Private Sub txtAssistant_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.TextChanged, txtLargeurCadre.TextChanged, txtLargeurMontant.TextChanged, txtHauteurBaie.TextChanged, txtLargeurBaie.TextChanged
+    Private Sub txtAssistant_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.TextChanged, txtLargeurCadre.TextChanged, txtLargeurMontant.TextChanged, txtHauteurBaie.TextChanged, txtLargeurBaie.TextChanged, txtHauteurOpaque.TextChanged, txtHauteurCoffre.TextChanged
         ReDraw_Panel_Result()
     End Sub
 
-    Private Sub txtAssistant_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.Leave, txtLargeurCadre.Leave, txtLargeurMontant.Leave, txtHauteurBaie.Leave, txtLargeurBaie.Leave
+    Private Sub txtAssistant_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNbVantaux.Leave, txtLargeurCadre.Leave, txtLargeurMontant.Leave, txtHauteurBaie.Leave, txtLargeurBaie.Leave, txtHauteurOpaque.Leave, txtHauteurCoffre.Leave
         Call checkInputTextbox(sender)
     End Sub
 
@@ -133,8 +142,9 @@ Partial Public Class frmAssistant
     End Sub
 
     ''' <summary>
-    ''' Keeps the inputs for this window type and gives the bay size, Lg (m) and Ag (m²) to frmXPP50;
-    ''' the bay size recomputes the surfaces there, then the frame area follows from Ag.
+    ''' Keeps the inputs for this window type and gives the bay size, Lg (m), Ap, Af, Ag and Ac (m²) to
+    ''' frmXPP50. Each surface set there recomputes another: Ap then Ag, Af then Ag (and Ag then Ap
+    ''' when the opaque part is checked, else Af), so Ap goes first and Af = H x L - Ap - Ag before Ag.
     ''' </summary>
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
         Dim strSection As String = "Type" & frmXPP50.typeWindow
@@ -142,10 +152,15 @@ Partial Public Class frmAssistant
         WriteIniFile(FileAssistant(), strSection, "NbVantaux", txtNbVantaux.Text)
         WriteIniFile(FileAssistant(), strSection, "LargeurCadre", txtLargeurCadre.Text)
         WriteIniFile(FileAssistant(), strSection, "LargeurMontant", txtLargeurMontant.Text)
+        WriteIniFile(FileAssistant(), strSection, "HauteurOpaque", txtHauteurOpaque.Text)
+        WriteIniFile(FileAssistant(), strSection, "HauteurCoffre", txtHauteurCoffre.Text)
         frmXPP50.txt_ParoiVitree_Hauteur.Text = txtHauteurBaie.Text
         frmXPP50.txt_ParoiVitree_Largeur.Text = txtLargeurBaie.Text
         frmXPP50.txt_Vitrage_GrandeLgSomme.Text = getNum(Format(Calculation_Lg / 1000, "0.00#"))
+        frmXPP50.txt_ParoiVitree_SurfaceOpaque.Text = getNum(Math.Round(Calculation_Ap, 2))
+        frmXPP50.txt_ParoiVitree_SurfaceMenuiserie.Text = getNum(Math.Round(dHauteurBaie * dLargeurBaie / 1000000 - Math.Round(Calculation_Ap, 2) - Math.Round(Calculation_Ag, 2), 2))
         frmXPP50.txt_ParoiVitree_SurfaceDeVitrage.Text = getNum(Math.Round(Calculation_Ag, 2))
+        frmXPP50.txt_ParoiVitree_SurfaceCoffre.Text = getNum(Math.Round(Calculation_Ac, 2))
         Me.Close()
     End Sub
 

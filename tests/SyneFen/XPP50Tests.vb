@@ -45,6 +45,28 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' With an opaque part of 300 mm and a box of 200 mm: panes of 660 x 780 mm, Ag = 1.03 m², Ap = 1.38 x 0.3 =
+    ' 0.41 m², Af = 1.8 - 0.41 - 1.03 = 0.36 m², and the box above the bay Ac = 1.5 x 0.2 = 0.3 m².
+    <Fact>
+    Public Sub OpaquePartAndBoxEnteredThroughTheAssistant()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        x.chk_ParoiVitree_AvecPartieOpaque.Checked = True : x.chk_ParoiVitree_AvecCoffreVoletRoulant.Checked = True
+        Profile.Handler(x, "btn_ParoiVitree_Assistant_Click", x.btn_ParoiVitree_Assistant)
+        Dim a As SyneFen.frmAssistant = SyneFen.My.MyProject.Forms.frmAssistant
+        a.txtHauteurBaie.Text = "1.2" : a.txtLargeurBaie.Text = "1.5" : a.txtNbVantaux.Text = "2"
+        a.txtHauteurOpaque.Text = "300" : a.txtHauteurCoffre.Text = "200"
+        Profile.Handler(a, "cmdOk_Click", a.cmdOk)
+
+        Assert.Equal({"1.03", "0.41", "0.36", "0.3"}, {x.txt_ParoiVitree_SurfaceDeVitrage.Text, x.txt_ParoiOpaque_SurfaceOpaque.Text, x.txt_Cadre_SurfaceAfDuCadre.Text, x.txt_Coffre_SurfaceAcDuCoffre.Text})
+        Profile.Handler(x, "btn_ParoiVitree_DescriptionDuVitrage_Click", x.btn_ParoiVitree_DescriptionDuVitrage)
+        Assert.Same(x.Tab_Vitrage, x.TabControlXPP50.SelectedTab)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
     ' Picks a glass of a maker's catalogue for a pane, as the user does in the pane's list and the chooser.
     Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
         Dim fabricant As String = nom.Split(" "c)(0)
