@@ -28,14 +28,18 @@ Partial Public Class frmXPP50
             ' cboStore02 index: 0 curtain, 1 blind, 2 roller shutter.
             If cboStore02.SelectedIndex = 1 Then 'STORE
                 frmSaisieDuStore_XPP50.Show()
-                ' The text is cleared so the choice is not left showing once its entry form is
-                ' open.
+                ' The choice is cleared, by index as well as by text (Mono keeps the index when only the
+                ' text is cleared), so it is not left showing once its entry form is open and picking it
+                ' again is a change; flagTextChange skips that clearing's event.
+                flagTextChange = True : cboStore03.SelectedIndex = -1
                 cboStore03.Text = ""
             ElseIf cboStore02.SelectedIndex = 2 Then 'Volet_Roulant
                 frmSaisieDuStoreVolet_XPP50.Show()
+                flagTextChange = True : cboStore03.SelectedIndex = -1
                 cboStore03.Text = ""
             ElseIf cboStore02.SelectedIndex = 0 Then 'Rideau_Toile
                 frmSaisieDuStoreToile_XPP50.Show()
+                flagTextChange = True : cboStore03.SelectedIndex = -1
                 cboStore03.Text = ""
             End If
         ElseIf cboStore03.Text = TradText010 Then 'RECHERCHER

@@ -67,6 +67,26 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' "Saisie manuelle" in the wizard's blind list opens the venetian entry form with its tints, and again at the
+    ' next pick, once the first form is closed.
+    <Fact>
+    Public Sub ManualBlindEntryOpensAgainAtTheNextPick()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        x.chk_ParoiVitree_ExistenceDunStore.Checked = True
+        x.cboStore02.SelectedIndex = 1
+        For essai As Integer = 1 To 2
+            x.cboStore03.SelectedIndex = 0
+            Dim s As SyneFen.frmSaisieDuStore_XPP50 = SyneFen.My.MyProject.Forms.frmSaisieDuStore_XPP50
+            Assert.True(s.Visible)
+            Assert.Contains("Bleu", s.CboStore05.Items.Cast(Of String)())
+            s.Close()
+        Next
+        x.Close()
+    End Sub
+
     ' Picks a glass of a maker's catalogue for a pane, as the user does in the pane's list and the chooser.
     Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
         Dim fabricant As String = nom.Split(" "c)(0)
