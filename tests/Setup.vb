@@ -52,6 +52,15 @@ Public Module Profile
         Return f
     End Function
 
+    ' Picks the glass (or interlayer) named nom in a chooser's catalogue grid and presses its OK, as the user does.
+    Public Sub ChoisirVerre(ByVal controle As SyneFen.uctlFormVerreTemplate, ByVal nom As String)
+        Application.DoEvents()
+        Dim ligne As DataGridViewRow = controle.T_grdBase.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = nom)
+        controle.T_grdBase.CurrentCell = ligne.Cells(2)
+        ligne.Selected = True
+        Handler(controle, "cmdOkRecherche_Click", controle.cmdOkRecherche)
+    End Sub
+
     ' Runs a window's event handler (most are Private), as a click on its control does.
     Public Sub Handler(ByVal window As Object, ByVal name As String, ByVal sender As Object)
         window.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {sender, EventArgs.Empty})

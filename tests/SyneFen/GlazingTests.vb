@@ -13,13 +13,7 @@ Public Class GlazingTests
         f.cboFabricant03.SelectedIndex = 2
         Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
         Assert.True(choix.Visible)
-        Application.DoEvents()
-        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
-        Dim ligne As DataGridViewRow = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Float clair 6 mm")
-        grille.CurrentCell = ligne.Cells(2)
-        ligne.Selected = True
-
-        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Profile.ChoisirVerre(choix.ControlVerre, "Float clair 6 mm")
 
         Assert.False(choix.Visible)
         Assert.Equal("Float clair 6 mm", f.lblDesignation03.Text)

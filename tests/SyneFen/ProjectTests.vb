@@ -55,14 +55,7 @@ Public Class ProjectTests
         f.cboGaz01.SelectedIndex = 0
         f.cboEpaisseurDeLame01.Text = "12"
         f.cboFabricant01.SelectedIndex = 2
-        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
-        Application.DoEvents()
-        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
-        Dim ligne As DataGridViewRow = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Float clair 6 mm")
-        grille.CurrentCell = ligne.Cells(2)
-        ligne.Selected = True
-
-        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmChooseVerre.ControlVerre, "Float clair 6 mm")
 
         ' 4 + 16 + 4 + 12 + 6
         Assert.Equal("42", f.lblEpaisseurTotal.Text)

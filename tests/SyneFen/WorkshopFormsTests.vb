@@ -132,11 +132,7 @@ Public Class WorkshopFormsTests
 
     ' Picks a glass in the catalogue chooser a maker list opened, as the user does.
     Private Sub Choisir(ByVal nom As String)
-        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
-        Application.DoEvents()
-        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
-        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = nom).Cells(2)
-        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmChooseVerre.ControlVerre, nom)
     End Sub
 
 End Class

@@ -9,11 +9,7 @@ Public Class WorkshopTests
         Dim m As SyneFen.frmModifEpaisseurVerre = SyneFen.My.MyProject.Forms.frmModifEpaisseurVerre
         m.Show()
         m.cboFabricant03.SelectedIndex = 2
-        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
-        Application.DoEvents()
-        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
-        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "Float clair 6 mm").Cells(2)
-        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmChooseVerre.ControlVerre, "Float clair 6 mm")
         m.TXTVerreFilm00.Text = "Float clair 8 mm"
         m.TXTVerreFilm01.Text = "8"
         Profile.Messages.Clear()
@@ -52,11 +48,7 @@ Public Class WorkshopTests
     ' Picks a glass or interlayer of a maker file for layer n, as the user does in the layer's list and its chooser.
     Private Sub Choisir(ByVal a As SyneFen.frmGlassAssembly, ByVal n As Integer, ByVal fichier As String, ByVal nom As String)
         a.cboVerre_Film(n).SelectedIndex = a.cboVerre_Film(n).Items.IndexOf(fichier)
-        Dim choix As SyneFen.frmRechercheVerre_GlassAssembly = SyneFen.My.MyProject.Forms.frmRechercheVerre_GlassAssembly
-        Application.DoEvents()
-        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
-        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = nom).Cells(2)
-        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmRechercheVerre_GlassAssembly.ControlVerre, nom)
         Assert.Equal(nom, a.lblDesignation(n).Text)
     End Sub
 

@@ -91,11 +91,7 @@ Public Class XPP50Tests
     Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
         Dim fabricant As String = nom.Split(" "c)(0)
         liste.SelectedIndex = If(fabricant = "Float", liste.Items.IndexOf("Generique"), liste.Items.IndexOf("VitroNord"))
-        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
-        Application.DoEvents()
-        Dim grille As DataGridView = choix.ControlVerre.T_grdBase
-        grille.CurrentCell = grille.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = nom).Cells(2)
-        Profile.Handler(choix.ControlVerre, "cmdOkRecherche_Click", choix.ControlVerre.cmdOkRecherche)
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmChooseVerre.ControlVerre, nom)
     End Sub
 
 End Class
