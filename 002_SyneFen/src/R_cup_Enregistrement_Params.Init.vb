@@ -89,8 +89,8 @@ Partial Module Récup_Enregistrement_Params
         WriteLine(F, "Disposition")
         WriteLine(F, "Inclinaison", Nb(P.txtDisposition11.Text))
         WriteLine(F, "Inclinaison en pourcentage", P.cboDisposition00.Text = "%")
-        WriteLine(F, "Hauteur", Nb(P.txtDisposition00.Text))
-        WriteLine(F, "Largeur", Nb(P.txtDisposition01.Text))
+        WriteLine(F, "Largeur", Nb(P.txtDisposition00.Text))
+        WriteLine(F, "Hauteur", Nb(P.txtDisposition01.Text))
         WriteLine(F, "Presence neige", P.chkMecanique00.Checked)
         WriteLine(F, "Vitrage exterieur", P.chkVitrage.Checked)
         WriteLine(F, "Localisation choisie", P.chkLocalisation.Checked)
@@ -216,6 +216,12 @@ Partial Module Récup_Enregistrement_Params
         End If
 
         FileClose(F)
+
+        ' Conditions climatiques spécifiques : la grille de l'onglet Thermique, que main.exe lit
+        If P.optThermique01.Checked Then
+            System.IO.Directory.CreateDirectory(PATHTEMP & "\Cdt_Clim_Specifiques")
+            ConditionSpecifique.Enregistrer_Cond_Spec(PATHTEMP & "\Cdt_Clim_Specifiques\Cdt_Clim_Ut.Tmp")
+        End If
     End Sub
 
     ''' <summary>Number of a text box, with a decimal comma taken as a point; empty text gives 0.</summary>

@@ -211,6 +211,13 @@ Public Class frmSelectValue
     End Sub
 
     Public Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        ' Climato.txt takes the altitude as a number: an empty or wrong box is refused as
+        ' checkInputTextbox refuses a wrong value, before anything is changed or written.
+        If Not IsNumeric(Replace(txtAltitude.Text, ".", ",")) Then
+            MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
+            txtAltitude.Focus()
+            Exit Sub
+        End If
         FrmPrincipale.lblConditionCountry.Show()
         ' For example, a title "Title" with countryCity "X" shows "Title - X".
         FrmPrincipale.lblCityCountry.Text = lblNameTitre.Text & " - " & countryCity

@@ -64,15 +64,24 @@ Module Programme
             G += Abs(K) * ROut(K) / R
         Next
 
-        ' Conditions : ensoleillement et températures (fichier des conditions spécifiques s'il en donne)
+        ' Conditions : ensoleillement et températures, from the specific conditions when the project chooses them.
+        ' Cdt_Clim_Ut.Tmp (ConditionSpecifique.Enregistrer_Cond_Spec): title, blank line, then one line per grid row
+        ' "label",Flux,he,hi,Te max,Ti,Te min, 999 for an empty cell. Flux and summer Ti from the "Facteur solaire"
+        ' row, winter Ti from the "Coefficient U" row, Te max and Te min the extremes of all rows.
         Dim Flux As Double = 750, TeEte As Double = 30, TeHiver As Double = -10, TiEte As Double = 25, TiHiver As Double = 20
-        For Each C As String() In Clim
-            If C.Length >= 7 AndAlso Num(C(1)) > Flux Then Flux = Num(C(1))
-            If C.Length >= 7 AndAlso C(0).Contains("_") Then
-                If Num(C(4)) > TeEte Then TeEte = Num(C(4))
-                If C(4).Trim <> "" AndAlso Num(C(4)) < TeHiver Then TeHiver = Num(C(4))
-            End If
-        Next
+        If Texte(Recs, "Conditions specifiques").Contains("TRUE") Then
+            Dim Haut As Double = Double.MinValue, Bas As Double = Double.MaxValue
+            For Each C As String() In Clim
+                If C.Length < 7 Then Continue For
+                If C(0).StartsWith("Facteur solaire") And Donnee(C(1)) Then Flux = Num(C(1))
+                If C(0).StartsWith("Facteur solaire") And Donnee(C(5)) Then TiEte = Num(C(5))
+                If C(0).StartsWith("Coefficient U") And Donnee(C(5)) Then TiHiver = Num(C(5))
+                If Donnee(C(4)) Then Haut = Math.Max(Haut, Num(C(4)))
+                If Donnee(C(6)) Then Bas = Math.Min(Bas, Num(C(6)))
+            Next
+            If Haut > Double.MinValue Then TeEte = Haut
+            If Bas < Double.MaxValue Then TeHiver = Bas
+        End If
 
         Dim H As Double = Valeur(Recs, "Hauteur"), Lg As Double = Valeur(Recs, "Largeur")
         Dim Petit As Double = Math.Max(1, Math.Min(H, Lg)) / 1000, Grand As Double = Math.Max(1, Math.Max(H, Lg)) / 1000
@@ -344,6 +353,12 @@ Module Programme
         EcrirePdf(Path.Combine(Dossier, "Note_Calc1.pdf"), Donnees.Concat(Resultats).ToList)
         EcrirePdf(Path.Combine(Dossier, "Donnees_et_Resultats_detail1.pdf"), Donnees.Concat(Resultats).ToList)
     End Sub
+
+    ''' <summary>A cell of the specific conditions holding a number (not 999, the mark of an empty cell).</summary>
+    Function Donnee(ByVal S As String) As Boolean
+        Dim V As Double
+        Return Double.TryParse(Trim(Replace(S, ",", ".")), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, V) AndAlso V <> 999
+    End Function
 
     ''' <summary>A section: marker, title, lines (one value each), a blank line, marker again.</summary>
     Sub Section(ByVal Marque As String, ByVal Titre As String, ByVal Contenu() As String)
