@@ -65,4 +65,36 @@ Public Class RunTests
         Assert.True(Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(3).Value) > 0)
     End Sub
 
+    <Fact>
+    Public Sub RunInputCarriesTheClimateGridAndTheDimensions()
+        Dim profil As String = Profile.Fresh()
+        Dim ini As String = Path.Combine(profil, "Init", "Coordonnees.INI")
+        SyneFen.ReadWriteINI.INIWrite("CLIENT", "NomdeUtilisateur", "Jean Martin", ini)
+        SyneFen.ReadWriteINI.INIWrite("CLIENT", "Entreprise", "Vitrerie Martin", ini)
+        SyneFen.ReadWriteINI.INIWrite("CLIENT", "email", "martin@example.fr", ini)
+        File.WriteAllText(Path.Combine(profil, "Enregistrer_Logo.txt"), "")
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.Check_Table.Checked = True
+        ' Specific climate conditions with a solar flux of 700; Hauteur 1800 and Largeur 1200 on the Disposition page.
+        f.optThermique01.Checked = True
+        f.T_MSFlexGridCondition.Rows(0).Cells(3).Value = "700"
+        f.txtDisposition01.Text = "1800"
+        f.txtDisposition00.Text = "1200"
+        Profile.Messages.Clear()
+
+        Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+
+        Assert.Empty(Profile.Messages)
+        Dim vd As String = File.ReadAllText(Path.Combine(profil, "VD.Tmp"), Text.Encoding.Default)
+        Assert.Contains("""Hauteur"",1800", vd)
+        Assert.Contains("""Largeur"",1200", vd)
+        Dim clim() As String = File.ReadAllLines(Path.Combine(profil, "Cdt_Clim_Specifiques", "Cdt_Clim_Ut.Tmp"), Text.Encoding.Default)
+        Assert.Equal(79, clim.Length)
+        Assert.StartsWith("""Facteur solaire_ - _ - "",700,", clim(2))
+        ' main.exe took the flux of the grid (thermal breakage report, DTU 39 rows).
+        Dim rapport() As String = File.ReadAllLines(Path.Combine(profil, "Donnees_Resultats", "Resultats_Simple.txt"), Text.Encoding.Default)
+        Assert.Equal("700", rapport(Array.IndexOf(rapport, "Flux solaire (W/m²)") + 1))
+    End Sub
+
 End Class
