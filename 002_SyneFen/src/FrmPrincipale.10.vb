@@ -357,6 +357,8 @@ Partial Public Class FrmPrincipale
     End Sub
 
     Private Sub cboStore03_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboStore03.SelectedIndexChanged
+        ' A project being loaded (LoadAllName) sets the blind without opening the blind chooser or forms.
+        If Encoursdechargement = True Then Exit Sub
         ' flagTextChange is a one-shot switch that skips exactly one selection event and is
         ' cleared here.
         If flagTextChange = True Then

@@ -107,8 +107,10 @@ Partial Public Class FrmPrincipale
                 frmCompositionVitrage.frmCompositionVitrage_Load(eventSender, eventArgs)
                 Draw_frmCompositionVitrage_Virtage()
             End If
-            ' Index 0 asks the user for custom values instead of recalculating the blind.
+            ' Index 0 asks the user for custom values instead of recalculating the blind; a project being
+            ' loaded (LoadAllName) brings its own slat values, so the form is not opened then.
             If cboStore05.SelectedIndex = 0 Then
+                If Encoursdechargement = True Then Exit Sub
                 frmSaisieStoVeniVert.Show()
             Else
                 Calc_Carac_Store_Venitien()

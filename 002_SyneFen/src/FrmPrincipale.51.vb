@@ -205,6 +205,16 @@ Partial Public Class FrmPrincipale
         flagGaz00 = True
     End Sub
 
+    ''' <summary>
+    ''' The pointer back on the glazing panel, off the gas boxes: a press on a box that picked nothing no
+    ''' longer counts, so only the user's own next pick in a gas box opens its dialog.
+    ''' </summary>
+    Private Sub TabControlPanel_definitiondesvitrages_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabControlPanel_definitiondesvitrages.MouseMove
+        flagGaz02 = False
+        flagGaz01 = False
+        flagGaz00 = False
+    End Sub
+
     Private Sub chkAtelierVerre_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAtelierVerre.CheckedChanged
         If chkAtelierVerre.CheckState = CheckState.Checked Then
             Call no_Outils_Atelierverre_NodeClick(sender, e)

@@ -198,15 +198,22 @@ Partial Module MdlEnCours
             v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant00.Text", F.cboFabricant00.Text)
             F.cboFabricant00.Text = String.Empty
             F.cboFabricant00.SelectedText = v
-            F.cboGaz00.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz00.Text", F.cboGaz00.Text)
+            ' A gas box saved blank (a hidden gap) keeps the choice its index gave: under Mono an empty Text
+            ' blanks the box but keeps SelectedIndex, so a later SelectedIndex = 0 would not show it again.
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz00.Text", F.cboGaz00.Text)
+            If v <> "" Then F.cboGaz00.Text = v
             v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant01.Text", F.cboFabricant01.Text)
             F.cboFabricant01.Text = String.Empty
             F.cboFabricant01.SelectedText = v
-            F.cboGaz01.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz01.Text", F.cboGaz01.Text)
-            F.cboGaz02.Text = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz02.Text", F.cboGaz02.Text)
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz01.Text", F.cboGaz01.Text)
+            If v <> "" Then F.cboGaz01.Text = v
+            v = ReadIniFile1(Filename, "FrmPrincipale", "cboGaz02.Text", F.cboGaz02.Text)
+            If v <> "" Then F.cboGaz02.Text = v
             v = ReadIniFile1(Filename, "FrmPrincipale", "cboFabricant03.Text", F.cboFabricant03.Text)
             F.cboFabricant03.Text = String.Empty
             F.cboFabricant03.SelectedText = v
+            ' No list entry is selected, as a language switch expects (its handlers put back a maker whose index is -1).
+            indexFabricant00 = -1 : indexFabricant01 = -1 : indexFabricant02 = -1 : indexFabricant03 = -1
             F.lblTypeRech03.Text = ReadIniFile1(Filename, "FrmPrincipale", "lblTypeRech03.Text", F.lblTypeRech03.Text)
             F.lblTypeRech02.Text = ReadIniFile1(Filename, "FrmPrincipale", "lblTypeRech02.Text", F.lblTypeRech02.Text)
             F.lblTypeRech01.Text = ReadIniFile1(Filename, "FrmPrincipale", "lblTypeRech01.Text", F.lblTypeRech01.Text)

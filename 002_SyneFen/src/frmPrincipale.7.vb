@@ -252,13 +252,16 @@ Partial Public Class FrmPrincipale
 
     ''' <summary>
     ''' A typed gap width must be a number; the last entry (12, custom width) is text and is let through.
-    ''' A valid typed width refreshes the total thickness and the summary, as a listed choice does.
+    ''' A valid typed width refreshes the total thickness and the summary, as a listed choice does; so does
+    ''' a width emptied for a wrong character, which no longer counts.
     ''' </summary>
     Private Sub cboEpaisseurDeLame_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboEpaisseurDeLame00.KeyUp, cboEpaisseurDeLame01.KeyUp, cboEpaisseurDeLame02.KeyUp
         Dim cbo As ComboBox = sender
         If cbo.SelectedIndex <> 12 And cbo.Text <> "" And Not IsNumeric(Replace(cbo.Text, ".", ",")) Then
             MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
             cbo.Text = ""
+            Récup_Enregistrement_Params.Affiche_EpT()
+            txtProjet_Infos()
         ElseIf cbo.SelectedIndex <> 12 And cbo.Text <> "" Then
             Récup_Enregistrement_Params.Affiche_EpT()
             txtProjet_Infos()

@@ -144,32 +144,35 @@ Partial Friend Class frmSaisieDuVitrage
                 Case 0
                     frmPrincipale.lblTypeRech00.Text = "Util"
                     frmPrincipale.cboFabricant00.Text = cboFabricant.Text
-                    frmPrincipale.lblDesignation00.Text = cboDesignation.Text
                     frmPrincipale.lblEpaisseurDeVerre00.Text = cboEpaisseur.Text
+                    frmPrincipale.lblDesignation00.Text = cboDesignation.Text
                     frmPrincipale.txtComposition00.Text = txtComposition.Text
 
                 Case 1
                     frmPrincipale.lblTypeRech01.Text = "Util"
                     frmPrincipale.cboFabricant01.Text = cboFabricant.Text
-                    frmPrincipale.lblDesignation01.Text = cboDesignation.Text
                     frmPrincipale.lblEpaisseurDeVerre01.Text = cboEpaisseur.Text
+                    frmPrincipale.lblDesignation01.Text = cboDesignation.Text
                     frmPrincipale.txtComposition01.Text = txtComposition.Text
 
                 Case 2
                     frmPrincipale.lblTypeRech02.Text = "Util"
                     frmPrincipale.cboFabricant02.Text = cboFabricant.Text
-                    frmPrincipale.lblDesignation02.Text = cboDesignation.Text
                     frmPrincipale.lblEpaisseurDeVerre02.Text = cboEpaisseur.Text
+                    frmPrincipale.lblDesignation02.Text = cboDesignation.Text
                     frmPrincipale.txtComposition02.Text = txtComposition.Text
 
                 Case 3
                     frmPrincipale.lblTypeRech03.Text = "Util"
                     frmPrincipale.cboFabricant03.Text = cboFabricant.Text
-                    frmPrincipale.lblDesignation03.Text = cboDesignation.Text
                     frmPrincipale.lblEpaisseurDeVerre03.Text = cboEpaisseur.Text
+                    frmPrincipale.lblDesignation03.Text = cboDesignation.Text
                     frmPrincipale.txtComposition03.Text = txtComposition.Text
 
             End Select
+            ' As for a glass from the chooser (MdlRetourVerre.EcrirePanneau): the thickness went in before
+            ' the designation, whose TextChanged rebuilds the header; the total follows the new thickness.
+            Récup_Enregistrement_Params.Affiche_EpT()
 
 
             ' Slot numbers run the other way from grid rows: slot 0 writes row 3 and slot 3 writes
