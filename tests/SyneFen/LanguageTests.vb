@@ -1,4 +1,4 @@
-' Languages: the language menu translates the main window and the message texts, and keeps the choice for the next start.
+' Languages: the language menu translates the main window and the message texts, keeps the loaded makers, and keeps the choice for the next start.
 Public Class LanguageTests
 
     <Fact>
@@ -14,6 +14,18 @@ Public Class LanguageTests
         Assert.Equal("&Quit", f.mnuQuitter.Text)
         Assert.NotEqual(francais, SyneFen.Declarations.TradText001)
         Assert.Equal("Anglais", SyneFen.ReadWriteINI.INIRead1(Path.Combine(profil, "Init", "Coordonnees.INI"), "LANGUE", "LangueUtilisee", ""))
+    End Sub
+
+    <Fact>
+    Public Sub EnglishMenuKeepsTheLoadedMaker()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Assert.Equal("Generique", f.cboFabricant03.Text)
+
+        f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
+
+        Assert.Equal("Generique", f.cboFabricant03.Text)
+        Assert.Equal("Generique", f.cboFabricant02.Text)
     End Sub
 
 End Class

@@ -1,5 +1,5 @@
 ' Projects: the main window saved to a project file (SaveAllName, as Save does) and read back (LoadAllName, as Open does);
-' a recent project reopened from the File menu, then saved; the glazing and its sketch in the main window.
+' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window.
 Public Class ProjectTests
 
     <Fact>
@@ -60,6 +60,31 @@ Public Class ProjectTests
         ' 4 + 16 + 4 + 12 + 6
         Assert.Equal("42", f.lblEpaisseurTotal.Text)
         Assert.EndsWith("4 + 12 + Float clair 6 mm 6", f.txtInformations01.Text)
+    End Sub
+
+    <Fact>
+    Public Sub VenetianBlindProjectReopensWithItsSlatsAndNoBlindForm()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim fichier As String = Path.Combine(profil, "Document SyneFen", "Store.sv")
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 1
+        f.cboStore03.SelectedIndex = 2
+        SyneFen.My.MyProject.Forms.frmChooseStore.Close()
+        ' Tint "Autre": the slat form, filled and confirmed.
+        f.cboStore05.SelectedIndex = 0
+        Dim lames As SyneFen.frmSaisieStoVeniVert = SyneFen.My.MyProject.Forms.frmSaisieStoVeniVert
+        lames.Te_Sto_Veni_Vert.Text = "5" : lames.Re1_Sto_Veni_Vert.Text = "55" : lames.Emn1_Sto_Veni_Vert.Text = "85"
+        Profile.Handler(lames, "Command1_Click", lames.Command1)
+        SyneFen.MdlEnCours.SaveAllName(f, fichier, False)
+
+        f = Profile.MainWindow()
+        SyneFen.MdlEnCours.LoadAllName(f, fichier, False)
+
+        Dim ouvertes = Application.OpenForms.Cast(Of Form)().Select(Function(w) w.Name)
+        Assert.DoesNotContain("frmChooseStore", ouvertes)
+        Assert.DoesNotContain("frmSaisieStoVeniVert", ouvertes)
+        Assert.Equal({"5", "55", "40", "85"}, f.T_grdCarEnergVenitVert.Rows(0).Cells.Cast(Of DataGridViewCell)().Take(4).Select(Function(c) CStr(c.Value)).ToArray())
     End Sub
 
     <Fact>
