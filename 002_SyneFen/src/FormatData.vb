@@ -382,11 +382,9 @@ Public Class FormatData
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        ' Images are read from Application.StartupPath here, while the Line tab handlers use
-        ' My.Application.Info.DirectoryPath.
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_0.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_0.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
 
     End Sub
 
@@ -394,31 +392,31 @@ Public Class FormatData
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_2.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_2.jpg")), reccompany)
         reccompany.Y = 30
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_3.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_3.jpg")), reccompany)
     End Sub
 
     Private Sub cbxAxisYStyle_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles cbxAxisYStyle.DrawItem
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_0.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_0.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
     End Sub
 
     Private Sub cbxAxisYWeight_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles cbxAxisYWeight.DrawItem
         Dim reccompany As Rectangle
         reccompany = e.Bounds
         reccompany.Y = 0
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_1.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_1.jpg")), reccompany)
         reccompany.Y = 15
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_2.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_2.jpg")), reccompany)
         reccompany.Y = 30
-        e.Graphics.DrawImage(Image.FromFile(Application.StartupPath & "\Images\weight_3.jpg"), reccompany)
+        e.Graphics.DrawImage(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Images", "weight_3.jpg")), reccompany)
     End Sub
 
     ''' <summary>

@@ -368,9 +368,11 @@ Partial Public Class FrmPrincipale
         frmAPropoDeSyneFen.Show()
     End Sub
     Private Sub mnuVue2D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVue2D.Click
+        Check_Graphic3D.Checked = False
         Call Draw_frmCompositionVitrage_Virtage()
     End Sub
     Private Sub mnuVue3D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVue3D.Click
+        Check_Graphic3D.Checked = True
         Call Draw_frmCompositionVitrage_Virtage3D()
     End Sub
     Public Sub mnuAssistance_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAssistance.Click
