@@ -37,8 +37,6 @@ Public Class MainMenuTests
         Application.DoEvents()
         Assert.True(SyneFen.My.MyProject.Forms.frmCompositionVitrage.Visible)
         Assert.Same(f, SyneFen.My.MyProject.Forms.frmCompositionVitrage.MdiParent)
-        ' The 3D view is drawn when "Composition 3D" is ticked (hidden in the designer, as is the menu item).
-        f.Check_Graphic3D.Checked = True
         Profile.Handler(f, "mnuVue3D_Click", f.mnuVue3D)
         Application.DoEvents()
 
