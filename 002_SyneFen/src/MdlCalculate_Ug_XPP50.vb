@@ -1169,7 +1169,7 @@ CELANOUS:
             ' Same floor as HI0 in energ41, since H0H sets Rapq in the next matrix build and at
             ' 201.
             If H0H < 0.000001 Then H0H = 0.000001
-            If (position_store - NV) <= 1 And (position_store - NV) >= 0 And QQ < 0.000001 Then
+            If (CShort(position_store) - NV) <= 1 And (CShort(position_store) - NV) >= 0 And QQ < 0.000001 Then
                 'traitement special lorsqu'il y a ventilation mais que la ventilation est arretee 
                 ' et qu'il y a encore un store entre le verre de l'avant de la lame et le verre arriere 
                 H_conv = Coef_echange_convectif(Tam, DTam, EPAR(NV), INCLINAISON, Pourcentage_Arg(NV), Pourcentage_Kr(NV), Pourcentage_Xe(NV), Pourcentage_Air(NV))

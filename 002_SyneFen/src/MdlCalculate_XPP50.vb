@@ -32,12 +32,14 @@ Module MdlCalculate_XPP50
     ''' light (cells 0, 1 and 3 of T_grdCarLumiVenitVert).
     ''' The direct share is the one typed in txt_ProportionDirect (percent); the rest is split
     ''' between sky and ground by the view factors (1 +/- cos inclination) / 2.
-    ''' Nothing is written until the detail form has loaded (its Load gives the grids their rows
-    ''' and calls the calculation again).
+    ''' The detail grids get their rows here as in the detail form's Load, so the wizard's blind
+    ''' grids (T_grdCarEnerg_Store, T_grdCarLum_Store) get a venetian blind's row whether or not the
+    ''' detail form was opened: T, R, A of face 1 and R, A of face 2 (light from the room), and the
+    ''' slat emissivities (cells 3 and 6 of T_grdCarEnergVenitVert).
     ''' </summary>
     Public Sub Main_Store(ByVal nInclinaison As Single, ByVal angleProfil As Single, ByVal EnergGSE1 As Double, ByVal EnergGSE2 As Double, ByVal EnergLongueur2 As Double, ByVal LumGSE1 As Double, ByVal LumGSE2 As Double, ByVal LumLongueur1 As Double, ByVal inclinaisonParoi As Double)
         Dim f As frmStoreDetail_XPP50 = frmStoreDetail_XPP50
-        If f.grd_1.RowCount < 2 Then Exit Sub
+        If f.grd_1.RowCount < 2 Then f.grd_1.RowCount = 2 : f.grd_3.RowCount = 2 : f.grd_5.RowCount = 2 : f.grd_2.RowCount = 3 : f.grd_4.RowCount = 3 : f.grd_6.RowCount = 3
         Dim L As Double = Val(getNum(frmXPP50.txt_ProtectionMobile_LargeurLame.Text))
         Dim s As Double = Val(getNum(frmXPP50.txt_ProtectionMobile_DistanceAxes.Text))
         Dim deg As Double = Math.PI / 180
@@ -52,6 +54,13 @@ Module MdlCalculate_XPP50
         f.txt_ProportionSol.Text = Format(ps * 100, "0.0")
         Remplir_Store(f.grd_1, f.grd_2, f.grd_3, f.grd_4, EnergGSE1 / 100, EnergGSE2 / 100, EnergLongueur2 / 100, L, s, theta, alpha, beta, pd, pc, ps)
         Remplir_Store(Nothing, Nothing, f.grd_5, f.grd_6, LumGSE1 / 100, LumGSE2 / 100, LumLongueur1 / 100, L, s, theta, alpha, beta, pd, pc, ps)
+        If frmXPP50.cboStore02.SelectedIndex <> 1 Then Exit Sub
+        Dim Ene As DataGridViewRow = frmXPP50.T_grdCarEnerg_Store.Rows(0), Lum As DataGridViewRow = frmXPP50.T_grdCarLum_Store.Rows(0)
+        Dim Ven As DataGridViewRow = frmXPP50.T_grdCarEnergVenitVert.Rows(0)
+        Ene.Cells(0).Value = f.grd_4.Rows(0).Cells(0).Value : Ene.Cells(1).Value = f.grd_4.Rows(1).Cells(0).Value : Ene.Cells(2).Value = f.grd_4.Rows(2).Cells(0).Value
+        Ene.Cells(3).Value = Ven.Cells(3).Value : Ene.Cells(4).Value = f.grd_4.Rows(1).Cells(1).Value : Ene.Cells(5).Value = f.grd_4.Rows(2).Cells(1).Value : Ene.Cells(6).Value = Ven.Cells(6).Value
+        Lum.Cells(0).Value = f.grd_6.Rows(0).Cells(0).Value : Lum.Cells(1).Value = f.grd_6.Rows(1).Cells(0).Value : Lum.Cells(2).Value = f.grd_6.Rows(2).Cells(0).Value
+        Lum.Cells(3).Value = f.grd_6.Rows(1).Cells(1).Value : Lum.Cells(4).Value = f.grd_6.Rows(2).Cells(1).Value
     End Sub
 
     ''' <summary>

@@ -7,7 +7,8 @@ Partial Module MdlTranduction
     ''' Captions of a form's controls from the resource SyneFen.language, key
     ''' &lt;FormName&gt;_&lt;ControlName&gt;, through all containers. A control with no key keeps its
     ''' text (GetString gives Nothing). A combo box with a key &lt;FormName&gt;_&lt;ComboName&gt;_Items gets
-    ''' those items, separated by "|", and keeps its selected index.
+    ''' those items, separated by "|", written in place (as ComboTranslation does), so the choice
+    ''' stays and no SelectedIndexChanged is raised; entries past them (the makers' catalogues) stay.
     ''' </summary>
     Public Sub LoadTanslation(ByVal aForm As Form, ByVal culture As System.Globalization.CultureInfo)
         Dim aResourceManager As New System.Resources.ResourceManager("SyneFen.language", GetType(MdlTranduction).Assembly)
@@ -25,10 +26,10 @@ Partial Module MdlTranduction
                 Dim items As String = rm.GetString(formName & "_" & c.Name & "_Items", culture)
                 If items IsNot Nothing Then
                     Dim cbo As ComboBox = CType(c, ComboBox)
-                    Dim idx As Integer = cbo.SelectedIndex
-                    cbo.Items.Clear()
-                    cbo.Items.AddRange(items.Split("|"c))
-                    If idx >= 0 And idx < cbo.Items.Count Then cbo.SelectedIndex = idx
+                    Dim parts() As String = items.Split("|"c)
+                    For i As Integer = 0 To parts.Length - 1
+                        Microsoft.VisualBasic.Compatibility.VB6.Support.SetItemString(cbo, i, parts(i))
+                    Next
                 End If
             End If
             If TypeOf c Is DevComponents.DotNetBar.Bar Then TranslateItems(rm, formName, CType(c, DevComponents.DotNetBar.Bar).Items, culture)

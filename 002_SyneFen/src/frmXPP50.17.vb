@@ -93,23 +93,24 @@ Partial Public Class frmXPP50
             Ep_Lame02 = 0
             Ep_Lame03 = 0
         ElseIf nb_verre = 2 Then
-            ' SelectedItem.ToString needs a selected item in every gap combo this branch reads.
-            Ep_Lame_h = cboEpaisseurDeLame02.SelectedItem.ToString
+            ' The gap widths are read from Text, so a typed width or one from frmEpLame_XPP50 counts
+            ' as a picked one.
+            Ep_Lame_h = cboEpaisseurDeLame02.Text
             Ep_Lame01 = Val(getNum(Ep_Lame_h))
             Ep_Lame02 = 0
             Ep_Lame03 = 0
         ElseIf nb_verre = 3 Then
-            Ep_Lame_h = cboEpaisseurDeLame02.SelectedItem.ToString
+            Ep_Lame_h = cboEpaisseurDeLame02.Text
             Ep_Lame01 = Val(getNum(Ep_Lame_h))
-            Ep_Lame_h = cboEpaisseurDeLame01.SelectedItem.ToString
+            Ep_Lame_h = cboEpaisseurDeLame01.Text
             Ep_Lame02 = Val(getNum(Ep_Lame_h))
             Ep_Lame03 = 0
         ElseIf nb_verre = 4 Then
-            Ep_Lame_h = cboEpaisseurDeLame02.SelectedItem.ToString
+            Ep_Lame_h = cboEpaisseurDeLame02.Text
             Ep_Lame01 = Val(getNum(Ep_Lame_h))
-            Ep_Lame_h = cboEpaisseurDeLame01.SelectedItem.ToString
+            Ep_Lame_h = cboEpaisseurDeLame01.Text
             Ep_Lame02 = Val(getNum(Ep_Lame_h))
-            Ep_Lame_h = cboEpaisseurDeLame00.SelectedItem.ToString
+            Ep_Lame_h = cboEpaisseurDeLame00.Text
             Ep_Lame03 = Val(getNum(Ep_Lame_h))
         End If
 

@@ -29,15 +29,15 @@ Partial Public Class frmXPP50
         If kap = 1 Then
             ncaa = 0 : napo = 0
         ElseIf kap = 2 Then
-            ncaa = Val(getNum(cboEpaisseurDeLame02.SelectedItem.ToString))
+            ncaa = Val(getNum(cboEpaisseurDeLame02.Text))
             napo = 0
         ElseIf kap = 3 Then
-            ncaa = Val(getNum(cboEpaisseurDeLame02.SelectedItem.ToString))
-            napo = Val(getNum(cboEpaisseurDeLame01.SelectedItem.ToString))
+            ncaa = Val(getNum(cboEpaisseurDeLame02.Text))
+            napo = Val(getNum(cboEpaisseurDeLame01.Text))
         ElseIf kap = 4 Then
-            ncaa = Val(getNum(cboEpaisseurDeLame02.SelectedItem.ToString))
-            napo = Val(getNum(cboEpaisseurDeLame01.SelectedItem.ToString))
-            nv = Val(getNum(cboEpaisseurDeLame00.SelectedItem.ToString))
+            ncaa = Val(getNum(cboEpaisseurDeLame02.Text))
+            napo = Val(getNum(cboEpaisseurDeLame01.Text))
+            nv = Val(getNum(cboEpaisseurDeLame00.Text))
         End If
         ' Grid row i holds pane i + 1. Its cells are percentages divided by 100 (85 → 0.85). Only
         ' cells 4 and 7 also pass through Emc.

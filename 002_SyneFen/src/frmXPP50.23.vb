@@ -54,13 +54,15 @@ Partial Public Class frmXPP50
     End Sub
 
     ''' <summary>
-    ''' Gap width: the last entry (12) opens the custom-width dialog for that gap; any other value
-    ''' updates the total thickness, the summary and the Ug.
+    ''' Gap width: the last entry (12, added at Load) opens the custom-width dialog for that gap;
+    ''' any other value, picked or typed, updates the total thickness, the summary and the Ug.
     ''' </summary>
     Private Sub cboEpaisseurDeLame_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboEpaisseurDeLame00.SelectedIndexChanged, cboEpaisseurDeLame01.SelectedIndexChanged, cboEpaisseurDeLame02.SelectedIndexChanged, cboEpaisseurDeLame00.TextChanged, cboEpaisseurDeLame01.TextChanged, cboEpaisseurDeLame02.TextChanged
         Dim Lame() As ComboBox = {cboEpaisseurDeLame00, cboEpaisseurDeLame01, cboEpaisseurDeLame02}
         Dim n As Short = Array.IndexOf(Lame, sender)
-        If Lame(n).SelectedIndex = 12 Then
+        ' Under Mono the index stays 12 once the dialog has put its width in Text, so the entry
+        ' itself must be showing.
+        If Lame(n).SelectedIndex = 12 AndAlso Lame(n).Text = Lame(n).SelectedItem.ToString Then
             frmEpLame_XPP50.SaisieEpLame(n)
             frmEpLame_XPP50.Show()
         Else

@@ -10,6 +10,8 @@ Partial Public Class frmXPP50
         FrmPrincipale.chkSolarFactorXP50.CheckState = CheckState.Checked
 
         Call LoadTanslation(Me, culture)
+        ' The gap lists get their entry 12 (custom width) as the main window's do in ComboTranslation.
+        cboEpaisseurDeLame00.Items.Add(TradText159) : cboEpaisseurDeLame01.Items.Add(TradText159) : cboEpaisseurDeLame02.Items.Add(TradText159)
         ' The glass lists hold the two fixed entries from the resources, then the makers' catalogues.
         CheckSpectralFile.checkSpectralFile(cboFabricant00, cboFabricant01, cboFabricant02, cboFabricant03)
 
