@@ -87,6 +87,55 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' A ventilated gap between two glasses of a 1.5 x 1.2 m bay: the ventilated-gap dialog's OK gives a Ug.
+    <Fact>
+    Public Sub VentilatedGapWithGlassGivesAUg()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Profile.Handler(x, "btn_ParoiVitree_Assistant_Click", x.btn_ParoiVitree_Assistant)
+        Dim a As SyneFen.frmAssistant = SyneFen.My.MyProject.Forms.frmAssistant
+        a.txtHauteurBaie.Text = "1.2" : a.txtLargeurBaie.Text = "1.5"
+        Profile.Handler(a, "cmdOk_Click", a.cmdOk)
+        Choisir(x.cboFabricant03, "Float clair 4 mm")
+        Choisir(x.cboFabricant02, "Float clair 4 mm")
+        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        x.cboGaz02.SelectedIndex = 2
+        Dim v As SyneFen.frmLameDAireVentile_XPP50 = SyneFen.My.MyProject.Forms.frmLameDAireVentile_XPP50
+
+        Profile.Handler(v, "cmdOk_Click", v.cmdOk)
+
+        Assert.InRange(Val(x.txt_Vitrage_CoefficientUgMoyen.Text), 2.0, 3.5)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
+    ' A venetian blind of a maker's catalogue (white slats at 45 degrees) passes the blind step, with the whole
+    ' blind's values in the blind grids.
+    <Fact>
+    Public Sub CatalogueVenetianBlindPassesTheBlindStep()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        x.chk_ParoiVitree_ExistenceDunStore.Checked = True : x.chk_ParoiVitree_AvecCoffreVoletRoulant.Checked = True
+        x.cboStore02.SelectedIndex = 1
+        x.cboStore03.SelectedItem = "LamelPro"
+        Dim c As SyneFen.frmChooseStore = SyneFen.My.MyProject.Forms.frmChooseStore
+        Application.DoEvents()
+        c.ControlStore.T_grdBaseStore.CurrentCell = c.ControlStore.T_grdBaseStore.Rows(0).Cells(3)
+        c.ControlStore.GetType().GetMethod("T_grdBaseStore_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.ControlStore, New Object() {c.ControlStore.T_grdBaseStore, New DataGridViewCellEventArgs(3, 0)})
+        Profile.Handler(c.ControlStore, "cmdOkRecherche_Click", c.ControlStore.cmdOkRecherche)
+
+        Profile.Handler(x, "btn_ProtectionMobile_Suite_Click", x.btn_ProtectionMobile_Suite)
+
+        Assert.Same(x.Tab_Coffre, x.TabControlXPP50.SelectedTab)
+        Assert.Equal({"41.1", "27.7", "31.2", "80"}, {x.T_grdCarEnerg_Store.Rows(0).Cells(0).Value, x.T_grdCarEnerg_Store.Rows(0).Cells(1).Value, x.T_grdCarEnerg_Store.Rows(0).Cells(2).Value, x.T_grdCarEnerg_Store.Rows(0).Cells(3).Value})
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
     ' Picks a glass of a maker's catalogue for a pane, as the user does in the pane's list and the chooser.
     Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
         Dim fabricant As String = nom.Split(" "c)(0)
