@@ -43,9 +43,12 @@ Namespace DevComponents.AdvTree
 
         ' Gives the nodes their images and the tree's font, and opens the nodes marked expanded. (Mono keeps the
         ' text widths measured before the form set its font, so the texts wrapped; with their own font they are measured again.)
+        ' Rows are as high as the text, images too (Mono's rows are 3 px higher): the designer's layout keeps the rows
+        ' above the pictures it puts in the tree (FrmPrincipale's PictureBox3 at 485 px under the 33 rows of Projet and résultats).
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
-            Dim il As New ImageList With {.ColorDepth = ColorDepth.Depth32Bit}
+            ItemHeight = Font.Height
+            Dim il As New ImageList With {.ColorDepth = ColorDepth.Depth32Bit, .ImageSize = New Size(ItemHeight, ItemHeight)}
             il.Images.Add(New Bitmap(16, 16))
             Prepare(Nodes, il, Font)
             If il.Images.Count > 1 Then ImageList = il
