@@ -507,7 +507,8 @@ Namespace DevComponents.DotNetBar
                 g.Header.SetBounds(4, y, w, 24)
                 y += 24
                 If g.Expanded Then
-                    g.Strip.SetBounds(4, y, w, g.Strip.GetPreferredSize(Size.Empty).Height)
+                    ' A group with no item shown keeps a strip 1 px high (Mono's ToolStrip fails to paint a zero height).
+                    g.Strip.SetBounds(4, y, w, Math.Max(1, g.Strip.GetPreferredSize(Size.Empty).Height))
                     y += g.Strip.Height
                 End If
                 y += 8
