@@ -152,6 +152,8 @@ Namespace DevComponents.DotNetBar
             For Each it In Items
                 Dim t = it.Item
                 t.DisplayStyle = If(t.Image IsNot Nothing AndAlso (Not menu OrElse t.Text = ""), ToolStripItemDisplayStyle.Image, ToolStripItemDisplayStyle.Text)
+                ' A new text (another language) gives the bar another width in its dock site.
+                AddHandler t.TextChanged, Sub(s, ev) If TypeOf Parent Is DockSite Then Parent.PerformLayout()
             Next
             If Stretch AndAlso Dock = DockStyle.None AndAlso Parent IsNot Nothing AndAlso DockOrientation = eOrientation.Horizontal Then
                 Width = Parent.ClientSize.Width - Left
