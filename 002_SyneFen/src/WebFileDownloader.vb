@@ -46,14 +46,15 @@ Public Class WebFileDownloader
                 File.Delete(Location)
                 Return False
             End If
-            RaiseEvent FileDownloadComplete()
-            Return True
         Catch ex As Exception
             If FS IsNot Nothing Then FS.Close()
             If Response IsNot Nothing Then Response.Close()
             RaiseEvent FileDownloadFailed(ex)
             Return False
         End Try
+        ' Outside the Try: an error in a handler of the completion does not report the finished download as failed.
+        RaiseEvent FileDownloadComplete()
+        Return True
     End Function
 
     ''' <summary>
