@@ -69,8 +69,10 @@ Partial Public Class frmMapWorldDownload
 
         MessageBox.Show(TradText448)
 
-        Me.Close()
+        ' Started before the form closes: under Mono a message box shown once the main form has closed (that of a file
+        ' that can't be started) is dismissed at once, and the program stays with no window.
         Process.Start(Me.sLocation)
+        Me.Close()
 
     End Sub
 
