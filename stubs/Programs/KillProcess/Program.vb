@@ -9,12 +9,13 @@ Module Programme
         Dim Nom As String = Path.GetFileNameWithoutExtension(Cible)
         For Each P As Process In Process.GetProcesses()
             If P.Id = Process.GetCurrentProcess().Id Then Continue For
-            If String.Equals(P.ProcessName, Nom, StringComparison.OrdinalIgnoreCase) OrElse LanceParMono(P.Id, Cible) Then
-                Try
+            ' A process that ends while it is looked at is skipped.
+            Try
+                If String.Equals(P.ProcessName, Nom, StringComparison.OrdinalIgnoreCase) OrElse LanceParMono(P.Id, Cible) Then
                     P.Kill()
-                Catch
-                End Try
-            End If
+                End If
+            Catch
+            End Try
         Next
     End Sub
 
