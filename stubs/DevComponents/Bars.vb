@@ -152,6 +152,8 @@ Namespace DevComponents.DotNetBar
             For Each it In Items
                 Dim t = it.Item
                 t.DisplayStyle = If(t.Image IsNot Nothing AndAlso (Not menu OrElse t.Text = ""), ToolStripItemDisplayStyle.Image, ToolStripItemDisplayStyle.Text)
+                ' A new text (another language) gives the bar another width in its dock site.
+                AddHandler t.TextChanged, Sub(s, ev) If TypeOf Parent Is DockSite Then Parent.PerformLayout()
             Next
             If Stretch AndAlso Dock = DockStyle.None AndAlso Parent IsNot Nothing AndAlso DockOrientation = eOrientation.Horizontal Then
                 Width = Parent.ClientSize.Width - Left
@@ -507,7 +509,8 @@ Namespace DevComponents.DotNetBar
                 g.Header.SetBounds(4, y, w, 24)
                 y += 24
                 If g.Expanded Then
-                    g.Strip.SetBounds(4, y, w, g.Strip.GetPreferredSize(Size.Empty).Height)
+                    ' A group with no item shown keeps a strip 1 px high (Mono's ToolStrip fails to paint a zero height).
+                    g.Strip.SetBounds(4, y, w, Math.Max(1, g.Strip.GetPreferredSize(Size.Empty).Height))
                     y += g.Strip.Height
                 End If
                 y += 8
