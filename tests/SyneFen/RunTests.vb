@@ -3,13 +3,7 @@ Public Class RunTests
 
     <Fact>
     Public Sub RunOfTheDefaultProjectWritesTheReport()
-        Dim profil As String = Profile.Fresh()
-        ' Run first asks for the user's details and logo (Check_Info_Image).
-        Dim ini As String = Path.Combine(profil, "Init", "Coordonnees.INI")
-        SyneFen.ReadWriteINI.INIWrite("CLIENT", "NomdeUtilisateur", "Jean Martin", ini)
-        SyneFen.ReadWriteINI.INIWrite("CLIENT", "Entreprise", "Vitrerie Martin", ini)
-        SyneFen.ReadWriteINI.INIWrite("CLIENT", "email", "martin@example.fr", ini)
-        File.WriteAllText(Path.Combine(profil, "Enregistrer_Logo.txt"), "")
+        Dim profil As String = ProfilPret()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.Check_Table.Checked = True
         ' Besides the default types (energy, U, solar factor, light): maximum temperatures, bay solar factor,
@@ -67,12 +61,7 @@ Public Class RunTests
 
     <Fact>
     Public Sub RunInputCarriesTheClimateGridAndTheDimensions()
-        Dim profil As String = Profile.Fresh()
-        Dim ini As String = Path.Combine(profil, "Init", "Coordonnees.INI")
-        SyneFen.ReadWriteINI.INIWrite("CLIENT", "NomdeUtilisateur", "Jean Martin", ini)
-        SyneFen.ReadWriteINI.INIWrite("CLIENT", "Entreprise", "Vitrerie Martin", ini)
-        SyneFen.ReadWriteINI.INIWrite("CLIENT", "email", "martin@example.fr", ini)
-        File.WriteAllText(Path.Combine(profil, "Enregistrer_Logo.txt"), "")
+        Dim profil As String = ProfilPret()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.Check_Table.Checked = True
         ' Specific climate conditions with a solar flux of 700; Hauteur 1800 and Largeur 1200 on the Disposition page.
@@ -96,5 +85,16 @@ Public Class RunTests
         Dim rapport() As String = File.ReadAllLines(Path.Combine(profil, "Donnees_Resultats", "Resultats_Simple.txt"), Text.Encoding.Default)
         Assert.Equal("700", rapport(Array.IndexOf(rapport, "Flux solaire (W/m²)") + 1))
     End Sub
+
+    ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
+    Private Function ProfilPret() As String
+        Dim profil As String = Profile.Fresh()
+        Dim ini As String = Path.Combine(profil, "Init", "Coordonnees.INI")
+        SyneFen.ReadWriteINI.INIWrite("CLIENT", "NomdeUtilisateur", "Jean Martin", ini)
+        SyneFen.ReadWriteINI.INIWrite("CLIENT", "Entreprise", "Vitrerie Martin", ini)
+        SyneFen.ReadWriteINI.INIWrite("CLIENT", "email", "martin@example.fr", ini)
+        File.WriteAllText(Path.Combine(profil, "Enregistrer_Logo.txt"), "")
+        Return profil
+    End Function
 
 End Class
