@@ -32,14 +32,14 @@ Module MdlCalculate_XPP50
     ''' light (cells 0, 1 and 3 of T_grdCarLumiVenitVert).
     ''' The direct share is the one typed in txt_ProportionDirect (percent); the rest is split
     ''' between sky and ground by the view factors (1 +/- cos inclination) / 2.
-    ''' The detail grids get their rows here as in the detail form's Load, so the wizard's blind
+    ''' The detail grids get their rows here (DonnerLignes, as the detail form's Load), so the wizard's blind
     ''' grids (T_grdCarEnerg_Store, T_grdCarLum_Store) get a venetian blind's row whether or not the
     ''' detail form was opened: T, R, A of face 1 and R, A of face 2 (light from the room), and the
     ''' slat emissivities (cells 3 and 6 of T_grdCarEnergVenitVert).
     ''' </summary>
     Public Sub Main_Store(ByVal nInclinaison As Single, ByVal angleProfil As Single, ByVal EnergGSE1 As Double, ByVal EnergGSE2 As Double, ByVal EnergLongueur2 As Double, ByVal LumGSE1 As Double, ByVal LumGSE2 As Double, ByVal LumLongueur1 As Double, ByVal inclinaisonParoi As Double)
         Dim f As frmStoreDetail_XPP50 = frmStoreDetail_XPP50
-        If f.grd_1.RowCount < 2 Then f.grd_1.RowCount = 2 : f.grd_3.RowCount = 2 : f.grd_5.RowCount = 2 : f.grd_2.RowCount = 3 : f.grd_4.RowCount = 3 : f.grd_6.RowCount = 3
+        If f.grd_1.RowCount < 2 Then f.DonnerLignes()
         Dim L As Double = Val(getNum(frmXPP50.txt_ProtectionMobile_LargeurLame.Text))
         Dim s As Double = Val(getNum(frmXPP50.txt_ProtectionMobile_DistanceAxes.Text))
         Dim deg As Double = Math.PI / 180

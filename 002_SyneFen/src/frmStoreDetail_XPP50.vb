@@ -5,7 +5,17 @@ Public Class frmStoreDetail_XPP50
 
         Call LoadTanslation(Me, Declarations.culture)
 
-        ' Designer adds no rows; 2 rows of 20 px fit the 42 px grids, 3 fit 63 px.
+        DonnerLignes()
+
+        grd_4.Columns(1).DefaultCellStyle.BackColor = Color.White
+        grd_6.Columns(1).DefaultCellStyle.BackColor = Color.White
+
+        frmXPP50.Calculate_CharacteristicOfTheBlind()
+
+    End Sub
+
+    ' Designer adds no rows; 2 rows of 20 px fit the 42 px grids, 3 fit 63 px.
+    Public Sub DonnerLignes()
         grd_1.RowCount = 2
         grd_3.RowCount = 2
         grd_5.RowCount = 2
@@ -13,11 +23,5 @@ Public Class frmStoreDetail_XPP50
         grd_2.RowCount = 3
         grd_4.RowCount = 3
         grd_6.RowCount = 3
-
-        grd_4.Columns(1).DefaultCellStyle.BackColor = Color.White
-        grd_6.Columns(1).DefaultCellStyle.BackColor = Color.White
-
-        frmXPP50.Calculate_CharacteristicOfTheBlind()
-
     End Sub
 End Class
