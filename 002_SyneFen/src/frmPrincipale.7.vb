@@ -257,12 +257,11 @@ Partial Public Class FrmPrincipale
     ''' </summary>
     Private Sub cboEpaisseurDeLame_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboEpaisseurDeLame00.KeyUp, cboEpaisseurDeLame01.KeyUp, cboEpaisseurDeLame02.KeyUp
         Dim cbo As ComboBox = sender
-        If cbo.SelectedIndex <> 12 And cbo.Text <> "" And Not IsNumeric(Replace(cbo.Text, ".", ",")) Then
-            MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
-            cbo.Text = ""
-            Récup_Enregistrement_Params.Affiche_EpT()
-            txtProjet_Infos()
-        ElseIf cbo.SelectedIndex <> 12 And cbo.Text <> "" Then
+        If cbo.SelectedIndex <> 12 And cbo.Text <> "" Then
+            If Not IsNumeric(Replace(cbo.Text, ".", ",")) Then
+                MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
+                cbo.Text = ""
+            End If
             Récup_Enregistrement_Params.Affiche_EpT()
             txtProjet_Infos()
         End If
