@@ -3,10 +3,7 @@ Public Class XPP50Tests
 
     <Fact>
     Public Sub UgOfADoubleGlazing()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
-        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
         Assert.True(x.Visible)
         Assert.Equal(0, x.cbo_ProtectionMobile_Possition.SelectedIndex)
         Assert.Equal(2, x.cbo_Vitrage_NombreDeVerres.SelectedIndex + 1)
@@ -29,10 +26,7 @@ Public Class XPP50Tests
     ' frame and mullion give panes of 660 x 1080 mm, so Lg = 6.96 m, Ag = 1.43 m² and Af = 1.8 - 1.43 m².
     <Fact>
     Public Sub BayEnteredThroughTheAssistant()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
-        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
         Profile.Handler(x, "btn_ParoiVitree_Assistant_Click", x.btn_ParoiVitree_Assistant)
         Dim a As SyneFen.frmAssistant = SyneFen.My.MyProject.Forms.frmAssistant
         a.txtHauteurBaie.Text = "1.2" : a.txtLargeurBaie.Text = "1.5" : a.txtNbVantaux.Text = "2"
@@ -49,10 +43,7 @@ Public Class XPP50Tests
     ' 0.41 m², Af = 1.8 - 0.41 - 1.03 = 0.36 m², and the box above the bay Ac = 1.5 x 0.2 = 0.3 m².
     <Fact>
     Public Sub OpaquePartAndBoxEnteredThroughTheAssistant()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
-        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
         x.chk_ParoiVitree_AvecPartieOpaque.Checked = True : x.chk_ParoiVitree_AvecCoffreVoletRoulant.Checked = True
         Profile.Handler(x, "btn_ParoiVitree_Assistant_Click", x.btn_ParoiVitree_Assistant)
         Dim a As SyneFen.frmAssistant = SyneFen.My.MyProject.Forms.frmAssistant
@@ -71,10 +62,7 @@ Public Class XPP50Tests
     ' next pick, once the first form is closed.
     <Fact>
     Public Sub ManualBlindEntryOpensAgainAtTheNextPick()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
-        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
         x.chk_ParoiVitree_ExistenceDunStore.Checked = True
         x.cboStore02.SelectedIndex = 1
         For essai As Integer = 1 To 2
@@ -90,10 +78,7 @@ Public Class XPP50Tests
     ' A ventilated gap between two glasses of a 1.5 x 1.2 m bay: the ventilated-gap dialog's OK gives a Ug.
     <Fact>
     Public Sub VentilatedGapWithGlassGivesAUg()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
-        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
         Profile.Handler(x, "btn_ParoiVitree_Assistant_Click", x.btn_ParoiVitree_Assistant)
         Dim a As SyneFen.frmAssistant = SyneFen.My.MyProject.Forms.frmAssistant
         a.txtHauteurBaie.Text = "1.2" : a.txtLargeurBaie.Text = "1.5"
@@ -115,10 +100,7 @@ Public Class XPP50Tests
     ' blind's values in the blind grids.
     <Fact>
     Public Sub CatalogueVenetianBlindPassesTheBlindStep()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
-        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
         x.chk_ParoiVitree_ExistenceDunStore.Checked = True : x.chk_ParoiVitree_AvecCoffreVoletRoulant.Checked = True
         x.cboStore02.SelectedIndex = 1
         x.cboStore03.SelectedItem = "LamelPro"
@@ -135,6 +117,14 @@ Public Class XPP50Tests
         Assert.Empty(Profile.Messages)
         x.Close()
     End Sub
+
+    ' Opens the wizard from the main window's menu (Outils › XP P50) in a new profile.
+    Private Function Ouvrir() As SyneFen.frmXPP50
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Return SyneFen.My.MyProject.Forms.frmXPP50
+    End Function
 
     ' Picks a glass of a maker's catalogue for a pane, as the user does in the pane's list and the chooser.
     Private Sub Choisir(ByVal liste As ComboBox, ByVal nom As String)
