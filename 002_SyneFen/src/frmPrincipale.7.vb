@@ -264,6 +264,9 @@ Partial Public Class FrmPrincipale
             End If
             Récup_Enregistrement_Params.Affiche_EpT()
             txtProjet_Infos()
+            ' The new total redraws the sketch, which takes the focus: the typing goes on in the box.
+            cbo.Focus()
+            cbo.SelectionStart = Len(cbo.Text)
         End If
     End Sub
 
