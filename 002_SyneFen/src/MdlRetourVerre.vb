@@ -92,6 +92,8 @@ Module MdlRetourVerre
                 Case 2 : glassID_Spectral02 = Val(r.Cells(16).Value & "")
                 Case 3 : glassID_Spectral03 = Val(r.Cells(16).Value & "")
             End Select
+            ' The pane's button opens the curve only of a glass with spectral data (an id).
+            frm.Controls.Find("btnSpectral" & s, True)(0).Enabled = Val(r.Cells(16).Value & "") <> 0
             arrCboFabricant_Inverse(3 - n) = inverse
             Récup_Enregistrement_Params.Affiche_EpT()
         Else

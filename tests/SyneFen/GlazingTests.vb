@@ -1,5 +1,5 @@
-' Glazing: a glass picked in the catalogue chooser fills pane 1 ("Verre 1", the 03 controls) of the main window; "Mixte"
-' chosen in a gap's gas combo opens the gas-fill dialog.
+' Glazing: a glass picked in the catalogue chooser fills pane 1 ("Verre 1", the 03 controls) of the main window, and one
+' with spectral data enables the pane's "Vue spectrale" button; "Mixte" chosen in a gap's gas combo opens the gas-fill dialog.
 Public Class GlazingTests
 
     <Fact>
@@ -20,6 +20,18 @@ Public Class GlazingTests
         Assert.Equal("6", f.lblEpaisseurDeVerre03.Text)
         Assert.Equal("79", CStr(f.T_grdCarEne_Vitrages.Rows(0).Cells(1).Value))
         Assert.Equal(102, CInt(SyneFen.Declarations.glassID_Spectral03))
+    End Sub
+
+    <Fact>
+    Public Sub GlassWithSpectralDataPickedEnablesItsPanesSpectralButton()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Assert.False(f.btnSpectral03.Enabled)
+        f.cboFabricant03.SelectedIndex = 2
+        ' Float clair 4 mm has spectral data (id 101).
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmChooseVerre.ControlVerre, "Float clair 4 mm")
+
+        Assert.True(f.btnSpectral03.Enabled)
     End Sub
 
     <Fact>
