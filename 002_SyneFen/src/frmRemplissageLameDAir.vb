@@ -353,6 +353,8 @@ errorTraduction:
                 FrmPrincipale.lblPourcentageDAire02.Text = sLameDAir
         End Select
         Récup_Enregistrement_Params.D_LameDaireVentile = False
+        ' The drawing of the composition shows the mix just written.
+        FrmPrincipale.Draw_frmCompositionVitrage_Virtage()
 
         Me.Close()
 
