@@ -390,6 +390,9 @@ Partial Module MdlEnCours
                     boolOptLameDaire02 = ReadIniFile1(Filename, "VitVEntil", "boolOptLameDaire02", boolOptLameDaire02)
                 End If
                 Récup_Enregistrement_Params.LV_Tab_Respirant(n) = ReadIniFile1(Filename, "VitVEntil", "LV_Tab_Respirant", Récup_Enregistrement_Params.LV_Tab_Respirant(n))
+                ' The gap's values as the ventilated dialog's OK leaves them: the sketch reads these, not the slot.
+                LV_ForTemp = LV_Tab_ForTemp(n) : LV_ForDebit = LV_Tab_ForDebit(n) : LV_ForRej = LV_Tab_ForRej(n)
+                LV_NatVent = LV_Tab_NatVent(n) : LV_NatRej = LV_Tab_NatRej(n) : LV_Bas = LV_Tab_Bas(n) : LV_Haut = LV_Tab_Haut(n) : LV_Lat = LV_Tab_Lat(n)
             End If
 
             Count_zoomin_Virtage1 = Val(getNum(ReadIniFile1(Filename, "Obstacle", "zoomObstacle", Count_zoomin_Virtage1)))
