@@ -37,7 +37,6 @@ Partial Module MdlEnCours
             ' Choices first: their change handlers set defaults that the saved texts below then
             ' overwrite. Keys with a trailing space are read with it, as SaveAllName writes them.
             F.chkDisposition11.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkDisposition11.Checked", F.chkDisposition11.Checked)
-            F.ChkPresence_Obst.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChkPresence_Obst.Checked", F.ChkPresence_Obst.Checked)
             F.ChChoixLocal04.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChChoixLocal04.Checked", F.ChChoixLocal04.Checked)
             F.ChChoixLocal03.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChChoixLocal03.Checked", F.ChChoixLocal03.Checked)
             F.ChChoixLocal02.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChChoixLocal02.Checked", F.ChChoixLocal02.Checked)
@@ -109,6 +108,8 @@ Partial Module MdlEnCours
             F.chkTypesDeCalculs02.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkTypesDeCalculs02.Checked", F.chkTypesDeCalculs02.Checked)
             F.chkTypesDeCalculs01.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkTypesDeCalculs01.Checked", F.chkTypesDeCalculs01.Checked)
             F.chkTypesDeCalculs00.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkTypesDeCalculs00.Checked", F.chkTypesDeCalculs00.Checked)
+            ' After the calculation types: the handler of type 08 (Controle_saisie) clears the presence.
+            F.ChkPresence_Obst.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChkPresence_Obst.Checked", F.ChkPresence_Obst.Checked)
             F.chkMecanique12.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkMecanique12.Checked", F.chkMecanique12.Checked)
             F.chkMecanique13.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkMecanique13.Checked", F.chkMecanique13.Checked)
             F.chkMecanique11.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkMecanique11.Checked", F.chkMecanique11.Checked)

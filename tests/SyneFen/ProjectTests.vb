@@ -1,5 +1,5 @@
 ' Projects: the main window saved to a project file (SaveAllName, as Save does) and read back (LoadAllName, as Open does);
-' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window.
+' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window; a project with an obstacle reopened with its presence ticked.
 Public Class ProjectTests
 
     <Fact>
@@ -105,6 +105,23 @@ Public Class ProjectTests
             Next
         End Using
         Assert.True(noir)
+    End Sub
+
+    <Fact>
+    Public Sub ObstacleProjectReopensWithItsPresenceTicked()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim fichier As String = Path.Combine(profil, "Document SyneFen", "Obstacle.sv")
+        ' Thermal breakage (08), whose change runs Controle_saisie; type 02 of the default project rules obstacles out.
+        f.chkTypesDeCalculs02.Checked = False
+        f.chkTypesDeCalculs08.Checked = True
+        f.ChkPresence_Obst.Checked = True
+        SyneFen.MdlEnCours.SaveAllName(f, fichier, False)
+
+        f = Profile.MainWindow()
+        SyneFen.MdlEnCours.LoadAllName(f, fichier, False)
+
+        Assert.True(f.ChkPresence_Obst.Checked)
     End Sub
 
 End Class
