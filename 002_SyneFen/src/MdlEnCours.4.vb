@@ -37,7 +37,6 @@ Partial Module MdlEnCours
             ' Choices first: their change handlers set defaults that the saved texts below then
             ' overwrite. Keys with a trailing space are read with it, as SaveAllName writes them.
             F.chkDisposition11.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkDisposition11.Checked", F.chkDisposition11.Checked)
-            F.ChkPresence_Obst.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChkPresence_Obst.Checked", F.ChkPresence_Obst.Checked)
             F.ChChoixLocal04.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChChoixLocal04.Checked", F.ChChoixLocal04.Checked)
             F.ChChoixLocal03.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChChoixLocal03.Checked", F.ChChoixLocal03.Checked)
             F.ChChoixLocal02.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChChoixLocal02.Checked", F.ChChoixLocal02.Checked)
@@ -109,6 +108,8 @@ Partial Module MdlEnCours
             F.chkTypesDeCalculs02.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkTypesDeCalculs02.Checked", F.chkTypesDeCalculs02.Checked)
             F.chkTypesDeCalculs01.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkTypesDeCalculs01.Checked", F.chkTypesDeCalculs01.Checked)
             F.chkTypesDeCalculs00.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkTypesDeCalculs00.Checked", F.chkTypesDeCalculs00.Checked)
+            ' After the calculation types: the handler of type 08 (Controle_saisie) clears the presence.
+            F.ChkPresence_Obst.Checked = ReadIniFile1(Filename, "FrmPrincipale", "ChkPresence_Obst.Checked", F.ChkPresence_Obst.Checked)
             F.chkMecanique12.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkMecanique12.Checked", F.chkMecanique12.Checked)
             F.chkMecanique13.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkMecanique13.Checked", F.chkMecanique13.Checked)
             F.chkMecanique11.Checked = ReadIniFile1(Filename, "FrmPrincipale", "chkMecanique11.Checked", F.chkMecanique11.Checked)
@@ -390,6 +391,9 @@ Partial Module MdlEnCours
                     boolOptLameDaire02 = ReadIniFile1(Filename, "VitVEntil", "boolOptLameDaire02", boolOptLameDaire02)
                 End If
                 Récup_Enregistrement_Params.LV_Tab_Respirant(n) = ReadIniFile1(Filename, "VitVEntil", "LV_Tab_Respirant", Récup_Enregistrement_Params.LV_Tab_Respirant(n))
+                ' The gap's values as the ventilated dialog's OK leaves them: the sketch reads these, not the slot.
+                LV_ForTemp = LV_Tab_ForTemp(n) : LV_ForDebit = LV_Tab_ForDebit(n) : LV_ForRej = LV_Tab_ForRej(n)
+                LV_NatVent = LV_Tab_NatVent(n) : LV_NatRej = LV_Tab_NatRej(n) : LV_Bas = LV_Tab_Bas(n) : LV_Haut = LV_Tab_Haut(n) : LV_Lat = LV_Tab_Lat(n)
             End If
 
             Count_zoomin_Virtage1 = Val(getNum(ReadIniFile1(Filename, "Obstacle", "zoomObstacle", Count_zoomin_Virtage1)))
