@@ -12,6 +12,8 @@ Public Class RunTests
         f.chkTypesDeCalculs07.Checked = True
         f.chkTypesDeCalculs08.Checked = True
         f.chkTypesDeCalculs09.Checked = True
+        ' A building 40 m high (Localisation page).
+        f.txtLocalisation01.Text = "40"
         Profile.Messages.Clear()
 
         ' The Run button is on the results page, opened by the tree's results node.
@@ -50,13 +52,15 @@ Public Class RunTests
         Assert.Equal(0, f.cboResultat.SelectedIndex)
         Assert.Equal(Path.Combine(resultats, "Donnees_et_Resultats_detail1.pdf"), Path.GetFullPath(f.SumatraPDFControl.filePath.Replace("\", "/")))
         ' Stresses and deflections, current part of the wall: extreme wind (ELU) stresses pane 1, normal wind (ELS)
-        ' bends it.
+        ' bends it, at the region's normal pressure taken to the building's height and the site's Ks as the NV65 page
+        ' takes them.
         Profile.Handler(f, "Node_resultats_Tab_NodeClick", f.Node_resultats_ContraintesetFlechesNV65)
         Assert.True(f.Data_ContraintesetflechesVN10.Visible)
         Assert.StartsWith("Vent extrême", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
         Assert.True(Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value) > 0)
         Assert.Equal("ELS", CStr(f.Data_ContraintesetflechesVN11.Rows(0).Cells(1).Value))
         Assert.True(Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(3).Value) > 0)
+        Assert.Equal(Val(f.lblMecanique05.Text) * SyneFen.Neige_Et_Vent.Calcul_qH_Sur_q10() * Val(f.txtMecanique00.Text) * SyneFen.Neige_Et_Vent.Calcul_Delta(), Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(2).Value), 2)
     End Sub
 
     <Fact>

@@ -269,7 +269,14 @@ Module Programme
         ' Collage VEC, per side (small side, long side, bottom rail under the glass weight): temperatures (2 rows
         ' of 6, first side only), joint sizes (2 rows of 5), forces (2 rows of 3) and 9 note lines; each block
         ' starts with a temperature label and is followed by a skipped line.
-        Dim Pv As Double = Valeur(Recs, "Pression de vent normale"), PvX As Double = Valeur(Recs, "Pression de vent extreme")
+        ' Wind as the NV65 page takes it (Neige_Et_Vent): the region's pressures times qH/q10 = 2.5 (H + 18) / (H + 60) at
+        ' the height H above the ground, the site coefficient Ks and delta of the largest side (at least 0.5 m), whose
+        ' curve holds H between 30 and 50 m (Calcul_qH_Sur_q10, Calcul_Ks, Calcul_Delta).
+        Dim Hs As Double = Valeur(Recs, "Hauteur au dessus du sol"), Hd As Double = Math.Min(50, Math.Max(30, Hs))
+        Dim Ad As Double = (0.7 + 0.1 * (Hd - 30) / 20 - 1) / (Math.Log(100) - Math.Log(0.5))
+        Dim Delta As Double = Math.Max(0.7 + 0.2 * (Hd - 30) / 20, 1 + Ad * (Math.Log(Math.Max(0.5, Grand)) - Math.Log(0.5)))
+        Dim Vent As Double = 2.5 * (Hs + 18) / (Hs + 60) * Valeur(Recs, "Coefficient de site") * Delta
+        Dim Pv As Double = Valeur(Recs, "Pression de vent normale") * Vent, PvX As Double = Valeur(Recs, "Pression de vent extreme") * Vent
         Dim Poids As Double = 25000 * Ep.Sum / 1000 * Petit * Grand
         Dim Vec As New List(Of String)
         Vec.AddRange({"Température été (°C)", Txt(TeEte), Txt(TiEte), Txt(TeEte + Flux * 0.02), Txt(TiEte + Flux * 0.01), Txt((TeEte + TiEte) / 2 + Flux * 0.015)})
