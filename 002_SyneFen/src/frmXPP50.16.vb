@@ -121,6 +121,9 @@ Partial Public Class frmXPP50
         chk_ParoiOpaque_AbsorptionForfaitaire.Checked = True
         txt_ParoiOpaque_AbsorptionOpaque.Text = "40"
         cbo_ParoiOpaque_AbsorptionForfaitaire.SelectedIndex = 0
+        ' Cleared by index as well as by text (Mono keeps the index when only the text is cleared),
+        ' so that setting the type again, here or from an opened study, is a change and its handler runs.
+        cboStore02.SelectedIndex = -1
         cboStore02.Text = String.Empty
         cboStore03.Enabled = False
         cboStore03.SelectedText = String.Empty

@@ -75,6 +75,22 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' A study with a venetian blind, saved, then Nouveau and Ouvrir of it: the blind's maker list is usable again.
+    <Fact>
+    Public Sub ReopenedVenetianBlindStudyLeavesItsMakerListUsable()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        Dim fichier As String = Path.Combine(SyneFen.Declarations.PATHTEMP, "Store.fs")
+        x.chk_ParoiVitree_ExistenceDunStore.Checked = True
+        x.cboStore02.SelectedIndex = 1
+        GetType(SyneFen.frmXPP50).GetMethod("SaveAllName_XPP50", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x, fichier, False})
+        Profile.Handler(x, "Tbar02_Nouveau_Click", x.Tbar02_Nouveau)
+        x.LoadAllName_XPP50(x, fichier, False)
+
+        Assert.Equal(1, x.cboStore02.SelectedIndex)
+        Assert.True(x.cboStore03.Enabled And x.chk_ProtectionMobile_CaracteristiquesMatrices.Enabled And x.txt_ProtectionMobile_DistanceAxes.Enabled)
+        x.Close()
+    End Sub
+
     ' A ventilated gap between two glasses of a 1.5 x 1.2 m bay: the ventilated-gap dialog's OK gives a Ug.
     <Fact>
     Public Sub VentilatedGapWithGlassGivesAUg()
