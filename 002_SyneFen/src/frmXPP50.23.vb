@@ -152,6 +152,7 @@ Partial Public Class frmXPP50
 
     Private Sub lblEpaisseurDeVerre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEpaisseurDeVerre00.TextChanged, lblEpaisseurDeVerre01.TextChanged, lblEpaisseurDeVerre02.TextChanged, lblEpaisseurDeVerre03.TextChanged
         Epaisseur_Total()
+        txtProjet_Infos()
         If isLoadedXPP50 Then Tranlate_Ug()
     End Sub
 
