@@ -86,14 +86,15 @@ Module MdlRetourVerre
         If TypeOf frm Is FrmPrincipale Then
             ' Spectral id and face flag of the pane, read by the spectral buttons
             ' (FrmPrincipale.52.vb: pane 03 uses inverse slot 0).
+            Dim id As Double = Val(r.Cells(16).Value & "")
             Select Case n
-                Case 0 : glassID_Spectral00 = Val(r.Cells(16).Value & "")
-                Case 1 : glassID_Spectral01 = Val(r.Cells(16).Value & "")
-                Case 2 : glassID_Spectral02 = Val(r.Cells(16).Value & "")
-                Case 3 : glassID_Spectral03 = Val(r.Cells(16).Value & "")
+                Case 0 : glassID_Spectral00 = id
+                Case 1 : glassID_Spectral01 = id
+                Case 2 : glassID_Spectral02 = id
+                Case 3 : glassID_Spectral03 = id
             End Select
             ' The pane's button opens the curve only of a glass with spectral data (an id).
-            frm.Controls.Find("btnSpectral" & s, True)(0).Enabled = Val(r.Cells(16).Value & "") <> 0
+            frm.Controls.Find("btnSpectral" & s, True)(0).Enabled = id <> 0
             arrCboFabricant_Inverse(3 - n) = inverse
             Récup_Enregistrement_Params.Affiche_EpT()
         Else
