@@ -25,9 +25,9 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
 
     ''' <summary>
     ''' Composition of the new laminate: the layers of the laminate of grid 03 (comp_Module5, as the
-    ''' catalogue writes them, e.g. "4.0.76.4") with the replaced glass, the outer layer opposite
-    ''' the glass kept (OptVerreFilm00: face 1 kept, the last layer goes), swapped for the new glass
-    ''' (arrModule5_Epsilon(2)): "4.0.76.6".
+    ''' catalogue writes them, glass thicknesses only, e.g. "4.4") with the replaced glass, the outer
+    ''' layer opposite the glass kept (OptVerreFilm00: face 1 kept, the last layer goes), swapped for
+    ''' the new glass (arrModule5_Epsilon(2)): "4.6".
     ''' </summary>
     Private Function calcuCompsition() As String
         Dim parts() As String = Split(comp_Module5 & "", ".")
