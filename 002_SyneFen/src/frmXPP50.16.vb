@@ -64,6 +64,9 @@ Partial Public Class frmXPP50
             CType(Me, SyneFen.frmXPP50).GetLabelByName(Me, "lblTypeRech" & (3 - i).ToString("00")).Text = String.Empty
         Next
         'frmVITRAGE_Assemblage
+        ' The gas flags are cleared first, as LoadAllName_XPP50 does, so that a click in a gas list of the
+        ' previous study does not open a gas dialog when the defaults below are set.
+        flagGaz02_XPP50 = False : flagGaz01_XPP50 = False : flagGaz00_XPP50 = False
         For i As Integer = 0 To 2
             changelblPourcentageDAire(lblPourcentageDAire02.Text)
             CType(Me, SyneFen.frmXPP50).GetComboBoxByName(Me, "cboGaz" & (2 - i).ToString("00")).Text = "Mixte"

@@ -112,6 +112,20 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' Air picked in a gap's list, then Nouveau: no gas dialog opens and the gaps hold the default gas again.
+    <Fact>
+    Public Sub NewStudyAfterAGasPickOpensNoGasDialog()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        x.cboGaz02.SelectedIndex = 0
+
+        Profile.Handler(x, "Tbar02_Nouveau_Click", x.Tbar02_Nouveau)
+
+        Assert.False(SyneFen.My.MyProject.Forms.frmRemplissageLameDAir_XPP50.Visible)
+        Assert.Equal({1, 1, 1}, {x.cboGaz00.SelectedIndex, x.cboGaz01.SelectedIndex, x.cboGaz02.SelectedIndex})
+        x.Close()
+    End Sub
+
     ' A venetian blind of a maker's catalogue (white slats at 45 degrees) passes the blind step, with the whole
     ' blind's values in the blind grids.
     <Fact>
