@@ -17,7 +17,10 @@ Partial Public Class frmMapWorldDownload
         Call My.MyApplication.Langue_Utilisateur()
         Application.EnableVisualStyles()
         Application.DoEvents()
-        Application.Run(New frmMapWorldDownload)
+        ' Shown modal: its loop ends once the form is hidden on closing. Application.Run's loop under Mono waits for the
+        ' quit that the closing posts, which the DoEvents of the progress handler takes when the form is closed during
+        ' a download, leaving the program running with no window.
+        Call New frmMapWorldDownload().ShowDialog()
         Application.Exit()
     End Sub
 
