@@ -64,17 +64,20 @@ Module MdlRetourVerre
     ''' <summary>
     ''' Pane n of the main window or of frmXPP50, as frmSaisieDuVitrage.4.vb:123 and
     ''' frmSaisieDuVitrage_XPP50.4.vb write it: labels of pane n, grid row 3 - n. cboFabricant0n
-    ''' is left alone, because a new text there fires its SelectedIndexChanged and reopens a
-    ''' chooser.
+    ''' takes the glass's maker (the row's maker cell) as SelectedText on an emptied box, as a
+    ''' project load puts it (MdlEnCours.4.vb): no list entry is selected, so no chooser reopens.
     ''' </summary>
     Public Sub EcrirePanneau(ByVal frm As Form, ByVal n As Short, ByVal r As DataGridViewRow, ByVal typeRech As String, ByVal inverse As Byte)
         Dim i As Integer
         Dim s As String = "0" & n
         frm.Controls.Find("lblTypeRech" & s, True)(0).Text = typeRech
+        frm.Controls.Find("cboFabricant" & s, True)(0).Text = ""
+        CType(frm.Controls.Find("cboFabricant" & s, True)(0), ComboBox).SelectedText = r.Cells(1).Value & ""
         frm.Controls.Find("lblEpaisseurDeVerre" & s, True)(0).Text = r.Cells(3).Value & ""
         ' The designation comes after the thickness: its TextChanged rebuilds the header from both.
         frm.Controls.Find("lblDesignation" & s, True)(0).Text = r.Cells(2).Value & ""
-        frm.Controls.Find("txtComposition" & s, True)(0).Text = r.Cells(20).Value & ""
+        ' A composition without a dot is one layer: shown as the program shows one (TradText081, as in frmSaisieDuVitrage).
+        frm.Controls.Find("txtComposition" & s, True)(0).Text = IIf(InStr(r.Cells(20).Value & "", ".") < 1, TradText081, r.Cells(20).Value & "")
         Dim ene As DataGridView = frm.Controls.Find("T_grdCarEne_Vitrages", True)(0)
         Dim lum As DataGridView = frm.Controls.Find("T_grdCarLum_Vitrages", True)(0)
         For i = 1 To 7
@@ -85,13 +88,14 @@ Module MdlRetourVerre
         Next i
         If TypeOf frm Is FrmPrincipale Then
             ' Spectral id and face flag of the pane, read by the spectral buttons
-            ' (FrmPrincipale.52.vb: pane 03 uses inverse slot 0).
+            ' (FrmPrincipale.52.vb: pane 03 uses inverse slot 0). No list entry names the maker
+            ' now, so a language switch puts its name back (index -1, as after a project load).
             Dim id As Double = Val(r.Cells(16).Value & "")
             Select Case n
-                Case 0 : glassID_Spectral00 = id
-                Case 1 : glassID_Spectral01 = id
-                Case 2 : glassID_Spectral02 = id
-                Case 3 : glassID_Spectral03 = id
+                Case 0 : glassID_Spectral00 = id : indexFabricant00 = -1
+                Case 1 : glassID_Spectral01 = id : indexFabricant01 = -1
+                Case 2 : glassID_Spectral02 = id : indexFabricant02 = -1
+                Case 3 : glassID_Spectral03 = id : indexFabricant03 = -1
             End Select
             ' The pane's button opens the curve only of a glass with spectral data (an id).
             frm.Controls.Find("btnSpectral" & s, True)(0).Enabled = id <> 0

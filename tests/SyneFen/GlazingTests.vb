@@ -35,6 +35,22 @@ Public Class GlazingTests
     End Sub
 
     <Fact>
+    Public Sub GlassPickedUnderAnotherMakerNamesThatMakerInItsPane()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        ' The chooser opened under Generique lists Generique alone; Solaverre is ticked there.
+        f.cboFabricant03.SelectedIndex = f.cboFabricant03.Items.IndexOf("Generique")
+        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+        Application.DoEvents()
+        choix.ControlVerre.chkRechercheVerre.First(Function(c) c.Text = "Solaverre").Checked = True
+        Profile.ChoisirVerre(choix.ControlVerre, "Teinte gris 6 mm")
+
+        Assert.Equal("Solaverre", f.cboFabricant03.Text)
+        Assert.Equal(SyneFen.Declarations.TradText081, f.txtComposition03.Text)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(w) TypeOf w Is SyneFen.frmChooseVerre)
+    End Sub
+
+    <Fact>
     Public Sub MixedGasChosenInTheGapComboOpensTheGasFillDialog()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
