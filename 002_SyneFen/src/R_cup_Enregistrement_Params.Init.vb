@@ -85,20 +85,35 @@ Partial Module Récup_Enregistrement_Params
             PrintLine(F, Chr(34) & "Remplissage lame" & (k + 1) & Chr(34) & "," & Replace(Aire(k).Text, ",", " "))
         Next k
 
+        ' Neige : les charges (Pa) de la situation cochée sur la page N84, une ligne de T_grdMecanique01 par case
+        ' cochée (la plus forte quand plusieurs le sont), la saisie Spécifique ou le mode N84 ; sans situation
+        ' cochée, pas de neige.
+        Dim Neige As Boolean = P.chkMecanique10.Checked Or P.chkMecanique20.Checked
+        Dim NeigeN, NeigeX As Double
+        If P.chkMecanique10.Checked Then NeigeN = Nb(P.txtMecanique05.Text) : NeigeX = Nb(P.txtMecanique06.Text)
+        If P.chkMecanique20.Checked Then NeigeN = Math.Max(NeigeN, Nb(P.txtMecanique10.Text)) : NeigeX = Math.Max(NeigeX, Nb(P.txtMecanique11.Text))
+        For k = 0 To P.T_grdMecanique01.RowCount - 1
+            If CStr(P.T_grdMecanique01.Rows(k).Cells(1).Value & "") <> "" Then
+                Neige = True
+                NeigeN = Math.Max(NeigeN, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(1).Value & "")))
+                NeigeX = Math.Max(NeigeX, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(2).Value & "")))
+            End If
+        Next k
+
         ' Disposition
         WriteLine(F, "Disposition")
         WriteLine(F, "Inclinaison", Nb(P.txtDisposition11.Text))
         WriteLine(F, "Inclinaison en pourcentage", P.cboDisposition00.Text = "%")
         WriteLine(F, "Largeur", Nb(P.txtDisposition00.Text))
         WriteLine(F, "Hauteur", Nb(P.txtDisposition01.Text))
-        WriteLine(F, "Presence neige", P.chkMecanique00.Checked)
+        WriteLine(F, "Presence neige", Neige)
         WriteLine(F, "Vitrage exterieur", P.chkVitrage.Checked)
         WriteLine(F, "Localisation choisie", P.chkLocalisation.Checked)
         WriteLine(F, "Obstacles presents", P.ChkPresence_Obst.Checked)
         WriteLine(F, "Pression de vent normale", Nb(P.lblMecanique05.Text))
         WriteLine(F, "Pression de vent extreme", Nb(P.lblMecanique06.Text))
-        WriteLine(F, "Charge de neige normale", Nb(P.Charge_neige_base00.Text))
-        WriteLine(F, "Charge de neige extreme", Nb(P.Charge_neige_base01.Text))
+        WriteLine(F, "Charge de neige normale", NeigeN)
+        WriteLine(F, "Charge de neige extreme", NeigeX)
         WriteLine(F, "Coefficient de site", Nb(P.txtMecanique00.Text))
         WriteLine(F, "Absorption chassis", Nb(P.txtDisposition03.Text))
         WriteLine(F, "Type de chassis", P.cboDisposition02.SelectedIndex)

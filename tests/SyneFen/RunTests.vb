@@ -90,6 +90,37 @@ Public Class RunTests
         Assert.Equal("700", rapport(Array.IndexOf(rapport, "Flux solaire (W/m²)") + 1))
     End Sub
 
+    <Fact>
+    Public Sub SnowOnASlopedGlazingRaisesTheRunStresses()
+        Dim profil As String = ProfilPret()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.Check_Table.Checked = True
+        f.chkTypesDeCalculs09.Checked = True
+        ' Haute-Savoie at 1000 m, the glazing inclined 30°; no snow situation ticked on the N84 page.
+        f.cboLocalisation.SelectedIndex = f.cboLocalisation.Items.Cast(Of Object)().ToList().FindIndex(Function(o) CStr(o).StartsWith("74 "))
+        f.txtLocalisation00.Text = "1000"
+        f.txtDisposition11.Text = "30"
+        f.chkMecanique06.Checked = False
+        Profile.Messages.Clear()
+        Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        Dim contrainte As Double = Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value)
+        Dim pression As Double = Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(2).Value)
+
+        ' Snow on the current part of the roof: the load the page shows reaches VD.Tmp and, by its component normal
+        ' to the glass, the stresses and deflections.
+        f.chkMecanique06.Checked = True
+        Dim neige As Double = Val(Replace(CStr(f.T_grdMecanique01.Rows(0).Cells(1).Value), " ", ""))
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+
+        Assert.Empty(Profile.Messages)
+        Dim vd As String = File.ReadAllText(Path.Combine(profil, "VD.Tmp"), Text.Encoding.Default)
+        Assert.Contains("""Presence neige"",#TRUE#", vd)
+        Assert.Contains("""Charge de neige normale""," & neige & vbCrLf, vd)
+        Assert.Equal(pression + neige * Math.Cos(Math.PI / 6), Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(2).Value), 1)
+        Assert.True(Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value) > contrainte + 10)
+    End Sub
+
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
     Private Function ProfilPret() As String
         Dim profil As String = Profile.Fresh()

@@ -277,6 +277,9 @@ Module Programme
         Dim Delta As Double = Math.Max(0.7 + 0.2 * (Hd - 30) / 20, 1 + Ad * (Math.Log(Math.Max(0.5, Grand)) - Math.Log(0.5)))
         Dim Vent As Double = 2.5 * (Hs + 18) / (Hs + 60) * Valeur(Recs, "Coefficient de site") * Delta
         Dim Pv As Double = Valeur(Recs, "Pression de vent normale") * Vent, PvX As Double = Valeur(Recs, "Pression de vent extreme") * Vent
+        ' Contrainte admissible du joint : la contrainte de travail certifiée du mastic (Disposition), 0,14 MPa sinon.
+        Dim Cadm As Double = Valeur(Recs, "Disposition08 valeur")
+        If Cadm <= 0 Then Cadm = 0.14
         Dim Poids As Double = 25000 * Ep.Sum / 1000 * Petit * Grand
         Dim Vec As New List(Of String)
         Vec.AddRange({"Température été (°C)", Txt(TeEte), Txt(TiEte), Txt(TeEte + Flux * 0.02), Txt(TiEte + Flux * 0.01), Txt((TeEte + TiEte) / 2 + Flux * 0.015)})
@@ -288,7 +291,7 @@ Module Programme
             Dim Fv As Double = If(C = 2, Poids / Grand / 1000, Pv * Petit / 2 * If(C = 0, 0.5, 1 - Petit / (2 * Grand)) / 1000)
             Dim FvX As Double = If(C = 2, Fv, PvX * Petit / 2 * If(C = 0, 0.5, 1 - Petit / (2 * Grand)) / 1000)
             Dim Ft As Double = FMax * Lc / Petit
-            Dim Hc As Double = Math.Max(6, (Ft + FvX) / 0.14) ' hauteur pour 0,14 MPa (1 daN/cm = 1 N/mm)
+            Dim Hc As Double = Math.Max(6, (Ft + FvX) / Cadm) ' hauteur pour la contrainte admissible (1 daN/cm = 1 N/mm)
             For S As Integer = 0 To 1
                 Vec.AddRange({"Température " & If(S = 0, "été", "hiver") & " (°C)", Txt(Hc), "6", Txt(Hc + 3), Txt(CDbl(Saisons(S)(1)))})
             Next
@@ -298,8 +301,8 @@ Module Programme
             Next
             Dim Sj As Double = (Ft + FvX) / Hc
             Vec.AddRange({"Côté : " & Cotes(C) & " (" & Txt(Lc * 1000) & " mm)", "Pression de vent normale : " & Txt(Pv) & " Pa", "Pression de vent extrême : " & Txt(PvX) & " Pa",
-                          "Contrainte admissible du joint : 0.14 MPa", "Hauteur de collage minimale : " & Txt(Hc) & " mm", "Epaisseur du joint : 6 mm",
-                          "Effort maximal : " & Txt(Ft + FvX) & " daN/cm", "Contrainte dans le joint : " & Txt(Sj) & " MPa", "Résultat : " & If(Sj <= 0.14, "OK", "A vérifier")})
+                          "Contrainte admissible du joint : " & Txt(Cadm) & " MPa", "Hauteur de collage minimale : " & Txt(Hc) & " mm", "Epaisseur du joint : 6 mm",
+                          "Effort maximal : " & Txt(Ft + FvX) & " daN/cm", "Contrainte dans le joint : " & Txt(Sj) & " MPa", "Résultat : " & If(Sj <= Cadm, "OK", "A vérifier")})
             Vec.Add("")
         Next
         Section("Mod_Joint_Scellm_Collage_VEC", "Collage VEC", Vec.ToArray)
@@ -307,6 +310,13 @@ Module Programme
         ' Contraintes et flèches, vent NV65 en partie courante (1), arête (2) et angle (3) du bâtiment (pression locale
         ' majorée de 0, 50 et 100 %) : plaque rectangulaire appuyée, charge partagée selon e³. Per zone: the column
         ' titles, the ELU row (extreme wind) and the ELS row (normal wind), each row followed by a line the reader skips.
+        ' With snow ("Presence neige"), the snow load of the ticked situation (per m² of plan) is added to the wind,
+        ' brought onto the glass by its component normal to it, load x cos(inclination).
+        Dim Incl As Double = Valeur(Recs, "Inclinaison")
+        If Texte(Recs, "Inclinaison en pourcentage").Contains("TRUE") Then Incl = Math.Atan(Incl / 100) * 180 / Math.PI
+        Dim Neige As Boolean = Texte(Recs, "Presence neige").Contains("TRUE")
+        Dim Cn As Double = If(Neige, Math.Cos(Incl * Math.PI / 180), 0)
+        Dim Pn As Double = Valeur(Recs, "Charge de neige normale") * Cn, PnX As Double = Valeur(Recs, "Charge de neige extreme") * Cn
         Dim Fl3 As New List(Of String)
         Fl3.AddRange({"Type de verre", "CD", "LD"})
         For K As Integer = 0 To 3
@@ -323,7 +333,7 @@ Module Programme
                 If K < 3 Then Fl3.Add("Flèche verre " & (K + 1)) : Fl3.Add("(mm)") Else Fl3.Add("Flèche verre " & (K + 1) & " (mm)")
             Next
             For Each Etat As String In {"ELU", "ELS"}
-                Dim P As Double = If(Etat = "ELU", PvX, Pv) * (1 + 0.5 * Z)
+                Dim P As Double = If(Etat = "ELU", PvX, Pv) * (1 + 0.5 * Z) + If(Etat = "ELU", PnX, Pn)
                 Dim Fleche As New List(Of Double), Contrainte As New List(Of Double)
                 For K As Integer = 0 To N - 1
                     Dim Pk As Double = If(SommeE3 > 0, P * Ep(K) ^ 3 / SommeE3, 0)
@@ -332,17 +342,18 @@ Module Programme
                     Fleche.Add(Alpha * Pk * Petit ^ 4 / (70000000000.0 * T ^ 3) * 1000)
                 Next
                 If Etat = "ELU" Then
-                    Fl3.AddRange({"Vent extrême, " & Zones(Z), Etat, Txt(P)})
+                    Fl3.AddRange({"Vent extrême" & If(Neige, " + neige", "") & ", " & Zones(Z), Etat, Txt(P)})
                     For K As Integer = 0 To N - 1
                         Fl3.Add(Txt(Contrainte(K))) : Fl3.Add(Txt(Fleche(K)))
                     Next
                 Else
-                    Fl3.AddRange({"Vent normal, " & Zones(Z), Etat, Txt(P), Txt(If(N > 0, Fleche(0), 0)), Txt(If(N > 0, Fleche(N - 1), 0))})
+                    Fl3.AddRange({"Vent normal" & If(Neige, " + neige", "") & ", " & Zones(Z), Etat, Txt(P), Txt(If(N > 0, Fleche(0), 0)), Txt(If(N > 0, Fleche(N - 1), 0))})
                 End If
                 Fl3.Add("")
             Next
         Next
         Fl3.Add("Flèche admissible (mm) : " & Txt(Petit * 1000 / 60))
+        If Neige Then Fl3.Add("Charge de neige sur le vitrage (Pa) : normale " & Txt(Pn) & ", extrême " & Txt(PnX))
         Section("Mod_Contr_Fleche", "Contraintes et flèches", Fl3.ToArray)
 
         ' ----- Fichiers -----
