@@ -119,6 +119,12 @@ Public Class RunTests
         Assert.Contains("""Charge de neige normale""," & neige & vbCrLf, vd)
         Assert.Equal(pression + neige * Math.Cos(Math.PI / 6), Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(2).Value), 1)
         Assert.True(Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value) > contrainte + 10)
+
+        ' Upright, the ticked row's loads (factor 1.5 - 0.02 x 90) fall below 0: no snow, the wind alone.
+        f.txtDisposition11.Text = "90"
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        Assert.Contains("""Presence neige"",#FALSE#", File.ReadAllText(Path.Combine(profil, "VD.Tmp"), Text.Encoding.Default))
+        Assert.StartsWith("Vent extrême, ", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
     End Sub
 
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
