@@ -73,19 +73,20 @@ Partial Public Class frmXPP50
     End Sub
 
     Private Sub cboGaz_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz00.MouseClick, cboGaz01.MouseClick, cboGaz02.MouseClick, cboGaz00.MouseDown, cboGaz01.MouseDown, cboGaz02.MouseDown
-        If sender Is cboGaz00 Then flagGaz00_XPP50 = True
-        If sender Is cboGaz01 Then flagGaz01_XPP50 = True
-        If sender Is cboGaz02 Then flagGaz02_XPP50 = True
+        If sender Is cboGaz00 Then flagGaz00_XPP50 = True : Index_cboGaz00 = cboGaz00.SelectedIndex
+        If sender Is cboGaz01 Then flagGaz01_XPP50 = True : Index_cboGaz01 = cboGaz01.SelectedIndex
+        If sender Is cboGaz02 Then flagGaz02_XPP50 = True : Index_cboGaz02 = cboGaz02.SelectedIndex
     End Sub
 
     ''' <summary>
     ''' Gap gas, as cboGaz01_SelectedIndexChanged of the main window: 0 air, 1 opens the gas-fill
     ''' dialog, 2 opens the ventilated-gap dialog (one ventilated gap only). The dialogs open only
-    ''' after a click on the combo, and read the gap from Tag, A_index and Index_Lame_Ventile_XPP50.
+    ''' when a click on the combo changes its gas, and read the gap from Tag, A_index and
+    ''' Index_Lame_Ventile_XPP50.
     ''' </summary>
     Private Sub cboGaz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboGaz00.SelectedIndexChanged, cboGaz01.SelectedIndexChanged, cboGaz02.SelectedIndexChanged
         Dim Gaz() As ComboBox = {cboGaz00, cboGaz01, cboGaz02}
-        Dim Flag() As Boolean = {flagGaz00_XPP50, flagGaz01_XPP50, flagGaz02_XPP50}
+        Dim Flag() As Boolean = {flagGaz00_XPP50 And cboGaz00.SelectedIndex <> Index_cboGaz00, flagGaz01_XPP50 And cboGaz01.SelectedIndex <> Index_cboGaz01, flagGaz02_XPP50 And cboGaz02.SelectedIndex <> Index_cboGaz02}
         Dim Aire() As Label = {lblPourcentageDAire00, lblPourcentageDAire01, lblPourcentageDAire02}
         Dim n As Short = Array.IndexOf(Gaz, sender)
 
