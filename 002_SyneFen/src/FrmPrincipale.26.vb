@@ -50,7 +50,7 @@ Partial Public Class FrmPrincipale
 			Case 1
 				tagIndex = 1
 				frmRemplissageLameDAir.Tag = tagIndex
-				If flagGaz01 = True Then frmRemplissageLameDAir.Show()
+				If flagGaz01 = True And cboGaz01.SelectedIndex <> IndexPresse_cboGaz01 Then frmRemplissageLameDAir.Show()
 				Index_cboGaz01 = 1
 			Case 2
 				' A ventilated cavity (index 2) is accepted only if no other gap already uses it.
@@ -61,7 +61,7 @@ Partial Public Class FrmPrincipale
 						cboGaz00.SelectedIndex = 0
 						Index_cboGaz00 = 0
 					End If
-					If flagGaz01 = True Then frmLameDAireVentile.Show()
+					If flagGaz01 = True And cboGaz01.SelectedIndex <> IndexPresse_cboGaz01 Then frmLameDAireVentile.Show()
 					frmLameDAireVentile.Tag = 1
 					Index_Lame_Ventile = 1
 					Index_cboGaz01 = 2
@@ -122,7 +122,7 @@ Partial Public Class FrmPrincipale
 			Case 1
 				tagIndex = 2
 				frmRemplissageLameDAir.Tag = tagIndex
-				If flagGaz02 = True Then frmRemplissageLameDAir.Show()
+				If flagGaz02 = True And cboGaz02.SelectedIndex <> IndexPresse_cboGaz02 Then frmRemplissageLameDAir.Show()
 				Index_cboGaz02 = 1
 			Case 2
 				' Same rule for this gap. If cboGaz00 and cboGaz01 are both hidden, any index 2
@@ -136,7 +136,7 @@ Partial Public Class FrmPrincipale
 						cboGaz01.SelectedIndex = 0
 						Index_cboGaz01 = 0
 					End If
-					If flagGaz02 = True Then frmLameDAireVentile.Show()
+					If flagGaz02 = True And cboGaz02.SelectedIndex <> IndexPresse_cboGaz02 Then frmLameDAireVentile.Show()
 					frmLameDAireVentile.Tag = 2
 					Index_Lame_Ventile = 2
 					Index_cboGaz02 = 2
@@ -194,11 +194,11 @@ Partial Public Class FrmPrincipale
 			Case 1
 				tagIndex = 0
 				frmRemplissageLameDAir.Tag = tagIndex
-				If flagGaz00 = True Then frmRemplissageLameDAir.Show()
+				If flagGaz00 = True And cboGaz00.SelectedIndex <> IndexPresse_cboGaz00 Then frmRemplissageLameDAir.Show()
 				Index_cboGaz00 = 1
 			Case 2
 				If cboGaz01.SelectedIndex <> 2 And cboGaz02.SelectedIndex <> 2 Then
-					If flagGaz00 = True Then frmLameDAireVentile.Show()
+					If flagGaz00 = True And cboGaz00.SelectedIndex <> IndexPresse_cboGaz00 Then frmLameDAireVentile.Show()
 					frmLameDAireVentile.Tag = 0
 					Index_Lame_Ventile = 0
 					Index_cboGaz00 = 2

@@ -193,16 +193,22 @@ Partial Public Class FrmPrincipale
         FrmSpectra.Show()
     End Sub
 
+    ' Each gas list's index when pressed: reopened after an Escape it raises SelectedIndexChanged, index unchanged; its dialog opens only on a change.
+    Private IndexPresse_cboGaz02, IndexPresse_cboGaz01, IndexPresse_cboGaz00 As Short
+
     Private Sub cboGaz02_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz02.MouseClick, cboGaz02.MouseDown
         flagGaz02 = True
+        IndexPresse_cboGaz02 = cboGaz02.SelectedIndex
     End Sub
 
     Private Sub cboGaz01_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz01.MouseClick, cboGaz01.MouseDown
         flagGaz01 = True
+        IndexPresse_cboGaz01 = cboGaz01.SelectedIndex
     End Sub
 
     Private Sub cboGaz00_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cboGaz00.MouseClick, cboGaz00.MouseDown
         flagGaz00 = True
+        IndexPresse_cboGaz00 = cboGaz00.SelectedIndex
     End Sub
 
     ''' <summary>
