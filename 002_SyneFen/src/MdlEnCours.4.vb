@@ -131,8 +131,9 @@ Partial Module MdlEnCours
             F.cboLocalisation.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboLocalisation.SelectedIndex", F.cboLocalisation.SelectedIndex)
             F.cboStore06.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore06.SelectedIndex", F.cboStore06.SelectedIndex)
             F.cboStore05.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore05.SelectedIndex", F.cboStore05.SelectedIndex)
-            F.cboStore03.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore03.SelectedIndex", F.cboStore03.SelectedIndex)
+            ' The blind type before the blind: its handler fills cboStore03's list, which the saved index points into.
             F.cboStore02.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore02.SelectedIndex ", F.cboStore02.SelectedIndex)
+            F.cboStore03.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore03.SelectedIndex", F.cboStore03.SelectedIndex)
             F.cboStore04.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore04.SelectedIndex", F.cboStore04.SelectedIndex)
             F.cboStore01.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore01.SelectedIndex", F.cboStore01.SelectedIndex)
             F.cboStore00.SelectedIndex = ReadIniFile1(Filename, "FrmPrincipale", "cboStore00.SelectedIndex", F.cboStore00.SelectedIndex)

@@ -132,6 +132,33 @@ Public Class FormsTests
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.chkStore00.Checked = True
         f.cboStore02.SelectedIndex = 0
+
+        ChoisirTexSol(f)
+
+        Assert.Equal("Screen 5% gris", f.txtStore04.Text)
+        Assert.Empty(Profile.Messages)
+    End Sub
+
+    ' Nouveau leaves the blind type to the user: Toile picked first in the new project shows in its box, and the
+    ' catalogue fabric keeps its own values (not the venetian formula's).
+    <Fact>
+    Public Sub FabricPickedFirstInANewProjectKeepsTheCatalogueValues()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboStore02.SelectedIndex = 1
+        Profile.Handler(f, "mnuNouveau_Click", f.mnuNouveau)
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 0
+        Assert.Equal(SyneFen.Declarations.TradText180, f.cboStore02.Text)
+
+        ChoisirTexSol(f)
+
+        Assert.Equal({"10", "25", "65", "88", "25", "65", "88"}, f.T_grdCarEnerg_Store.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(g) CStr(g.Value)).ToArray())
+        Assert.Equal({"7", "20", "73", "20", "73"}, f.T_grdCarLum_Store.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(g) CStr(g.Value)).ToArray())
+    End Sub
+
+    ' Picks TexSol in the blind's maker list, then its "Screen 5% gris" in the chooser that opens, and presses its OK.
+    Private Sub ChoisirTexSol(ByVal f As SyneFen.FrmPrincipale)
         f.cboStore03.SelectedItem = "TexSol"
         Dim c As SyneFen.frmChooseStore = SyneFen.My.MyProject.Forms.frmChooseStore
         Assert.True(c.Visible)
@@ -139,12 +166,8 @@ Public Class FormsTests
         Dim grille As DataGridView = c.ControlStore.T_grdBaseStore
         grille.CurrentCell = grille.Rows(1).Cells(3)
         Appel(c.ControlStore, "T_grdBaseStore_CellClick", grille, New DataGridViewCellEventArgs(3, 1))
-
         Profile.Handler(c.ControlStore, "cmdOkRecherche_Click", c.ControlStore.cmdOkRecherche)
-
         Assert.False(c.Visible)
-        Assert.Equal("Screen 5% gris", f.txtStore04.Text)
-        Assert.Empty(Profile.Messages)
     End Sub
 
     ' Runs a handler whose event passes its own arguments (mouse, grid cell), also one a base class holds.
