@@ -88,16 +88,12 @@ Partial Module Récup_Enregistrement_Params
         ' Neige : les charges (Pa) de la situation cochée sur la page N84, une ligne de T_grdMecanique01 par case
         ' cochée (la plus forte quand plusieurs le sont), la saisie Spécifique ou le mode N84 ; sans situation
         ' cochée, ou dont la charge n'est pas positive (vitrage vertical), pas de neige.
-        Dim Neige As Boolean = P.chkMecanique10.Checked Or P.chkMecanique20.Checked
         Dim NeigeN, NeigeX As Double
         If P.chkMecanique10.Checked Then NeigeN = Nb(P.txtMecanique05.Text) : NeigeX = Nb(P.txtMecanique06.Text)
         If P.chkMecanique20.Checked Then NeigeN = Math.Max(NeigeN, Nb(P.txtMecanique10.Text)) : NeigeX = Math.Max(NeigeX, Nb(P.txtMecanique11.Text))
         For k = 0 To P.T_grdMecanique01.RowCount - 1
-            If CStr(P.T_grdMecanique01.Rows(k).Cells(1).Value & "") <> "" Then
-                Neige = True
-                NeigeN = Math.Max(NeigeN, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(1).Value & "")))
-                NeigeX = Math.Max(NeigeX, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(2).Value & "")))
-            End If
+            NeigeN = Math.Max(NeigeN, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(1).Value & "")))
+            NeigeX = Math.Max(NeigeX, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(2).Value & "")))
         Next k
 
         ' Disposition
@@ -106,7 +102,7 @@ Partial Module Récup_Enregistrement_Params
         WriteLine(F, "Inclinaison en pourcentage", P.cboDisposition00.Text = "%")
         WriteLine(F, "Largeur", Nb(P.txtDisposition00.Text))
         WriteLine(F, "Hauteur", Nb(P.txtDisposition01.Text))
-        WriteLine(F, "Presence neige", Neige And (NeigeN > 0 Or NeigeX > 0))
+        WriteLine(F, "Presence neige", NeigeN > 0 Or NeigeX > 0)
         WriteLine(F, "Vitrage exterieur", P.chkVitrage.Checked)
         WriteLine(F, "Localisation choisie", P.chkLocalisation.Checked)
         WriteLine(F, "Obstacles presents", P.ChkPresence_Obst.Checked)
