@@ -294,6 +294,8 @@ Partial Public Class FrmPrincipale
             Check_ShowTab.Show_Tab_Table()
         End If
         Controle_saisie()
+        ' Ticked, it brings the ticked situations up to the current site and slope, as a change of altitude does.
+        If chkTypesDeCalculs09.Checked Then txtLocalisation00_TextChanged(txtLocalisation00, New System.EventArgs())
         Check_Visible.Check_Table_Visible()
 
         nFlagDarw_CompositionVitrage = True

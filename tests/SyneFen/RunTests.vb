@@ -95,14 +95,19 @@ Public Class RunTests
         Dim profil As String = ProfilPret()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.Check_Table.Checked = True
-        f.chkTypesDeCalculs09.Checked = True
-        ' Haute-Savoie at 1000 m, the glazing inclined 30°; no snow situation ticked on the N84 page.
+        ' Haute-Savoie at 1000 m, the glazing inclined 30°, then Contraintes ticked last as a click does: the ticked
+        ' Partie courante row follows the site and the slope, so the run gives the stress it gives below.
         f.cboLocalisation.SelectedIndex = f.cboLocalisation.Items.Cast(Of Object)().ToList().FindIndex(Function(o) CStr(o).StartsWith("74 "))
         f.txtLocalisation00.Text = "1000"
         f.txtDisposition11.Text = "30"
-        f.chkMecanique06.Checked = False
         Profile.Messages.Clear()
+        f.chkTypesDeCalculs09.Checked = True
+        Profile.Handler(f, "chkTypesDeCalculs09_Click", f.chkTypesDeCalculs09)
         Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        Dim dernier As Double = Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value)
+        ' No snow situation ticked on the N84 page.
+        f.chkMecanique06.Checked = False
         Profile.Handler(f, "Button_Run_Click", f.Button_Run)
         Dim contrainte As Double = Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value)
         Dim pression As Double = Val(f.Data_ContraintesetflechesVN11.Rows(0).Cells(2).Value)
@@ -114,6 +119,7 @@ Public Class RunTests
         Profile.Handler(f, "Button_Run_Click", f.Button_Run)
 
         Assert.Empty(Profile.Messages)
+        Assert.Equal(dernier, Val(f.Data_ContraintesetflechesVN10.Rows(0).Cells(3).Value))
         Dim vd As String = File.ReadAllText(Path.Combine(profil, "VD.Tmp"), Text.Encoding.Default)
         Assert.Contains("""Presence neige"",#TRUE#", vd)
         Assert.Contains("""Charge de neige normale""," & neige & vbCrLf, vd)
