@@ -87,7 +87,8 @@ Partial Module Récup_Enregistrement_Params
 
         ' Neige : les charges (Pa) de la situation cochée sur la page N84, une ligne de T_grdMecanique01 par case
         ' cochée (la plus forte quand plusieurs le sont), la saisie Spécifique ou le mode N84 ; sans situation
-        ' cochée, ou dont la charge n'est pas positive (vitrage vertical), pas de neige.
+        ' cochée, ou dont la charge n'est pas positive, pas de neige, ni au-dessus de 60° (Inclinaison_projet),
+        ' où les pages Neige et Situation sont cachées et désactivées.
         Dim NeigeN, NeigeX As Double
         If P.chkMecanique10.Checked Then NeigeN = Nb(P.txtMecanique05.Text) : NeigeX = Nb(P.txtMecanique06.Text)
         If P.chkMecanique20.Checked Then NeigeN = Math.Max(NeigeN, Nb(P.txtMecanique10.Text)) : NeigeX = Math.Max(NeigeX, Nb(P.txtMecanique11.Text))
@@ -95,6 +96,7 @@ Partial Module Récup_Enregistrement_Params
             NeigeN = Math.Max(NeigeN, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(1).Value & "")))
             NeigeX = Math.Max(NeigeX, Nb(CStr(P.T_grdMecanique01.Rows(k).Cells(2).Value & "")))
         Next k
+        If Inclinaison_projet > 60 Then NeigeN = 0 : NeigeX = 0
 
         ' Disposition
         WriteLine(F, "Disposition")

@@ -125,6 +125,13 @@ Public Class RunTests
         Profile.Handler(f, "Button_Run_Click", f.Button_Run)
         Assert.Contains("""Presence neige"",#FALSE#", File.ReadAllText(Path.Combine(profil, "VD.Tmp"), Text.Encoding.Default))
         Assert.StartsWith("Vent extrême, ", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
+
+        ' At 70° the row's loads are still above 0, but above 60° the snow and situation pages are hidden and
+        ' disabled: no snow either.
+        f.txtDisposition11.Text = "70"
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        Assert.Contains("""Presence neige"",#FALSE#", File.ReadAllText(Path.Combine(profil, "VD.Tmp"), Text.Encoding.Default))
+        Assert.DoesNotContain("neige", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
     End Sub
 
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
