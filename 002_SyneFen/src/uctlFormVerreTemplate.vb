@@ -37,6 +37,9 @@ Public Class uctlFormVerreTemplate
     End Property
 
     Private Sub uctlFormVerreTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Captions in the chosen language, as the forms do on Load, before the caller's own texts.
+        ' LoadTanslation writes to frmChooseVerre, so the control of any other form is left alone.
+        If Not DesignMode And TypeOf ParentForm Is frmChooseVerre Then LoadTanslation(Me, culture)
         ' Some callers set Tag or the options just after Show, so the lists are filled once
         ' their code has run.
         If Not DesignMode Then Me.BeginInvoke(New MethodInvoker(AddressOf Charger))

@@ -17,6 +17,20 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
+    Public Sub EnglishGlassChooserOpensInEnglish()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
+
+        f.cboFabricant03.SelectedIndex = 2
+        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+
+        Assert.Equal("Search for a glass in the database", choix.ControlVerre.fraRechercheVerre.Text)
+        Assert.Equal("&Cancel", choix.ControlVerre.cmdRechercheVerreAnnuler.Text)
+        choix.Close()
+    End Sub
+
+    <Fact>
     Public Sub EnglishMenuKeepsTheLoadedMaker()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
