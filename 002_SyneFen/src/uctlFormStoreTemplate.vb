@@ -26,8 +26,9 @@ Public Class uctlFormStoreTemplate
 
     Private Sub uctlFormStoreTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The callers set Tag and Flag_Spectral just after Show, so the lists are filled once
-        ' their code has run.
-        If Not DesignMode Then Me.BeginInvoke(New MethodInvoker(AddressOf Charger))
+        ' their code has run. Each showing is a new chooser (the callers close it first), so its
+        ' captions are translated here, within Show: the title the callers set after it stays.
+        If Not DesignMode Then LoadTanslation(Me, culture) : Me.BeginInvoke(New MethodInvoker(AddressOf Charger))
     End Sub
 
     Private Function Fichier() As String

@@ -28,4 +28,22 @@ Public Class LanguageTests
         Assert.Equal("Generique", f.cboFabricant02.Text)
     End Sub
 
+    ' The blind chooser is a new window at each opening (the main window closes it first), so it translates itself as it opens.
+    <Fact>
+    Public Sub EnglishBlindChooserOpensInEnglish()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 0
+
+        f.cboStore03.SelectedItem = "TexSol"
+        Dim c As SyneFen.frmChooseStore = SyneFen.My.MyProject.Forms.frmChooseStore
+        Application.DoEvents()
+
+        Assert.Equal("All ranges", c.ControlStore.chkRechercheStore00.Text)
+        Assert.Equal("&Cancel", c.ControlStore.cmdRechercheStoreAnnuler.Text)
+        c.Close()
+    End Sub
+
 End Class
