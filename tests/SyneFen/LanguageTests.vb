@@ -17,20 +17,6 @@ Public Class LanguageTests
     End Sub
 
     <Fact>
-    Public Sub EnglishGlassChooserOpensInEnglish()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
-
-        f.cboFabricant03.SelectedIndex = 2
-        Dim choix As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
-
-        Assert.Equal("Search for a glass in the database", choix.ControlVerre.fraRechercheVerre.Text)
-        Assert.Equal("&Cancel", choix.ControlVerre.cmdRechercheVerreAnnuler.Text)
-        choix.Close()
-    End Sub
-
-    <Fact>
     Public Sub EnglishMenuKeepsTheLoadedMaker()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
@@ -42,22 +28,28 @@ Public Class LanguageTests
         Assert.Equal("Generique", f.cboFabricant02.Text)
     End Sub
 
-    ' The blind chooser is a new window at each opening (the main window closes it first), so it translates itself as it opens.
+    ' The glass and blind choosers are new windows at each opening (the main window closes them first), so they
+    ' translate themselves as they open.
     <Fact>
-    Public Sub EnglishBlindChooserOpensInEnglish()
+    Public Sub EnglishChoosersOpenInEnglish()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
+
+        f.cboFabricant03.SelectedIndex = 2
+        Dim verre As SyneFen.frmChooseVerre = SyneFen.My.MyProject.Forms.frmChooseVerre
+        Assert.Equal("Search for a glass in the database", verre.ControlVerre.fraRechercheVerre.Text)
+        Assert.Equal("&Cancel", verre.ControlVerre.cmdRechercheVerreAnnuler.Text)
+        verre.Close()
+
         f.chkStore00.Checked = True
         f.cboStore02.SelectedIndex = 0
-
         f.cboStore03.SelectedItem = "TexSol"
-        Dim c As SyneFen.frmChooseStore = SyneFen.My.MyProject.Forms.frmChooseStore
+        Dim store As SyneFen.frmChooseStore = SyneFen.My.MyProject.Forms.frmChooseStore
         Application.DoEvents()
-
-        Assert.Equal("All ranges", c.ControlStore.chkRechercheStore00.Text)
-        Assert.Equal("&Cancel", c.ControlStore.cmdRechercheStoreAnnuler.Text)
-        c.Close()
+        Assert.Equal("All ranges", store.ControlStore.chkRechercheStore00.Text)
+        Assert.Equal("&Cancel", store.ControlStore.cmdRechercheStoreAnnuler.Text)
+        store.Close()
     End Sub
 
 End Class
