@@ -275,6 +275,16 @@ Partial Module MdlTranduction
         VB6.SetItemString(FrmPrincipale.cboStore02, 0, TradText180)
         VB6.SetItemString(FrmPrincipale.cboStore02, 1, TradText181)
 
+        ' The maker list opens with manual entry and the user base (addValueStore). A maker written over
+        ' the choice (user base, typed) is written back; a choice shown as it is takes the new language.
+        If FrmPrincipale.cboStore03.Items.Count > 1 Then
+            longueurText = FrmPrincipale.cboStore03.Text
+            If longueurText = FrmPrincipale.cboStore03.SelectedItem Then longueurText = ""
+            VB6.SetItemString(FrmPrincipale.cboStore03, 0, TradText009)
+            VB6.SetItemString(FrmPrincipale.cboStore03, 1, TradText010)
+            If longueurText <> "" And FrmPrincipale.cboStore03.Text <> longueurText Then FrmPrincipale.cboStore03.Text = longueurText
+        End If
+
         VB6.SetItemString(FrmPrincipale.cboStore04, 0, TradText102)
         VB6.SetItemString(FrmPrincipale.cboStore04, 1, TradText103)
 

@@ -16,16 +16,27 @@ Public Class LanguageTests
         Assert.Equal("Anglais", SyneFen.ReadWriteINI.INIRead1(Path.Combine(profil, "Init", "Coordonnees.INI"), "LANGUE", "LangueUtilisee", ""))
     End Sub
 
+    ' The glass makers and the blind maker stay; the blind list's manual entry then reads English and opens the
+    ' manual form (in English), not the chooser.
     <Fact>
     Public Sub EnglishMenuKeepsTheLoadedMaker()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         Assert.Equal("Generique", f.cboFabricant03.Text)
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 0
+        f.cboStore03.SelectedItem = "TexSol"
+        SyneFen.My.MyProject.Forms.frmChooseStore.Close()
 
         f.mnuLangueAnglais_Click(f.mnuLangueAnglais, EventArgs.Empty)
 
         Assert.Equal("Generique", f.cboFabricant03.Text)
         Assert.Equal("Generique", f.cboFabricant02.Text)
+        Assert.Equal("TexSol", f.cboStore03.Text)
+        Assert.Equal({"Manual input", "User database"}, {f.cboStore03.Items(0), f.cboStore03.Items(1)})
+        f.cboStore03.SelectedIndex = 0
+        Assert.Equal({"frmSaisieDuStoreToile"}, Application.OpenForms.Cast(Of Form)().Select(Function(w) w.Name).Where(Function(n) n.Contains("Store")))
+        Assert.Equal("Fabric blind characteristics", SyneFen.My.MyProject.Forms.frmSaisieDuStoreToile.fraSaisieDuStore01.Text)
     End Sub
 
     ' The glass and blind choosers are new windows at each opening (the main window closes them first), so they
