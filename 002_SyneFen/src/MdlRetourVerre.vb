@@ -71,8 +71,9 @@ Module MdlRetourVerre
         Dim i As Integer
         Dim s As String = "0" & n
         frm.Controls.Find("lblTypeRech" & s, True)(0).Text = typeRech
-        frm.Controls.Find("cboFabricant" & s, True)(0).Text = ""
-        CType(frm.Controls.Find("cboFabricant" & s, True)(0), ComboBox).SelectedText = r.Cells(1).Value & ""
+        Dim fabricant As ComboBox = frm.Controls.Find("cboFabricant" & s, True)(0)
+        fabricant.Text = ""
+        fabricant.SelectedText = r.Cells(1).Value & ""
         frm.Controls.Find("lblEpaisseurDeVerre" & s, True)(0).Text = r.Cells(3).Value & ""
         ' The designation comes after the thickness: its TextChanged rebuilds the header from both.
         frm.Controls.Find("lblDesignation" & s, True)(0).Text = r.Cells(2).Value & ""
