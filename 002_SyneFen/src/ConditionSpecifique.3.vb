@@ -61,6 +61,8 @@ Module ConditionSpecifique
             Next
             FileClose(NumeroFichier)
         Catch Exp As System.Exception
+            FileClose(NumeroFichier)
+            Throw
         End Try
 
     End Sub
@@ -198,6 +200,7 @@ Module ConditionSpecifique
             ' Closing here releases the file number when an exception stops the loop, including
             ' the out-of-range label index.
             FileClose(NumeroFichier)
+            Throw
         End Try
     End Sub
 
