@@ -78,6 +78,7 @@ Partial Module ConditionSpecifique
             FileClose(Monfichier)
 
         Catch ex As Exception
+            If Monfichier <> 0 Then FileClose(Monfichier)
         End Try
     End Function
 
