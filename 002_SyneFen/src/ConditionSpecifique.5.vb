@@ -442,7 +442,7 @@ Partial Module ConditionSpecifique
                 ''''''''''''''
                 FrmPrincipale.T_MSFlexGridCondition.Rows(73).Cells(3).Value = "353"
                 FrmPrincipale.T_MSFlexGridCondition.Rows(74).Cells(3).Value = "621"
-                FrmPrincipale.T_MSFlexGridCondition.Rows(75).Cells(3).Value = "375"
+                FrmPrincipale.T_MSFlexGridCondition.Rows(75).Cells(3).Value = "353"
                 FrmPrincipale.T_MSFlexGridCondition.Rows(76).Cells(3).Value = "80"
 
                 ''''''''''''''
