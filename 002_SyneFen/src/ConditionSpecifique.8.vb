@@ -35,12 +35,14 @@ Partial Module ConditionSpecifique
 
 		sqliteConnect.ConnectionString = "Data Source=" & strDatabasePath & ";"
 		sqliteConnect.Open()
+		Try
 		sqliteCommand = sqliteConnect.CreateCommand
 
 		sqliteCommand.CommandText = "SELECT id_location FROM tblDepartment WHERE id=" & _
 									index.ToString
 		' When no department row matches, the empty scalar converts to 0.
 		idLocation = sqliteCommand.ExecuteScalar
+		sqliteCommand.Dispose()
 
 		sqliteCommand = sqliteConnect.CreateCommand
 		sqliteCommand.CommandText = "SELECT * FROM tblLocation WHERE id=" & idLocation
@@ -55,6 +57,8 @@ Partial Module ConditionSpecifique
             frmSelectValue.txtLatitude.Tag = sqliteDatareader(10)
             frmSelectValue.txtLongitude.Tag = sqliteDatareader(11)
 		Loop
+		sqliteDatareader.Close()
+		sqliteCommand.Dispose()
 		sqliteCommand = sqliteConnect.CreateCommand
 
         sqliteCommand.CommandText = "SELECT * FROM tblData WHERE city=@city And Country=@country"
@@ -85,9 +89,12 @@ Partial Module ConditionSpecifique
                 Next
             End If
         Loop
+        sqliteDatareader.Close()
 		sqliteCommand.Dispose()
 
+		Finally
 		sqliteConnect.Close()
+		End Try
 
 		frmSelectValue.countryCity = strCountry
 
