@@ -26,6 +26,7 @@ Public Class Crypto
             retour = encoder.GetString(TripleDES.CreateDecryptor().TransformFinalBlock(Buffer, 0, Buffer.Length))
 
         Catch ex As Exception
+            Throw
         End Try
         Return retour
     End Function
