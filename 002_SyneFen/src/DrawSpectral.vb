@@ -60,10 +60,11 @@ Module DrawSpectral
 
         myConnection.ConnectionString = "Data Source=" & path & ";"
         myConnection.Open()
+        Try
         ' DEBUT LECTURE ENREGISTREMENT
         mySQLiteCommand = myConnection.CreateCommand()
         mySQLiteCommand.CommandText = "SELECT * FROM " & strNameTable & " where glass_id=" & glassID
-        Dim mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
+        Using mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
         If flagInverse_Module = 0 Then
             While mySQLiteDataReader.Read()
                 If (i < numRow + 1) Then
@@ -110,10 +111,13 @@ Module DrawSpectral
             End While
         End If
 
+        End Using
         ' FIN LECTURE ENREGISTREMENT
         ' Dispose of the command and connection.
         mySQLiteCommand.Dispose()
-        myConnection.Close()
+        Finally
+            myConnection.Close()
+        End Try
     End Sub
     Public Sub ReadFile_Text(ByVal FileName As String)
         Dim Temp As Object
@@ -271,7 +275,7 @@ Module DrawSpectral
         Using inFile As StreamReader = New StreamReader(FileName)
             str_FileContent = inFile.ReadLine()
 
-            ID = getMaxID("spectral_energy")
+            ID = getMaxID("spectral_energy") + 1
 
             ReDim Lamda(numRow)
             ReDim Transmission(numRow)
@@ -573,19 +577,24 @@ Module DrawSpectral
 
         myConnection.ConnectionString = "Data Source=" & path & ";"
         myConnection.Open()
+        Try
         ' DEBUT LECTURE ENREGISTREMENT
         mySQLiteCommand = myConnection.CreateCommand()
         mySQLiteCommand.CommandText = "select * from spectral_energy where glass_id=" & glass_id
 
-        Dim mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
+        Using mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
 
         While mySQLiteDataReader.Read()
             If Math.Abs(mySQLiteDataReader(4) - mySQLiteDataReader(5)) > 1 Then
                 Return False
             End If
         End While
+        End Using
 
         Return True
+        Finally
+            myConnection.Close()
+        End Try
     End Function
     Public Sub Delete_Spectral_User_ID(ByVal ID As Integer)
         Dim mySQLiteCommand As SQLiteCommand
@@ -877,9 +886,10 @@ Module DrawSpectral
             End If
             myConnection.ConnectionString = "Data Source=" & path & ";"
             myConnection.Open()
+            Try
             Dim mySQLiteCommand As SQLiteCommand = myConnection.CreateCommand()
             mySQLiteCommand.CommandText = "SELECT * FROM " & strNameTableSQL & " where glass_id=" & idGlass
-            Dim mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
+            Using mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
             Dim arr As String()
             While mySQLiteDataReader.Read
                 If flagInverse Then
@@ -899,11 +909,14 @@ Module DrawSpectral
                 End If
                 frmDataSpectral.dgvDataSpectral.Rows.Add(arr)
             End While
+            End Using
 
 
             'Dispose of the command and connection.
             mySQLiteCommand.Dispose()
-            myConnection.Close()
+            Finally
+                myConnection.Close()
+            End Try
             frmDataSpectral.Show()
         Catch ex As Exception
             MsgBox("An exception occurred:" & vbCrLf & ex.Message)
@@ -928,9 +941,10 @@ Module DrawSpectral
             End If
             myConnection.ConnectionString = "Data Source=" & path & ";"
             myConnection.Open()
+            Try
             Dim mySQLiteCommand As SQLiteCommand = myConnection.CreateCommand()
             mySQLiteCommand.CommandText = "SELECT * FROM spectral_store where glass_id=" & idStore
-            Dim mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
+            Using mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
             Dim arr As String()
             While mySQLiteDataReader.Read
                 If flagInverse Then
@@ -950,11 +964,14 @@ Module DrawSpectral
                 End If
                 frmDataSpectral.dgvDataSpectral.Rows.Add(arr)
             End While
+            End Using
 
 
             'Dispose of the command and connection.
             mySQLiteCommand.Dispose()
-            myConnection.Close()
+            Finally
+                myConnection.Close()
+            End Try
             frmDataSpectral.Show()
         Catch ex As Exception
             MsgBox("An exception occurred:" & vbCrLf & ex.Message)
@@ -979,9 +996,10 @@ Module DrawSpectral
             End If
             myConnection.ConnectionString = "Data Source=" & path & ";"
             myConnection.Open()
+            Try
             Dim mySQLiteCommand As SQLiteCommand = myConnection.CreateCommand()
             mySQLiteCommand.CommandText = "SELECT * FROM " & strNameTableSQL & " where glass_id=" & idGlass
-            Dim mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
+            Using mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
             Dim arr As String()
             While mySQLiteDataReader.Read
                 If flagInverse Then
@@ -1001,11 +1019,14 @@ Module DrawSpectral
                 End If
                 frmSaisieDuVitrageSpectral.dgvDesDataSpectral.Rows.Add(arr)
             End While
+            End Using
 
 
             'Dispose of the command and connection.
             mySQLiteCommand.Dispose()
-            myConnection.Close()
+            Finally
+                myConnection.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox("An exception occurred:" & vbCrLf & ex.Message)
@@ -1030,9 +1051,10 @@ Module DrawSpectral
             End If
             myConnection.ConnectionString = "Data Source=" & path & ";"
             myConnection.Open()
+            Try
             Dim mySQLiteCommand As SQLiteCommand = myConnection.CreateCommand()
             mySQLiteCommand.CommandText = "SELECT * FROM spectral_store where glass_id=" & idStore
-            Dim mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
+            Using mySQLiteDataReader As SQLiteDataReader = mySQLiteCommand.ExecuteReader()
             Dim arr As String()
             While mySQLiteDataReader.Read
                 If flagInverse Then
@@ -1052,11 +1074,14 @@ Module DrawSpectral
                 End If
                 frmSaisieDuStoreToile.dgvDesDataSpectral.Rows.Add(arr)
             End While
+            End Using
 
 
             'Dispose of the command and connection.
             mySQLiteCommand.Dispose()
-            myConnection.Close()
+            Finally
+                myConnection.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox("An exception occurred:" & vbCrLf & ex.Message)
