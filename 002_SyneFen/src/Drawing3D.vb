@@ -193,7 +193,7 @@ Module Drawing3D
                     End If
                     If Emn(Count, 2) < 30 And Emn(Count, 2) > 0 Then
                         If Count = 1 Then
-                            DrawGlass(0, 200, 200, 150, 1, aintColorFilm)
+                            DrawGlass(-1, 200, 200, 150, 1, aintColorFilm)
                         End If
                     End If
                 End If
@@ -257,7 +257,7 @@ Module Drawing3D
                         Case 0
                             cboStore00_DarwStore_Venitien(2, 0, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1), 10, decalage, aintColorStore)
                         Case 1
-                            cboStore00_DarwStore_Venitien(2, 1, aintPositionVerre(0) + dblEpaisseurLame(0) / 2, 30, decalage, aintColorStore)
+                            cboStore00_DarwStore_Venitien(2, 1, aintPositionVerre(0) + dblEpaisseurLame(0) / 2 - 10, 30, decalage, aintColorStore)
                         Case 2
                             cboStore00_DarwStore_Venitien(2, 2, aintPositionVerre(0), 10, 360 - decalage, aintColorStore)
                     End Select
@@ -397,8 +397,8 @@ Module Drawing3D
             If FrmPrincipale.cboGaz02.SelectedIndex = 2 Then
                 If Not boolOptLameDaire02 Then
                     For Count = 0 To 6
-                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(0) / 2, 50, 20, 50 * Count, 1, aintColorSun)
-                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(0) / 2, 150, 20, 50 * Count, 1, aintColorSun)
+                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) / 2, 50, 20, 50 * Count, 1, aintColorSun)
+                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) / 2, 150, 20, 50 * Count, 1, aintColorSun)
                     Next
                 End If
             ElseIf FrmPrincipale.cboGaz01.SelectedIndex = 2 Then
@@ -483,7 +483,7 @@ Module Drawing3D
                 If FrmPrincipale.cboStore02.SelectedIndex = 0 Then
                     Select Case FrmPrincipale.cboStore00.SelectedIndex
                         Case 0
-                            cboStore00_DarwStore_Toile(4, 0, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) + aintPositionVerre(2) + dblEpaisseurLame(2), 0, aintColorStore)
+                            cboStore00_DarwStore_Toile(4, 0, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) + aintPositionVerre(2) + dblEpaisseurLame(2) + aintPositionVerre(3), 0, aintColorStore)
                         Case 1
                             cboStore00_DarwStore_Toile(4, 1, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) + aintPositionVerre(2) + dblEpaisseurLame(2) / 2 - 10, 0, aintColorStore)
                         Case 2
@@ -500,7 +500,7 @@ Module Drawing3D
                         Case 1
                             cboStore00_DarwStore_Venitien(4, 1, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) + aintPositionVerre(2) + dblEpaisseurLame(2) / 2 - 10, 30, decalage, aintColorStore)
                         Case 2
-                            cboStore00_DarwStore_Venitien(4, 2, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(0) / 2 - 10, 30, decalage, aintColorStore)
+                            cboStore00_DarwStore_Venitien(4, 2, aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) / 2 - 10, 30, decalage, aintColorStore)
                         Case 3
                             cboStore00_DarwStore_Venitien(4, 3, aintPositionVerre(0) + dblEpaisseurLame(0) / 2 - 10, 30, decalage, aintColorStore)
                         Case 4
@@ -532,8 +532,8 @@ Module Drawing3D
             ElseIf FrmPrincipale.cboGaz01.SelectedIndex = 2 Then
                 If Not boolOptLameDaire02 Then
                     For Count = 0 To 6
-                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(0) / 2, 50, 20, 50 * Count, 1, aintColorSun)
-                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(0) / 2, 150, 20, 50 * Count, 1, aintColorSun)
+                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) / 2, 50, 20, 50 * Count, 1, aintColorSun)
+                        DrawCylin(aintPositionVerre(0) + dblEpaisseurLame(0) + aintPositionVerre(1) + dblEpaisseurLame(1) / 2, 150, 20, 50 * Count, 1, aintColorSun)
                     Next
                 End If
             ElseIf FrmPrincipale.cboGaz00.SelectedIndex = 2 Then
@@ -786,7 +786,7 @@ Module Drawing3D
             ' coordinates and no shape inherits a transform from the one drawn before it. Only the
             ' projection set in SetView carries the view rotation and zoom.
             Gl.glLoadIdentity()
-            Gl.glBegin(Gl.GL_COMPILE)
+            Gl.glPushMatrix()
             Gl.glTranslatef(midx, midy, -midz)
 
             Gl.glColor4f(color(0), color(1), color(2), color(3)) ' Set primary drawing color
@@ -796,7 +796,7 @@ Module Drawing3D
 
             Gl.glColor4f(wireFrameColor(0), wireFrameColor(1), wireFrameColor(2), wireFrameColor(3)) ' Set wireframe drawing color
             wireCube(1.0)
-            Gl.glEnd()
+            Gl.glPopMatrix()
 
         Catch ex As Exception
         End Try
@@ -820,7 +820,7 @@ Module Drawing3D
 
         Try
             Gl.glLoadIdentity()
-            Gl.glBegin(Gl.GL_COMPILE)
+            Gl.glPushMatrix()
             Gl.glTranslatef(midx, midy, -midz)
             Gl.glRotatef(angle, 1.0, 0.0, 0.0)
 
@@ -828,7 +828,7 @@ Module Drawing3D
             Glut.glutSolidCylinder(2, 40, 20, 1)
             Gl.glRotatef(-180, 1.0, 0.0, 0.0)
             Glut.glutSolidCone(4, 15, 20, 1)
-            Gl.glEnd()
+            Gl.glPopMatrix()
 
         Catch ex As Exception
 
@@ -858,7 +858,7 @@ Module Drawing3D
 
         Try
             Gl.glLoadIdentity()
-            Gl.glBegin(Gl.GL_COMPILE)
+            Gl.glPushMatrix()
             Gl.glTranslatef(midx, midy, -midz)
             Gl.glColor4f(color(0), color(1), color(2), color(3)) ' Set primary drawing color
             Gl.glScalef(thickness, height, width)
@@ -866,7 +866,7 @@ Module Drawing3D
 
             Gl.glColor4f(wireFrameColor(0), wireFrameColor(1), wireFrameColor(2), wireFrameColor(3)) ' Set wireframe drawing color
             wireCube(1.0)
-            Gl.glEnd()
+            Gl.glPopMatrix()
 
         Catch ex As Exception
 
@@ -897,7 +897,7 @@ Module Drawing3D
 
         Try
             Gl.glLoadIdentity()
-            Gl.glBegin(Gl.GL_COMPILE)
+            Gl.glPushMatrix()
             Gl.glTranslatef(midx, midy, -midz)
 
             Gl.glColor4f(color(0), color(1), color(2), color(3)) ' Set primary drawing color
@@ -907,7 +907,7 @@ Module Drawing3D
 
             Gl.glColor4f(wireFrameColor(0), wireFrameColor(1), wireFrameColor(2), wireFrameColor(3)) ' Set wireframe drawing color
             wireCube(1.0)
-            Gl.glEnd()
+            Gl.glPopMatrix()
 
         Catch ex As Exception
 
@@ -929,7 +929,7 @@ Module Drawing3D
 
         Try
             Gl.glLoadIdentity()
-            Gl.glBegin(Gl.GL_COMPILE)
+            Gl.glPushMatrix()
             Gl.glTranslatef(mdlx, mdly, -midz)
             Gl.glRotatef(angle, 0, 0, 1)
             Gl.glColor4f(color(0), color(1), color(2), color(3)) ' Set primary drawing color
@@ -938,7 +938,7 @@ Module Drawing3D
 
             Gl.glColor4f(wireFrameColor(0), wireFrameColor(1), wireFrameColor(2), wireFrameColor(3)) ' Set wireframe drawing color
             wireCube(1.0)
-            Gl.glEnd()
+            Gl.glPopMatrix()
 
         Catch ex As Exception
 
