@@ -17,7 +17,7 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
         If Test_saisie_du_vitrage = True Then
 
             If FrmPrincipale.chkTypesDeCalculs13.CheckState = 1 Then
-                frmSaisieDuVitrageSpectral.Close()
+                frmSaisieDuVitrageSpectral.Show()
                 frmSaisieDuVitrageSpectral.txtSaisie_Vitrage00.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(2).Value
                 frmSaisieDuVitrageSpectral.txtSaisie_Vitrage01.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(3).Value
                 frmSaisieDuVitrageSpectral.txtSaisie_Vitrage02.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(4).Value
@@ -37,7 +37,7 @@ Partial Friend Class frmModifEpaisseurVerreFeuil
                 frmSaisieDuVitrageSpectral.txtComposition.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(0).Value
 
             Else
-                frmSaisieDuVitrage.Close()
+                frmSaisieDuVitrage.Show()
                 frmSaisieDuVitrage.txtSaisie_Vitrage00.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(2).Value
                 frmSaisieDuVitrage.txtSaisie_Vitrage01.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(3).Value
                 frmSaisieDuVitrage.txtSaisie_Vitrage02.Text = T_grdCarEne_Vitrages00.Rows(0).Cells(4).Value
