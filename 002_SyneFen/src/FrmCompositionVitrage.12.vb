@@ -340,6 +340,8 @@ Partial Public Class frmCompositionVitrage
 
         End With
 
+        penColor.Dispose()
+
     End Sub
 
 #End Region
