@@ -214,6 +214,8 @@ Partial Public Class frmCompositionVitrage
             ' again, or GDI+ calls on them fail.
             hdSCX.ReleaseHdc(destHDC)
             strokeGraphics.ReleaseHdc(sourceHDC)
+            hdSCX.Dispose()
+            strokeGraphics.Dispose()
 
             Return sourceImage
         End If
@@ -367,8 +369,10 @@ Partial Public Class frmCompositionVitrage
 
         ptsCircle = {ptzero, ptDiagGauche, PtDiagLarge, PtHautLarge}
         PathGBrush = New Drawing2D.PathGradientBrush(ptsCircle)
+        PathGBrush.Dispose()
 
         grpPath = New Drawing2D.GraphicsPath
+        grpPath.Dispose()
         grpPath = New Drawing2D.GraphicsPath
         grpPath.AddEllipse(Positions_x, Positions_y, Srfc_Actuel_x, Srfc_Actuel_y)
         ' Only this ellipse-based brush is used for the fill.
@@ -381,6 +385,8 @@ Partial Public Class frmCompositionVitrage
         PathGBrush.SetBlendTriangularShape(1)
 
         eGraphic.Graphics.FillEllipse(PathGBrush, Positions_x, Positions_y, Srfc_Actuel_x, Srfc_Actuel_y)
+        PathGBrush.Dispose()
+        grpPath.Dispose()
 
     End Sub
     Private Sub Animate_Sun1(ByVal facScale As Double, ByVal eGraphic As System.Windows.Forms.PaintEventArgs, ByVal ColorSun As Color, ByVal ColorCirle As Color)
@@ -403,8 +409,10 @@ Partial Public Class frmCompositionVitrage
 
         ptsCircle = {ptzero, ptDiagGauche, PtDiagLarge, PtHautLarge}
         PathGBrush = New Drawing2D.PathGradientBrush(ptsCircle)
+        PathGBrush.Dispose()
 
         grpPath = New Drawing2D.GraphicsPath
+        grpPath.Dispose()
         grpPath = New Drawing2D.GraphicsPath
         grpPath.AddEllipse(Positions_x, Positions_y, Srfc_Actuel_x, Srfc_Actuel_y)
         PathGBrush = New Drawing2D.PathGradientBrush(grpPath)
@@ -415,6 +423,8 @@ Partial Public Class frmCompositionVitrage
         PathGBrush.SetBlendTriangularShape(1)
 
         eGraphic.Graphics.FillEllipse(PathGBrush, Positions_x, Positions_y, Srfc_Actuel_x, Srfc_Actuel_y)
+        PathGBrush.Dispose()
+        grpPath.Dispose()
     End Sub
 
 End Class
