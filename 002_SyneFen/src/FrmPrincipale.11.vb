@@ -40,7 +40,7 @@ Partial Public Class FrmPrincipale
             Fichier = My.Application.Info.DirectoryPath & "\Langages\" & Langage & "\Obst_All_Teinte_ES.txt"
         End If
 
-        ' Any failure here ends the handler silently. That covers a missing file, an empty path,
+        ' Any failure here ends the handler with a message. That covers a missing file, an empty path,
         ' or a matching line with fewer than four tab fields. In each case the grids are not
         ' refreshed, nothing is redrawn and no calculation runs.
         Try
@@ -117,6 +117,8 @@ Partial Public Class FrmPrincipale
             End If
 
         Catch ex As Exception
+            FileClose(Ficstore)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
