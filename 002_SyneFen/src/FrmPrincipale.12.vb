@@ -57,7 +57,7 @@ Partial Public Class FrmPrincipale
 		Dim nfile As Short = FreeFile
 		FichierCaract = ""
 		' Only these four languages set a path; any other value leaves it empty, FileOpen throws,
-		' and the catch leaves fields and Allege_Color unchanged.
+		' and the catch blanks the fields and reports the error.
 		If Langage = "Français" Then
 			FichierCaract = My.Application.Info.DirectoryPath & "\Langages\" & Langage & "\Obst_All_Teinte.txt"
 		ElseIf Langage = "Anglais" Then
@@ -96,6 +96,15 @@ Partial Public Class FrmPrincipale
 				Next
 			Loop
 			FileClose(nfile)
+		Catch ex As Exception
+			FileClose(nfile)
+			txtTe_Allege.Text = ""
+			txtRe_Allege.Text = ""
+			txtEm_Allege.Text = ""
+			MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+		End Try
+
+		Try
 
 			' Entry 0 is the user-defined tint: its fields are cleared and made editable (yellow),
 			' while any listed tint locks them (green).
