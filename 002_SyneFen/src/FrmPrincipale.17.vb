@@ -145,7 +145,7 @@ Partial Public Class FrmPrincipale
                 Pn_extrême_pondérée = Pn_extreme * d_pondération_q_Normale
                 Pn_accidentelle_pondérée = Pn_accidentelle * d_pondération_q_Extrême
             ElseIf Inclinaison_projet > 25 And Inclinaison_projet <= 75 Then
-                d_pondération_q_Normale = 2
+                d_pondération_q_Normale = 0.5
                 ' Falls linearly from 1 at 25° to 0 at 75°. For example, 50° gives 1 - 25 / 50 =
                 ' 0.5.
                 d_pondération_q_Extrême = 1 - (Inclinaison_projet - 25) / 50
@@ -164,6 +164,7 @@ Partial Public Class FrmPrincipale
                 For I = 0 To 3
                     T_grdMecanique01.Rows(5).Cells(I).Value = ""
                 Next I
+                Exit Sub
             End If
 
             '------------------------------------------------------------------------------------------------------------------
@@ -186,8 +187,7 @@ Partial Public Class FrmPrincipale
                 T_grdMecanique01.Rows(5).Cells(3).Value = Format(Pn_accidentelle_pondérée, "# ##0")
             End If
 
-            ' A filled row means a load option is active, so chkMecanique20 is locked off here
-            ' whatever the branch above did.
+            ' A filled row means a load option is active, so chkMecanique20 is locked off here.
             chkMecanique20.Enabled = False
             chkMecanique20.CheckState = System.Windows.Forms.CheckState.Unchecked
             Call chkMecanique20_CheckValueChanged(chkMecanique20, New System.EventArgs())
