@@ -328,15 +328,18 @@ Partial Public Class FrmPrincipale
         T_grdCarEne_Vitrages.RowCount = 4
         T_grdCarLum_Vitrages.RowCount = 4
 
-        ' A count of 0 matches no branch, so row visibility stays as it was. Row 3 is only ever
-        ' made visible here.
+        ' A count of 0 matches no branch, so row visibility stays as it was. Row 3 is shown
+        ' only for four panes and hidden otherwise.
         If NombreVitrage = 1 Then
+            T_grdCarEne_Vitrages.Rows(3).Visible = False
             T_grdCarEne_Vitrages.Rows(2).Visible = False
             T_grdCarEne_Vitrages.Rows(1).Visible = False
         ElseIf NombreVitrage = 2 Then
+            T_grdCarEne_Vitrages.Rows(3).Visible = False
             T_grdCarEne_Vitrages.Rows(2).Visible = False
             T_grdCarEne_Vitrages.Rows(1).Visible = True
         ElseIf NombreVitrage = 3 Then
+            T_grdCarEne_Vitrages.Rows(3).Visible = False
             T_grdCarEne_Vitrages.Rows(2).Visible = True
             T_grdCarEne_Vitrages.Rows(1).Visible = True
         ElseIf NombreVitrage = 4 Then
