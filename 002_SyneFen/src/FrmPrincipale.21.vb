@@ -304,7 +304,7 @@ Partial Public Class FrmPrincipale
             .Filter = "(*.txt)|*.txt|All files (*.*)|*.*"
             .FilterIndex = 1
         End With
-        Me.openDialogOpen.ShowDialog()
+        If Me.openDialogOpen.ShowDialog() <> DialogResult.OK Then Exit Sub
         strFilename = Me.openDialogOpen.FileName
         ' An empty FileName is treated as no file chosen, and nothing is loaded.
         If strFilename = "" Then
@@ -445,7 +445,7 @@ ErrorMsg:
     ''' 255 in a 16 x 16 array indexed (x, y).
     ''' </summary>
     Private Function GetGrayScaleValues(ByVal img As Image) As Double(,)
-        Using g As Bitmap = GetGrayScaleVersion(ResizeImage(img, 16, 16))
+        Using r As Image = ResizeImage(img, 16, 16), g As Bitmap = GetGrayScaleVersion(r)
             Dim bmr(15, 15) As Double
 
             For y As Integer = 0 To 15
@@ -462,8 +462,11 @@ ErrorMsg:
     ''' of any size or aspect ratio are therefore compared cell by cell, indexed (x, y).
     ''' </summary>
     Private Function GetDifferences(ByVal img1 As Image, ByVal img2 As Image) As Double(,)
-        Dim g1 As Bitmap = GetGrayScaleVersion(ResizeImage(img1, 16, 16)), g2 As Bitmap =
-            GetGrayScaleVersion(ResizeImage(img2, 16, 16))
+        Dim r1 As Image = ResizeImage(img1, 16, 16), r2 As Image = ResizeImage(img2, 16, 16)
+        Dim g1 As Bitmap = GetGrayScaleVersion(r1), g2 As Bitmap =
+            GetGrayScaleVersion(r2)
+        r1.Dispose()
+        r2.Dispose()
         Dim vals1(15, 15) As Double, vals2(15, 15) As Double, valuedifs(15, 15) As Double
 
         vals1 = GetGrayScaleValues(g1)
@@ -554,7 +557,9 @@ ErrorMsg:
                 Next i
                 strlogo = VB.Right(strlogo, Len(strlogo) - 1) & "\"
                 iFichier = New FileStream(strLogoChoisi, FileMode.Open, FileAccess.Read)
-                frmCoordonnees.Image1.Image = System.Drawing.Bitmap.FromStream(iFichier)
+                Using imgTemp As Image = System.Drawing.Bitmap.FromStream(iFichier)
+                    frmCoordonnees.Image1.Image = New Bitmap(imgTemp)
+                End Using
                 iFichier.Close()
 
                 ' Codage 07082012
