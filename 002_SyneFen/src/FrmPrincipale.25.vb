@@ -112,6 +112,7 @@ Partial Public Class FrmPrincipale
 
                 ' Dir with a pattern starts the listing and Dir() continues it, returning "" when
                 ' no file is left, so no other Dir call may run inside this loop.
+                frmRechercheVerre.ListRechercheBase.Items.Clear()
                 sFichier = Dir(PATHTEMP & "\Base Utilisateur\Vitrages\*.vdd")
 
                 Do While sFichier <> ""
