@@ -50,7 +50,7 @@ Partial Public Class FrmPrincipale
         ' Windows accepts both path separators used here.
         fic = ReadWriteINI.INIWrite(Section, cle, Langage, IniE & "/" & entree)
 
-        ' Any exception below ends the remaining steps with no message, and windows and lists
+        ' Any exception below ends the remaining steps with a message, and windows and lists
         ' translated so far keep the new language.
         Try
             Call Traduction_Divers(culture)
@@ -280,7 +280,7 @@ Partial Public Class FrmPrincipale
                 ' CarEner_sto gets the tint names, including the empty last slot.
                 CarEner_sto = Val_array_Obst_All_Teinte_WOs
             Catch ex As Exception
-
+                FileClose(FichierObst_All_Teinte)
             End Try
 
             'Chargement du tableau de teintes
@@ -317,6 +317,7 @@ Partial Public Class FrmPrincipale
             ReDim Val_array_Obst_Mat_WOs(I_Obst_All_Teinte)
             ReDim Table(I_Obst_All_Teinte)
             FileOpen(FichierObst_Mat, Val_Generik_Obst_Mat, OpenMode.Input)
+            Try
             'lister tous les enregistrements
             Do While Not EOF(FichierObst_Mat)
                 I_Obst_Mat = I_Obst_Mat + 1
@@ -334,7 +335,9 @@ Partial Public Class FrmPrincipale
                 Table(I_Obst_Mat - 1) = Microsoft.VisualBasic.Right(Val_array_Obst_Mat, Len(Val_array_Obst_Mat) - Car)
 
             Loop
-            FileClose(FichierObst_Mat)
+            Finally
+                FileClose(FichierObst_Mat)
+            End Try
 
             ' All five material lists get the same entries, replaced in place at the same indices.
             For I_Obst_Mat = 0 To UBound(Val_array_Obst_Mat_WOs) - 1
@@ -369,6 +372,7 @@ Partial Public Class FrmPrincipale
             Call WriteFileLanguageEx("Culture=en-US")
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
