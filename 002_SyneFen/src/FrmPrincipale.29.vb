@@ -64,7 +64,7 @@ Partial Public Class FrmPrincipale
         ' throws and the Catch skips the rest.
         DossierSelectionne = INIWrite(FichierINI, value, Langage, CheminCoordonneesTemp & "/" & SectionINI)
 
-        ' Any exception from here on is swallowed with no message, and every later step is
+        ' Any exception from here on is shown in a message, and every later step is
         ' skipped, including WriteFileLanguageEx at the end.
         Try
 
@@ -362,6 +362,7 @@ Partial Public Class FrmPrincipale
                 CarEner_sto = SelectCombo2
 
             Catch exp As Exception
+                FileClose(FF2)
             End Try
 
             For q = 0 To UBound(SelectCombo2) - 1
@@ -417,6 +418,7 @@ Partial Public Class FrmPrincipale
             StockData3 = New Object(index) {}
 
             FileOpen(FF3, Ficname_Mat, OpenMode.Input)
+            Try
 
             Do Until EOF(FF3)
 
@@ -432,8 +434,8 @@ Partial Public Class FrmPrincipale
                 Dim lenLine As Short = InStr(lineOfText3, Chr(9))
 
                 ' Same layout as the tint file: the name comes before the first tab and the rest
-                ' after it. A line without a tab throws, and since there is no inner Try here, the
-                ' handler stops.
+                ' after it. A line without a tab throws: the file is closed and the handler
+                ' stops.
                 SelectCombo3(index3 - 1) = Mid(lineOfText3, delimiter3, lenLine - delimiter3)
 
                 delimiter3 = lenLine
@@ -443,7 +445,9 @@ Partial Public Class FrmPrincipale
             Loop
 
             ' Close file.
-            FileClose(FF3)
+            Finally
+                FileClose(FF3)
+            End Try
 
             ' Each material name goes into all five CboMateriau boxes at the same position. UBound
             ' - 1 skips the empty last slot.
@@ -495,6 +499,7 @@ Partial Public Class FrmPrincipale
             Call WriteFileLanguageEx("Culture=es-ES")
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
