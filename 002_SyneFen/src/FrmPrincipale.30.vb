@@ -235,10 +235,8 @@ Partial Public Class FrmPrincipale
 					flagOpenFile = True
 					
 					'Init du fichier Save
-					MyFileName = GetSetting("SyneFen 5.0", "SAVE", "SV", sLog)
-					' GetSetting returns the path already stored under this key when there is one,
-					' and uses the picked file only as the fallback, so the file loaded can differ
-					' from the one chosen in the dialog.
+					MyFileName = sLog
+					' The file loaded is the one chosen in the dialog.
 					sPathSave = MyFileName
 					System.Windows.Forms.Application.DoEvents()
 					'Init all Object
@@ -254,6 +252,7 @@ Partial Public Class FrmPrincipale
 				End If
 				
 			Catch excep As System.Exception
+				MsgBox(excep.Message, MsgBoxStyle.Exclamation)
 				
 			End Try
 			
