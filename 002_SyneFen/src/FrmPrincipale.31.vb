@@ -790,24 +790,24 @@ Partial Public Class FrmPrincipale
 
     ' Sets desseinBoolean when any cboEpaisseurDeLame combo in use holds more than 30; exactly 30
     ' does not count. Which combos are checked follows N_verre, counted from 02 downward: 2 panes
-    ' check 02 only, 3 panes check 01 and 02, and 4 or more check all three. Each combo checked
-    ' must hold text that CInt can convert to a number.
+    ' check 02 only, 3 panes check 01 and 02, and 4 or more check all three. Text that Val
+    ' cannot read counts as 0.
     For i = 0 To 2
         If i = 0 Then
             If N_verre >= 4 Then
-                If CInt(cboEpaisseurDeLame00.Text) > 30 Then
+                If CInt(Val(Récup_Enregistrement_Params.getNum(cboEpaisseurDeLame00.Text))) > 30 Then
                     desseinBoolean = True
                 End If
             End If
         ElseIf i = 1 Then
             If N_verre >= 3 Then
-                If CInt(cboEpaisseurDeLame01.Text) > 30 Then
+                If CInt(Val(Récup_Enregistrement_Params.getNum(cboEpaisseurDeLame01.Text))) > 30 Then
                     desseinBoolean = True
                 End If
             End If
         ElseIf i = 2 Then
             If N_verre >= 2 Then
-                If CInt(cboEpaisseurDeLame02.Text) > 30 Then
+                If CInt(Val(Récup_Enregistrement_Params.getNum(cboEpaisseurDeLame02.Text))) > 30 Then
                     desseinBoolean = True
                 End If
             End If
