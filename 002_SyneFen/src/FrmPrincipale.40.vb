@@ -54,13 +54,13 @@ EventExitSub:
 
 
     ''' <summary>
-    ''' Checks only this sub-dimension against the overall size. An oversized value is replaced by
-    ''' the overall size and the warning is shown. Otherwise the warning is hidden.
+    ''' Checks only this sub-dimension against the overall size, once one is entered. An oversized
+    ''' value is replaced by the overall size and the warning is shown. Otherwise the warning is hidden.
     ''' </summary>
     Private Sub txtStore01_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txtStore01.Validating
         Dim sTraduction As String
         sTraduction = TradText221
-        If (Val(Récup_Enregistrement_Params.getNum(txtStore00.Text))) < (Val(Récup_Enregistrement_Params.getNum(txtStore01.Text))) Then
+        If Val(Récup_Enregistrement_Params.getNum(txtStore00.Text)) > 0 AndAlso (Val(Récup_Enregistrement_Params.getNum(txtStore00.Text))) < (Val(Récup_Enregistrement_Params.getNum(txtStore01.Text))) Then
             txtStore01.Text = Récup_Enregistrement_Params.getNum(txtStore00.Text)
             lblStore26.Visible = True
             lblStore26.Text = sTraduction
@@ -74,7 +74,7 @@ EventExitSub:
     Private Sub txtStore02_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txtStore02.Validating
         Dim sTraduction As String
         sTraduction = TradText221
-        If (Val(Récup_Enregistrement_Params.getNum(txtStore00.Text))) < (Val(Récup_Enregistrement_Params.getNum(txtStore02.Text))) Then
+        If Val(Récup_Enregistrement_Params.getNum(txtStore00.Text)) > 0 AndAlso (Val(Récup_Enregistrement_Params.getNum(txtStore00.Text))) < (Val(Récup_Enregistrement_Params.getNum(txtStore02.Text))) Then
             txtStore02.Text = Récup_Enregistrement_Params.getNum(txtStore00.Text)
             lblStore26.Visible = True
             lblStore26.Text = sTraduction
@@ -88,7 +88,7 @@ EventExitSub:
     Private Sub txtStore03_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txtStore03.Validating
         Dim sTraduction As String
         sTraduction = TradText221
-        If (Val(Récup_Enregistrement_Params.getNum(txtStore00.Text))) < (Val(Récup_Enregistrement_Params.getNum(txtStore03.Text))) Then
+        If Val(Récup_Enregistrement_Params.getNum(txtStore00.Text)) > 0 AndAlso (Val(Récup_Enregistrement_Params.getNum(txtStore00.Text))) < (Val(Récup_Enregistrement_Params.getNum(txtStore03.Text))) Then
             txtStore03.Text = Récup_Enregistrement_Params.getNum(txtStore00.Text)
             lblStore26.Visible = True
             lblStore26.Text = sTraduction
