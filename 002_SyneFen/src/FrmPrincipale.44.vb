@@ -304,8 +304,8 @@ Partial Public Class FrmPrincipale
 
     Private Sub no_Outils_EpaisseurDTU39_NodeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles no_Outils_EpaisseurDTU39.NodeClick
         ' The path is quoted so a directory containing spaces still launches. Shell returns at
-        ' once without waiting, and the tool's window is hidden.
-        Shell(Chr(34) & My.Application.Info.DirectoryPath & "\DTU39.exe" & Chr(34), AppWinStyle.Hide)
+        ' once without waiting, and the tool's window is shown with focus.
+        Shell(Chr(34) & My.Application.Info.DirectoryPath & "\DTU39.exe" & Chr(34), AppWinStyle.NormalFocus)
 
     End Sub
 
@@ -473,6 +473,8 @@ Partial Public Class FrmPrincipale
                 ' reverse order of acquisition.
                 g.ReleaseHdc(src)
                 bmpGraphics.ReleaseHdc(dst)
+                bmpGraphics.Dispose()
+                g.Dispose()
 
                 Return bmp
             End If
@@ -571,6 +573,8 @@ Partial Public Class FrmPrincipale
             End If
         Catch ex As Exception
 
+        Finally
+            If bmp IsNot Nothing Then bmp.Dispose()
         End Try
 
     End Sub
