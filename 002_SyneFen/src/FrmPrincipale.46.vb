@@ -12,8 +12,8 @@ Partial Public Class FrmPrincipale
     ''' <summary>
     ''' Switches the whole interface to English: saves the choice, retranslates every form, reloads
     ''' the translated list files, then restores the manufacturer choices and redraws. Every step
-    ''' after the settings write sits in one Try with an empty Catch, so the first exception
-    ''' silently skips all the steps after it.
+    ''' after the settings write sits in one Try whose Catch shows the error message, so the first
+    ''' exception skips all the steps after it.
     ''' </summary>
     Public Sub Tbar05_LangueAnglais_Click(sender As Object, e As EventArgs) Handles Tbar05_LangueAnglais.Click
         Dim j As Short
@@ -65,7 +65,7 @@ Partial Public Class FrmPrincipale
         Valeur = INIWrite(Key, LangueUtilisee, Langage, Section & "/" & FileName1)
 
         ' No Catch follows the settings write, so a failure there is raised to the caller, while
-        ' any failure from here on is swallowed.
+        ' any failure from here on is shown in a message.
         Try
 
             LoadTanslation(Me, culture)
@@ -283,6 +283,7 @@ Partial Public Class FrmPrincipale
                 CarEner_sto = Tablo
 
             Catch Err As Exception
+                FileClose(Space2)
             End Try
 
 
@@ -311,6 +312,7 @@ Partial Public Class FrmPrincipale
             ReDim Tablo(Space1)
             ReDim Tablo1(Space1)
             FileOpen(OrgPositions1, CarEner_sto5, OpenMode.Input, OpenAccess.Read, OpenShare.Shared, -1)
+            Try
 
 
             Do While EOF(OrgPositions1) = False
@@ -321,8 +323,8 @@ Partial Public Class FrmPrincipale
                 Chaine07 = LineInput(OrgPositions1)
                 Space5 = 1
                 Space1 = InStr(Chaine07, vbTab)
-                ' No inner Try here: a material line without a tab throws and skips every later
-                ' step through the outer Catch.
+                ' A material line without a tab throws; the file is closed and every later
+                ' step is skipped through the outer Catch.
                 Tablo(Space3 - 1) = Mid(Chaine07, Space5, Space1 - Space5)
                 Space5 = Space1
                 Tablo1(Space3 - 1) = VB.Right(Chaine07, Len(Chaine07) - Space5)
@@ -330,7 +332,9 @@ Partial Public Class FrmPrincipale
 
             Loop
 
-            FileClose(OrgPositions1)
+            Finally
+                FileClose(OrgPositions1)
+            End Try
 
 
             '------------------------------------------------------------
@@ -369,7 +373,7 @@ Partial Public Class FrmPrincipale
             WriteFileLanguageEx("Culture=en-US")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
