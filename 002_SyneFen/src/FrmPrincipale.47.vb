@@ -37,8 +37,8 @@ Partial Public Class FrmPrincipale
 
         Dim MyDir = My.Application.Info.DirectoryPath & "\DefaultTranslation"
 
-        ' Any exception below ends the handler silently and skips every later step, so keep the
-        ' steps that must run even after a failure ahead of the ones that can throw.
+        ' Any exception below ends the handler with a message and skips every later step, so keep
+        ' the steps that must run even after a failure ahead of the ones that can throw.
         Try
             Call LoadTanslation(Me, culture)
             Call LoadTanslation(frmAtelier_Verre, culture)
@@ -253,6 +253,7 @@ Partial Public Class FrmPrincipale
                 FileClose(Fil998)
                 CarEner_sto = MsgInf002
             Catch ex1 As Exception
+                FileClose(Fil998)
             End Try
 
             For iTeinte = 0 To UBound(MsgInf002) - 1
@@ -287,6 +288,7 @@ Partial Public Class FrmPrincipale
 
             'Définitions de Materiau 0)
             FileOpen(Fil999, MyFile1, OpenMode.Input)
+            Try
             Do While Not EOF(Fil999)
                 Posit2 = Posit2 + 1
                 ReDim Preserve tabMsgInf003dep(Posit2)
@@ -303,7 +305,9 @@ Partial Public Class FrmPrincipale
                 tabMsgInf003arr(Posit2 - 1) = Microsoft.VisualBasic.Right(Lgn7, Len(Lgn7) - debut0)
 
             Loop
-            FileClose(Fil999)
+            Finally
+                FileClose(Fil999)
+            End Try
 
             ' The same material list fills all five material combos at the same indices.
             For iMateriau = 0 To UBound(tabMsgInf003dep) - 1
@@ -365,6 +369,7 @@ Partial Public Class FrmPrincipale
             ' choice.
             Call WriteFileLanguageEx("Culture=fr-FR")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
