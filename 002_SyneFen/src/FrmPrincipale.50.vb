@@ -37,7 +37,7 @@ Partial Public Class FrmPrincipale
         ' This is written before the Try, so the German choice is kept in Coordonnees.INI even if
         ' any later translation step fails.
         afficheResult = INIWrite(section, args, Langage, Cheminmulti & "/" & fichier)
-        ' Any exception below is swallowed and ends the rest of the switch silently. For example,
+        ' Any exception below ends the rest of the switch and its message is shown. For example,
         ' a missing list file or a non-numeric cboNbVerre.Text leaves the later labels, lists and
         ' WriteFileLanguageEx untouched.
         Try
@@ -271,7 +271,7 @@ Partial Public Class FrmPrincipale
                 ' CarEner_sto is replaced only when the whole file was read without error.
                 CarEner_sto = sample7
             Catch ex As Exception
-
+                FileClose(FF7)
             End Try
 
             'Chargement des valeurs du fichier dans les grilles
@@ -310,9 +310,10 @@ Partial Public Class FrmPrincipale
             ee8 = 0
             ReDim sample1(ee7)
             ReDim sample1D(ee7)
-            ' Unlike the tint file, this read has no inner Try, so a missing or tab-less line
+            ' Unlike the tint file, this read has no inner Catch, so a missing or tab-less line
             ' aborts the rest of the switch.
             FileOpen(FF8, MyAnotherFile8, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+            Try
             Do While Not EOF(FF8)
                 ee8 = ee8 + 1
                 ReDim Preserve sample1(ee8)
@@ -325,7 +326,9 @@ Partial Public Class FrmPrincipale
                 start = [next]
                 sample1D(ee8 - 1) = VB.Right(OneString8, Len(OneString8) - start)
             Loop
-            FileClose(FF8)
+            Finally
+                FileClose(FF8)
+            End Try
             'Chargement des valeurs du fichier dans les grilles
 
             For h As Object = 0 To UBound(sample1) - 1
@@ -366,7 +369,7 @@ Partial Public Class FrmPrincipale
             ' This is reached only if every step above succeeded.
             WriteFileLanguageEx("Culture=de-DE")
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
     End Sub
