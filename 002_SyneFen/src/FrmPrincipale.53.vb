@@ -225,10 +225,8 @@ Partial Public Class FrmPrincipale
             End If
 
 
-            ' The file actually loaded is the SAVE/SV setting under "SyneFen 5.0" when
-            ' one exists. The undo path is used only as the default, so the existence check above
-            ' covers only that default path.
-            MyFileName = GetSetting("SyneFen 5.0", "SAVE", "SV", MyDoc)
+            ' The file loaded is the undo file checked above.
+            MyFileName = MyDoc
             sPathSave = MyFileName
 
             Application.DoEvents()
@@ -605,14 +603,14 @@ Partial Public Class FrmPrincipale
 
     End Sub
 
-    Private Sub txtDistanceAllege_TextChanged(sender As Object, e As EventArgs) Handles txtDistanceAllege.TextChanged
+    Private Sub txtDistanceAllege_TextChanged(sender As Object, e As EventArgs) Handles txtDistanceAllege.TextChanged, txtDistanceAllege.LostFocus
 
         If txtEspace_LatAllege.Text <> "" Then
             If txtDistanceAllege.Text <> "" Then
                 ' This is the mirror rule: a distance below the lateral space is raised to that
-                ' space. With a space of 30, typing "120" is reset to 30 at the first keystroke
-                ' "1".
-                If Val(txtEspace_LatAllege.Text) > Val(txtDistanceAllege.Text) Then
+                ' space. While the box has focus the check waits, so "120" can be typed with a
+                ' space of 30; it runs when focus leaves the box.
+                If Val(txtEspace_LatAllege.Text) > Val(txtDistanceAllege.Text) AndAlso Not txtDistanceAllege.Focused Then
                     MsgBox(TradText158, vbOKOnly, textVersion)
                     txtDistanceAllege.Text = Val(txtEspace_LatAllege.Text)
                 End If
