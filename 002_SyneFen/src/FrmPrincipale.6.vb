@@ -185,6 +185,9 @@ Partial Public Class FrmPrincipale
             ' the empty string set at the top. With four panes, VERRE4 falls back the same way to
             ' the VERRE3 value.
             lame_Air = ReadWriteINI.INIRead1(PATHTEMPINI + "\" + Fich, Rep, NumVerre, lame_Air)
+            If lame_Air = "" Then
+                lame_Air = CStr(0)
+            End If
 
             ' Pane 3 is checked against cboGaz01 and pane 4 against cboGaz00. The combo numbers
             ' count down as the pane numbers go up.
@@ -248,6 +251,9 @@ Partial Public Class FrmPrincipale
             NumVerre = "CboLameAir3"
 
             lame_Air = ReadWriteINI.INIRead1(PATHTEMPINI + "\" + Fich, Rep, NumVerre, lame_Air)
+            If lame_Air = "" Then
+                lame_Air = CStr(0)
+            End If
             lame_Air_Max = cboGaz00.Items.Count - 1
 
             If lame_Air_Max >= CShort(lame_Air) Then
@@ -462,6 +468,10 @@ Partial Public Class FrmPrincipale
                 chkMecanique07.Enabled = True
                 chkMecanique08.Enabled = True
                 chkMecanique09.Enabled = True
+                lblMecanique15.Enabled = True
+                lblMecanique16.Enabled = True
+                lblMecanique17.Enabled = True
+                lblMecanique18.Enabled = True
                 chkMecanique18.Enabled = True
                 chkMecanique00.Enabled = True
                 chkMecanique00.CheckState = CheckState.Unchecked
