@@ -416,6 +416,8 @@ Partial Friend Class frmRechercheStore
                 FrmPrincipale.cmdViewSpectraStore.Enabled = True
             Else
 
+                id_spectral_store = 0
+                spectral_store_index = 0
                 FrmPrincipale.cmdViewSpectraStore.Enabled = False
             End If
 
