@@ -26,6 +26,7 @@ Public Class FrmSpectra
     Private the_pen_Ref As New Pen(Color.Orange, 2)
 
     Private fontNotice As New Font("Arial", 8, FontStyle.Regular)
+    Private fontAxis As Font
 
     ' flagInverse is used to identify if it is the spectars of the primary or secondary face
     Private flagInverse As Byte
@@ -130,6 +131,7 @@ Public Class FrmSpectra
         End If
         sqlconn.ConnectionString = "Data Source=" & Path_Rc & ";"
         sqlconn.Open()
+        Try
         sqlcomm = sqlconn.CreateCommand
         sqlcomm.CommandText = "SELECT * FROM " & strNameTableSQL & " where glass_id=@glass_id"
         sqlcomm.Parameters.AddWithValue("@glass_id", ID)
@@ -193,8 +195,11 @@ Public Class FrmSpectra
             Loop
         End If
 
-        sqlcomm.Dispose()
-        sqlconn.Close()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If sqlcomm IsNot Nothing Then sqlcomm.Dispose()
+            sqlconn.Close()
+        End Try
 
     End Sub
 
@@ -399,7 +404,7 @@ Public Class FrmSpectra
 
             txtAXisX.Location = New Point((LastX_Spectra - 70) * WSpace, (HInterval * 4.7) * HSpace)
             txtAXisX.ForeColor = colorText
-            txtAXisX.Font = New Font(Me.Font.Name, CInt(Me.Font.Size * HSpace), FontStyle.Bold)
+            UpdateAxisFont()
             ' 502 / 5 is rounded to 100 on assignment, so the vertical grid lines fall at x 80,
             ' 180, … 580.
             Dim WInterval As Integer = Pict_Spectra_Width / 5
@@ -416,7 +421,7 @@ Public Class FrmSpectra
             Next
             txtAXisY.Location = New Point((WInterval * 2 + LastX_Spectra) * WSpace, (HInterval * 10 + LastX_Spectra + 10) * HSpace)
             txtAXisY.ForeColor = colorText
-            txtAXisY.Font = New Font(Me.Font.Name, CInt(Me.Font.Size * HSpace), FontStyle.Bold)
+            UpdateAxisFont()
 
             rtbTitleSpectra.Width = CSng((CSng(((Pict_Spectra_Width + LastX_Spectra - 2) * WSpace)) - CSng((LastX_Spectra * WSpace))))
             rtbTitleSpectra.Location = New Point(CSng((LastX_Spectra * WSpace)), CSng(CSng(50 * HSpace - 1.2 * HInterval) - CSng((12))))
@@ -432,7 +437,7 @@ Public Class FrmSpectra
 
             txtAXisX.Location = New Point((LastX_Spectra - 70) * WSpace, (HInterval * 4.7) * HSpace)
             txtAXisX.ForeColor = colorText
-            txtAXisX.Font = New Font(Me.Font.Name, CInt(Me.Font.Size * HSpace), FontStyle.Bold)
+            UpdateAxisFont()
             Dim WInterval As Integer = Pict_Spectra_Width / 5
 
             e.Graphics.DrawLine(thePen_AxisY, CSng(LastX_Spectra * WSpace), CSng(50 * HSpace), CSng(LastX_Spectra * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
@@ -445,13 +450,24 @@ Public Class FrmSpectra
 
             txtAXisY.Location = New Point((WInterval * 2 + LastX_Spectra) * WSpace, (HInterval * 10 + LastX_Spectra + 10) * HSpace)
             txtAXisY.ForeColor = colorText
-            txtAXisY.Font = New Font(Me.Font.Name, CInt(Me.Font.Size * HSpace), FontStyle.Bold)
+            UpdateAxisFont()
 
             rtbTitleSpectra.Width = CSng((CSng(((Pict_Spectra_Width + LastX_Spectra - 2) * WSpace)) - CSng((LastX_Spectra * WSpace))))
             rtbTitleSpectra.Location = New Point(CSng((LastX_Spectra * WSpace)), CSng(CSng(50 * HSpace - 1.2 * HInterval) - CSng((12))))
 
             e.Graphics.DrawLine(thePen_Coordinate, CSng(LastX_Spectra * WSpace), CSng((HInterval * 10 + 50) * HSpace), CSng((CInt(Pict_Spectra_Width / 5) * 5 + LastX_Spectra) * WSpace), CSng((HInterval * 10 + 50) * HSpace))
             e.Graphics.DrawLine(thePen_Coordinate, CSng(LastX_Spectra * WSpace), CSng(50 * HSpace), CSng(LastX_Spectra * WSpace), CSng((Pict_Spectra_Height + 50) * HSpace))
+        End If
+    End Sub
+
+    Private Sub UpdateAxisFont()
+        Dim size As Integer = CInt(Me.Font.Size * HSpace)
+        If fontAxis Is Nothing OrElse fontAxis.Size <> size OrElse fontAxis.Name <> Me.Font.Name Then
+            Dim oldFont As Font = fontAxis
+            fontAxis = New Font(Me.Font.Name, size, FontStyle.Bold)
+            txtAXisX.Font = fontAxis
+            txtAXisY.Font = fontAxis
+            If oldFont IsNot Nothing Then oldFont.Dispose()
         End If
     End Sub
 
