@@ -53,7 +53,7 @@ Module MdlAffichagePdf
         ' Any runtime error returns 0 without a message.
         On Error GoTo ProgNotFound
 
-        Info.cbSize = Len(Info)
+        Info.cbSize = System.Runtime.InteropServices.Marshal.SizeOf(Info)
         ' NO_UI stops the shell from showing its own error dialogs, so the messages below are the
         ' only ones shown. NOCLOSEPROCESS makes the call fill hProcess.
         Info.fMask = SEE_MASK_FLAG_NO_UI Or SEE_MASK_NOCLOSEPROCESS
@@ -63,7 +63,7 @@ Module MdlAffichagePdf
         Info.lpParameters = Chr(0)
         Info.lpDirectory = Chr(0)
         Info.nShow = SW_SHOW
-        Info.hInstApp = OwnerhWnd
+        Info.hInstApp = 0
 
         RetVal = ShellExecuteEx(Info)
 
