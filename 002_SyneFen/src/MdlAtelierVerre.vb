@@ -134,10 +134,13 @@ Module MdlAtelierVerre
         FileOpen(k, Declarations.PATHTEMP & "\Temp\Couple_Verre_Film.out", OpenMode.Input)
         ' Shell was called with Wait set to True, so the calculator has exited before its output
         ' is opened. The quotes around the path keep a directory name with spaces in one argument.
+        Try
         content1 = LineInput(k)
         content2 = LineInput(k)
         ' The file is closed before any parsing, so a short line cannot leave it open.
-        FileClose(k)
+        Finally
+            FileClose(k)
+        End Try
 
         ' Field 0 is the row label and is skipped. Fields 1 to 7 fill energy cells 2 to 8, and
         ' fields 8 to 12 fill light cells 0 to 4. The line needs at least 13 comma-separated
@@ -339,6 +342,7 @@ Module MdlAtelierVerre
 
         ' The file stays open across all four reads and is closed only after the last one.
         FileOpen(k, Declarations.PATHTEMP & "\Temp\Modif_Ep_Feuil_Sym.out", OpenMode.Input)
+        Try
         content1 = LineInput(k)
         ' First line, initial laminate: fields 1 to 7 go to energy cells 0 to 6 of grid 01 (field
         ' n to cell n-1). Fields 8 to 12 go to light cells 0 to 4.
@@ -426,7 +430,9 @@ Module MdlAtelierVerre
         InformationSplit = Split(content1, ",")
         frmModifEpaisseurVerreFeuil.T_grdCarEne_Vitrages00.Rows(0).Cells(0).Value = _
             Replace(CType(InformationSplit(1), String), """", "", 1, , CompareMethod.Binary)
-        FileClose(k)
+        Finally
+            FileClose(k)
+        End Try
         ' The buttons come back only when neither message 460 nor 454 was shown.
         If flagNegativeValues = False Then
             frmModifEpaisseurVerreFeuil.cmdVerreFilm03.Enabled = True ' Calcul effectue !
@@ -604,8 +610,11 @@ Module MdlAtelierVerre
         k = FreeFile()
         'Récupération des données de sortie
         FileOpen(k, Declarations.PATHTEMP & "\Temp\Modif_Ep_Mono.out", OpenMode.Input)
+        Try
         content1 = LineInput(k)
-        FileClose(k)
+        Finally
+            FileClose(k)
+        End Try
         InformationSplit = Split(content1, ",")
 
         ' Fields 1 to 7 go to energy cells 0 to 6 (field n to cell n-1), not to cells 2 to 8 as in
@@ -764,7 +773,7 @@ Module MdlAtelierVerre
 
         ' Lancement du processus externe
         Call Shell(Chr(34) & My.Application.Info.DirectoryPath & "\Collage_couche.exe" & Chr(34), AppWinStyle.Hide, True)
-        ' Any failure inside this block ends the routine without a message, for example a missing
+        ' Any failure inside this block ends the routine with a message, for example a missing
         ' output file or a line with fewer than 13 fields. Cells set before the failure keep their
         ' new values, and both buttons keep their previous state.
         Try
@@ -824,6 +833,8 @@ Module MdlAtelierVerre
             End If
 
         Catch ex As Exception
+            FileClose(k)
+            System.Windows.Forms.MessageBox.Show(ex.Message, textVersion, System.Windows.Forms.MessageBoxButtons.OK)
 
         End Try
     End Sub
@@ -978,7 +989,7 @@ Module MdlAtelierVerre
 
     ''' <summary>
     ''' Runs Nouv_Feuil_Chgt_Verre.exe and reads two lines into frmCoupleVerreFilmRemplacerVerre.
-    ''' With no Try block, a missing file or a short line raises an exception to the caller.
+    ''' Nothing is caught here: a missing file or a short line raises an exception to the caller.
     ''' </summary>
     Sub Lancement_Feuil_Chgt_Verre()
 
@@ -996,9 +1007,12 @@ Module MdlAtelierVerre
         k = FreeFile()
         'Récupération des données de sortie
         FileOpen(k, Declarations.PATHTEMP & "\Temp\Nouv_Feuil_chgt_verre.out", OpenMode.Input)
+        Try
         content1 = LineInput(k)
         content2 = LineInput(k)
-        FileClose(k)
+        Finally
+            FileClose(k)
+        End Try
 
         InformationSplit = Split(content1, ",")
 
@@ -1146,7 +1160,7 @@ Module MdlAtelierVerre
 
     ''' <summary>
     ''' Runs Glass_assembly.exe and loads one line into grid 03 of frmGlassAssembly. Any exception
-    ''' is caught and ignored.
+    ''' is caught and its message shown.
     ''' </summary>
     Sub Lancement_Module6()
         Try
@@ -1163,8 +1177,11 @@ Module MdlAtelierVerre
 
             'Récupération des données de sortie
             FileOpen(k, Declarations.PATHTEMP & "\Temp\Glass_assembly.out", OpenMode.Input)
+            Try
             content1 = LineInput(k)
-            FileClose(k)
+            Finally
+                FileClose(k)
+            End Try
 
             InformationSplit = Split(content1, ",")
             ' Cell 0 takes the name typed in TXTVerreFilm00, not a field of the output.
@@ -1195,6 +1212,7 @@ Module MdlAtelierVerre
             frmGlassAssembly.T_grdCarEne_Vitrages03.Rows(0).Cells(1).Value = Epaisseur.ToString
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, textVersion, System.Windows.Forms.MessageBoxButtons.OK)
 
         End Try
 
