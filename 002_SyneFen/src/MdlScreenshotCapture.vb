@@ -34,6 +34,8 @@ Module MdlScreenshotCapture
         BitBlt(hBmpDC, 0, 0, nWidth, nHeight, hWindowDC, 0, 0, SRCCOPY)
         gReal.ReleaseHdc(hWindowDC)
         gBmp.ReleaseHdc(hBmpDC)
+        gBmp.Dispose()
+        gReal.Dispose()
         'return the image for the screen
         Return bmpImage
     End Function
@@ -59,6 +61,8 @@ Module MdlScreenshotCapture
         BitBlt(hBmpDC, 0, 0, nWidth, nHeight, hWindowDC, 0, 0, SRCCOPY)
         gReal.ReleaseHdc(hWindowDC)
         gBmp.ReleaseHdc(hBmpDC)
+        gBmp.Dispose()
+        gReal.Dispose()
         'return the image for the screen
         Return bmpImage
     End Function
@@ -87,8 +91,12 @@ Module MdlScreenshotCapture
         BitBlt(hBmpDC, nXDest, nYDest, nWidth, nHeight, hWindowDC, nXDest, nYDest, SRCCOPY)
         gReal.ReleaseHdc(hWindowDC)
         gBmp.ReleaseHdc(hBmpDC)
+        gBmp.Dispose()
+        gReal.Dispose()
+        Dim cropped As Bitmap = CropImage(bmpImage, nXDest, nYDest, nWidth, nHeight)
+        bmpImage.Dispose()
         'return the image for the screen
-        Return CropImage(bmpImage, nXDest, nYDest, nWidth, nHeight)
+        Return cropped
     End Function
 
     ''' <summary>
@@ -97,6 +105,7 @@ Module MdlScreenshotCapture
     Public Sub SaveFormImage(ByVal frm As Form, ByVal file_name As String,
         Optional ByVal image_format As ImageFormat = Nothing)
         ' m_PrintBitmap keeps the last capture and is replaced on every save.
+        If m_PrintBitmap IsNot Nothing Then m_PrintBitmap.Dispose()
         m_PrintBitmap = GetFormImage(frm)
         ' The format does not follow the file name's extension.
         If image_format Is Nothing Then image_format = System.Drawing.Imaging.ImageFormat.Bmp
@@ -108,6 +117,7 @@ Module MdlScreenshotCapture
     ''' </summary>
     Public Sub SaveControlImage(ByVal control As DevComponents.DotNetBar.Controls.GroupPanel, ByVal file_name As String,
         Optional ByVal image_format As ImageFormat = Nothing)
+        If m_PrintBitmap IsNot Nothing Then m_PrintBitmap.Dispose()
         m_PrintBitmap = GetControlImage(control)
         If image_format Is Nothing Then image_format = System.Drawing.Imaging.ImageFormat.Bmp
         m_PrintBitmap.Save(file_name, image_format)
@@ -120,6 +130,7 @@ Module MdlScreenshotCapture
                                 ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer,
                                 ByVal file_name As String,
         Optional ByVal image_format As ImageFormat = Nothing)
+        If m_PrintBitmap IsNot Nothing Then m_PrintBitmap.Dispose()
         m_PrintBitmap = GetControlImage(control, nXDest, nYDest, nWidth, nHeight)
         If image_format Is Nothing Then image_format = System.Drawing.Imaging.ImageFormat.Bmp
         m_PrintBitmap.Save(file_name, image_format)
