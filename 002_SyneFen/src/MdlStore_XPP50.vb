@@ -230,6 +230,7 @@ Module MdlStore_XPP50
             Loop
 
         Catch ex As Exception
+            MsgBox(FileName & " : " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
         FileClose(NumFichier)
@@ -357,6 +358,7 @@ Module MdlStore_XPP50
             Loop
 
         Catch ex As Exception
+            MsgBox(FileName & " : " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
 
