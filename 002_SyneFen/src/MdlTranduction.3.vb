@@ -101,27 +101,27 @@ Partial Module MdlTranduction
                 FrmPrincipale.cboFabricant00.Text = TradText009
                 ' The three translated entries are written right after the clear, before any
                 ' database name is added, so they stay at indexes 0 to 2 ahead of the files.
-                VB6.SetItemString(FrmPrincipale.cboFabricant00, 0, TradText009)
-                VB6.SetItemString(FrmPrincipale.cboFabricant00, 1, TradText010)
-                VB6.SetItemString(FrmPrincipale.cboFabricant00, 2, TradText011)
+                FrmPrincipale.cboFabricant00.Items.Add(TradText009)
+                FrmPrincipale.cboFabricant00.Items.Add(TradText010)
+                FrmPrincipale.cboFabricant00.Items.Add(TradText011)
                 j = 3
             ElseIf i = 1 Then
                 FrmPrincipale.cboFabricant01.Text = TradText009
-                VB6.SetItemString(FrmPrincipale.cboFabricant01, 0, TradText009)
-                VB6.SetItemString(FrmPrincipale.cboFabricant01, 1, TradText010)
-                VB6.SetItemString(FrmPrincipale.cboFabricant01, 2, TradText011)
+                FrmPrincipale.cboFabricant01.Items.Add(TradText009)
+                FrmPrincipale.cboFabricant01.Items.Add(TradText010)
+                FrmPrincipale.cboFabricant01.Items.Add(TradText011)
                 j = 3
             ElseIf i = 2 Then
                 FrmPrincipale.cboFabricant02.Text = TradText009
-                VB6.SetItemString(FrmPrincipale.cboFabricant02, 0, TradText009)
-                VB6.SetItemString(FrmPrincipale.cboFabricant02, 1, TradText010)
-                VB6.SetItemString(FrmPrincipale.cboFabricant02, 2, TradText011)
+                FrmPrincipale.cboFabricant02.Items.Add(TradText009)
+                FrmPrincipale.cboFabricant02.Items.Add(TradText010)
+                FrmPrincipale.cboFabricant02.Items.Add(TradText011)
                 j = 3
             ElseIf i = 3 Then
                 FrmPrincipale.cboFabricant03.Text = TradText009
-                VB6.SetItemString(FrmPrincipale.cboFabricant03, 0, TradText009)
-                VB6.SetItemString(FrmPrincipale.cboFabricant03, 1, TradText010)
-                VB6.SetItemString(FrmPrincipale.cboFabricant03, 2, TradText011)
+                FrmPrincipale.cboFabricant03.Items.Add(TradText009)
+                FrmPrincipale.cboFabricant03.Items.Add(TradText010)
+                FrmPrincipale.cboFabricant03.Items.Add(TradText011)
                 j = 3
             End If
         Next i
