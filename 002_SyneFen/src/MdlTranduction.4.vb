@@ -238,7 +238,7 @@ suitTraEsp2:
 
 suitTraEsp3:
 
-            If Str.Contains("Air") Then
+            If Str.Contains("Air") AndAlso Not Str.Contains("Aire") Then
                 Str = Str.Replace("Air", "Aire") : GoTo suitTraEsp4
             End If
 
