@@ -22,7 +22,7 @@ Partial Module MdlTranduction
 
                 tempo = ""
                 Err.Clear()
-                If Err.Number <> 0 Then
+                If Err.Number = 0 Then
                     tempo = ""
                     tempo = Obj.Text
                     If tempo <> "" Then
