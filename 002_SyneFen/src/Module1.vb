@@ -95,9 +95,9 @@ vv:
         ' NbVerre is the index of the last pane, not a count. Pane index 0 reads label 03 and
         ' index 3 reads label 00, so panes are read in reverse label order. Only four panes are
         ' read; any higher index adds nothing.
-        NbVerre = Nb_Verres() - 1
         EpTot = 0
         Try
+            NbVerre = Nb_Verres() - 1
             For Idx = 0 To NbVerre
                 If Idx = 0 Then
                     StrLame = FrmPrincipale.lblEpaisseurDeVerre03.Text
@@ -248,8 +248,10 @@ vv:
     End Sub
 
     Public Function getDPI() As Integer
-        ' GetDC(Nothing) gives the device context of the whole screen.
-        Return GetDeviceCaps(GetDC(Nothing), &H58)
+        ' A Graphics on the whole screen gives its horizontal logical DPI.
+        Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromHwnd(IntPtr.Zero)
+            Return CInt(g.DpiX)
+        End Using
     End Function
 
     ''' <summary>

@@ -3,11 +3,6 @@ Imports System.Windows.Forms
 
 Public Module User32
 
-    ' The screen device context: GetDeviceCaps reads it without a handle.
-    Public Function GetDC(ByVal hWnd As IntPtr) As IntPtr
-        Return IntPtr.Zero
-    End Function
-
     ' Calls lpEnumFunc(hWnd, lParam) for each child window, children's children included, until it returns 0.
     Public Function EnumChildWindows(ByVal hWndParent As IntPtr, ByVal lpEnumFunc As [Delegate], ByVal lParam As Integer) As Integer
         For Each c As Control In Control.FromHandle(hWndParent).Controls
