@@ -80,10 +80,10 @@ error_handler:
 
 
         Dim strKey As String
-        ' lngPos and lngEnd are Short. An InStr result above 32767 throws OverflowException, so
-        ' every entry that is looked up must end within the first 32767 characters of the file.
-        Dim lngPos As Short
-        Dim lngEnd As Short
+        ' lngPos and lngEnd are Integer, so an entry that is looked up may lie anywhere in the
+        ' file.
+        Dim lngPos As Integer
+        Dim lngEnd As Integer
         Dim strFullKey As String
         ' The trailing "=" stops "IDS_A" from matching "IDS_AB=". The search is still a plain
         ' substring search where the first occurrence wins, so a longer key ending in the same
