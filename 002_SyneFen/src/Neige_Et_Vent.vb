@@ -151,6 +151,7 @@ Module Neige_Et_Vent
                         If i > 0 Then
                             numdep = Mid(canton_neige(k), 1, i - 1) & vbNewLine
                             nom = Mid(canton_neige(k), i + 4, canton_neige(k).Length) & vbNewLine
+                            complément = ""
                             If j > 0 Then
                                 nom = Mid(canton_neige(k), i + 4, j - i - 4) & vbNewLine
                                 complément = Mid(canton_neige(k), j + 4, canton_neige(k).Length) & vbNewLine
@@ -645,6 +646,7 @@ Module Neige_Et_Vent
                     If Fin1 > 0 Then
                         Num = Mid(canton(i), 1, Fin1 - 1) & vbNewLine
                         Nom_Dep = Mid$(canton(i), Fin1 + 4, canton(i).Length) & vbNewLine
+                        Nom = ""
                         If Fin2 > 0 Then
                             Nom_Dep = Mid$(canton(i), Fin1 + 4, Fin2 - Fin1 - 4) & vbNewLine
                             Nom = Mid$(canton(i), Fin2 + 4, canton(i).Length) & vbNewLine
