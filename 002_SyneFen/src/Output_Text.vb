@@ -6,7 +6,7 @@ Module Output_Text
         Dim fic As String
 
         fic = PATHTEMP & "\Donnees_Resultats\"
-        If Not Left(fic, 1) = "\" Then fic = fic & "\"
+        If Not Right(fic, 1) = "\" Then fic = fic & "\"
 
         fic = fic & Name
 
