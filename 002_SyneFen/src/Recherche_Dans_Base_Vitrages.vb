@@ -233,6 +233,7 @@ Module Recherche_Dans_Base_Vitrages
             RemplirTable_FormRechercheverre = total
 
         Catch ex As Exception
+            FileClose(Nfich)
 
         End Try
 
@@ -391,6 +392,7 @@ Module Recherche_Dans_Base_Vitrages
                 RemplirTable = total
 
             Catch ex As Exception
+                FileClose(Nfich)
 
             End Try
 
