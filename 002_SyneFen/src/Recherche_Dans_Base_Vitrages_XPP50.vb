@@ -32,7 +32,7 @@ Module Recherche_Dans_Base_Vitrages_XPP50
         Dim Ligne_Lue As String = ""
         Dim Num_Ligne As Short = 1
         Dim F_Num As Short
-        Dim Nb_Ligne_Lue As Short = 0
+        Dim Nb_Ligne_Lue As Integer = 0
 
         ' Dir with a pattern starts a new listing and Dir() with no argument continues it. Nothing
         ' called inside the loop may call Dir with a pattern, or the listing restarts.
@@ -238,11 +238,12 @@ Module Recherche_Dans_Base_Vitrages_XPP50
                     End If
                 End If
             Loop
-            ' *** Fermeture du fichier [zzzz.vdd] ***
-            FileClose(Num_Vitrage)
             RemplirTable_XPP50 = Nb_Enreg_Tble
 
         Catch ex As Exception
+        Finally
+            ' *** Fermeture du fichier [zzzz.vdd] ***
+            FileClose(Num_Vitrage)
         End Try
 
     End Function
@@ -285,6 +286,7 @@ Module Recherche_Dans_Base_Vitrages_XPP50
                 Ind_Ligne_Lue = Ind_Ligne_Lue + 1
 
                 Tab_Chaine = Split(Ligne_Lue, Chr(9))
+                Try
                 If Tab_Chaine.Length < 21 Then
                 Else
                     ' Variables declared inside a VB loop without an initializer keep their value
@@ -418,17 +420,20 @@ Module Recherche_Dans_Base_Vitrages_XPP50
                         End If
                     End If
                 End If
+                Catch
+                End Try
             Loop
 
-            ' *** Fermeture du fichier [zzzz.vdd] ***
-            FileClose(Num_Vitrage)
             ' Clears the selection so that no row is preselected after the fill. This runs only
-            ' when the whole file was read without an exception.
+            ' when the scan of the file was not ended by an exception.
             frmRechercheVerre_XPP50.T_grdBase.ClearSelection()
             frmRechercheVerre_XPP50.T_grdSelection.ClearSelection()
             RemplirTable_frmXPP50 = Nb_Enreg_Tble
 
         Catch ex As Exception
+        Finally
+            ' *** Fermeture du fichier [zzzz.vdd] ***
+            FileClose(Num_Vitrage)
         End Try
     End Function
 
