@@ -104,6 +104,7 @@ Module Resultats
             ' Saving comes after the display so the files carry the bold and size formatting.
             Save_Click()
         Catch erreur As Exception
+            MsgBox(erreur.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     Private Sub Valid_Gras(ByRef Text As System.Windows.Forms.RichTextBox)
