@@ -15,7 +15,9 @@ Partial Friend Class frmSaisieDuStore
         ' pour verifier si la marque  peut etre  utilisee comme parois du store
 
 
-        If file_Name <> "" Then
+        cboGamme.Items.Clear()
+
+        If file_Name <> "" AndAlso cboFabricant.SelectedIndex >= 0 Then
             ' The file number is kept in a form field and reopened on every selection. Each
             ' handler closes it before finishing normally.
             NumFic_util = FreeFile()
@@ -58,6 +60,7 @@ Partial Friend Class frmSaisieDuStore
 
         ' Cleared first so that only products of the newly chosen range are listed.
         cboDesignation.Items.Clear()
+        If cboGamme.SelectedItem Is Nothing Then Exit Sub
 
         Try
 
@@ -95,7 +98,7 @@ Partial Friend Class frmSaisieDuStore
                 FileClose(NumFic_util)
             End If
         Catch excep As Exception
-
+            FileClose(NumFic_util)
         End Try
 
     End Sub
@@ -105,6 +108,8 @@ Partial Friend Class frmSaisieDuStore
         Dim ligne_string As String
         Dim champs As Object
         Dim premier_champ As String
+
+        If cboDesignation.SelectedItem Is Nothing Then Exit Sub
 
         Try
 
@@ -191,7 +196,7 @@ Partial Friend Class frmSaisieDuStore
             End If
 
         Catch excep As Exception
-
+            FileClose(NumFic_util)
         End Try
     End Sub
 
