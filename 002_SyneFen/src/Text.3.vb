@@ -24,7 +24,7 @@ Partial Module Text
                     Do
                         Temp = sr.ReadLine
 
-                        If Temp = "Mod_Casse_Therm" Then Exit Do
+                        If Temp Is Nothing OrElse Temp = "Mod_Casse_Therm" Then Exit Do
                         ' cboNbVerre.Text is converted to a number here (Option Strict Off), so
                         ' text that is not numeric throws. k counts matching blocks and picks the
                         ' grid (1 to 3); a fourth block is ignored.
@@ -139,9 +139,11 @@ Partial Module Text
 
                                 For i = 0 To 15
                                     For j = 0 To 1
-                                        Temp = Replace(Temp, Chr(9), "")
-                                        FrmPrincipale.Resultats_DTU39P3_1.Rows(i).Cells(j).Value = Temp
-                                        Temp = sr.ReadLine
+                                        If Not Temp = "Mod_Casse_Therm" Then
+                                            Temp = Replace(Temp, Chr(9), "")
+                                            FrmPrincipale.Resultats_DTU39P3_1.Rows(i).Cells(j).Value = Temp
+                                            Temp = sr.ReadLine
+                                        End If
                                     Next
                                 Next
                             Else
