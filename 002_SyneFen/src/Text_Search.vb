@@ -84,7 +84,7 @@ Public Class Text_Search
         index = InStr(startIndex, FrmPrincipale.UserControl11.rtbDoc.Text, Textsearch, Compare)
 
         If index = 0 Then
-            MessageBox.Show("String: " & txtSearchTerm.Text.ToString & " not found", "No Matches", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("String: " & Textsearch & " not found", "No Matches", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             FrmPrincipale.UserControl11.rtbDoc.Select(index - 1, Textsearch.Length)
             FrmPrincipale.UserControl11.rtbDoc.ScrollToCaret()
