@@ -65,6 +65,7 @@ Partial Public Class UserControl1
         ' File.OpenText reads the file as UTF-8 and throws FileNotFoundException if the selected
         ' report is missing.
         fs = System.IO.File.OpenText(Bufferfichier)
+        Try
 
         Dim sContenu As String
         sContenu = fs.ReadLine()
@@ -541,7 +542,9 @@ Partial Public Class UserControl1
 
         Loop
 
-        fs.Close()
+        Finally
+            fs.Close()
+        End Try
 
     End Sub
 
