@@ -45,12 +45,11 @@ Partial Public Class UserControl1
 
         OpenFileDialog1.Title = "RTE - Open File"
         OpenFileDialog1.DefaultExt = "rtf"
-        ' FilterIndex 1 selects the first entry, "*.doc" under the Rich Text label. Such files
-        ' still go through the plain-text branch below, because only ".RTF" is loaded as rich
-        ' text.
-        OpenFileDialog1.Filter = "Rich Text Files|*.doc|Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
+        ' FilterIndex 1 selects the first entry, "*.rtf" under the Rich Text label, which the
+        ' branch below loads as rich text.
+        OpenFileDialog1.Filter = "Rich Text Files|*.rtf|Text Files|*.txt|HTML Files|*.htm|All Files|*.*"
         OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         'Exit the sub if the user has not selected a file to open.
         If OpenFileDialog1.FileName = "" Then Exit Sub
@@ -146,7 +145,7 @@ Partial Public Class UserControl1
         SaveFileDialog1.FilterIndex = 1
 
         'Show the savefiledialog box
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         'Exit the sub if the user did not select a file
         If SaveFileDialog1.FileName = "" Then Exit Sub
@@ -424,7 +423,7 @@ Partial Public Class UserControl1
         OpenFileDialog1.DefaultExt = "rtf"
         OpenFileDialog1.Filter = "Bitmap Files|*.bmp|JPEG Files|*.jpg|GIF Files|*.gif"
         OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         'Exit the sub if the user has not selected a file to open.
         If OpenFileDialog1.FileName = "" Then Exit Sub
@@ -436,13 +435,14 @@ Partial Public Class UserControl1
             ' Unsupported or unreadable files throw here and end in the message below.
             img = Image.FromFile(path)
             ' The image goes in through the clipboard, replacing whatever the user had copied.
-            Clipboard.SetDataObject(img)
+            Clipboard.SetDataObject(img, True)
             Format = DataFormats.GetFormat(DataFormats.Bitmap)
 
             ' If the control refuses a Bitmap paste, nothing is inserted and no message is shown.
             If rtbDoc.CanPaste(Format) Then
                 rtbDoc.Paste(Format)
             End If
+            img.Dispose()
 
         Catch ex As Exception
             MessageBox.Show("Unable to insert image format selected.", "RTE - Paste", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -512,7 +512,8 @@ Partial Public Class UserControl1
         rtbDoc.Text &= String.Format("{0,90}", "SyneFen 4.05a - Study report") & vbCrLf
         ' A field width of 93 makes this line end three columns further right than the title line
         ' above.
-        rtbDoc.Text &= String.Format("{0,93}", "Date:Monday 1 Feb 2010 - Time:14:42:28") & vbCrLf
+        Dim dtNow As Date = Now
+        rtbDoc.Text &= String.Format("{0,93}", "Date:" & dtNow.ToString("dddd d MMM yyyy", System.Globalization.CultureInfo.InvariantCulture) & " - Time:" & dtNow.ToString("HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)) & vbCrLf
 
         ' ReadLine returns Nothing only at end of file. An empty line comes back as "" and falls
         ' to the Else branch, which gives a blank line.
