@@ -24,6 +24,9 @@ Partial Public Class frmCompositionVitrage
         img = New Bitmap(imgPath)
         Dim sillBrush As New TextureBrush(img)
         e.Graphics.FillRectangle(sillBrush, CSng(Fac * pointX) + 20, CSng(Fac * 320), CSng(Fac * 250), CSng(Fac * 2800))
+        sillBrush.Dispose()
+        img.Dispose()
+        railPen.Dispose()
         If My.Forms.FrmPrincipale.chkObstacles05.Checked Then
             Dim i As Integer
             Dim hatchPen As New Pen(Color.Black, 1)
@@ -34,6 +37,7 @@ Partial Public Class frmCompositionVitrage
             For i = 1 To CInt(Fac * 241 / 4)
                 e.Graphics.DrawLine(hatchPen, CSng(Fac * pointX) + CSng(Fac * 1050) + 4 * i, CSng(Fac * 2300), CSng(Fac * pointX) + CSng(Fac * 1050) + 4 * i, CSng(Fac * 2300) + CSng(Fac * 1129))
             Next
+            hatchPen.Dispose()
         End If
     End Sub
 
@@ -52,6 +56,9 @@ Partial Public Class frmCompositionVitrage
         img = New Bitmap(imgPath)
         Dim sillBrush As New TextureBrush(img)
         e.Graphics.FillRectangle(sillBrush, CSng(Fac * pointX) + 20, CSng(Fac * 320), CSng(Fac * 250), CSng(Fac * 2500))
+        sillBrush.Dispose()
+        img.Dispose()
+        railPen.Dispose()
         If My.Forms.FrmPrincipale.chkObstacles05.Checked Then
             Dim i As Integer
             Dim hatchPen As New Pen(Color.Black, 1)
@@ -59,6 +66,7 @@ Partial Public Class frmCompositionVitrage
             For i = 1 To CInt(Fac * 241 / 4)
                 e.Graphics.DrawLine(hatchPen, CSng(Fac * pointX) + CSng(Fac * 1050) + 4 * i, CSng(Fac * 2300), CSng(Fac * pointX) + CSng(Fac * 1050) + 4 * i, CSng(Fac * 2300) + CSng(Fac * 1129))
             Next
+            hatchPen.Dispose()
         End If
     End Sub
 
@@ -89,6 +97,9 @@ Partial Public Class frmCompositionVitrage
                     e.Graphics.FillRectangle(sandBrush, CSng(Fac * pointX) - 1, CSng(Fac * 200), CSng(Fac * 400) * 2, CSng(Fac * 3000))
                     e.Graphics.DrawRectangle(Pens.DarkGray, CSng(Fac * pointX), CSng(Fac * 200), CSng(Fac * 400) * 2 - 1, CSng(Fac * 3000))
                 End If
+                sandBrush.Dispose()
+                sandImage.Dispose()
+                sandPen.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -141,12 +152,16 @@ Partial Public Class frmCompositionVitrage
                     e.Graphics.DrawLine(hatchPen, CSng(Fac * pointX) + CSng(Fac * 900) + 4 * i, CSng(Fac * 2000), CSng(Fac * pointX) + CSng(Fac * 900) + 4 * i, CSng(Fac * 2000) + CSng(Fac * 1129))
                 Next
             End If
+            hatchPen.Dispose()
         End If
         ' These rails are always drawn, last, over everything above. They stop at pointX + 800, so
         ' with chkObstacles03 the part out to 1690 comes only from the rails drawn in that block.
         railPen.Width = CSng(Fac * 300)
         e.Graphics.DrawLine(railPen, CSng(Fac * LastX - 1), CSng(Fac * 100), CSng(Fac * pointX) + CSng(Fac * 400) * 2, CSng(Fac * 100))
         e.Graphics.DrawLine(railPen, CSng(Fac * LastX - 1), CSng(Fac * 3350), CSng(Fac * pointX) + CSng(Fac * 400) * 2, CSng(Fac * 3350))
+        railPen.Dispose()
+        barPen.Dispose()
+        radiatorPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -194,6 +209,10 @@ Partial Public Class frmCompositionVitrage
             e.Graphics.FillRectangle(textureBrush, CSng(Fac * LastX) + 5, CSng(Fac * 3700) + 5, CSng(Fac * 1290), CSng(Fac * 1110))
             e.Graphics.FillRectangle(glassBrush, CSng(Fac * LastX), CSng(Fac * 3700), CSng(Fac * 1370), glassPen.Width)
             e.Graphics.DrawRectangle(Pens.DodgerBlue, CSng(Fac * LastX), CSng(Fac * 3700), CSng(Fac * 1370), glassPen.Width)
+            textureBrush.Dispose()
+            img.Dispose()
+            glassBrush.Dispose()
+            linePen.Dispose()
         Else
             Dim startPoint As New Point(0, 0)
             ' These points are fixed pixels, not scaled by Fac, so with the brush's default tiling
@@ -204,6 +223,7 @@ Partial Public Class frmCompositionVitrage
             gradientBrush.SetBlendTriangularShape(0.4F)
             e.Graphics.FillRectangle(gradientBrush, CSng(Fac * LastX), CSng(Fac * 3700), CSng(Fac * 1370), glassPen.Width)
             e.Graphics.DrawRectangle(Pens.DodgerBlue, CSng(Fac * LastX), CSng(Fac * 3700), CSng(Fac * 1370), glassPen.Width)
+            gradientBrush.Dispose()
             If My.Forms.FrmPrincipale.chkObstacles05.Checked Then
                 hatchPen = New Pen(Color.Black, 1)
                 e.Graphics.FillRectangle(Brushes.White, CSng(Fac * LastX) + 22, CSng(Fac * 4300), CSng(Fac * 1008), CSng(Fac * 524))
@@ -213,6 +233,7 @@ Partial Public Class frmCompositionVitrage
                 For i = 1 To CInt(Fac * 1008 / 4)
                     e.Graphics.DrawLine(hatchPen, CSng(Fac * LastX + 22) + 4 * i, CSng(Fac * 4300), CSng(Fac * LastX + 22) + 4 * i, CSng(Fac * 4300) + CSng(Fac * 524))
                 Next
+                hatchPen.Dispose()
             End If
             If My.Forms.FrmPrincipale.chkObstacles04.Checked Then
                 sandPen = New Pen(Color.Black, 1)
@@ -220,6 +241,9 @@ Partial Public Class frmCompositionVitrage
                 sandImage = New Bitmap(sandPath)
                 sandBrush = New TextureBrush(sandImage)
                 e.Graphics.FillRectangle(sandBrush, CSng(Fac * LastX) + 1, CSng(Fac * 3700), CSng(Fac * 130), CSng(Fac * 1190))
+                sandBrush.Dispose()
+                sandImage.Dispose()
+                sandPen.Dispose()
             End If
             If My.Forms.FrmPrincipale.chkObstacles03.Checked Then
                 ' The brush runs from DarkGray at x = Fac * 122 to White at x = 0 and repeats
@@ -232,6 +256,7 @@ Partial Public Class frmCompositionVitrage
                 ' The radiator starts 595 units (1190 / 2) right of LastX and is 120 units wide.
                 e.Graphics.FillRectangle(radiatorBrush, CSng(Fac * LastX) + CSng(Fac * 1190) / 2, CSng(Fac * 3700), CSng(Fac * 120), CSng(Fac * 1190))
                 e.Graphics.DrawRectangle(Pens.LightGray, CSng(Fac * LastX) + CSng(Fac * 1190) / 2, CSng(Fac * 3700), CSng(Fac * 120), CSng(Fac * 1190))
+                radiatorBrush.Dispose()
             End If
             If My.Forms.FrmPrincipale.chkObstacles00.Checked Then
                 ' Index 0 draws the full 1370-unit width and 1 draws 960 units from LastX. Index 2
@@ -275,6 +300,9 @@ Partial Public Class frmCompositionVitrage
                 End If
             End If
         End If
+        glassPen.Dispose()
+        barPen.Dispose()
+        blackPen.Dispose()
     End Sub
 
 End Class
