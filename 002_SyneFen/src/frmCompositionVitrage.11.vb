@@ -45,6 +45,10 @@ Partial Public Class frmCompositionVitrage
             e.Graphics.FillRectangle(imgBrush3, CSng(Fac * LastX) + 5, CSng(Fac * 4100) + 5, CSng(Fac * 1290), CSng(Fac * 1110))
             e.Graphics.FillRectangle(gradientBrush, CSng(Fac * LastX), CSng(Fac * 4100), CSng(Fac * 1370), C1.Width)
             e.Graphics.DrawRectangle(Pens.DodgerBlue, CSng(Fac * LastX), CSng(Fac * 4100), CSng(Fac * 1370), C1.Width)
+            imgBrush3.Dispose()
+            img3.Dispose()
+            gradientBrush.Dispose()
+            Texture.Dispose()
         Else
             ' The gradient end points are fixed pixels, neither scaled by Fac nor moved by LastX,
             ' so the shading is anchored to the drawing surface origin.
@@ -57,6 +61,7 @@ Partial Public Class frmCompositionVitrage
             ' The blend peaks at 40 % of the gradient length and fades to white on both sides.
             gradientBrush.SetBlendTriangularShape(0.4)
             e.Graphics.FillRectangle(gradientBrush, CSng(Fac * LastX), CSng(Fac * 4100), CSng(Fac * 1370), C1.Width)
+            gradientBrush.Dispose()
             e.Graphics.DrawRectangle(Pens.DodgerBlue, CSng(Fac * LastX), CSng(Fac * 4100), CSng(Fac * 1370), C1.Width)
             If frmPrincipale.chkObstacles05.Checked Then
                 Dim Pen33 As Pen = New Pen(Color.Black, 1)
@@ -67,6 +72,7 @@ Partial Public Class frmCompositionVitrage
                 For i = 1 To CInt(Fac * 1008 / 4)
                     e.Graphics.DrawLine(Pen33, CSng(Fac * LastX + 22) + 4 * i, CSng(Fac * 4800), CSng(Fac * LastX + 22) + 4 * i, CSng(Fac * 4800) + CSng(Fac * 924))
                 Next
+                Pen33.Dispose()
             End If
             If frmPrincipale.chkObstacles04.Checked Then
                 Dim Texture As Pen = New Pen(Color.Black, 1) ' couche lisse
@@ -75,6 +81,9 @@ Partial Public Class frmCompositionVitrage
                 Dim img4 As Image = New Bitmap(Chemin1)
                 Dim imgBrush4 As TextureBrush = New TextureBrush(img4)
                 e.Graphics.FillRectangle(imgBrush4, CSng(Fac * LastX) + 1, CSng(Fac * 4100), CSng(Fac * 130), CSng(Fac * 1190))
+                imgBrush4.Dispose()
+                img4.Dispose()
+                Texture.Dispose()
             End If
 
 
@@ -87,6 +96,7 @@ Partial Public Class frmCompositionVitrage
                        Color.White)
                 gradientBrush1.SetBlendTriangularShape(1)
                 e.Graphics.FillRectangle(gradientBrush1, CSng(Fac * LastX) + CSng(Fac * 1190) / 2, CSng(Fac * 4100), CSng(Fac * 120), CSng(Fac * 1190))
+                gradientBrush1.Dispose()
                 e.Graphics.DrawRectangle(Pens.LightGray, CSng(Fac * LastX) + CSng(Fac * 1190) / 2, CSng(Fac * 4100), CSng(Fac * 120), CSng(Fac * 1190))
 
             End If
@@ -135,6 +145,9 @@ Partial Public Class frmCompositionVitrage
                 End If
             End If
         End If
+        C1.Dispose()
+        C2.Dispose()
+        MyPen.Dispose()
     End Sub
 
 #End Region
