@@ -366,6 +366,8 @@ Partial Public Class frmCompositionVitrage
             Next i
         End With
 
+        Pen2.Dispose()
+
     End Sub
 
 #End Region
