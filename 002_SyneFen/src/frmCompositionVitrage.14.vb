@@ -123,6 +123,8 @@ Partial Public Class frmCompositionVitrage
 
         End If
 
+        Return Total
+
     End Function
 
     ''' <summary>
