@@ -225,7 +225,9 @@ Partial Public Class frmCompositionVitrage
             ' Clearing first leaves only the current triangle, not a trail of earlier ones.
             g_Img.Clear(Me.BackColor)
 
-            g_Img.FillPolygon(New SolidBrush(Color.Yellow), tb_Points)
+            Using yellowBrush As New SolidBrush(Color.Yellow)
+                g_Img.FillPolygon(yellowBrush, tb_Points)
+            End Using
 
             brush_Obj = New Drawing2D.PathGradientBrush(tb_Points)
 
@@ -239,6 +241,7 @@ Partial Public Class frmCompositionVitrage
             g_Img.FillPolygon(brush_Obj, tb_Points)
 
             brush_Obj.Dispose()
+            g_Img.Dispose()
 
         End If
 
