@@ -175,23 +175,27 @@ Partial Public Class frmCompositionVitrage
             New Point(VitX1, VitY2)
         }
         Dim label1 As String = FrmPrincipale.txtDisposition00.Text & " mm"
-        Dim Brush As New LinearGradientBrush(New Point(VitX1, VitY1), New Point(VitX1, VitY2), Vitrage_color, Color.White)
+        Dim Brush As New LinearGradientBrush(New Point(VitX1, VitY1), New Point(VitX1, If(CInt(VitY2) = CInt(VitY1), CInt(VitY1) + 1, VitY2)), Vitrage_color, Color.White)
         Dim Rect As Rectangle = New Rectangle(VitX1, VitY1, (VitX2 - VitX1), (VitY2 - VitY1))
         Brush.SetBlendTriangularShape(0.5, 1)
         e.Graphics.FillRectangle(Brush, Rect)
-        e.Graphics.DrawRectangle(New Pen(Color.Gray, 1), Rect)
+        Using Pen_Rect As New Pen(Color.Gray, 1)
+            e.Graphics.DrawRectangle(Pen_Rect, Rect)
+        End Using
 
         ' The height label is vertical, 25 px left of the pane. Its offset of label.Length * 3
         ' approximately centres it on the edge.
+        Using Brush_Text As New SolidBrush(Text_color), Format_Vert As New StringFormat(StringFormatFlags.DirectionVertical)
         e.Graphics.DrawString(label, Vitrage_font, _
-            New SolidBrush(Text_color), TabPt(0).X - 25, _
+            Brush_Text, TabPt(0).X - 25, _
             TabPt(0).Y + (TabPt(3).Y - TabPt(0).Y) / 2 - label.Length * 3, _
-            New StringFormat(StringFormatFlags.DirectionVertical))
+            Format_Vert)
 
         ' The width label sits 25 px above the top edge and is centred the same way.
         e.Graphics.DrawString(label1, Vitrage_font, _
-            New SolidBrush(Text_color), TabPt(0).X + (TabPt(1).X - TabPt(0).X) / 2 - label1.Length * 3, _
+            Brush_Text, TabPt(0).X + (TabPt(1).X - TabPt(0).X) / 2 - label1.Length * 3, _
             TabPt(0).Y - 25)
+        End Using
 
 
         Brush.Dispose()
@@ -226,13 +230,16 @@ Partial Public Class frmCompositionVitrage
         ' This box is centred on the baseline start point, at (VitX1, VitY2 + widthArc + 20). The
         ' arc radius is therefore widthArc / 2, half the length of the two lines.
         Dim recta1 As Rectangle = New Rectangle(CInt(VitX1) - widthArc / 2, CInt(VitY2) + widthArc / 2 + 20, widthArc, widthArc)
-        Dim hlineargradientbrush As LinearGradientBrush = New LinearGradientBrush(recta1, Color.Blue, Color.Red, LinearGradientMode.BackwardDiagonal)
+        Dim hlineargradientbrush As LinearGradientBrush = Nothing
+        If widthArc <> 0 Then hlineargradientbrush = New LinearGradientBrush(recta1, Color.Blue, Color.Red, LinearGradientMode.BackwardDiagonal)
         ' GDI+ sweeps clockwise with y pointing down, so the negative angle draws the arc and the
         ' sloped line upward. The label below negates it back to a positive figure.
-        e.Graphics.DrawArc(Pen_Line, recta1, 0, angle)
+        If widthArc <> 0 Then e.Graphics.DrawArc(Pen_Line, recta1, 0, angle)
         Pen_Line.Color = Col_d_t_Mesureligne
-        e.Graphics.DrawString(CStr(angle * (-1)) & "°", Vitrage_font, _
-            New SolidBrush(Text_color), x2, y2 + widthArc + 20)
+        Using Brush_Angle As New SolidBrush(Text_color)
+            e.Graphics.DrawString(CStr(angle * (-1)) & "°", Vitrage_font, _
+                Brush_Angle, x2, y2 + widthArc + 20)
+        End Using
         ' end draw arc
 
         ' Border
@@ -274,6 +281,9 @@ Partial Public Class frmCompositionVitrage
             Pen_Line.Color = Color.Gray
         End If
         e.Graphics.DrawLine(Pen_Line, CSng(VitX1), CSng(VitY1), CSng(VitX2), CSng(VitY1))
+
+        If hlineargradientbrush IsNot Nothing Then hlineargradientbrush.Dispose()
+        Pen_Line.Dispose()
 
     End Sub
 
