@@ -74,6 +74,7 @@ Partial Public Class frmCompositionVitrage
                     Dim gradientBrush1 As New Drawing.Drawing2D.LinearGradientBrush(New Point((scaleFactor * PosX), (scaleFactor * 200)), New Point((scaleFactor * PosX), (scaleFactor * 3200)), Mypen.Color, Color.White)
                     gradientBrush1.SetBlendTriangularShape(0.5)
                     e.Graphics.FillRectangle(gradientBrush1, (scaleFactor * PosX), (scaleFactor * 200), Mypen.Width, (scaleFactor * 3200) - (scaleFactor * 200))
+                    gradientBrush1.Dispose()
                     PosX = PosX + (ObjGraph * Verre_Renamed(Vit, j))
                 End If
             Next
@@ -92,6 +93,7 @@ Partial Public Class frmCompositionVitrage
                 Dim gradientBrush2 As New Drawing.Drawing2D.LinearGradientBrush(New Point((scaleFactor * PosX), (scaleFactor * 200)), New Point((scaleFactor * PosX), (scaleFactor * 3200)), Mypen.Color, Color.White)
                 gradientBrush2.SetBlendTriangularShape(0.5)
                 e.Graphics.FillRectangle(gradientBrush2, (scaleFactor * PosX), (scaleFactor * 200), Mypen.Width, (scaleFactor * 3200) - (scaleFactor * 200))
+                gradientBrush2.Dispose()
                 PosX = PosX + (ObjGraph * Verre_Renamed(Vit, j))
             End If
             ' Set on every pass, so it ends at the right edge of the last pane even when trailing
@@ -137,8 +139,8 @@ Partial Public Class frmCompositionVitrage
                     End If
                     Mypen.Width = 36
                     Mypen.Color = Color.AliceBlue
-                    e.Graphics.DrawLine(Mypen, (scaleFactor * PosX), (scaleFactor * 200) + (Mypen.Width / 2), (scaleFactor * (PosX + (ObjGraph * Ep_Air(Vit)) - 9)), (scaleFactor * 200) + (Mypen.Width / 2)) 'supperieur
-                    e.Graphics.DrawLine(Mypen, (scaleFactor * PosX), (scaleFactor * 3200) - (Mypen.Width / 2), (scaleFactor * (PosX + (ObjGraph * Ep_Air(Vit)) - 9)), (scaleFactor * 3200) - (Mypen.Width / 2)) 'Inferieur
+                    e.Graphics.DrawLine(Mypen, (scaleFactor * PosX), (scaleFactor * 200) + (Mypen.Width / 2), (scaleFactor * (PosX + (ObjGraph * Ep_Obs) - 9)), (scaleFactor * 200) + (Mypen.Width / 2)) 'supperieur
+                    e.Graphics.DrawLine(Mypen, (scaleFactor * PosX), (scaleFactor * 3200) - (Mypen.Width / 2), (scaleFactor * (PosX + (ObjGraph * Ep_Obs) - 9)), (scaleFactor * 3200) - (Mypen.Width / 2)) 'Inferieur
                     Mypen.Width = 1
                     PictComp.ForeColor = ColorTranslator.FromOle(16711680)
                 Else
@@ -235,8 +237,11 @@ Partial Public Class frmCompositionVitrage
                     e.Graphics.DrawLine(Mypen_obs, (scaleFactor * Larg_Vitr) + 10 + 50, (scaleFactor * 3200), (scaleFactor * Larg_Vitr) + 10 + 230, (scaleFactor * 3200))
                 End If
             End If
+            Mypen_obs.Dispose()
             Vit = Vit + 1
         Loop Until Vit > 3
+        Mypen_contour.Dispose()
+        Mypen.Dispose()
 
     End Sub       'Paint_Obstacle
 
