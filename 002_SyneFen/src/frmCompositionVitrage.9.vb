@@ -27,6 +27,7 @@ Partial Public Class frmCompositionVitrage
         RempliGaz()
         Largeur = 30
         Dim P3 As New Pen(Color.Yellow, 1)
+        Dim TextBrush As New SolidBrush(Text_color)
 
         'Affichage(Selon echelle)
         Haut = Me.Height
@@ -96,7 +97,8 @@ Partial Public Class frmCompositionVitrage
                     P3.Width = CSng((P3.Width / 2.0!) - 1.5)
                     MyLinearGradientBrush1.SetBlendTriangularShape(0.5!)
                     e.Graphics.FillRectangle(MyLinearGradientBrush1, CSng(AA * X), CSng(AA * 200), P3.Width, CSng(AA * 3200) - CSng(AA * 200))
-                    e.Graphics.DrawString(CStr(Verre_Renamed(C01, j)), Vitrage_font, New SolidBrush(Text_color), CSng(AA * (X + (Largeur * Verre_Renamed(C01, j) / 2)) - 5), CSng(AA * 3500))
+                    MyLinearGradientBrush1.Dispose()
+                    e.Graphics.DrawString(CStr(Verre_Renamed(C01, j)), Vitrage_font, TextBrush, CSng(AA * (X + (Largeur * Verre_Renamed(C01, j) / 2)) - 5), CSng(AA * 3500))
                     X = X + (Largeur * Verre_Renamed(C01, j))
                 End If
             Next j
@@ -120,6 +122,7 @@ Partial Public Class frmCompositionVitrage
                 P3.Width = AA * Largeur * Verre_Renamed(C01, j)
                 MyLinearGradientBrush2.SetBlendTriangularShape(0.5!)
                 e.Graphics.FillRectangle(MyLinearGradientBrush2, CSng(AA * X), CSng(AA * 200), P3.Width, CSng(AA * 3200) - CSng(AA * 200))
+                MyLinearGradientBrush2.Dispose()
                 X = X + (Largeur * Verre_Renamed(C01, j))
             End If
             ' This is set on every pass, so stpX ends as the right edge after the last pane of
@@ -165,18 +168,18 @@ Partial Public Class frmCompositionVitrage
                         ' no label.
                         If G_Argon(C01 - 1) <> 0 Then
                             Lib_GazComp = CStr(G_Argon(C01 - 1)) & "%"
-                            e.Graphics.DrawString(TradText003, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(TradText003) / 2)) - 20, AA * 650)
-                            e.Graphics.DrawString(Lib_GazComp, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 900)
+                            e.Graphics.DrawString(TradText003, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(TradText003) / 2)) - 20, AA * 650)
+                            e.Graphics.DrawString(Lib_GazComp, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 900)
                         End If
                         If G_Krypton(C01 - 1) <> 0 Then
                             Lib_GazComp = CStr(G_Krypton(C01 - 1)) & "%"
-                            e.Graphics.DrawString(TradText004, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(TradText004) / 2)) - 25, AA * 1250)
-                            e.Graphics.DrawString(Lib_GazComp, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 1500)
+                            e.Graphics.DrawString(TradText004, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(TradText004) / 2)) - 25, AA * 1250)
+                            e.Graphics.DrawString(Lib_GazComp, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 1500)
                         End If
                         If G_Xenon(C01 - 1) <> 0 Then
                             Lib_GazComp = CStr(G_Xenon(C01 - 1)) & "%"
-                            e.Graphics.DrawString(TradText005, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(TradText005) / 2)) - 20, AA * 1850)
-                            e.Graphics.DrawString(Lib_GazComp, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 2100)
+                            e.Graphics.DrawString(TradText005, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(TradText005) / 2)) - 20, AA * 1850)
+                            e.Graphics.DrawString(Lib_GazComp, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 2100)
                         End If
                         ' The remainder goes to HElium. For example, 60 argon, 30 krypton and 0
                         ' xenon leaves 10. If any read above fails, the exception is dropped and
@@ -187,8 +190,8 @@ Partial Public Class frmCompositionVitrage
                     End Try
                     If HElium <> 0 Then
                         Lib_GazComp = CStr(HElium) & "%"
-                        e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(TradText005) / 2)) - 10, AA * 2450)
-                        e.Graphics.DrawString(Lib_GazComp, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 2700)
+                        e.Graphics.DrawString(TradText006, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(TradText006) / 2)) - 10, AA * 2450)
+                        e.Graphics.DrawString(Lib_GazComp, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2) - (Len(Lib_GazComp) / 2)) - 10, AA * 2700)
                     End If
 
                     If Ep_Air(C01) <= 50 Then
@@ -199,18 +202,18 @@ Partial Public Class frmCompositionVitrage
                         ' bar.
                         e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 200 + P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01)) - 9) + 2 + 0.1), CSng(AA * 200 + P3.Width / 2))
                         e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 3200 - P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01)) - 9) + 2 + 0.1), CSng(AA * 3200 - P3.Width / 2))
-                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 3500)
+                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, TextBrush, AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 3500)
                     Else
                         P3.Width = 36 'AA * 1000
                         P3.Color = Border_color
-                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 200 + P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01) - 60))), CSng(AA * 200 + P3.Width / 2))
-                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 3200 - P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01) - 60))), CSng(AA * 3200 - P3.Width / 2))
-                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 3500)
+                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 200 + P3.Width / 2), CSng(AA * (X + (Largeur * E_G - 60))), CSng(AA * 200 + P3.Width / 2))
+                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 3200 - P3.Width / 2), CSng(AA * (X + (Largeur * E_G - 60))), CSng(AA * 3200 - P3.Width / 2))
+                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, TextBrush, AA * (X + (Largeur * E_G / 2)) - 10, AA * 3500)
                     End If
                 Else
                     If Ep_Air(C01) <= 50 Then
-                        e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 1800)
-                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 3500)
+                        e.Graphics.DrawString(TradText006, Vitrage_font, TextBrush, AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 1800)
+                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, TextBrush, AA * (X + (Largeur * Ep_Air(C01) / 2)) - 10, AA * 3500)
                         P3.Width = 36 'AA * 1000
                         P3.Color = Border_color
                         e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 200 + P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01)) - 9) + 2 + 0.1), CSng(AA * 200 + P3.Width / 2))
@@ -218,12 +221,12 @@ Partial Public Class frmCompositionVitrage
                     Else
                         ' The label is centred on the capped 50-unit width, not on the real cavity
                         ' width.
-                        e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * 50 / 2)) - 10, AA * 1800)
-                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, New SolidBrush(Text_color), AA * (X + (Largeur * 50 / 2)) - 10, AA * 3500)
+                        e.Graphics.DrawString(TradText006, Vitrage_font, TextBrush, AA * (X + (Largeur * 50 / 2)) - 10, AA * 1800)
+                        e.Graphics.DrawString(Ep_Air(C01).ToString, Vitrage_font, TextBrush, AA * (X + (Largeur * 50 / 2)) - 10, AA * 3500)
                         P3.Width = 36 'AA * 1000
                         P3.Color = Border_color
-                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 200 + P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01) - 60))), CSng(AA * 200 + P3.Width / 2))
-                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 3200 - P3.Width / 2), CSng(AA * (X + (Largeur * Ep_Air(C01) - 60))), CSng(AA * 3200 - P3.Width / 2))
+                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 200 + P3.Width / 2), CSng(AA * (X + (Largeur * 50 - 60))), CSng(AA * 200 + P3.Width / 2))
+                        e.Graphics.DrawLine(P3, CSng(AA * X) - 2, CSng(AA * 3200 - P3.Width / 2), CSng(AA * (X + (Largeur * 50 - 60))), CSng(AA * 3200 - P3.Width / 2))
                     End If
                 End If
             End If
@@ -251,6 +254,9 @@ Partial Public Class frmCompositionVitrage
             'bouché de l'ollége
             DrawObstacle_Rectangle(P4, AA, stpX, X, e)
         End If
+        P3.Dispose()
+        P4.Dispose()
+        TextBrush.Dispose()
 
     End Sub
 
@@ -287,6 +293,7 @@ Partial Public Class frmCompositionVitrage
                 End If
             End If
         Next i
+        P2.Dispose()
     End Sub
 
 End Class
