@@ -295,7 +295,7 @@ GestionErr:
     Private Sub TextFlux03_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextFlux03.Leave
         If CommandCond01.Focused = True Then
             Me.Close()
-
+            Exit Sub
         End If
 
         checkInputTextbox(TextFlux03)
