@@ -41,7 +41,7 @@ Friend Class frmCoordonnees
     End Sub
 
     Function EmailAddressCheck(ByVal emailAddress As String) As Boolean
-        Dim pattern As String = "^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"
+        Dim pattern As String = "^[\w\.+-]+@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"
         Dim emailAddressMatch As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(emailAddress, pattern)
         If emailAddressMatch.Success Then
             EmailAddressCheck = True
@@ -101,7 +101,9 @@ Friend Class frmCoordonnees
         Dim fs As System.IO.FileStream
         If System.IO.File.Exists(PATHTEMP & "\Logo_Client.jpg") = True Then
             fs = New System.IO.FileStream(PATHTEMP & "\Logo_Client.jpg", System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Image1.Image = System.Drawing.Image.FromStream(fs)
+            Using tmpLogo As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                Image1.Image = New System.Drawing.Bitmap(tmpLogo)
+            End Using
             fs.Close()
         End If
 
