@@ -53,7 +53,7 @@ Partial Friend Class frmCoupleVerreFilmColle
                 LoadDataSpectral1(pathCalculSpectral)
 
                 ' This window closes only after the target form is filled. On any exception the
-                ' Catch below swallows it, and this window stays open with the target form
+                ' Catch below shows its message, and this window stays open with the target form
                 ' possibly partly filled.
                 Me.Close()
             Else
@@ -95,6 +95,7 @@ Partial Friend Class frmCoupleVerreFilmColle
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
         End Try
 
     End Sub
