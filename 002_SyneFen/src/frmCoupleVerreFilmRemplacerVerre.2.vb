@@ -16,7 +16,7 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
     ''' <summary>
     ''' Copies the chosen glass into the spectral or the standard glazing input screen. Energy grid
     ''' cells 2 to 8 go to fields 00 to 06, light grid cells 0 to 4 go to fields 07 to 11, and
-    ''' energy cell 0 gives the designation. Any exception ends the handler without a message.
+    ''' energy cell 0 gives the designation. Any exception ends the handler with a message.
     ''' </summary>
     Private Sub cmdVerreFilm05_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdVerreFilm05.Click
         Try
@@ -136,7 +136,7 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, , textVersion)
         End Try
 
     End Sub
