@@ -180,7 +180,7 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
             Case 1   'rechercher verre via code 
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant02.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
@@ -290,7 +290,7 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
             Case 1   'rechercher verre via code
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant01.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
