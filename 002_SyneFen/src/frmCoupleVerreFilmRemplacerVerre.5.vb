@@ -45,7 +45,7 @@ Partial Friend Class frmCoupleVerreFilmRemplacerVerre
 
             Case 1 'verre utilisateur
                 '2007_06_09
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant00.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
