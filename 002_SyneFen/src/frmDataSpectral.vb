@@ -21,9 +21,9 @@ Public Class frmDataSpectral
         Dim iref As Integer
         Dim i As Integer
         iref = 0
-        For i = iref To dgvDataSpectral.RowCount - 1
+        For i = dgvDataSpectral.RowCount - 1 To iref Step -1
             If dgvDataSpectral.Rows(i).Cells(0).Value < 0 Then
-                dgvDataSpectral.Rows(i).Dispose()
+                dgvDataSpectral.Rows.RemoveAt(i)
             End If
         Next
     End Sub
