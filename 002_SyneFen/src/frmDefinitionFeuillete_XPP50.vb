@@ -12,6 +12,7 @@ Friend Class frmDefinitionFeuillete_XPP50
     ''' that also loops over i.
     ''' </summary>
     Dim i As Short
+    Private AncienneEpaisseur As String
     Private Function Nb_Glasse() As Byte
         ' ******Numéro de la feuille*****
         Dim NumFeuillete As Object
@@ -27,6 +28,11 @@ Friend Class frmDefinitionFeuillete_XPP50
 
     Private Sub fermer_fenetre()
         Me.Close()
+    End Sub
+
+    Private Sub frmDefinitionFeuillete_XPP50_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not IsNothing(AncienneEpaisseur) Then frmSaisieDuVitrage_XPP50.cboEpaisseur.Text = AncienneEpaisseur
+        AncienneEpaisseur = Nothing
     End Sub
 
     Private Sub cmdDefinitionFeuilleteOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDefinitionFeuilleteOk.Click
@@ -99,6 +105,7 @@ Friend Class frmDefinitionFeuillete_XPP50
                 Next Indice
                 ' The handler keeps running after Close, so the two fields below are still written
                 ' to the entry form.
+                AncienneEpaisseur = Nothing
                 Me.Close()
                 frmSaisieDuVitrage_XPP50.cboEpaisseur.Text = CStr(Epaisseur)
                 frmSaisieDuVitrage_XPP50.txtComposition.Text = EP_Vitrage
@@ -163,6 +170,7 @@ Friend Class frmDefinitionFeuillete_XPP50
         ' setup is skipped.
         On Error GoTo EndLoad
         'Mise à jour du contour de la phrase dans la feuille
+        AncienneEpaisseur = frmSaisieDuVitrage_XPP50.cboEpaisseur.Text
         frmSaisieDuVitrage_XPP50.cboEpaisseur.Text = TradText036
         ' The pane count list offers only 2 to 4.
         For i = 2 To 4
@@ -311,9 +319,9 @@ EndLoad:
         End If
         Select Case cboNb_Glaces.Text
             ' Each correction writes a new Text and then refreshes the visible rows directly.
-            Case Is > 5 ' (On sélectionne un nombre de glacesupérieur à 5)
+            Case Is > 4 ' (On sélectionne un nombre de glacesupérieur à 4)
                 MsgVal = MsgBox(TradText038, MsgBoxStyle.Exclamation, TradText034)
-                cboNb_Glaces.Text = "5"
+                cboNb_Glaces.Text = "4"
                 cboNb_Glaces_SelectedIndexChanged(cboNb_Glaces, New System.EventArgs())
             Case Is < 2
                 MsgVal = MsgBox(TradText039, MsgBoxStyle.Exclamation, TradText034)
