@@ -39,7 +39,7 @@ Friend Class frmExport_Util1
         'Source des fichiers Vitrages et Toiles
         SousDossierToile = PATHTEMP & "\Base Utilisateur\Stores\Toile"
         SousDossierDesti = PATHTEMP & "\Base Utilisateur\Vitrages"
-        ' Any failure during the export is caught without a message and the form stays open.
+        ' Any failure during the export is reported in a message and the form stays open.
         Try
             ' Only files from the user glazing folder or the fabric folder get a header; the path
             ' is compared without regard to case, and any other folder shows a message and exports
@@ -103,18 +103,16 @@ Friend Class frmExport_Util1
 
             Me.Close()
         Catch exp As Exception
+            MsgBox(exp.Message, MsgBoxStyle.Critical, textVersion)
         End Try
 	End Sub
 	
 	Private Sub drvImp_Export_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles drvImp_Export.SelectedIndexChanged
         Try
             dirImp_Export.Path = drvImp_Export.Drive
-            If Err.Number = 68 And Err.Number <> 0 Then
-                MsgBox(TradText069, MsgBoxStyle.Critical, TradText070)
-                drvImp_Export.Refresh()
-            End If
         Catch ex As Exception
-
+            MsgBox(TradText069, MsgBoxStyle.Critical, TradText070)
+            drvImp_Export.Refresh()
         End Try
 	End Sub
 
