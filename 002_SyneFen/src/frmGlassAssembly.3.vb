@@ -67,9 +67,9 @@ Partial Public Class frmGlassAssembly
         MonLinearGradientBrush10.SetSigmaBellShape(CSng(0.8))
         MonLinearGradientBrush11.SetSigmaBellShape(CSng(0.2))
 
-        ' The text is compared with the numbers 1 to 10. Any other value matches no case, so
-        ' nothing is painted and the panel keeps its size.
-        Select Case cboNbVerre.Text
+        ' The numeric value of the text is compared with the numbers 1 to 10. Any other value
+        ' matches no case, so nothing is painted and the panel keeps its size.
+        Select Case Val(cboNbVerre.Text)
             Case 1
                 ' The panel is resized before drawing, so pnlVerre_Film.Width in the band formulas
                 ' is already the new width. For 1 to 9 layers the width is the last selected
@@ -160,6 +160,19 @@ Partial Public Class frmGlassAssembly
                 ' This last band ends at Tx(9) / Tx(9), the full panel width.
                 e.Graphics.FillRectangle(MonLinearGradientBrush11, CSng(Tx(8) / Tx(9) * 100 * (pnlVerre_Film.Width / 100)), 0, CSng(CSng(Tx(9) - Tx(8)) / Tx(9) * 100 * (pnlVerre_Film.Width / 100)), pnlVerre_Film.Height)
         End Select
+        jaune.Dispose()
+        Rouge.Dispose()
+        MonLinearGradientBrush1.Dispose()
+        MonLinearGradientBrush2.Dispose()
+        MonLinearGradientBrush3.Dispose()
+        MonLinearGradientBrush4.Dispose()
+        MonLinearGradientBrush5.Dispose()
+        MonLinearGradientBrush6.Dispose()
+        MonLinearGradientBrush7.Dispose()
+        MonLinearGradientBrush8.Dispose()
+        MonLinearGradientBrush9.Dispose()
+        MonLinearGradientBrush10.Dispose()
+        MonLinearGradientBrush11.Dispose()
     End Sub
 #End Region
 
