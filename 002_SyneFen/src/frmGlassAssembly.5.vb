@@ -143,6 +143,7 @@ Partial Public Class frmGlassAssembly
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
 
         End Try
     End Sub
