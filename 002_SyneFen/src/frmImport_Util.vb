@@ -30,9 +30,9 @@ Friend Class frmImport_Util
             If EtatSel = True Then
                 Dim FicDBSeul As String
 
-                ' The path joins the highlighted folder entry and the selected file name, so
+                ' The path joins the folder shown by the file list and the selected file name, so
                 ' "C:\Data" and "base.mdb" give "C:\Data\base.mdb".
-                FicDBSeul = dirImport.get_DirList(dirImport.DirListIndex) & "\" & FilImport.get_Items(FilImport.SelectedIndex)
+                FicDBSeul = System.IO.Path.Combine(FilImport.Path, CStr(FilImport.get_Items(FilImport.SelectedIndex)))
 
                 ' This must be set before the import step opens.
                 Récup_Enregistrement_Params.NomFic_Import = FicDBSeul
@@ -47,7 +47,7 @@ Friend Class frmImport_Util
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, TradText034)
         End Try
 
 
@@ -76,7 +76,8 @@ Friend Class frmImport_Util
             ElseIf Dir(My.Application.Info.DirectoryPath & "\" & "DefaultTranslation.def") <> "" Then
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, TradText034)
+            drvImport.Drive = dirImport.Path
         End Try
     End Sub
 

@@ -172,10 +172,13 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             SelectedIndex = Items.IndexOf(IO.Path.GetPathRoot(Directory.GetCurrentDirectory()))
         End Sub
 
-        Public ReadOnly Property Drive() As String
+        Public Property Drive() As String
             Get
                 Return CStr(SelectedItem)
             End Get
+            Set(ByVal value As String)
+                SelectedIndex = Items.IndexOf(IO.Path.GetPathRoot(value))
+            End Set
         End Property
     End Class
 
