@@ -21,10 +21,7 @@ Friend Class frmModifEpaisseurVerre
         If Test_saisie_du_vitrage = True Then
 
             If frmPrincipale.chkTypesDeCalculs13.CheckState = CheckState.Checked Then
-                frmSaisieDuVitrageSpectral.Close()
-                ' Close disposes a shown default instance. The next access through the default
-                ' name creates a new form, so these values land on a fresh instance that this
-                ' method does not show.
+                frmSaisieDuVitrageSpectral.Show()
                 frmSaisieDuVitrageSpectral.txtSaisie_Vitrage00.Text = T_grdCarEne_Vitrages02.Rows(0).Cells(0).Value
                 frmSaisieDuVitrageSpectral.txtSaisie_Vitrage01.Text = T_grdCarEne_Vitrages02.Rows(0).Cells(1).Value
                 frmSaisieDuVitrageSpectral.txtSaisie_Vitrage02.Text = T_grdCarEne_Vitrages02.Rows(0).Cells(2).Value
@@ -44,7 +41,7 @@ Friend Class frmModifEpaisseurVerre
                 frmSaisieDuVitrageSpectral.txtComposition.Text = TradText081
 
             Else
-                frmSaisieDuVitrage.Close()
+                frmSaisieDuVitrage.Show()
                 frmSaisieDuVitrage.txtSaisie_Vitrage00.Text = T_grdCarEne_Vitrages02.Rows(0).Cells(0).Value
                 frmSaisieDuVitrage.txtSaisie_Vitrage01.Text = T_grdCarEne_Vitrages02.Rows(0).Cells(1).Value
                 frmSaisieDuVitrage.txtSaisie_Vitrage02.Text = T_grdCarEne_Vitrages02.Rows(0).Cells(2).Value
@@ -139,7 +136,7 @@ Friend Class frmModifEpaisseurVerre
         Try
             ' A cell holding Nothing compares equal to "" in VB, so nothing is transferred until a
             ' calculation has filled the first result cell. Any exception, including a grid with
-            ' no row, is swallowed by the empty Catch.
+            ' no row, is shown in a message.
             If T_grdCarEne_Vitrages02.Rows(0).Cells(0).Value <> "" Then
 
 
@@ -217,7 +214,7 @@ Friend Class frmModifEpaisseurVerre
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, , textVersion)
         End Try
     End Sub
 	Private Sub frmModifEpaisseurVerre_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
