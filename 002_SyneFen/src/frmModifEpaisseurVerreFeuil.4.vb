@@ -44,7 +44,7 @@ Partial Class frmModifEpaisseurVerreFeuil
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
             Case 1 'User Database
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant02.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
