@@ -20,8 +20,7 @@ Partial Friend Class frmPanComplexe
 				' txtRTotale.
 				If Lambda1 <> 0 Then txtResistObstacle01.Text = IIf(Epaisseur1 / (1000 * Lambda1) < 0.01, "0.01", getNum(Format(Epaisseur1 / (1000 * Lambda1), "0.00"))) Else txtResistObstacle01.Text = ""
 			Else
-				' A blank result box makes the total handlers skip their sum, so the total shows
-				' 0.01 until the box is filled again.
+				' A blank result box adds nothing to the total computed by the total handlers.
 				txtResistObstacle01.Text = ""
 			End If
 			
@@ -93,9 +92,9 @@ Partial Friend Class frmPanComplexe
 		
 		Dim i As Integer
 		For i = 0 To nbCouches(O_tag) - 1
-			' Only this handler's own box is tested. When it is blank nothing is added, and the
-			' total falls to the 0.01 floor.
-			If Me.txtResistObstacle00.Text <> "" Then
+			' When this handler's own box is blank it adds nothing, and the other layers are
+			' still summed.
+			If Me.txtResistObstacle00.Text <> "" Or i <> 0 Then
 				If i = 0 Then
 					resistTotal = resistTotal + Val(getNum(Me.txtResistObstacle00.Text))
 				ElseIf i = 1 Then 
@@ -120,7 +119,7 @@ Partial Friend Class frmPanComplexe
 		
 		Dim i As Integer
 		For i = 0 To nbCouches(O_tag) - 1
-			If Me.txtResistObstacle01.Text <> "" Then
+			If Me.txtResistObstacle01.Text <> "" Or i <> 1 Then
 				If i = 0 Then
 					resistTotal = resistTotal + Val(getNum(Me.txtResistObstacle00.Text))
 				ElseIf i = 1 Then 
@@ -144,7 +143,7 @@ Partial Friend Class frmPanComplexe
 		
 		Dim i As Integer
 		For i = 0 To nbCouches(O_tag) - 1
-			If Me.txtResistObstacle02.Text <> "" Then
+			If Me.txtResistObstacle02.Text <> "" Or i <> 2 Then
 				If i = 0 Then
 					resistTotal = resistTotal + Val(getNum(Me.txtResistObstacle00.Text))
 				ElseIf i = 1 Then 
@@ -168,7 +167,7 @@ Partial Friend Class frmPanComplexe
 		
 		Dim i As Integer
 		For i = 0 To nbCouches(O_tag) - 1
-			If Me.txtResistObstacle03.Text <> "" Then
+			If Me.txtResistObstacle03.Text <> "" Or i <> 3 Then
 				If i = 0 Then
 					resistTotal = resistTotal + Val(getNum(Me.txtResistObstacle00.Text))
 				ElseIf i = 1 Then 
@@ -192,7 +191,7 @@ Partial Friend Class frmPanComplexe
 		
 		Dim i As Integer
 		For i = 0 To nbCouches(O_tag) - 1
-			If Me.txtResistObstacle04.Text <> "" Then
+			If Me.txtResistObstacle04.Text <> "" Or i <> 4 Then
 				If i = 0 Then
 					resistTotal = resistTotal + Val(getNum(Me.txtResistObstacle00.Text))
 				ElseIf i = 1 Then 
