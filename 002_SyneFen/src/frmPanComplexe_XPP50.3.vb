@@ -48,6 +48,7 @@ Partial Friend Class frmPanComplexe_XPP50
             ' A line with no tab gives fin = 0, which passes a negative length to Mid and raises
             ' an exception.
             fin = InStr(buff, Chr(9))
+            If fin = 0 Then FileClose(hfic)
             obst(encore - 1) = Mid(buff, deb, fin - deb)
             deb = fin
             fin = InStr(deb + 1, buff, Chr(9))
@@ -280,12 +281,14 @@ Partial Friend Class frmPanComplexe_XPP50
             If O_first(4) Then
                 For k = 0 To nbCouches(O_tag) - 1
                     If k = 0 Then
+                        txtNbCouches.Text = nbCouches(O_tag)
                         UpDown1_ValueChanged(UpDown1, New System.EventArgs())
                         CboNatureObstacle00.Text = O_Poteau(k, 0)
                         txtLambda00.Text = O_Poteau(k, 1)
                         txtEpaisseur00.Text = O_Poteau(k, 2)
                         txtResistObstacle00.Text = O_Poteau(k, 3)
                     ElseIf k = 1 Then
+                        txtNbCouches.Text = nbCouches(O_tag)
                         UpDown1_ValueChanged(UpDown1, New System.EventArgs())
                         CboNatureObstacle01.Text = O_Poteau(k, 0)
                         txtLambda01.Text = O_Poteau(k, 1)
