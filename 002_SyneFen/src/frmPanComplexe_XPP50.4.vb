@@ -22,9 +22,9 @@ Partial Friend Class frmPanComplexe_XPP50
         ' Layers at index nbCouches(O_tag) or above are left out even if their boxes still hold
         ' text. An index above 4 matches no branch and adds nothing.
         For i = 0 To nbCouches(O_tag) - 1
-            ' Only this box is tested. If it is empty, nothing is added and the total drops to the
-            ' 0.01 floor, whatever the other layers hold. Val reads text it cannot parse as 0.
-            If Not txtResistObstacle02.Text = vbNullString Then
+            ' If this box is empty, only this layer is skipped; the other layers are still summed.
+            ' Val reads text it cannot parse as 0.
+            If Not (i = 2 And txtResistObstacle02.Text = vbNullString) Then
                 If i = 0 Then
                     resistTotal = resistTotal + Val(getNum(txtResistObstacle00.Text))
                 ElseIf i = 1 Then
@@ -43,13 +43,13 @@ Partial Friend Class frmPanComplexe_XPP50
         txtRTotale.Text = IIf(resistTotal < 0.01, "0.01", getNum(Format(resistTotal, "0.00")))
     End Sub
     ''' <summary>
-    ''' Same sum as the layer 2 handler, but gated on this box being non-empty.
+    ''' Same sum as the layer 2 handler, skipping only this layer when its box is empty.
     ''' </summary>
     Private Sub txtResistObstacle03_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtResistObstacle03.TextChanged
 
         resistTotal = 0
         For i = 0 To nbCouches(O_tag) - 1
-            If Not txtResistObstacle03.Text = vbNullString Then
+            If Not (i = 3 And txtResistObstacle03.Text = vbNullString) Then
                 If i = 0 Then
                     resistTotal = resistTotal + Val(getNum(txtResistObstacle00.Text))
                 ElseIf i = 1 Then
@@ -66,13 +66,13 @@ Partial Friend Class frmPanComplexe_XPP50
         txtRTotale.Text = IIf(resistTotal < 0.01, "0.01", getNum(Format(resistTotal, "0.00")))
     End Sub
     ''' <summary>
-    ''' Same sum as the layer 2 handler, but gated on this box being non-empty.
+    ''' Same sum as the layer 2 handler, skipping only this layer when its box is empty.
     ''' </summary>
     Private Sub txtResistObstacle04_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtResistObstacle04.TextChanged
 
         resistTotal = 0
         For i = 0 To nbCouches(O_tag) - 1
-            If Not txtResistObstacle04.Text = vbNullString Then
+            If Not (i = 4 And txtResistObstacle04.Text = vbNullString) Then
                 If i = 0 Then
                     resistTotal = resistTotal + Val(getNum(txtResistObstacle00.Text))
                 ElseIf i = 1 Then
