@@ -199,6 +199,7 @@ Partial Public Class FrmPrincipale
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerreBase.Visible = True
+                frmRechercheVerre.ListRechercheBase.Items.Clear()
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
                 frmRechercheVerre.ListRechercheBase.Visible = True
                 frmRechercheVerre.lblRechercheVerre00.Text = TradText028
@@ -219,7 +220,7 @@ Partial Public Class FrmPrincipale
                 FreeFiles = 0
                 CurrentFile = Dir(PATHTEMP & "\Base Utilisateur\Vitrages" & "\*.vdd")
                 Do Until CurrentFile = ""
-                    ' Unlike pane 0, the list is not cleared before names are added.
+                    ' As in pane 0, the list was cleared before names are added.
                     frmRechercheVerre.ListRechercheBase.Items.Add(System.IO.Path.GetFileNameWithoutExtension(CurrentFile))
                     If InStr(CurrentFile, ".vdd", CompareMethod.Text) > 0 Then
                         FFile = FreeFile()
@@ -315,6 +316,7 @@ Partial Public Class FrmPrincipale
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerreBase.Visible = True
+                frmRechercheVerre.ListRechercheBase.Items.Clear()
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
                 frmRechercheVerre.ListRechercheBase.Visible = True
                 frmRechercheVerre.lblRechercheVerre00.Text = TradText028
