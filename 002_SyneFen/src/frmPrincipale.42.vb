@@ -56,6 +56,7 @@ Partial Public Class FrmPrincipale
                     .Size = New Size(Me.Width - Bar_Tab.Width - Bar2.Width - Bar3.Width - i, DockSite02_Proprietes.Height)
                     .Location = New Point(iLocationXComposition, Bar3.Location.Y)
                 End With
+                frmCompositionVitrage.MdiParent = Me
                 ' Run is called again after Size and Location are set, so its second pass works at
                 ' the final size.
                 frmCompositionVitrage.Run()
@@ -435,21 +436,21 @@ Partial Public Class FrmPrincipale
 		For nVitrage = 0 To 2
 			If nVitrage = 0 Then
 				If N_verre >= 4 Then
-					' CInt rounds to the nearest integer and throws on empty or non-numeric text,
-					' so "30.4" passes as 30 while "30.6" becomes 31 and sets the flag.
-					If CInt(cboEpaisseurDeLame00.Text) > 30 Then
+					' CInt rounds to the nearest integer, so "30.4" passes as 30 while "30.6"
+					' becomes 31 and sets the flag. Empty or non-numeric text is skipped.
+					If IsNumeric(cboEpaisseurDeLame00.Text) AndAlso CInt(cboEpaisseurDeLame00.Text) > 30 Then
 						bCheckDiffDistanceLamme = True
 					End If
 				End If
 			ElseIf nVitrage = 1 Then
 				If N_verre >= 3 Then
-					If CInt(cboEpaisseurDeLame01.Text) > 30 Then
+					If IsNumeric(cboEpaisseurDeLame01.Text) AndAlso CInt(cboEpaisseurDeLame01.Text) > 30 Then
 						bCheckDiffDistanceLamme = True
 					End If
 				End If
 			ElseIf nVitrage = 2 Then
 				If N_verre >= 2 Then
-					If CInt(cboEpaisseurDeLame02.Text) > 30 Then
+					If IsNumeric(cboEpaisseurDeLame02.Text) AndAlso CInt(cboEpaisseurDeLame02.Text) > 30 Then
 						bCheckDiffDistanceLamme = True
 					End If
 				End If
