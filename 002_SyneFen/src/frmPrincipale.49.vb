@@ -47,8 +47,8 @@ Partial Public Class FrmPrincipale
         '-------------------------------------------------
 
         Try
-            ' Any exception from here on drops into the empty Catch at the end. Every later step
-            ' is then skipped without a message, including WriteFileLanguageEx.
+            ' Any exception from here on drops into the Catch at the end, which shows it. Every
+            ' later step is then skipped, including WriteFileLanguageEx.
             LoadTanslation(Me, culture)
 
             LoadTanslation(frmAtelier_Verre, culture)
@@ -277,8 +277,8 @@ Partial Public Class FrmPrincipale
             ReDim TblObstDispoNr2(NbDispo2)
             ReDim TableMot2(NbDispo2)
             Try
-                ' Errors while reading the tint file are swallowed here. In that case CarEner_sto
-                ' keeps its old value, and the lists below use only the lines read so far.
+                ' Errors while reading the tint file close it and are swallowed here. In that case
+                ' CarEner_sto keeps its old value, and the lists below use only the lines read so far.
                 FileOpen(nFile2, Rep2, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
                 Do Until EOF(nFile2)
                     NbDispo2 = NbDispo2 + 1
@@ -299,7 +299,7 @@ Partial Public Class FrmPrincipale
                 ' The shared array includes the trailing empty slot.
                 CarEner_sto = TblObstDispoNr2
             Catch ex As Exception
-
+                FileClose(nFile2)
             End Try
 
             For Rang2 = 0 To UBound(TblObstDispoNr2) - 1
@@ -397,7 +397,7 @@ Partial Public Class FrmPrincipale
             WriteFileLanguageEx("Culture=de-DE")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
