@@ -7,8 +7,8 @@ Partial Friend Class frmRechercheStore
     ''' VenitVert grids.
     ''' </summary>
     Public Sub ReturnData()
-        ' Any exception ends the method with no message. Values already written to the main form
-        ' stay as they are.
+        ' Any exception ends the method and is passed on to the caller. Values already written to
+        ' the main form stay as they are.
         Try
             'décomposition de la ligne sélectionnée----------------------------
             Dim i As Integer
@@ -187,7 +187,7 @@ Partial Friend Class frmRechercheStore
             FrmPrincipale.T_grdCarLumiVenitVert.Refresh()
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 End Class

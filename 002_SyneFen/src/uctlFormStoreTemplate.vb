@@ -188,7 +188,12 @@ Public Class uctlFormStoreTemplate
         If TypeOf CallForm Is frmXPP50 Then
             frmRechercheStore_XPP50.ReturnData()
         Else
-            frmRechercheStore.ReturnData()
+            ' If ReturnData fails, the chooser stays open and no colour or spectral state is changed.
+            Try
+                frmRechercheStore.ReturnData()
+            Catch ex As Exception
+                Return
+            End Try
             ' The rest of frmRechercheStore's double-click (FrmRechercheStore.2.vb:386).
             If TypeOfStore = "Toile" Then str_StoreColor = T_grdSelectionStore.Rows(0).Cells(4).Value & ""
             If Flag_Spectral And Val(T_grdSelectionStore.Rows(0).Cells(20).Value & "") > 0 Then
