@@ -17,8 +17,8 @@ Partial Public Class frmRechercheStore_XPP50
         Dim j As Integer
         Dim k As Integer
 
-        ' Every exception is swallowed with no message, so a failure partway leaves the earlier
-        ' fields written and the later ones untouched. The colour is parsed last in each branch,
+        ' Every exception is shown to the user in a message, but a failure partway leaves the
+        ' earlier fields written and the later ones untouched. The colour is parsed last in each branch,
         ' so an unreadable colour in cell 19 keeps the grids filled but leaves Store_color
         ' unchanged.
         Try
@@ -270,6 +270,7 @@ Partial Public Class frmRechercheStore_XPP50
             frmXPP50.T_grdCarEnergVenitVert.Refresh()
             frmXPP50.T_grdCarLumiVenitVert.Refresh()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
