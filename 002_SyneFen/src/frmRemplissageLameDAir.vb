@@ -176,30 +176,30 @@ errorTraduction:
         ' values are stored before the range check below, so they are kept even when that check
         ' beeps and exits.
         If CDbl(Me.Tag) = 2 Then
-            ' CShort raises an error on an empty or non-numeric box, and this handler has no error
-            ' trap, so all four boxes must hold whole numbers before Ok.
-            val0 = CShort(Me.TxtPourcentage00.Text)
-            val1 = CShort(Me.TxtPourcentage01.Text)
-            val2 = CShort(Me.TxtPourcentage02.Text)
+            ' Val reads an empty box as 0, as the key-up handlers do, so a cleared box counts as
+            ' 0%.
+            val0 = CShort(Val(Me.TxtPourcentage00.Text))
+            val1 = CShort(Val(Me.TxtPourcentage01.Text))
+            val2 = CShort(Val(Me.TxtPourcentage02.Text))
             NFirst1 = True
         End If
         If CDbl(Me.Tag) = 1 Then
-            val3 = CShort(Me.TxtPourcentage00.Text)
-            val4 = CShort(Me.TxtPourcentage01.Text)
-            val5 = CShort(Me.TxtPourcentage02.Text)
+            val3 = CShort(Val(Me.TxtPourcentage00.Text))
+            val4 = CShort(Val(Me.TxtPourcentage01.Text))
+            val5 = CShort(Val(Me.TxtPourcentage02.Text))
             NFirst2 = True
         End If
         If CDbl(Me.Tag) = 0 Then
-            val6 = CShort(Me.TxtPourcentage00.Text)
-            val7 = CShort(Me.TxtPourcentage01.Text)
-            val8 = CShort(Me.TxtPourcentage02.Text)
+            val6 = CShort(Val(Me.TxtPourcentage00.Text))
+            val7 = CShort(Val(Me.TxtPourcentage01.Text))
+            val8 = CShort(Val(Me.TxtPourcentage02.Text))
             NFirst3 = True
         End If
 
 
         ' Air is included, so a consistent mix adds up to exactly 100. A total outside 0-100 beeps
         ' and leaves the dialog open with nothing written to the main window.
-        Pour_Gaz = CShort(Me.TxtPourcentage00.Text) + CShort(Me.TxtPourcentage01.Text) + CShort(Me.TxtPourcentage02.Text) + CShort(Me.TxtPourcentage03.Text)
+        Pour_Gaz = CShort(Val(Me.TxtPourcentage00.Text)) + CShort(Val(Me.TxtPourcentage01.Text)) + CShort(Val(Me.TxtPourcentage02.Text)) + CShort(Val(Me.TxtPourcentage03.Text))
         If Pour_Gaz < 0 Or Pour_Gaz > 100 Then
             Beep()
             Exit Sub
@@ -211,7 +211,7 @@ errorTraduction:
 
             Select Case Ind
                 Case 0
-                    If CDbl(Me.TxtPourcentage00.Text) <> 0 Then
+                    If Val(Me.TxtPourcentage00.Text) <> 0 Then
                         Select Case Ind
                             Case 0
                                 ' Argon, when present, starts the string. Each later gas is
@@ -244,7 +244,7 @@ errorTraduction:
                         End Select
                     End If
                 Case 1
-                    If CDbl(Me.TxtPourcentage01.Text) <> 0 Then
+                    If Val(Me.TxtPourcentage01.Text) <> 0 Then
                         Select Case Ind
                             Case 0
                                 sLameDAir = TradText266 & " " & TxtPourcentage01.Text & "%"
@@ -276,7 +276,7 @@ errorTraduction:
                         End Select
                     End If
                 Case 2
-                    If CDbl(Me.TxtPourcentage02.Text) <> 0 Then
+                    If Val(Me.TxtPourcentage02.Text) <> 0 Then
                         Select Case Ind
                             Case 0
                                 sLameDAir = TradText266 & " " & TxtPourcentage02.Text & "%"
@@ -294,7 +294,7 @@ errorTraduction:
 
                                     sLameDAir = sLameDAir & TradText268 & " " & TxtPourcentage02.Text & "%"
                                 Else
-                                    sLameDAir = sLameDAir & "  - " & TradText005 & " " & TxtPourcentage02.Text & "%"
+                                    sLameDAir = sLameDAir & "  - " & TradText268 & " " & TxtPourcentage02.Text & "%"
 
                                 End If
                             Case 3
@@ -379,20 +379,20 @@ errorTraduction:
         Ind1 = 2
         ' The other two gases are read from the text boxes, which still hold the previous values.
         ' This slider's own box is updated only after the maximums are reset.
-        Ind = CShort(Me.TxtPourcentage01.Text) + CShort(Me.TxtPourcentage02.Text)
+        Ind = Val(Me.TxtPourcentage01.Text) + Val(Me.TxtPourcentage02.Text)
         ' When krypton and xenon already fill 100%, argon cannot grow, so nothing is changed.
         If Ind = 100 Then
             Beep()
             Exit Sub
         Else
             Me.Slider00.Max = 100 - Ind
-            If CShort(Me.TxtPourcentage00.Text) + CShort(Me.TxtPourcentage02.Text) < 100 Then
+            If Val(Me.TxtPourcentage00.Text) + Val(Me.TxtPourcentage02.Text) < 100 Then
                 ' A maximum is changed only while the two gases it depends on stay under 100.
                 ' Otherwise the previous maximum stays.
-                Me.Slider01.Max = 100 - CShort(Me.TxtPourcentage00.Text) - CShort(Me.TxtPourcentage02.Text)
+                Me.Slider01.Max = 100 - Val(Me.TxtPourcentage00.Text) - Val(Me.TxtPourcentage02.Text)
             End If
-            If CShort(Me.TxtPourcentage00.Text) + CShort(Me.TxtPourcentage01.Text) < 100 Then
-                Me.Slider02.Max = 100 - CShort(Me.TxtPourcentage00.Text) - CShort(Me.TxtPourcentage01.Text)
+            If Val(Me.TxtPourcentage00.Text) + Val(Me.TxtPourcentage01.Text) < 100 Then
+                Me.Slider02.Max = 100 - Val(Me.TxtPourcentage00.Text) - Val(Me.TxtPourcentage01.Text)
             End If
 
 
@@ -400,11 +400,11 @@ errorTraduction:
             For Ind = 0 To 2
                 Select Case Ind
                     Case 0
-                        Pour_Gaz = Pour_Gaz + CShort(Me.TxtPourcentage00.Text)
+                        Pour_Gaz = Pour_Gaz + Val(Me.TxtPourcentage00.Text)
                     Case 1
-                        Pour_Gaz = CShort(Pour_Gaz) + CShort(Me.TxtPourcentage01.Text)
+                        Pour_Gaz = CShort(Pour_Gaz) + Val(Me.TxtPourcentage01.Text)
                     Case 2
-                        Pour_Gaz = CShort(Pour_Gaz) + CShort(Me.TxtPourcentage02.Text)
+                        Pour_Gaz = CShort(Pour_Gaz) + Val(Me.TxtPourcentage02.Text)
                 End Select
             Next Ind
             ' The sum is clamped at zero air, so the air box never shows a negative value.
@@ -427,17 +427,17 @@ errorTraduction:
         Cpt = 2
         Ind1 = 0
         ' Same scheme as Slider00_scroll, with krypton as the moving gas.
-        Ind = CShort(Me.TxtPourcentage02.Text) + CShort(Me.TxtPourcentage00.Text)
+        Ind = Val(Me.TxtPourcentage02.Text) + Val(Me.TxtPourcentage00.Text)
         If Ind = 100 Then
             Beep()
             Exit Sub
         Else
             Me.Slider01.Max = 100 - Ind
-            If CShort(Me.TxtPourcentage01.Text) + CShort(Me.TxtPourcentage02.Text) < 100 Then
-                Me.Slider00.Max = 100 - CShort(Me.TxtPourcentage01.Text) - CShort(Me.TxtPourcentage02.Text)
+            If Val(Me.TxtPourcentage01.Text) + Val(Me.TxtPourcentage02.Text) < 100 Then
+                Me.Slider00.Max = 100 - Val(Me.TxtPourcentage01.Text) - Val(Me.TxtPourcentage02.Text)
             End If
-            If CShort(Me.TxtPourcentage00.Text) + CShort(Me.TxtPourcentage01.Text) < 100 Then
-                Me.Slider02.Max = 100 - CShort(Me.TxtPourcentage00.Text) - CShort(Me.TxtPourcentage01.Text)
+            If Val(Me.TxtPourcentage00.Text) + Val(Me.TxtPourcentage01.Text) < 100 Then
+                Me.Slider02.Max = 100 - Val(Me.TxtPourcentage00.Text) - Val(Me.TxtPourcentage01.Text)
             End If
 
 
@@ -445,11 +445,11 @@ errorTraduction:
             For Ind = 0 To 2
                 Select Case Ind
                     Case 0
-                        Pour_Gaz = Pour_Gaz + CShort(Me.TxtPourcentage00.Text)
+                        Pour_Gaz = Pour_Gaz + Val(Me.TxtPourcentage00.Text)
                     Case 1
-                        Pour_Gaz = CShort(Pour_Gaz) + CShort(Me.TxtPourcentage01.Text)
+                        Pour_Gaz = CShort(Pour_Gaz) + Val(Me.TxtPourcentage01.Text)
                     Case 2
-                        Pour_Gaz = CShort(Pour_Gaz) + CShort(Me.TxtPourcentage02.Text)
+                        Pour_Gaz = CShort(Pour_Gaz) + Val(Me.TxtPourcentage02.Text)
                 End Select
             Next Ind
             If Pour_Gaz < 100 Then
@@ -469,17 +469,17 @@ Handles Slider02.Scroll
         Cpt = 0
         Ind1 = 1
         ' Same scheme as Slider00_scroll, with xenon as the moving gas.
-        Ind = CShort(Me.TxtPourcentage00.Text) + CShort(Me.TxtPourcentage01.Text)
+        Ind = Val(Me.TxtPourcentage00.Text) + Val(Me.TxtPourcentage01.Text)
         If Ind = 100 Then
             Beep()
             Exit Sub
         Else
             Me.Slider02.Max = 100 - Ind
-            If CShort(Me.TxtPourcentage00.Text) + CShort(Me.TxtPourcentage02.Text) < 100 Then
-                Me.Slider01.Max = 100 - CShort(Me.TxtPourcentage00.Text) - CShort(Me.TxtPourcentage02.Text)
+            If Val(Me.TxtPourcentage00.Text) + Val(Me.TxtPourcentage02.Text) < 100 Then
+                Me.Slider01.Max = 100 - Val(Me.TxtPourcentage00.Text) - Val(Me.TxtPourcentage02.Text)
             End If
-            If CShort(Me.TxtPourcentage02.Text) + CShort(Me.TxtPourcentage01.Text) < 100 Then
-                Me.Slider00.Max = 100 - CShort(Me.TxtPourcentage02.Text) - CShort(Me.TxtPourcentage01.Text)
+            If Val(Me.TxtPourcentage02.Text) + Val(Me.TxtPourcentage01.Text) < 100 Then
+                Me.Slider00.Max = 100 - Val(Me.TxtPourcentage02.Text) - Val(Me.TxtPourcentage01.Text)
             End If
 
 
@@ -487,11 +487,11 @@ Handles Slider02.Scroll
             For Ind = 0 To 2
                 Select Case Ind
                     Case 0
-                        Pour_Gaz = Pour_Gaz + CShort(Me.TxtPourcentage00.Text)
+                        Pour_Gaz = Pour_Gaz + Val(Me.TxtPourcentage00.Text)
                     Case 1
-                        Pour_Gaz = CShort(Pour_Gaz) + CShort(Me.TxtPourcentage01.Text)
+                        Pour_Gaz = CShort(Pour_Gaz) + Val(Me.TxtPourcentage01.Text)
                     Case 2
-                        Pour_Gaz = CShort(Pour_Gaz) + CShort(Me.TxtPourcentage02.Text)
+                        Pour_Gaz = CShort(Pour_Gaz) + Val(Me.TxtPourcentage02.Text)
                 End Select
             Next Ind
             If Pour_Gaz < 100 Then
@@ -530,8 +530,8 @@ Handles Slider02.Scroll
         End If
 
         Pour_Gaz = 0
-        ' Val gives 0 for an empty box, so a cleared box counts as 0% here, unlike the CShort
-        ' calls in the slider and Ok handlers.
+        ' Val gives 0 for an empty box, so a cleared box counts as 0% here, as in the slider
+        ' and Ok handlers.
         Ind = Val(Me.TxtPourcentage01.Text) + Val(Me.TxtPourcentage02.Text)
         ' If krypton and xenon already take 100% or more, argon is forced back to 0.
         If Ind >= 100 Then
