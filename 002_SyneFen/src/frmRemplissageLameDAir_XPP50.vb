@@ -134,10 +134,19 @@ Err_Renamed:
 
     Private Sub cmdRemplissageLameDAirOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRemplissageLameDAirOk.Click
         Dim Message1 As String
+        ' An empty box counts as 0%, as while typing.
+        If TxtPourcentage00.Text = "" Then TxtPourcentage00.Text = "0"
+        If TxtPourcentage01.Text = "" Then TxtPourcentage01.Text = "0"
+        If TxtPourcentage02.Text = "" Then TxtPourcentage02.Text = "0"
+        If Not IsNumeric(TxtPourcentage00.Text) Or Not IsNumeric(TxtPourcentage01.Text) Or Not IsNumeric(TxtPourcentage02.Text) Or Not IsNumeric(TxtPourcentage03.Text) Then
+            Beep()
+            Exit Sub
+        End If
         ' The slot is written before the total is checked, so a total that is refused below still
         ' changes the remembered values.
         If CDbl(Me.Tag) = 2 Then
-            ' CShort throws on an empty or non-numeric box, and nothing in this method catches it.
+            ' An empty box was set to 0 and any other non-numeric box refused above with a beep,
+            ' so CShort can read each box.
             val0 = CShort(TxtPourcentage00.Text)
             val1 = CShort(TxtPourcentage01.Text)
             val2 = CShort(TxtPourcentage02.Text)
@@ -186,7 +195,7 @@ Err_Renamed:
                     Select Case indice_Gaz
                         Case 0 : Message1 = TradText266 & " " & TxtPourcentage02.Text & "%"
                         Case 1 : If Message1 = "" Then Message1 = Message1 & TradText267 & " " & TxtPourcentage02.Text & "%" Else Message1 = Message1 & "  - " & TradText267 & " " & TxtPourcentage02.Text & "%"
-                        Case 2 : If Message1 = "" Then Message1 = Message1 & TradText268 & " " & TxtPourcentage02.Text & "%" Else Message1 = Message1 & "  - " & TradText005 & " " & TxtPourcentage02.Text & "%"
+                        Case 2 : If Message1 = "" Then Message1 = Message1 & TradText268 & " " & TxtPourcentage02.Text & "%" Else Message1 = Message1 & "  - " & TradText268 & " " & TxtPourcentage02.Text & "%"
                         Case 3 : If Message1 = "" Then Message1 = Message1 & TradText269 & " " & TxtPourcentage02.Text & "%" Else Message1 = Message1 & "  - " & TradText269 & " " & TxtPourcentage02.Text & "%"
                     End Select
                 End If
