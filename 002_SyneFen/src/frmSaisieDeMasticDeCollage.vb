@@ -60,7 +60,7 @@ LoadTranslation_err:
 		' These messages do not stop the calculation below from running.
 		If txtMastic01.Text = "" Then
 			MsgBox(TradText272, MsgBoxStyle.OkOnly, textVersion)
-			txtMastic02.Focus()
+			txtMastic01.Focus()
 		End If
 		If txtMastic02.Text = "" Then
 			MsgBox(TradText273, MsgBoxStyle.OkOnly, textVersion)
