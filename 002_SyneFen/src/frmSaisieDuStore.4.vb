@@ -93,6 +93,7 @@ Partial Class frmSaisieDuStore
                         End If
                     Next
                 Catch ex As Exception
+                    MsgBox(ex.Message, 0, textVersion)
                 End Try
             End If
         Catch ex As Exception
@@ -167,6 +168,7 @@ Partial Class frmSaisieDuStore
             FileClose(FileNum)
         Catch ex As Exception
             ' A read error counts as not found.
+            FileClose(FileNum)
             Check_Venetian_Exist = False
         End Try
 
