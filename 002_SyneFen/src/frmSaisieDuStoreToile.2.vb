@@ -38,6 +38,7 @@ Partial Friend Class frmSaisieDuStoreToile
     Private Sub cboFilename_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboFilename.SelectedIndexChanged
         Dim Ligne As String
         Dim Donnee As Object
+        cboFabricant.Items.Clear()
         NumFic_util = FreeFile()
         ' The chosen name picks the catalogue file. For example, "Catalogue" reads PATHTEMP\Base
         ' Utilisateur\Stores\Toile\Catalogue.vdd.
@@ -76,7 +77,8 @@ Partial Friend Class frmSaisieDuStoreToile
         Dim Categorie As String
 
         ' Nothing is read until a catalogue has been chosen in cboFilename, which sets file_Name.
-        If file_Name <> "" Then
+        cboGamme.Items.Clear()
+        If file_Name <> "" AndAlso cboFabricant.SelectedIndex >= 0 Then
             NumFic_util = FreeFile()
             FileOpen(NumFic_util, file_Name, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             Do While Not EOF(NumFic_util)
@@ -108,7 +110,7 @@ Partial Friend Class frmSaisieDuStoreToile
         ' The model list is rebuilt from scratch on each range choice.
         cboDesignation.Items.Clear()
         Try
-            If file_Name <> "" Then
+            If file_Name <> "" AndAlso cboFabricant.SelectedIndex >= 0 AndAlso cboGamme.SelectedIndex >= 0 Then
                 NumFic_util = FreeFile()
                 FileOpen(NumFic_util, file_Name, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
                 Do While Not EOF(NumFic_util)
