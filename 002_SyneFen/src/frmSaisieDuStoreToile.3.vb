@@ -71,7 +71,7 @@ Partial Friend Class frmSaisieDuStoreToile
 
                                     ' The trimmed text is compared as a number. Any value
                                     ' other than 1 selects index 0.
-                                    If Data(16).Trim = 1 Then
+                                    If Val(Data(16) & "") = 1 Then
                                         ComboCertif.SelectedIndex = 1
                                     Else
                                         ComboCertif.SelectedIndex = 0
@@ -134,7 +134,7 @@ Partial Friend Class frmSaisieDuStoreToile
 
                                     txtStore14.Text = 100 - Val(Récup_Enregistrement_Params.getNum(txtStore10.Text)) - Val(Récup_Enregistrement_Params.getNum(txtStore13.Text))
 
-                                    If Data(16).Trim = 1 Then
+                                    If Val(Data(16) & "") = 1 Then
                                         ComboCertif.SelectedIndex = 1
                                     Else
                                         ComboCertif.SelectedIndex = 0
@@ -163,7 +163,7 @@ Partial Friend Class frmSaisieDuStoreToile
             FileClose(NumFic_util)
 
         Catch ex As Exception
-
+            FileClose(NumFic_util)
         End Try
     End Sub
 
