@@ -65,6 +65,7 @@ Partial Friend Class frmSaisieDuStoreToile
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
@@ -129,7 +130,7 @@ Partial Friend Class frmSaisieDuStoreToile
     ''' <summary>
     ''' Replaces the first line whose first three fields, trimmed, equal the manufacturer, range and
     ''' designation. If no line matches, the file is left unchanged. The last two fields come from
-    ''' spec_Store and id_Glass_Store.
+    ''' spec_Store and id_Glass_Store. A read or write error is passed on to the caller.
     ''' </summary>
     Private Sub Update_Spectral_Glass_User_Text(ByVal ID As Integer)
 
@@ -169,6 +170,7 @@ Partial Friend Class frmSaisieDuStoreToile
             Next
 
         Catch ex As Exception
+            Throw
 
         End Try
 
