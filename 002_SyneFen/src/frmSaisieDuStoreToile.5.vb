@@ -318,7 +318,7 @@ Partial Friend Class frmSaisieDuStoreToile
             ' row was.
             If dgvDesDataSpectral.SelectedRows.Count > 0 Then
                 ' Retrieving the first Index from selected rows 
-                ILine = dgvDesDataSpectral.CurrentRow.Index
+                ILine = dgvDesDataSpectral.SelectedRows(0).Index
                 'remove all rows selected
                 For Each MyDatagridviewRow In dgvDesDataSpectral.SelectedRows
 
