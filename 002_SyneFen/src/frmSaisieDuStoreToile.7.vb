@@ -65,7 +65,8 @@ Partial Friend Class frmSaisieDuStoreToile
                 MsgBox(TradText428)
             Else : MsgBox(TradText440)
             End If
-        Catch notUsed As System.Exception
+        Catch ex As System.Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, textVersion)
             Return
         End Try
 		
