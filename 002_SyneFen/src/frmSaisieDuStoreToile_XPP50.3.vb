@@ -9,6 +9,9 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
         ' before opening.
         NumFic_util = FreeFile()
         Dim chaine As String
+        cboDesignation.Items.Clear()
+        cboGamme.Items.Clear()
+        cboFabricant.Items.Clear()
         chaine = PATHTEMP + "\Base Utilisateur\Stores\Toile\" + cboFilename.Text + ".vdd"
         ' Kept so the other list handlers reread the same file; while it is empty they do nothing.
         file_Name = chaine
@@ -40,7 +43,9 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
         Dim liste_FAB As Object
         Dim Line_Input As String
         Dim cle_search As String
-        If file_Name = "" Then Exit Sub
+        cboDesignation.Items.Clear()
+        cboGamme.Items.Clear()
+        If file_Name = "" OrElse cboFabricant.SelectedItem Is Nothing Then Exit Sub
         NumFic_util = FreeFile()
         FileOpen(NumFic_util, file_Name, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
         While Not EOF(NumFic_util)
@@ -68,7 +73,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
         ' each range change.
         cboDesignation.Items.Clear()
         Try
-            If file_Name = "" Then Exit Sub
+            If file_Name = "" OrElse cboFabricant.SelectedItem Is Nothing OrElse cboGamme.SelectedItem Is Nothing Then Exit Sub
             NumFic_util = FreeFile()
             FileOpen(NumFic_util, file_Name, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             While Not EOF(NumFic_util)
@@ -88,6 +93,8 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
             End While
             FileClose(NumFic_util)
         Catch ex As Exception
+            FileClose(NumFic_util)
+            MsgBox(ex.Message, 0, "XP P50-777")
         End Try
     End Sub
 
@@ -97,7 +104,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
         Dim cle_search As String
         Dim i As Integer
         Try
-            If file_Name = "" Then Exit Sub
+            If file_Name = "" OrElse cboFabricant.SelectedItem Is Nothing OrElse cboGamme.SelectedItem Is Nothing OrElse cboDesignation.SelectedItem Is Nothing Then Exit Sub
             NumFic_util = FreeFile()
             FileOpen(NumFic_util, file_Name, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             While Not EOF(NumFic_util)
@@ -134,7 +141,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
                                     txtStore14.Text = (100 - Val(getNum(txtStore10.Text))) - Val(getNum(txtStore13.Text))
                                     ' Field 16 equal to 1 selects the second certification entry;
                                     ' any other number selects the first.
-                                    If liste_FAB(16).Trim = 1 Then
+                                    If Val(liste_FAB(16) & "") = 1 Then
                                         ComboCertif.SelectedIndex = 1
                                     Else
                                         ComboCertif.SelectedIndex = 0
@@ -161,6 +168,8 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
             End While
             FileClose(NumFic_util)
         Catch ex As Exception
+            FileClose(NumFic_util)
+            MsgBox(ex.Message, 0, "XP P50-777")
         End Try
     End Sub
 
@@ -206,7 +215,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, 0, "XP P50-777")
         End Try
 
     End Sub
