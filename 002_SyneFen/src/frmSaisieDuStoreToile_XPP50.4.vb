@@ -87,6 +87,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
                 End If
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "XP P50-777")
         End Try
     End Sub
 
