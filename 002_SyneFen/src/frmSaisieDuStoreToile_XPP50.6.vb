@@ -267,8 +267,8 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
         value1 = cboFabricant.Text
         value2 = cboGamme.Text
         MyTableName = cboDesignation.Text
+        Dim n_File As Short = FreeFile()
         Try
-            Dim n_File As Short = FreeFile()
             FileOpen(n_File, path, OpenMode.Input)
             While Not EOF(n_File) = True
                 Dim TabFileData01(22) As Object
@@ -292,7 +292,8 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
             FileClose(n_File)
 
         Catch ex As Exception
-            Return False
+            FileClose(n_File)
+            Throw
         End Try
         Return False
 
@@ -336,6 +337,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
                 Exit Sub
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
         End Try
 
     End Sub
