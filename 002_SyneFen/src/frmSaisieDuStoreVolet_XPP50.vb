@@ -46,6 +46,7 @@ Public Class frmSaisieDuStoreVolet_XPP50
 		Dim zz As Object
 		Dim mystring, str32 As String
 		NumFic_util = FreeFile()
+		cboFabricant.Items.Clear()
 		' Every later lookup reads this path. The other handlers do nothing while file_Name is
 		' still empty.
 		file_Name = PATHTEMP & "\Base Utilisateur\Stores\Volet\" & cboFilename.Text & ".vdd"
@@ -73,6 +74,8 @@ Public Class frmSaisieDuStoreVolet_XPP50
 	Private Sub cboFabricant_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboFabricant.SelectedIndexChanged
 		Dim zz As Object
 		Dim mystring, str32 As String
+		cboGamme.Items.Clear()
+		If cboFabricant.SelectedItem Is Nothing Then Exit Sub
 		If Not file_Name = "" Then
 			NumFic_util = FreeFile()
 			FileOpen(NumFic_util, file_Name, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
@@ -98,6 +101,7 @@ Public Class frmSaisieDuStoreVolet_XPP50
 		Dim mystring, str32 As String
 		' Designations are rebuilt from scratch for each gamme chosen.
 		cboDesignation.Items.Clear()
+		If cboGamme.SelectedItem Is Nothing Then Exit Sub
 		Try
 			If Not file_Name = "" Then
 				NumFic_util = FreeFile()
@@ -127,6 +131,7 @@ Public Class frmSaisieDuStoreVolet_XPP50
 	Private Sub cboDesignation_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboDesignation.SelectedIndexChanged
 		Dim zz As Object
 		Dim mystring, str32 As String
+		If cboDesignation.SelectedItem Is Nothing Then Exit Sub
 		Try
 			If Not file_Name = "" Then
 				NumFic_util = FreeFile()
@@ -706,7 +711,7 @@ Traitement_err:
 						End If
 					Next
 				Catch ex2 As Exception
-					
+					MsgBox(TradText274, MsgBoxStyle.OkOnly, "XP P50-777")
 				End Try
 			End If
 		Catch ex As Exception
@@ -756,9 +761,10 @@ Traitement_err:
 				End While
 				FileClose(f4)
 			Catch e As Exception
-				' A read failure is reported as "does not exist", which sends Add down the append
-				' path.
-				Return False
+				' A read failure closes the file and is passed on to the caller, so nothing is
+				' saved.
+				FileClose(f4)
+				Throw
 			End Try
 			
 		Else
