@@ -93,6 +93,9 @@ Partial Public Class frmSaisieDuStore_XPP50
         file_Name = PATHTEMP & "\Base Utilisateur\Stores\Venitien\" & cboFilename.Text & ".vdd"
         'UPGRADE_WARNING: Le couple Open...Access.[type] peut être modifié. Cliquez ici pour plus d'informations : 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="814CC8EA-3389-4136-9EC8-A4D27FA8EDC5"'
         FileOpen(NumFic_util, file_Name, VB.OpenMode.Input, VB.OpenAccess.Read, VB.OpenShare.Shared)
+        cboFabricant.Items.Clear()
+        cboGamme.Items.Clear()
+        cboDesignation.Items.Clear()
         While Not EOF(NumFic_util)
             ZoneText = LineInput(NumFic_util)
             ' Fields are tab-separated. Only field 0 (the manufacturer) and field 18 are read.
@@ -105,7 +108,7 @@ Partial Public Class frmSaisieDuStore_XPP50
             ' Only lines whose field 18 is exactly "1" or "0" contribute a manufacturer. Any other
             ' value, including blank, is ignored.
             If Valeur = "1" Or Valeur = "0" Then
-                ' The list is not cleared first, so names from earlier selections stay. Trouver
+                ' The lists are cleared before reading, so only names from this file appear. Trouver
                 ' keeps each name in the list only once.
                 If Not Trouver(cboFabricant, Num(0)) Then
                     cboFabricant.Items.Add(Num(0))
