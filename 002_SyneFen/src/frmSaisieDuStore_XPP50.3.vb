@@ -2,6 +2,7 @@ Partial Public Class frmSaisieDuStore_XPP50
     Inherits System.Windows.Forms.Form
 
     Private Sub cboFabricant_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFabricant.SelectedIndexChanged
+        cboGamme.Items.Clear()
         Dim aLine_Data As String
         Dim Trouve As Boolean
         Dim tab As Object
