@@ -144,8 +144,8 @@ Partial Public Class frmSaisieDuStore_XPP50
             End If
 
         Catch Exc As Exception
-            ' Any exception shows the same message as missing input.
-            MsgBox(TradText274, , "XP P50-777")
+            ' Any exception shows its own message.
+            MsgBox(Exc.Message, , "XP P50-777")
         End Try
 
     End Sub
