@@ -83,6 +83,7 @@ Partial Public Class frmSaisieDuStore_XPP50
                         End If
                     Next
                 Catch ex As Exception
+                    MsgBox(ex.Message, , "XP P50-777")
                 End Try
             End If
 
@@ -138,6 +139,10 @@ Partial Public Class frmSaisieDuStore_XPP50
                 Loop
                 FileClose(ff2)
             Catch ex As System.Exception
+                Try
+                    FileClose(ff2)
+                Catch
+                End Try
                 Return False
             End Try
 
