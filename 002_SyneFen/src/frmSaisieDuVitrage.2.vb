@@ -106,10 +106,10 @@ Partial Friend Class frmSaisieDuVitrage
 
             FolderDOS = PATHTEMP & "\Base Utilisateur\Vitrages\" & Dir(PATHTEMP & "\Base Utilisateur\Vitrages\*.vdd") 'Récupération du 1er Fichier *.vdd
 
-            ' If no .vdd file exists, the path names the folder itself. The open then throws, and
-            ' the empty Catch skips every step after it, including the button setup and
-            ' translation.
+            ' If no .vdd file exists, the path names the folder itself, so no file is opened and
+            ' the line count stays 0.
             l = 0
+            If Not FolderDOS.EndsWith("\") Then
             FileOpen(NumFic_util, FolderDOS, OpenMode.Input, OpenAccess.Read) 'Ouverture du Fichier verre en lecture
 
             ' The lines are only counted, and their text is discarded.
@@ -120,6 +120,7 @@ Partial Friend Class frmSaisieDuVitrage
                 l = l + 1
             Loop
             FileClose(NumFic_util) 'Fermeture du Fichier
+            End If
             If l > 0 Then
                 ' ReDim Preserve may change only the last dimension, so the first must stay 19.
                 ' With 7 lines the array becomes 20 by 8, because VB bounds are inclusive.
