@@ -9,7 +9,7 @@ Partial Friend Class frmSaisieDuVitrage
 	Private Sub cmdSaisieDuVitrage01_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaisieDuVitrage01.Click
 
 		Dim TypeInfoFic_util As Vitrages
-		Dim [stEp]() As Short
+		Dim [stEp]() As Double
 		Dim i As Short
 		Dim StModif As Short
 		Dim j As Short
@@ -18,7 +18,7 @@ Partial Friend Class frmSaisieDuVitrage
 		'-
 		Dim Monfich_Util As FileInfo
 		'-
-		If Trim(cboEpaisseur.Text) = "0" Then
+		If Val(Récup_Enregistrement_Params.getNum(Trim(cboEpaisseur.Text))) = 0 Then
 			' A zero thickness stops the handler before the table or file is touched.
 			MsgBox(TradText454)
 			Exit Sub
@@ -101,7 +101,7 @@ Partial Friend Class frmSaisieDuVitrage
 			'-
 			If m > 1 Then
 				'-
-				Do While m > 2 And TypeInfoFic_util.Gamme < TabVerre_FicUtil(19, m - 1)
+				Do While m > 2 And TypeInfoFic_util.Gamme < TabVerre_FicUtil(2, m - 1)
 					For i = 1 To 19
 						TabVerre_FicUtil(i, m) = TabVerre_FicUtil(i, m - 1)
 					Next i
@@ -109,7 +109,7 @@ Partial Friend Class frmSaisieDuVitrage
 				Loop
 				' The loop stops at m = 2 so that column 1 is handled here and nothing is ever
 				' shifted into column 0.
-				If m = 2 And TypeInfoFic_util.Gamme < TabVerre_FicUtil(19, m - 1) Then
+				If m = 2 And TypeInfoFic_util.Gamme < TabVerre_FicUtil(2, m - 1) Then
 					For i = 1 To 19
 						TabVerre_FicUtil(i, m) = TabVerre_FicUtil(i, m - 1)
 					Next i
