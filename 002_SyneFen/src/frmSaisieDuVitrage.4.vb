@@ -20,7 +20,7 @@ Partial Friend Class frmSaisieDuVitrage
 
         Try
 
-            Dim myConnection As New SQLiteConnection
+            Using myConnection As New SQLiteConnection
             Dim strPathDB As String = _
             PATHTEMP & _
             "\Base Utilisateur\Vitrages\SpectralDB\VD_Spectral_User.db"
@@ -28,7 +28,7 @@ Partial Friend Class frmSaisieDuVitrage
             myConnection.ConnectionString = "Data Source=" & strPathDB & ";"
             myConnection.Open()
 
-            Dim Command As SQLiteCommand = myConnection.CreateCommand
+            Using Command As SQLiteCommand = myConnection.CreateCommand
 
             Command.CommandText = "INSERT INTO glass" & _
                                   "(glass_name, producer) " & _
@@ -38,7 +38,9 @@ Partial Friend Class frmSaisieDuVitrage
 
             Command.ExecuteNonQuery()
             Command.Dispose()
+            End Using
             myConnection.Close()
+            End Using
 
         Catch ex As Exception
         End Try
@@ -49,7 +51,7 @@ Partial Friend Class frmSaisieDuVitrage
 
     ''' <summary>
     ''' Removes the selected glazing lines from the .vd file. The file is rewritten after each
-    ''' removal, and any exception ends the deletion without a message.
+    ''' removal, and any exception ends the deletion with a message.
     ''' </summary>
     Private Sub cmdSaisieDuVitrage03_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaisieDuVitrage03.Click
 
@@ -67,7 +69,7 @@ Partial Friend Class frmSaisieDuVitrage
 
             If File.Exists(Filename) Then
 
-                For i As Integer = 0 To UBound(arrSelectNumLine) - 1
+                For i As Integer = UBound(arrSelectNumLine) - 1 To 0 Step -1
 
                     ' Entries marked -1 are the ones chosen for deletion. arrNumLine gives the
                     ' matching line index in the .vd file.
@@ -116,6 +118,7 @@ Partial Friend Class frmSaisieDuVitrage
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
         End Try
 
     End Sub
