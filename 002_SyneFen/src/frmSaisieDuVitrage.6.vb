@@ -108,6 +108,8 @@ Partial Class frmSaisieDuVitrage
             cmdSaisieDuVitrage03.Enabled = False
 
         Catch ex As Exception
+            FileClose(NumFic_util)
+            cmdSaisieDuVitrage03.Enabled = False
         End Try
 
     End Sub
@@ -214,6 +216,7 @@ Partial Class frmSaisieDuVitrage
             End If
 
         Catch ex As Exception
+            FileClose(NumFic_util)
         End Try
 
     End Sub
