@@ -54,7 +54,7 @@ Partial Friend Class frmSaisieDuVitrage
 
                 ' Récupère l'index du fabricant
                 IndexFabriquant = CByte(frmPrincipale.IndexFabricant)
-                Dim epaisseur(5) As Short
+                Dim epaisseur(5) As Double
 
                 ' Définir les variables modifiables par Access
                 With vitrageSaisi
@@ -124,9 +124,9 @@ Partial Friend Class frmSaisieDuVitrage
                     If m > 1 Then  ' Condition qui ne s'exécute que si plusieurs Vitrages présents dans ...
 
                         ' Insertion step: shifts earlier columns up one slot while the new Gamme
-                        ' compares lower than field 19 of the preceding column. Column 0 is never
+                        ' compares lower than field 2 of the preceding column. Column 0 is never
                         ' used, so the loop stops at slot 2.
-                        While (m > 2) And (.Gamme < TabVerre_FicUtil(19, m - 1))
+                        While (m > 2) And (.Gamme < TabVerre_FicUtil(2, m - 1))
 
                             For n = 1 To 19
                                 TabVerre_FicUtil(n, m) = TabVerre_FicUtil(n, m - 1)
@@ -136,7 +136,7 @@ Partial Friend Class frmSaisieDuVitrage
                         End While
                         ' The move from slot 2 into slot 1 is handled apart so that the comparison
                         ' never reads column 0.
-                        If (m = 2) And (.Gamme < TabVerre_FicUtil(19, m - 1)) Then
+                        If (m = 2) And (.Gamme < TabVerre_FicUtil(2, m - 1)) Then
                             For n = 1 To 19
                                 TabVerre_FicUtil(n, m) = TabVerre_FicUtil(n, m - 1)
                             Next n
@@ -237,30 +237,30 @@ Partial Friend Class frmSaisieDuVitrage
                                     ' and thickness text (field 2), compared as raw text. Only the
                                     ' form values are trimmed, not the file fields. A line with
                                     ' fewer than 19 fields raises an error here, and the Catch
-                                    ' below ends the scan silently.
+                                    ' below ends the scan with a message.
                                     If fabricant.Trim = tabVitrs(18) And designation.Trim = tabVitrs(0) And epaisseurTexte.Trim = tabVitrs(2) Then
 
-                                        ' Builds the line from the last column of the table.
+                                        ' Builds the line from the column holding the new entry.
                                         ' Layout: 16 values, two "0" fields, manufacturer, then
                                         ' spec and id, giving 21 tab-separated fields (0 to 20).
                                         ' This is the layout Check_Glass_Exist reads.
-                                        TextLines(u) = Trim(TabVerre_FicUtil(1, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(2, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(3, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(4, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(5, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(6, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(7, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(8, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(9, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(10, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(11, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(12, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(13, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(14, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(15, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & Trim(TabVerre_FicUtil(16, UBound(TabVerre_FicUtil, 2))) & vbTab _
-                                                     & "0" & vbTab & "0" & vbTab & Trim(TabVerre_FicUtil(19, UBound(TabVerre_FicUtil, 2))) & vbTab _
+                                        TextLines(u) = Trim(TabVerre_FicUtil(1, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(2, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(3, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(4, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(5, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(6, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(7, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(8, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(9, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(10, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(11, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(12, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(13, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(14, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(15, m)) & vbTab _
+                                                     & Trim(TabVerre_FicUtil(16, m)) & vbTab _
+                                                     & "0" & vbTab & "0" & vbTab & Trim(TabVerre_FicUtil(19, m)) & vbTab _
                                                      & spec_Glass_Edit & vbTab _
                                                      & id_Glass_Edit
 
@@ -275,6 +275,7 @@ Partial Friend Class frmSaisieDuVitrage
                                 Next
 
                             Catch ex As Exception
+                                MsgBox(ex.Message, vbOKOnly, textVersion)
                             End Try
                         Else
                             ' If no matching line exists in the file, the user is asked whether to
