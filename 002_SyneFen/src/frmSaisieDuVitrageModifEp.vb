@@ -44,7 +44,7 @@ Friend Class frmSaisieDuVitrageModifEp
             ' frmDefinitionFeuillete and hands it the Tag of frmSaisieDuVitrage.
             Case 0 : frmDefinitionFeuillete.Tag = frmSaisieDuVitrage.Tag : frmDefinitionFeuillete.Show()
                 frmDefinitionFeuillete.Close()
-                frmDefinitionFeuillete.Show()
+                frmDefinitionFeuillete.Tag = frmSaisieDuVitrage.Tag : frmDefinitionFeuillete.Show()
 				
 			' With no item selected, the box takes the total thickness shown on
 			' frmDefinitionFeuillete.
@@ -86,8 +86,9 @@ Friend Class frmSaisieDuVitrageModifEp
 		l = 0
 		Dim h As Short
 		h = 1
-		' On Error is set only after the file has been read. A missing or unreadable file
-		' therefore raises an exception here instead of reaching ErrorHandler.
+		' A missing or unreadable file goes to ErreurFichier, which closes the handle and
+		' continues with the lines counted so far.
+		On Error GoTo ErreurFichier
 		FileOpen(NumFic_util, NomFichier, OpenMode.Input)
 		
 		Do Until EOF(NumFic_util)
@@ -100,6 +101,7 @@ Friend Class frmSaisieDuVitrageModifEp
 			
 		Loop 
 		FileClose(NumFic_util)
+SuiteLecture:
 		
 		' TabVerre_FicUtil gets 20 rows (0 to 19) and l + 1 columns, and an empty file still gets
 		' columns 0 and 1. ReDim Preserve can change only the last dimension, which is why the
@@ -128,6 +130,10 @@ Friend Class frmSaisieDuVitrageModifEp
 
         Exit Sub
 
+ErreurFichier:
+        FileClose(NumFic_util)
+        Resume SuiteLecture
+
 ErrorHandler:
         ' An error in the translation step is shown with its number and description under the
         ' textVersion title. The form then stays open.
@@ -153,9 +159,8 @@ ErrorHandler:
 			Exit Sub
 		End If
 		
-		' Only the exact text "0" is rejected. The list items carry a leading space, and text such
-		' as "0.0" does not match.
-		If cboEpaisseur.Text = "0" Then
+		' The thickness is read as a number, so "0", " 0" and "0.0" are all rejected.
+		If Val(getNum(Trim(cboEpaisseur.Text))) = 0 Then
 			MsgBox(TradText454)
 			Exit Sub
 		End If
