@@ -28,8 +28,8 @@ Partial Public Class frmSaisieDuVitrageSpectral
 
             If checkInputData() = True Then
 
-                ' The check compares trimmed text, so " 0 " is refused but "0.0" passes.
-                If Microsoft.VisualBasic.Trim(cboEpaisseur.Text) = "0" Then
+                ' The check reads the trimmed text as a number, so " 0 ", "0.0" and "00" are refused.
+                If Val(Récup_Enregistrement_Params.getNum(Microsoft.VisualBasic.Trim(cboEpaisseur.Text))) = 0 Then
                     MsgBox(TradText454)
                     Exit Sub
                 End If
@@ -77,6 +77,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -144,7 +145,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -160,19 +161,24 @@ Partial Public Class frmSaisieDuVitrageSpectral
 
         SQLDBSPECTRAL = PATHTEMP & "\Base Utilisateur\Vitrages\SpectralDB\VD_Spectral_User.db"
         SqlConnectSpectral.ConnectionString = "Data Source=" & SQLDBSPECTRAL & ";"
-        SqlConnectSpectral.Open()
+        Try
+            SqlConnectSpectral.Open()
 
-        sqlCommSPECTRAL = SqlConnectSpectral.CreateCommand
-        ' Every double quote is doubled and the name is wrapped in double quotes, so the table
-        ' name stays one SQLite identifier.
-        sqlCommSPECTRAL.CommandText = "SELECT max(glassid) FROM """ & Replace(tblSpectralEnergy, """", """""") & """"
+            sqlCommSPECTRAL = SqlConnectSpectral.CreateCommand
+            ' Every double quote is doubled and the name is wrapped in double quotes, so the table
+            ' name stays one SQLite identifier.
+            sqlCommSPECTRAL.CommandText = "SELECT max(glassid) FROM """ & Replace(tblSpectralEnergy, """", """""") & """"
 
-        ' On an empty table max() gives NULL, which comes back as DBNull and cannot convert to
-        ' Integer, so this line throws instead of returning 0.
-        getMax_ID_Energy = sqlCommSPECTRAL.ExecuteScalar
-
-        sqlCommSPECTRAL.Dispose()
-        SqlConnectSpectral.Close()
+            ' On an empty table max() gives NULL, which comes back as DBNull, so 0 is returned.
+            Dim MaxResult As Object = sqlCommSPECTRAL.ExecuteScalar
+            If MaxResult IsNot Nothing AndAlso Not IsDBNull(MaxResult) Then
+                getMax_ID_Energy = CInt(MaxResult)
+            End If
+        Finally
+            If sqlCommSPECTRAL IsNot Nothing Then sqlCommSPECTRAL.Dispose()
+            SqlConnectSpectral.Close()
+            SqlConnectSpectral.Dispose()
+        End Try
 
     End Function
 
