@@ -57,7 +57,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
                                 ' grid.
                                 If arrGlass.Count = 4 Then
 
-                                    If Not IsNumeric(arrGlass(0).Trim) Or Not IsNumeric(arrGlass(1).Trim) Or Not IsNumeric(arrGlass(2).Trim) Or Not IsNumeric(arrGlass(3).Trim) Then
+                                    If Not IsNumeric(Replace(arrGlass(0).Trim, ".", ",")) Or Not IsNumeric(Replace(arrGlass(1).Trim, ".", ",")) Or Not IsNumeric(Replace(arrGlass(2).Trim, ".", ",")) Or Not IsNumeric(Replace(arrGlass(3).Trim, ".", ",")) Then
                                         dgvDesDataSpectral.Rows.Clear()
                                         MsgBox(TradText440)
                                         cmdBrowseDB.Focus()
@@ -127,6 +127,7 @@ Cas_particulier:
 
                 Exit Sub
             Catch Er
+                MsgBox(Er.Message)
             End Try
         End If
     End Sub
@@ -256,7 +257,7 @@ Cas_particulier:
     Private Sub cboFabricant_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFabricant.SelectedIndexChanged
         Dim arrLine As Object, sData2 As String, ligne As String
         cboGamme.Items.Clear()
-        If Filename <> "" Then
+        If Filename <> "" AndAlso Me.cboFabricant.SelectedIndex >= 0 Then
             NumFic_util = FreeFile()
             FileOpen(NumFic_util, Filename, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
             Do While Not EOF(NumFic_util)
@@ -282,7 +283,7 @@ Cas_particulier:
         cboDesignation.Items.Clear()
         Dim i As Integer = 0, k As Integer = 0
         Try
-            If Filename <> "" Then
+            If Filename <> "" AndAlso Me.cboFabricant.SelectedIndex >= 0 AndAlso Me.cboGamme.SelectedIndex >= 0 Then
                 NumFic_util = FreeFile()
                 FileOpen(NumFic_util, Filename, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
 
@@ -321,6 +322,8 @@ Cas_particulier:
             End If
             Me.btnDelete.Enabled = False
         Catch Ex As Exception
+            FileClose(NumFic_util)
+            MsgBox(Ex.Message)
         End Try
     End Sub
 
