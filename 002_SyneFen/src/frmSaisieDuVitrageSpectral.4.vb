@@ -113,7 +113,7 @@ suite0:
             FileClose(NumFic_util)
 
         Catch ex As Exception
-
+            FileClose(NumFic_util)
         End Try
 
     End Sub
@@ -122,13 +122,14 @@ suite0:
         Dim con As New SQLiteConnection
         Dim con_Str As String
         Dim index As Integer = 0
-        Dim cmd As SQLiteCommand
-        Dim read As SQLiteDataReader
+        Dim cmd As SQLiteCommand = Nothing
+        Dim read As SQLiteDataReader = Nothing
         Dim rowTemp() As String
 
 
         con_Str = PATHTEMP & "\Base Utilisateur\Vitrages\SpectralDB\VD_Spectral_User.db"
         con.ConnectionString = "Data Source=" & con_Str & ";"
+        Try
         con.Open()
         cmd = con.CreateCommand
         cmd.CommandText = "SELECT lamda,transmission_energy,reflection_energy_face1,reflection_energy_face2 FROM spectral_energy where glass_id=@glass_id"
@@ -143,8 +144,11 @@ suite0:
             dgvDesDataSpectral.Rows.Add(rowTemp)
         End While
 
-        cmd.Dispose()
-        con.Close()
+        Finally
+            If read IsNot Nothing Then read.Close()
+            If cmd IsNot Nothing Then cmd.Dispose()
+            con.Close()
+        End Try
     End Sub
 
     Private Sub cboEpaisseur_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboEpaisseur.SelectedIndexChanged
@@ -213,12 +217,14 @@ final1:
             ' Dir is restarted here, so only the first .vdd file found is counted.
             fich = PATHTEMP & "\Base Utilisateur\Vitrages\" & Dir(PATHTEMP & "\Base Utilisateur\Vitrages\*.vdd")
             l = 0
-            FileOpen(NumFic_util, fich, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
-            While Not EOF(NumFic_util)
-                enrg = LineInput(NumFic_util)
-                l = l + 1
-            End While
-            FileClose(NumFic_util)
+            If File.Exists(fich) Then
+                FileOpen(NumFic_util, fich, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+                While Not EOF(NumFic_util)
+                    enrg = LineInput(NumFic_util)
+                    l = l + 1
+                End While
+                FileClose(NumFic_util)
+            End If
 
             If l > 0 Then
                 ' ReDim Preserve may only change the last dimension, so the first dimension must
