@@ -7,8 +7,8 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 		Dim Con As System.Data.SQLite.SQLiteConnection
 		Dim NameDB As String
 		
-		' Any failure in opening or inserting is discarded, so callers get no sign that the row
-		' was not added.
+		' Any failure in opening or inserting is shown to the user in a message, so it is not
+		' taken as a saved row.
 		Try
 			Con = New System.Data.SQLite.SQLiteConnection
 			
@@ -32,6 +32,10 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 			
 			Con.Close()
 		Catch ex As Exception
+			MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
+		Finally
+			If cmd IsNot Nothing Then cmd.Dispose()
+			If Con IsNot Nothing Then Con.Dispose()
 		End Try
 	End Sub
 	
@@ -41,7 +45,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 		Dim tblLines As List(Of String)
 		Dim IndexFilename As Integer
 		
-		' Any exception, such as a missing or locked file, is discarded with no message.
+		' Any exception, such as a missing or locked file, is shown in a message.
 		Try
 			' The index is taken before the file changes so the same combo entry can be removed if
 			' the file ends up empty.
@@ -50,7 +54,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 			tblLines = New List(Of String)(System.IO.File.ReadAllLines(Filename))
 			
 			If System.IO.File.Exists(Filename) = True Then
-				For i = 0 To UBound(arrSelectNumLine) - 1 Step 1
+				For i = UBound(arrSelectNumLine) - 1 To 0 Step -1
 					If arrSelectNumLine(i) = -1 Then
 						' Each element of arrNumLine is the line number in the file that matches
 						' the same position in arrSelectNumLine. A value of -1 there marks the
@@ -92,6 +96,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 				Next 
 			End If
 		Catch ex As Exception
+			MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
 		End Try
 	End Sub
 	
