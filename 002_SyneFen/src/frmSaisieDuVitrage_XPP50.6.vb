@@ -116,6 +116,7 @@ Partial Class frmSaisieDuVitrage_XPP50
             cmdSaisieDuVitrage03.Enabled = False
 
         Catch ex As Exception
+            FileClose(NumFic_util)
 
 
         End Try
@@ -242,6 +243,7 @@ Partial Class frmSaisieDuVitrage_XPP50
             End If
 
         Catch ex As Exception
+            FileClose(NumFic_util)
 
         End Try
 
