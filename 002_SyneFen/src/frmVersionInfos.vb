@@ -68,7 +68,6 @@ Public Class frmVersionInfos
 			T_grdVersionInfos.Columns(2).HeaderText = champs(2)
 			nbLignes = 0
 			Do While Not EOF(numFic)
-				nbLignes = 0
 				ligne = LineInput(numFic)
 				champs = Split(ligne, vbTab)
 				' Every later line adds one row. Fields past the third are dropped, and a line
@@ -76,9 +75,10 @@ Public Class frmVersionInfos
 				T_grdVersionInfos.Rows.Add(New Object() {champs(0), champs(1), champs(2)})
 				nbLignes = nbLignes + 1
 			Loop
-			FileClose(numFic)
 			RemplirTableVersionInfos = nbLignes + 1
 		Catch ex As System.Exception
+		Finally
+			FileClose(numFic)
 		End Try
 	End Function
 
