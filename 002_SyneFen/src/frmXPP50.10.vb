@@ -68,7 +68,8 @@ Partial Public Class frmXPP50
 
     Private Sub cboTypeSaisie_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboTypeSaisie.SelectedIndexChanged
 
-        ' The permeability class list is disabled whichever entry mode is picked.
+        ' The permeability class list is disabled first and only enabled again in list mode for
+        ' non-roller protections.
         cboClassePermeabilite.Enabled = False
 
         ' Roller shutters take their resistance from the closure type list, all other protections
@@ -84,6 +85,7 @@ Partial Public Class frmXPP50
                 Case 1
                     txt_ProtectionMobile_LaResistance.Enabled = False
                     txt_ProtectionMobile_LaResistance.BackColor = Color.FromArgb(255, 255, 128)
+                    cboClassePermeabilite.Enabled = True
                     Select_Value_LaResistance(cboClassePermeabilite, txt_ProtectionMobile_LaResistance)
             End Select
         Else
@@ -318,7 +320,7 @@ Partial Public Class frmXPP50
         checkInputTextbox(txt_ProtectionMobile_Haut)
         ' Haut may not exceed the store-to-glazing distance. A larger value is cut down to the
         ' distance and the warning label shown; otherwise the label is cleared.
-        If Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < Val(getNum(txt_ProtectionMobile_Haut.Text)) Then
+        If Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) > 0 AndAlso Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < Val(getNum(txt_ProtectionMobile_Haut.Text)) Then
             txt_ProtectionMobile_Haut.Text = getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)
             lblStore26.Visible = True
             lblStore26.Text = s
