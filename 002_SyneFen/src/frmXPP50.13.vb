@@ -360,12 +360,14 @@ Partial Public Class frmXPP50
             '-------------------------------
         Catch ex As Exception
             ' Shows the full exception text. Records written before the failure stay in the file
-            ' and the rest are skipped.
+            ' and the rest are skipped. The file is closed and the error is passed to the caller.
             MessageBox.Show(ex.ToString, "XP P50-777", MessageBoxButtons.OK)
+            FileClose(FicNum)
+            Throw
         End Try
 
-        ' Runs after the Catch, so the file is closed whether or not a write inside the Try
-        ' failed.
+        ' Runs only when every write inside the Try succeeded; after a failed write the Catch
+        ' closes the file.
         FileClose(FicNum)
     End Sub
 #End Region
