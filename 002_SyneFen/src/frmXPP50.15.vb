@@ -13,8 +13,8 @@ Partial Public Class frmXPP50
 	''' </summary>
 	Sub LoadAllName_XPP50(ByRef aForm As System.Windows.Forms.Form, ByVal Filename As String, ByVal VuePatienterVisible As Boolean)
 		
-		' This flag is raised before any control changes and is cleared only at the end of a
-		' successful VD5.0 load.
+		' This flag is raised before any control changes and is cleared when the load ends,
+		' whatever its outcome.
 		flag_LoadAllName = True
 		
 		MyFileName = Filename
@@ -57,7 +57,7 @@ Partial Public Class frmXPP50
 				
 				' An unknown culture name makes CreateSpecificCulture throw, which sends the whole
 				' load to the warning below.
-				Culture = System.Globalization.CultureInfo.CreateSpecificCulture(v)
+				If v = "" Then Culture = Nothing Else Culture = System.Globalization.CultureInfo.CreateSpecificCulture(v)
 				
 				Langage = ReadIniFile1(MyFileName, "frmXPP50", "Langage", "")
 				' This fallback maps the four stored language names to cultures. Any other name
@@ -381,6 +381,8 @@ Partial Public Class frmXPP50
 			' on the form.
 			MsgBox(TradText438, MsgBoxStyle.OkOnly, "XP P50-777")
 			
+		Finally
+			flag_LoadAllName = False
 		End Try
 		
 	End Sub
