@@ -203,7 +203,7 @@ Partial Public Class frmXPP50
             strFileName = openFileDialog.FileName
             ' An empty name leaves str_PathSave and the form untouched.
             If strFileName = "" Then Exit Sub
-            MyFileName = GetSetting("SyneFen 5.0", "SAVE", "SV", strFileName)
+            MyFileName = strFileName
             str_PathSave = MyFileName
             LoadAllName_XPP50(Me, MyFileName, True)
         End If
@@ -219,8 +219,19 @@ Partial Public Class frmXPP50
             If str_PathSave <> "" Then
                 ' Dir returns an empty string when the file is absent, so Kill runs only on an
                 ' existing file and the project is rewritten from scratch.
+                Dim str_Backup As String = String.Empty
+                If Dir(str_PathSave) <> "" Then
+                    str_Backup = Path.GetTempFileName()
+                    File.Copy(str_PathSave, str_Backup, True)
+                End If
                 If Dir(str_PathSave) <> "" Then Kill(str_PathSave)
-                SaveAllName_XPP50(Me, str_PathSave, True)
+                Try
+                    SaveAllName_XPP50(Me, str_PathSave, True)
+                Catch
+                    If str_Backup <> "" Then File.Copy(str_Backup, str_PathSave, True)
+                    Throw
+                End Try
+                If str_Backup <> "" Then File.Delete(str_Backup)
                 Exit Sub
             Else
                 With saveFileDialog
@@ -243,8 +254,8 @@ Partial Public Class frmXPP50
             saveFileDialog = Nothing
         Catch ex As Exception
 
-            ' Error numbers 75 and 0 pass silently; any other failure shows TradText153.
-            If Not Err.Number = 75 And Not Err.Number = 0 Then
+            ' Error number 0 passes silently; any other failure shows TradText153.
+            If Not Err.Number = 0 Then
                 MsgBox(TradText153, MsgBoxStyle.Critical, TradText070)
             End If
         End Try
@@ -393,6 +404,7 @@ Partial Public Class frmXPP50
                 cbo_Cadre_TypeAir.Enabled = True
                 txt_Cadre_Psi.Enabled = False
                 txt_Cadre_Psi.BackColor = Color.FromArgb(255, 255, 128)
+                Select_Value_Psi(cbo_Cadre_Materiaux, cbo_Cadre_Intercalaire, cbo_Cadre_TypeAir, txt_Cadre_Psi)
 
 
         End Select
