@@ -30,6 +30,7 @@ Partial Public Class frmXPP50
 
             'calcul du grand Lg
             txt_Vitrage_GrandeLgSomme.Text = getNum(Format(frmAssistant.Calculation_Lg / 1000, "0.00#"))
+            frmAssistant.Dispose()
 
         End If
 
