@@ -16,14 +16,17 @@ Partial Public Class frmXPP50
         FileNumber1 = FreeFile()
         Fichier8 = PATHTEMP & "\Temp\" & "CoeffU_Vit_XPP50.out"
         FileOpen(FileNumber1, Fichier8, OpenMode.Input)
-        Input(FileNumber1, MyString)
-        Input(FileNumber1, MyDouble1)
-        Coeff_U_vit = MyDouble1
-        Input(FileNumber1, MyString)
-        Input(FileNumber1, MyDouble1)
-        Coeff_U_vit_673 = MyDouble1
-        ' Without a file number, FileClose closes every file opened with FileOpen.
-        FileClose()
+        Try
+            Input(FileNumber1, MyString)
+            Input(FileNumber1, MyDouble1)
+            Coeff_U_vit = MyDouble1
+            Input(FileNumber1, MyString)
+            Input(FileNumber1, MyDouble1)
+            Coeff_U_vit_673 = MyDouble1
+        Finally
+            ' Without a file number, FileClose closes every file opened with FileOpen.
+            FileClose()
+        End Try
         If cbo_Vitrage_NombreDeVerres.SelectedIndex + 1 = 2 Or cbo_Vitrage_NombreDeVerres.SelectedIndex + 1 = 3 Then
             Return Coeff_U_vit_673
         Else
@@ -45,10 +48,13 @@ Partial Public Class frmXPP50
         FileNumber1 = FreeFile()
         Fichier8 = PATHTEMP & "\Temp\" & "CoeffU_Vit_Ventil_XPP50.out"
         FileOpen(FileNumber1, Fichier8, OpenMode.Input)
-        Input(FileNumber1, MyString)
-        Input(FileNumber1, MyDouble1)
-        Coeff_U_vit = MyDouble1
-        FileClose()
+        Try
+            Input(FileNumber1, MyString)
+            Input(FileNumber1, MyDouble1)
+            Coeff_U_vit = MyDouble1
+        Finally
+            FileClose()
+        End Try
 
         Return Coeff_U_vit
     End Function
@@ -188,6 +194,7 @@ Partial Public Class frmXPP50
 
                         txt_ProtectionMobile_DistanceStoreVitrage_TextChanged(txt_ProtectionMobile_DistanceStoreVitrage, New System.EventArgs())
                     ElseIf cbo_ProtectionMobile_Possition.Items.Count = 3 Then
+                        lblStore25.Visible = False
                         txt_ProtectionMobile_DistanceStoreVitrage.Enabled = True
                         txt_ProtectionMobile_DistanceStoreVitrage.BackColor = System.Drawing.Color.White
                     End If
@@ -216,6 +223,7 @@ Partial Public Class frmXPP50
 
 
                     ElseIf cbo_ProtectionMobile_Possition.Items.Count = 4 Then
+                        lblStore25.Visible = False
                         txt_ProtectionMobile_DistanceStoreVitrage.Enabled = True
                         txt_ProtectionMobile_DistanceStoreVitrage.BackColor = System.Drawing.Color.White
                     End If
