@@ -30,7 +30,7 @@ Partial Public Class frmXPP50
     Next
 
     ' A 1x1 bitmap only supplies a Graphics to measure with; nothing is drawn on it.
-    Using gr As Graphics = Graphics.FromImage(New Bitmap(1, 1))
+    Using bmp As New Bitmap(1, 1), gr As Graphics = Graphics.FromImage(bmp)
 
       sz = gr.MeasureString(longestString, obj.Font)
 
