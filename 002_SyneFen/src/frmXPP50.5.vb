@@ -124,10 +124,9 @@ Partial Public Class frmXPP50
 
                     ' InStr is 1-based and returns 0 when there is no comma, so Substring keeps
                     ' only the text before the first comma ("90,5" gives posMin 3 and "90").
-                    ' Without a comma Substring(0, -1) throws, and the empty Catch leaves
-                    ' txtInformations01 unchanged.
+                    ' Without a comma the whole percentage text is kept.
                     posMin = InStr(Pourcentage, ",")
-                    Pourcentage = Pourcentage.Substring(0, posMin - 1)
+                    If posMin > 0 Then Pourcentage = Pourcentage.Substring(0, posMin - 1)
                     Vitrage_txtInformations = Vitrage_txtInformations & " + " & Pourcentage & " " & cboEpaisseurDeLame02.Text & " + " & lblDesignation02.Text & " " & lblEpaisseurDeVerre02.Text
 
                 End If
@@ -148,7 +147,7 @@ Partial Public Class frmXPP50
                 ElseIf cboGaz01.SelectedIndex = 2 Then
 
                     posMin = InStr(Pourcentage, ",")
-                    Pourcentage = Pourcentage.Substring(0, posMin - 1)
+                    If posMin > 0 Then Pourcentage = Pourcentage.Substring(0, posMin - 1)
                     Vitrage_txtInformations = Vitrage_txtInformations & " + " & Pourcentage & " " & cboEpaisseurDeLame01.Text & " + " & lblDesignation01.Text & " " & lblEpaisseurDeVerre01.Text
 
                 End If
@@ -168,7 +167,7 @@ Partial Public Class frmXPP50
                 ElseIf cboGaz00.SelectedIndex = 2 Then
 
                     posMin = InStr(Pourcentage, ",")
-                    Pourcentage = Pourcentage.Substring(0, posMin - 1)
+                    If posMin > 0 Then Pourcentage = Pourcentage.Substring(0, posMin - 1)
                     Vitrage_txtInformations = Vitrage_txtInformations & " + " & Pourcentage & " " & cboEpaisseurDeLame00.Text & " + " & lblDesignation00.Text & " " & lblEpaisseurDeVerre00.Text
 
                 End If
