@@ -47,6 +47,7 @@ Partial Public Class frmXPP50
             frmRechercheVerre_XPP50.lblRechercheVerre.Text = TradText026 '"Choisir le fabriquant du verre"
             frmRechercheVerre_XPP50.lblRechercheVerre00.Text = TradText028 '"Liste des verres de la base utilisateur"
             IndexFabricant_XPP50 = 2
+            frmRechercheVerre_XPP50.ListRechercheBase.Items.Clear()
 
             ' ///////////////////////////////////////////////// recupération des noms inclus dans la base utilisateur ///////////////////////////////////////////////////////////////
             Chemin_1 = PATHTEMP + "\Base Utilisateur\Vitrages\*.vdd"
@@ -159,6 +160,7 @@ Partial Public Class frmXPP50
             frmRechercheVerre_XPP50.lblRechercheVerre.Text = TradText026 '"Choisir le fabriquant du verre"
             frmRechercheVerre_XPP50.lblRechercheVerre00.Text = TradText028 '"Liste des verres de la base utilisateur"
             IndexFabricant_XPP50 = 1
+            frmRechercheVerre_XPP50.ListRechercheBase.Items.Clear()
 
             ' ///////////////////////////////////////////////// recupération des noms inclus dans la base utilisateur ///////////////////////////////////////////////////////////////
             Chemin_1 = PATHTEMP + "\Base Utilisateur\Vitrages\*.vdd"
@@ -255,6 +257,7 @@ Partial Public Class frmXPP50
             frmRechercheVerre_XPP50.lblRechercheVerre.Text = TradText026 '"Choisir le fabriquant du verre"
             frmRechercheVerre_XPP50.lblRechercheVerre00.Text = TradText028 '"Liste des verres de la base utilisateur"
             IndexFabricant_XPP50 = 0
+            frmRechercheVerre_XPP50.ListRechercheBase.Items.Clear()
 
             ' ///////////////////////////////////////////////// recupération des noms inclus dans la base utilisateur ///////////////////////////////////////////////////////////////
             Chemin_1 = PATHTEMP + "\Base Utilisateur\Vitrages\*.vdd"
@@ -425,9 +428,9 @@ Partial Public Class frmXPP50
             Exit Function
         End If
 
-        ' Here Ug is tested with LessThanZero, so zero passes at "Next". Leaving the field uses
-        ' LessThanOrEqualToZero instead.
-        If Check_TextBoxValue_LessThanZero(txt_Vitrage_CoefficientUgMoyen, Tab_Vitrage) <> True Then
+        ' Here Ug is tested with LessThanOrEqualToZero, so zero is refused at "Next", as on
+        ' leaving the field.
+        If Check_TextBoxValue_LessThanOrEqualToZero(txt_Vitrage_CoefficientUgMoyen, Tab_Vitrage) <> True Then
 
             Exit Function
         End If
