@@ -46,4 +46,16 @@ Public Class ClimateTests
         Assert.Equal({"A1", "350", "600", "0", "0"}, charges())
     End Sub
 
+    <Fact>
+    Public Sub SpecificConditionsGiveTheNorthWestTheFluxesOfTheNorthEast()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+
+        f.optThermique01.Checked = True
+
+        ' Permanent thermal breakage: north-west spring, summer and autumn as north-east (353, 621, 353 W/m²).
+        Dim flux = Function(premier As Integer) Enumerable.Range(premier, 3).Select(Function(i) CStr(f.T_MSFlexGridCondition.Rows(i).Cells(3).Value)).ToArray()
+        Assert.Equal(flux(49), flux(73))
+    End Sub
+
 End Class
