@@ -21,6 +21,12 @@ Public Class SpectralEntryTests
         s.cboFabricant.Text = "Verrerie Test" : s.cboGamme.Text = "Clair" : s.cboDesignation.Text = "Clair spectral 6"
         s.cboEpaisseur.SelectedItem = "6"
         s.txtSaisie_Vitrage03.Text = "0.84" : s.txtSaisie_Vitrage06.Text = "0.84"
+        ' A thickness typed as 0.0 is zero: Add refuses it and saves nothing.
+        s.cboEpaisseur.Text = "0.0"
+        Profile.Messages.Clear()
+        Profile.Handler(s, "cmdSave_Click", s.cmdSave)
+        Assert.Equal({SyneFen.Declarations.TradText454}, Profile.Messages)
+        s.cboEpaisseur.Text = "6"
         Profile.Messages.Clear()
 
         Profile.Handler(s, "cmdSave_Click", s.cmdSave)
