@@ -1,5 +1,5 @@
 ' Projects: the main window saved to a project file (SaveAllName, as Save does) and read back (LoadAllName, as Open does);
-' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window; a project with an obstacle reopened with its presence ticked.
+' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window, and the bay sketch with a zero height; a project with an obstacle reopened with its presence ticked.
 Public Class ProjectTests
 
     <Fact>
@@ -87,16 +87,28 @@ Public Class ProjectTests
         Assert.Equal({"5", "55", "40", "85"}, f.T_grdCarEnergVenitVert.Rows(0).Cells.Cast(Of DataGridViewCell)().Take(4).Select(Function(c) CStr(c.Value)).ToArray())
     End Sub
 
-    <Fact>
-    Public Sub ShippedDefaultProjectDrawsTheSketch()
+    ' A new project in a fresh profile, its sketch opened (View 2D).
+    Private Function NewProjectWithItsSketch() As SyneFen.FrmPrincipale
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         Profile.Handler(f, "mnuVue2D_Click", f.mnuVue2D)
         Application.DoEvents()
+        Return f
+    End Function
+
+    ' The sketch as it is drawn now.
+    Private Function Sketch() As Drawing.Bitmap
         Dim croquis As PictureBox = SyneFen.My.MyProject.Forms.frmCompositionVitrage.PictComp
+        Dim image As New Drawing.Bitmap(croquis.Width, croquis.Height)
+        croquis.DrawToBitmap(image, New Drawing.Rectangle(0, 0, image.Width, image.Height))
+        Return image
+    End Function
+
+    <Fact>
+    Public Sub ShippedDefaultProjectDrawsTheSketch()
+        NewProjectWithItsSketch()
         Dim noir As Boolean = False
-        Using image As New Drawing.Bitmap(croquis.Width, croquis.Height)
-            croquis.DrawToBitmap(image, New Drawing.Rectangle(0, 0, image.Width, image.Height))
+        Using image As Drawing.Bitmap = Sketch()
             ' The panes have black edges; a paint that fails leaves the white background alone.
             For x As Integer = 0 To image.Width - 1 Step 2
                 For y As Integer = 0 To image.Height - 1 Step 2
@@ -105,6 +117,28 @@ Public Class ProjectTests
             Next
         End Using
         Assert.True(noir)
+    End Sub
+
+    <Fact>
+    Public Sub BaySketchWithAZeroHeightStillDrawsItsEdges()
+        Dim f As SyneFen.FrmPrincipale = NewProjectWithItsSketch()
+        ' A height of 0 typed and left: the sketch turns to the bay and is redrawn.
+        f.txtDisposition01.Text = "0"
+        Profile.Handler(f, "txtDisposition01_Leave", f.txtDisposition01)
+        Application.DoEvents()
+        Dim bord As Integer = SyneFen.Declarations.Border_color.ToArgb()
+        Dim trait As Integer = 0
+        Using image As Drawing.Bitmap = Sketch()
+            ' The bay's edges, drawn last, lie on one line 1000 mm long; text strokes are far shorter.
+            For y As Integer = 0 To image.Height - 1
+                Dim suite As Integer = 0
+                For x As Integer = 0 To image.Width - 1
+                    If image.GetPixel(x, y).ToArgb() = bord Then suite += 1 Else suite = 0
+                    trait = Math.Max(trait, suite)
+                Next
+            Next
+        End Using
+        Assert.InRange(trait, 40, Integer.MaxValue)
     End Sub
 
     <Fact>
