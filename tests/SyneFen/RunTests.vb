@@ -140,6 +140,22 @@ Public Class RunTests
         Assert.DoesNotContain("neige", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
     End Sub
 
+    ' Noues (valleys) on the N84 page at a 45° slope: the normal load is halved, as it is at 25°.
+    <Fact>
+    Public Sub ValleyRowOnA45DegreeSlopeHalvesTheNormalSnowLoad()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.txtDisposition11.Text = "45"
+        f.chkTypesDeCalculs09.Checked = True
+        Profile.Handler(f, "chkTypesDeCalculs09_Click", f.chkTypesDeCalculs09)
+
+        f.chkMecanique19.Checked = True
+
+        Dim noues As DataGridViewRow = f.T_grdMecanique01.Rows(5)
+        Assert.Equal(0.5, Val(Replace(CStr(noues.Cells(0).Value), ",", ".")))
+        Assert.Equal(SyneFen.Declarations.Pn_normale * 0.5, Val(Replace(CStr(noues.Cells(1).Value), " ", "")))
+    End Sub
+
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
     Private Function ProfilPret() As String
         Dim profil As String = Profile.Fresh()
