@@ -158,4 +158,25 @@ Public Class ProjectTests
         Assert.True(f.ChkPresence_Obst.Checked)
     End Sub
 
+    ' A sill distance larger than the lateral space is typed digit by digit ("1" is below 30); the check waits until
+    ' the box is left.
+    <Fact>
+    Public Sub SillDistanceLargerThanTheLateralSpaceCanBeTyped()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.chkTypesDeCalculs02.Checked = False
+        f.chkTypesDeCalculs08.Checked = True
+        Profile.Handler(f, "No_Obstade_AllegeOpaque_NodeClick", f.No_Obstade_AllegeOpaque)
+        f.ChkPresence_Obst.Checked = True
+        f.txtEspace_LatAllege.Text = "30"
+        Assert.True(f.txtDistanceAllege.Focus())
+        For Each saisie As String In {"1", "12", "120"}
+            f.txtDistanceAllege.Text = saisie
+        Next
+        Application.DoEvents()
+
+        Assert.Equal("120", f.txtDistanceAllege.Text)
+        Assert.Empty(Profile.Messages)
+    End Sub
+
 End Class
