@@ -148,6 +148,59 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' A Psi typed by hand, then the link taken from the table: Psi is the table's (PVC frame, first spacer, first
+    ' air type: 0.06), not the typed one.
+    <Fact>
+    Public Sub PsiTakenFromTheTableReplacesTheTypedOne()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        x.cbo_Cadre_Liaison.SelectedIndex = 0
+        x.txt_Cadre_Psi.Text = "0.5"
+
+        x.cbo_Cadre_Liaison.SelectedIndex = 1
+
+        Assert.Equal("0.06", x.txt_Cadre_Psi.Text)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
+    ' The gas-fill dialog with its krypton box cleared: OK takes it as 0% and writes argon 90% to the gap.
+    <Fact>
+    Public Sub GasFillWithAClearedBoxIsTakenAsZero()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        x.cboGaz02.SelectedIndex = 0
+        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        x.cboGaz02.SelectedIndex = 1
+        Dim g As SyneFen.frmRemplissageLameDAir_XPP50 = SyneFen.My.MyProject.Forms.frmRemplissageLameDAir_XPP50
+        Assert.True(g.Visible)
+        g.TxtPourcentage01.Text = ""
+
+        Profile.Handler(g, "cmdRemplissageLameDAirOk_Click", g.cmdRemplissageLameDAirOk)
+
+        Assert.False(g.Visible)
+        Assert.Equal({90.0, 0.0}, {x.val02_Argon, x.val02_Krypton})
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
+    ' A study's two-line description, saved and opened twice (Ouvrir then Enregistrer): its lines stay as typed.
+    <Fact>
+    Public Sub DescriptionKeepsItsLinesThroughOpenAndSaveAgain()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        Dim fichier As String = Path.Combine(SyneFen.Declarations.PATHTEMP, "Description.fs")
+        Dim description As String = "Double vitrage" & Environment.NewLine & "salle de bain"
+        x.txtInformations02.Text = description
+        For fois As Integer = 1 To 2
+            If File.Exists(fichier) Then File.Delete(fichier)
+            GetType(SyneFen.frmXPP50).GetMethod("SaveAllName_XPP50", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x, fichier, False})
+            Profile.Handler(x, "Tbar02_Nouveau_Click", x.Tbar02_Nouveau)
+            x.LoadAllName_XPP50(x, fichier, False)
+        Next
+
+        Assert.Equal(description, x.txtInformations02.Text)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
     ' Opens the wizard from the main window's menu (Outils › XP P50) in a new profile.
     Private Function Ouvrir() As SyneFen.frmXPP50
         Profile.Fresh()
