@@ -1,5 +1,5 @@
 ' Glazing: a glass picked in the catalogue chooser fills pane 1 ("Verre 1", the 03 controls) of the main window, and one
-' with spectral data enables the pane's "Vue spectrale" button; "Mixte" chosen in a gap's gas combo opens the gas-fill dialog.
+' with spectral data enables the pane's "Vue spectrale" button; "Mixte" chosen in a gap's gas combo opens the gas-fill dialog, whose Ok writes the mix to the gap.
 Public Class GlazingTests
 
     <Fact>
@@ -61,6 +61,21 @@ Public Class GlazingTests
         Dim gaz As SyneFen.frmRemplissageLameDAir = SyneFen.My.MyProject.Forms.frmRemplissageLameDAir
         Assert.True(gaz.Visible)
         Assert.Equal(2, CInt(gaz.Tag))
+    End Sub
+
+    <Fact>
+    Public Sub GasMixWithAClearedBoxIsWrittenToTheGapAtOk()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cboGaz02, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0)})
+        f.cboGaz02.SelectedIndex = 1
+        Dim gaz As SyneFen.frmRemplissageLameDAir = SyneFen.My.MyProject.Forms.frmRemplissageLameDAir
+        ' The user empties the krypton box (90% argon and 10% air stay), then presses Ok.
+        gaz.TxtPourcentage01.Text = ""
+
+        Profile.Handler(gaz, "cmdRemplissageLameDAirOk_Click", gaz.cmdRemplissageLameDAirOk)
+
+        Assert.Equal(SyneFen.Declarations.TradText266 & " 90%  - " & SyneFen.Declarations.TradText269 & " 10%", f.lblPourcentageDAire02.Text)
     End Sub
 
 End Class
