@@ -1,5 +1,5 @@
 ' Forms opened from their callers: ventilated gap, world map, edge-length assistant, user glass search,
-' roller-shutter entry and catalogue blind chooser, each reached and confirmed as a user does.
+' roller-shutter entry, catalogue blind chooser and wall layers, each reached and confirmed as a user does.
 Public Class FormsTests
 
     <Fact>
@@ -155,6 +155,28 @@ Public Class FormsTests
 
         Assert.Equal({"10", "25", "65", "88", "25", "65", "88"}, f.T_grdCarEnerg_Store.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(g) CStr(g.Value)).ToArray())
         Assert.Equal({"7", "20", "73", "20", "73"}, f.T_grdCarLum_Store.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(g) CStr(g.Value)).ToArray())
+    End Sub
+
+    ' Layers of the sill's wall: the total resistance keeps the other layers while one layer's box is emptied.
+    <Fact>
+    Public Sub WallLayerEmptiedLeavesTheOtherLayersInTheTotal()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "cmdModifier_Resis_Term_Obstacle00_Click", f.cmdModifier_Resis_Term_Obstacle00)
+        Dim p As SyneFen.frmPanComplexe = SyneFen.My.MyProject.Forms.frmPanComplexe
+        Assert.True(p.Visible)
+        p.UpDown1.Value = 2
+        ' Brique pleine (0.84) 200 mm gives 0.24; Laine de verre (0.04) 40 mm gives 1.00.
+        p.CboNatureObstacle00.SelectedItem = "Brique pleine"
+        p.txtEpaisseur00.Text = "200"
+        p.CboNatureObstacle01.SelectedItem = "Laine de verre"
+        p.txtEpaisseur01.Text = "40"
+        Assert.Equal("1.24", p.txtRTotale.Text)
+
+        p.txtEpaisseur01.Text = ""
+
+        Assert.Equal("0.24", p.txtRTotale.Text)
+        Assert.Empty(Profile.Messages)
     End Sub
 
     ' Picks TexSol in the blind's maker list, then its "Screen 5% gris" in the chooser that opens, and presses its OK.
