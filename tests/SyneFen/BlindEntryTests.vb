@@ -37,6 +37,33 @@ Public Class BlindEntryTests
     Public Sub TypedFabricBlindIsAddedToTheUserBase()
         Dim profil As String = Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+
+        AjouterToile(f)
+
+        Assert.Equal({SyneFen.Declarations.TradText275}, Profile.Messages)
+        Dim ligne() As String = File.ReadAllLines(Path.Combine(profil, "Base Utilisateur", "Stores", "Toile", "Mes_stores.vdd"), Text.Encoding.Default).Last().Split(ControlChars.Tab)
+        Assert.Equal({"Toiles Test", "Screen", "Screen 5 gris", "12", "10", "0.6", "5", "0", "0"}, {ligne(0), ligne(1), ligne(2), ligne(4), ligne(9), ligne(12), ligne(14), ligne(18), ligne(19)})
+    End Sub
+
+    ' Picking one maker of the user file, then another, lists only the second maker's ranges.
+    <Fact>
+    Public Sub FabricRangesFollowTheChosenMaker()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        AjouterToile(f)
+        f.cboStore03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuStoreToile = SyneFen.My.MyProject.Forms.frmSaisieDuStoreToile
+        s.cboFilename.SelectedItem = "Mes_stores"
+
+        s.cboFabricant.SelectedItem = "Utilisateur"
+        s.cboFabricant.SelectedItem = "Toiles Test"
+
+        Assert.Equal({"Screen"}, s.cboGamme.Items.Cast(Of Object)().Select(Function(g) CStr(g)).ToArray())
+    End Sub
+
+    ' Opens the fabric entry form of the main window (the blind's first list entry) and adds the Toiles Test
+    ' blind to the user file Mes_stores with its Add button.
+    Private Sub AjouterToile(ByVal f As SyneFen.FrmPrincipale)
         f.chkStore00.Checked = True
         f.cboStore02.SelectedIndex = 0
         f.cboStore03.SelectedIndex = 0
@@ -48,12 +75,7 @@ Public Class BlindEntryTests
         Dim boites() As TextBox = {s.Text1_01, s.Text1_02, s.txtStore02, s.Text1_03, s.txtStore03, s.txtStore04, s.txtStore06, s.txtStore07, s.txtStore09, s.txtStore10, s.txtStore11, s.txtStore13}
         For i As Integer = 0 To 11 : boites(i).Text = v(i) : Next
         Profile.Messages.Clear()
-
         Profile.Handler(s, "cmdSaisieDuStore00_Click", s.cmdSaisieDuStore00)
-
-        Assert.Equal({SyneFen.Declarations.TradText275}, Profile.Messages)
-        Dim ligne() As String = File.ReadAllLines(Path.Combine(profil, "Base Utilisateur", "Stores", "Toile", "Mes_stores.vdd"), Text.Encoding.Default).Last().Split(ControlChars.Tab)
-        Assert.Equal({"Toiles Test", "Screen", "Screen 5 gris", "12", "10", "0.6", "5", "0", "0"}, {ligne(0), ligne(1), ligne(2), ligne(4), ligne(9), ligne(12), ligne(14), ligne(18), ligne(19)})
     End Sub
 
 End Class
