@@ -57,6 +57,7 @@ Partial Friend Class frmSaisieDuStore
         ' FreeFile returns a file number not in use, so this handler does not collide with other
         ' open files.
         NumFic_util = FreeFile()
+        cboFabricant.Items.Clear()
         Dim Chaine_Casse As Object
         Dim Ligne As String
         ' The file is expected under PATHTEMP with the combo text plus ".vdd". FileOpen throws if
