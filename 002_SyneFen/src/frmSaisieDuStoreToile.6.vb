@@ -421,8 +421,8 @@ Partial Friend Class frmSaisieDuStoreToile
         Dim glass_fabricant As String = cboFabricant.Text
         Dim glass_gamme As String = cboGamme.Text
         Dim glass_designation As String = cboDesignation.Text
+        Dim num As Short = FreeFile()
         Try
-            Dim num As Short = FreeFile()
             FileOpen(num, path, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
             While Not EOF(num)
                 Dim Tabswin(22) As Object
@@ -444,6 +444,7 @@ Partial Friend Class frmSaisieDuStoreToile
             FileClose(num)
         Catch ex As Exception
             ' Any read error is reported as not found.
+            FileClose(num)
             Return False
         End Try
         Return False
