@@ -23,6 +23,32 @@ Public Class WorkshopTests
         m.Close()
     End Sub
 
+    ' Glass entry by hand, Suivant to the workshop: after the thickness change, Ok puts the new glass into the entry
+    ' window, which the calculation had closed.
+    <Fact>
+    Public Sub ThicknessChangeOkFillsTheGlassEntry()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        Profile.Handler(s, "cmdSaisieDuVitrage00_Click", s.cmdSaisieDuVitrage00)
+        f.Check_Modifierlepaisseur_dunverreconnu.Checked = True
+        Dim m As SyneFen.frmModifEpaisseurVerre = SyneFen.My.MyProject.Forms.frmModifEpaisseurVerre
+        m.cboFabricant03.SelectedIndex = 2
+        Profile.ChoisirVerre(SyneFen.My.MyProject.Forms.frmChooseVerre.ControlVerre, "Float clair 6 mm")
+        m.TXTVerreFilm00.Text = "Float clair 8 mm"
+        m.TXTVerreFilm01.Text = "8"
+        Profile.Handler(m, "cmdVerreFilm04_Click", m.cmdVerreFilm04)
+        Dim te As String = CStr(m.T_grdCarEne_Vitrages02.Rows(0).Cells(0).Value)
+
+        Profile.Handler(m, "cmdVerreFilm02_Click", m.cmdVerreFilm02)
+
+        s = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        Assert.True(s.Visible)
+        Assert.Equal({"Float clair 8 mm", "8", te}, {s.cboDesignation.Text, s.cboEpaisseur.Text, s.txtSaisie_Vitrage00.Text})
+        s.Close()
+    End Sub
+
     <Fact>
     Public Sub AssemblyOfTwoGlassesAndAPvbGivesTheLaminate()
         Profile.Fresh()
