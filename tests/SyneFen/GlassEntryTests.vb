@@ -28,4 +28,17 @@ Public Class GlassEntryTests
         Assert.Equal("87", CStr(f.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value))
     End Sub
 
+    ' With no user glass file (the last glass deleted takes the file with it), the entry window still offers the
+    ' glass workshop.
+    <Fact>
+    Public Sub GlassEntryWithoutUserFileOffersTheWorkshop()
+        Dim profil As String = Profile.Fresh()
+        File.Delete(Path.Combine(profil, "Base Utilisateur", "Vitrages", "Base util2.vdd"))
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        Assert.True(s.cmdSaisieDuVitrage00.Visible)
+        s.Close()
+    End Sub
+
 End Class
