@@ -270,7 +270,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 			End If
 
 			'--- Minimum thickness between layers ------
-			If Trim(cboEpaisseur.Text) = "0" Then
+			If Val(Récup_Enregistrement_Params.getNum(Trim(cboEpaisseur.Text))) = 0 Then
 				MsgBox(TradText454)
 				Exit Sub
 			End If
