@@ -11,8 +11,8 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 	'UPGRADE_WARNING: L'événement cmdSaisieDuVitrage01.Click a changé. Cliquez ici pour plus d'informations : ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="76E12B34-041E-480F-AAD0-B0A19F9D79C3"
 	Private Sub cmdSaisieDuVitrage01_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaisieDuVitrage01.Click
 		
-        ' A thickness of "0" is rejected before the glass table or the file is touched.
-        If Trim(cboEpaisseur.Text) = "0" Then
+        ' A thickness that reads as zero ("0", "0.0", "00") is rejected before the glass table or the file is touched.
+        If Val(getNum(Trim(cboEpaisseur.Text))) = 0 Then
             MsgBox(TradText454, MsgBoxStyle.OkOnly, "XP P50-777")
             Exit Sub
         End If
