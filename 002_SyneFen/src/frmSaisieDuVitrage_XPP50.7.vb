@@ -46,7 +46,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
     ''' of the .vdd file or offers to add the glazing.
     ''' </summary>
     Private Sub cmdSaisieDuVitrage06_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaisieDuVitrage06.Click
-        If Trim(cboEpaisseur.Text) = "0" Then
+        If Val(getNum(Trim(cboEpaisseur.Text))) = 0 Then
             MsgBox(TradText454, MsgBoxStyle.OkOnly, "XP P50-777")
         Else
 
