@@ -15,6 +15,7 @@ Partial Public Class frmCompositionVitrage
         Dim Selection As Double
 
         Dim mypen As New System.Drawing.Pen(System.Drawing.Color.Yellow, 1)
+        Dim TextBrush As New SolidBrush(Text_color)
         Dim EpAirOK As Int16
         Dim Coef_Vantane As Double
 
@@ -123,7 +124,7 @@ Partial Public Class frmCompositionVitrage
 
                         ' The label is centered on the layer, minus 5 px. Example: x 800,
                         ' thickness 4 and Coef_desire 0.15 give 0.15 * 860 - 5 = 124.
-                        e.Graphics.DrawString(Verre_Renamed(I, J), Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Verre_Renamed(I, J)) / 2)) - 5, (Coef_desire * 3600))
+                        e.Graphics.DrawString(Verre_Renamed(I, J), Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * Verre_Renamed(I, J)) / 2)) - 5, (Coef_desire * 3600))
                         Height_Temp = Height_Temp + Scale_Temp * Verre_Renamed(I, J)
 
                     Else
@@ -137,7 +138,7 @@ Partial Public Class frmCompositionVitrage
                         myLinearGradientBrush2.SetBlendTriangularShape(0.5)
                         e.Graphics.FillRectangle(myLinearGradientBrush2, CSng(Coef_desire * Height_Temp), CSng(Coef_desire * 500), mypen.Width, CSng(Coef_desire * 3500) - CSng(Coef_desire * 500))
 
-                        e.Graphics.DrawString(Verre_Renamed(I, J), Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Verre_Renamed(I, J)) / 2)) - 5, (Coef_desire * 3600))
+                        e.Graphics.DrawString(Verre_Renamed(I, J), Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * Verre_Renamed(I, J)) / 2)) - 5, (Coef_desire * 3600))
                         Height_Temp = Height_Temp + Scale_Temp * Verre_Renamed(I, J)
                     End If
 
@@ -211,19 +212,19 @@ Partial Public Class frmCompositionVitrage
                 ' on the 50-wide drawing.
                 If Ep_Air(I) > 50 Then
                     If I = 1 Then
-                        e.Graphics.DrawString("..." & FrmPrincipale.cboEpaisseurDeLame02.Text & "...", Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 3600))
+                        e.Graphics.DrawString("..." & FrmPrincipale.cboEpaisseurDeLame02.Text & "...", Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 3600))
                     ElseIf I = 2 Then
-                        e.Graphics.DrawString("..." & FrmPrincipale.cboEpaisseurDeLame01.Text & "...", Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 3600))
+                        e.Graphics.DrawString("..." & FrmPrincipale.cboEpaisseurDeLame01.Text & "...", Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 3600))
                     ElseIf I = 3 Then
-                        e.Graphics.DrawString("..." & FrmPrincipale.cboEpaisseurDeLame00.Text & "...", Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 3600))
+                        e.Graphics.DrawString("..." & FrmPrincipale.cboEpaisseurDeLame00.Text & "...", Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 3600))
                     End If
                 Else
                     If I = 1 Then
-                        e.Graphics.DrawString(FrmPrincipale.cboEpaisseurDeLame02.Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 5, (Coef_desire * 3600))
+                        e.Graphics.DrawString(FrmPrincipale.cboEpaisseurDeLame02.Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 5, (Coef_desire * 3600))
                     ElseIf I = 2 Then
-                        e.Graphics.DrawString(FrmPrincipale.cboEpaisseurDeLame01.Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 5, (Coef_desire * 3600))
+                        e.Graphics.DrawString(FrmPrincipale.cboEpaisseurDeLame01.Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 5, (Coef_desire * 3600))
                     ElseIf I = 3 Then
-                        e.Graphics.DrawString(FrmPrincipale.cboEpaisseurDeLame00.Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 5, (Coef_desire * 3600))
+                        e.Graphics.DrawString(FrmPrincipale.cboEpaisseurDeLame00.Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 5, (Coef_desire * 3600))
                     End If
                 End If
 
@@ -271,9 +272,9 @@ Partial Public Class frmCompositionVitrage
                     If LV_Forcee = True Then ' dessin de la lame ventilée forcée
                         mypen.Color = Text_color
                         Text = LV_ForDebit & " m³/h"
-                        e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 2200))     ' debit de la lame ventilée
+                        e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 2200))     ' debit de la lame ventilée
                         Text = LV_ForTemp & " °C"
-                        e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 1800))     ' temperature de la lame ventilée
+                        e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 1800))     ' temperature de la lame ventilée
 
                         ' 0 puts the arrow on the side of higher pane numbers (+250 to +400). Any
                         ' other value mirrors it to the other side.
@@ -307,14 +308,14 @@ Partial Public Class frmCompositionVitrage
                         ' below.
                         If LV_Respirant = True Then
                             Text = LV_Bas & " mm"
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 3900))   ' orifice bas de la lame simple respir , on len le nombre de caractère de la string
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 3900))   ' orifice bas de la lame simple respir , on len le nombre de caractère de la string
                         Else
                             Text = LV_Lat & " mm"
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 2200))       ' orifice lateral de la lame simple non respirante, on len le nombre de caractère de la string
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 2200))       ' orifice lateral de la lame simple non respirante, on len le nombre de caractère de la string
                             Text = LV_Haut & " mm"
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 200))        ' orifice haut de la lame simple non respirante, on len le nombre de caractère de la string
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 200))        ' orifice haut de la lame simple non respirante, on len le nombre de caractère de la string
                             Text = LV_Bas & " mm"
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 3900))        ' orifice bas de la lame simple non respirante, on len le nombre de caractère de la string
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - (Coef_desire * 150), (Coef_desire * 3900))        ' orifice bas de la lame simple non respirante, on len le nombre de caractère de la string
                         End If
 
                         PictComp.ForeColor = System.Drawing.ColorTranslator.FromOle(16711680)
@@ -369,18 +370,18 @@ Partial Public Class frmCompositionVitrage
                     Try
                         If G_Argon(I - 1) <> 0 Then
                             Text = G_Argon(I - 1) & "%"
-                            e.Graphics.DrawString(TradText003, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(TradText003) / 2)) - 20, (Coef_desire * 850))    ' texte argon
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 1100))   ' pourcentage
+                            e.Graphics.DrawString(TradText003, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(TradText003) / 2)) - 20, (Coef_desire * 850))    ' texte argon
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 1100))   ' pourcentage
                         End If
                         If G_Krypton(I - 1) <> 0 Then
                             Text = G_Krypton(I - 1) & "%"
-                            e.Graphics.DrawString(TradText004, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(TradText004) / 2)) - 25, (Coef_desire * 1450))    ' texte krypton
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 1700))   ' pourcentage
+                            e.Graphics.DrawString(TradText004, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(TradText004) / 2)) - 25, (Coef_desire * 1450))    ' texte krypton
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 1700))   ' pourcentage
                         End If
                         If G_Xenon(I - 1) <> 0 Then
                             Text = G_Xenon(I - 1) & "%"
-                            e.Graphics.DrawString(TradText005, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(TradText005) / 2)) - 20, (Coef_desire * 2050))    ' texte xenon
-                            e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 2300))   ' pourcentage
+                            e.Graphics.DrawString(TradText005, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(TradText005) / 2)) - 20, (Coef_desire * 2050))    ' texte xenon
+                            e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 2300))   ' pourcentage
                         End If
                         ' The remainder is shown under the plain-air label. Example: 90 argon, 0
                         ' krypton and 0 xenon leave 10%. A remainder of 0 hides it.
@@ -390,8 +391,8 @@ Partial Public Class frmCompositionVitrage
 
                     If Pourcentage <> 0 Then
                         Text = Pourcentage & "%"
-                        e.Graphics.DrawString(frmRemplissageLameDAir.lblRemplissageLameDAir04.Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(frmRemplissageLameDAir.lblRemplissageLameDAir04.Text) / 2)) - 10, (Coef_desire * 2650))      ' texte normal
-                        e.Graphics.DrawString(Text, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 2900))      ' pourcentage
+                        e.Graphics.DrawString(frmRemplissageLameDAir.lblRemplissageLameDAir04.Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(frmRemplissageLameDAir.lblRemplissageLameDAir04.Text) / 2)) - 10, (Coef_desire * 2650))      ' texte normal
+                        e.Graphics.DrawString(Text, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * EpAirOK) / 2 - Len(Text) / 2)) - 10, (Coef_desire * 2900))      ' pourcentage
                     End If
 
 
@@ -407,13 +408,13 @@ Partial Public Class frmCompositionVitrage
                     ' A contiguous gap still gets the spacer bars top and bottom. The cap at 50
                     ' follows the same rule as the other branches.
                     If Ep_Air(I) <= 50 Then
-                        e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 10, (Coef_desire * 1800))      ' texte jointif
+                        e.Graphics.DrawString(TradText006, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) / 2)) - 10, (Coef_desire * 1800))      ' texte jointif
                         mypen.Width = 36
                         mypen.Color = Border_color
                         e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 0.1), CSng(Coef_desire * 500 + mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) - 9) + 1 + 0.1), CSng(Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
                         e.Graphics.DrawLine(mypen, CSng(Coef_desire * Height_Temp - 0.1), CSng(Coef_desire * 3500 - mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * Ep_Air(I)) - 9) + 1 + 0.1), CSng(Coef_desire * 3500 - mypen.Width / 2))  ' ligne du bas
                     Else
-                        e.Graphics.DrawString(TradText006, Vitrage_font, New SolidBrush(Text_color), (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 1800))      ' texte jointif
+                        e.Graphics.DrawString(TradText006, Vitrage_font, TextBrush, (Coef_desire * (Height_Temp + (Scale_Temp * 50) / 2)) - 10, (Coef_desire * 1800))      ' texte jointif
                         mypen.Width = 36
                         mypen.Color = Border_color
                         e.Graphics.DrawLine(mypen, CSng(Coef_desire * (Height_Temp)), CSng(Coef_desire * 500 + mypen.Width / 2), CSng(Coef_desire * (Height_Temp + (Scale_Temp * 50) - 10)), CSng(Coef_desire * 500 + mypen.Width / 2))  ' ligne du haut
@@ -478,6 +479,7 @@ Partial Public Class frmCompositionVitrage
         If FrmPrincipale.chkStore00.CheckState = CheckState.Checked Then
             Call DessinStore(e)
         End If
+        TextBrush.Dispose()
 
     End Sub
 
