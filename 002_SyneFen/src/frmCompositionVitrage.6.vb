@@ -31,6 +31,7 @@ Partial Public Class frmCompositionVitrage
         ObsWidth = 30
         'Pen
         Dim penVitrage As New Pen(Color.Yellow, 1)
+        Dim TextBrush As New SolidBrush(Text_color)
 
 
         Hauteurfenetre = Me.Height
@@ -119,7 +120,7 @@ Partial Public Class frmCompositionVitrage
 
                     ' The thickness label is centred under its layer at height 3500, then nudged 5
                     ' px left.
-                    e.Graphics.DrawString(Verre_Renamed(i, j), Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastX + ObsWidth * Verre_Renamed(i, j) / 2) - 5, ZoomFenetre * (3500))
+                    e.Graphics.DrawString(Verre_Renamed(i, j), Vitrage_font, TextBrush, ZoomFenetre * (LastX + ObsWidth * Verre_Renamed(i, j) / 2) - 5, ZoomFenetre * (3500))
                     LastX = LastX + ObsWidth * Verre_Renamed(i, j)
                 End If
 
@@ -226,10 +227,10 @@ Partial Public Class frmCompositionVitrage
                         TxtLV = LV_ForDebit & " " & "m³/h"
                         ' The text is centred by subtracting half its character count in model
                         ' units, then moved 150 units left.
-                        e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (2200))
+                        e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (2200))
 
                         TxtLV = LV_ForTemp & " " & "°C"
-                        e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (1800))
+                        e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (1800))
 
                         ' LV_ForRej 0 puts the forced-flow arrow 250 to 400 units right of the
                         ' cavity centre, above the pane top. Any other value mirrors it to the
@@ -270,14 +271,14 @@ Partial Public Class frmCompositionVitrage
                         ' top and bottom gaps are each labelled in mm, and the arrows are drawn.
                         If LV_Respirant = True Then
                             TxtLV = LV_Bas & " " & "mm"
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (3850))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (3850))
                         Else
                             TxtLV = LV_Lat & " " & "mm"
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (2000))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (2000))
                             TxtLV = LV_Haut & " " & "mm"
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (-300))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (-300))
                             TxtLV = LV_Bas & " " & "mm"
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (3850))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - ZoomFenetre * (150), ZoomFenetre * (3850))
 
                         End If
 
@@ -348,18 +349,18 @@ Partial Public Class frmCompositionVitrage
                         ' Cavities are numbered from 1 but the gas arrays from 0, hence i - 1.
                         If Not G_Argon(i - 1) = 0 Then
                             TxtLV = G_Argon(i - 1) & "%"
-                            e.Graphics.DrawString(Declarations.TradText003, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText003) / 2)) - 20, ZoomFenetre * (650))
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (900))
+                            e.Graphics.DrawString(Declarations.TradText003, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText003) / 2)) - 20, ZoomFenetre * (650))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (900))
                         End If
                         If Not G_Krypton(i - 1) = 0 Then
                             TxtLV = G_Krypton(i - 1) & "%"
-                            e.Graphics.DrawString(Declarations.TradText004, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText004) / 2)) - 25, ZoomFenetre * (1250))
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (1500))
+                            e.Graphics.DrawString(Declarations.TradText004, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText004) / 2)) - 25, ZoomFenetre * (1250))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (1500))
                         End If
                         If Not G_Xenon(i - 1) = 0 Then
                             TxtLV = G_Xenon(i - 1) & "%"
-                            e.Graphics.DrawString(Declarations.TradText005, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText005) / 2)) - 20, ZoomFenetre * (1850))
-                            e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (2100))
+                            e.Graphics.DrawString(Declarations.TradText005, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText005) / 2)) - 20, ZoomFenetre * (1850))
+                            e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (2100))
                         End If
 
 
@@ -374,8 +375,8 @@ Partial Public Class frmCompositionVitrage
 
                     If Not G_Env = 0 Then
                         TxtLV = G_Env & "%"
-                        e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText005) / 2)) - 10, ZoomFenetre * (2450))
-                        e.Graphics.DrawString(TxtLV, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (2700))
+                        e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(Declarations.TradText005) / 2)) - 10, ZoomFenetre * (2450))
+                        e.Graphics.DrawString(TxtLV, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * TailleAir) / 2) - (Len(TxtLV) / 2)) - 10, ZoomFenetre * (2700))
                     End If
 
 
@@ -390,7 +391,7 @@ Partial Public Class frmCompositionVitrage
                         e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
                         e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
 
-                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
+                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
                     Else
                         'LastY au milieu 
                         penVitrage.Width = 36
@@ -399,13 +400,13 @@ Partial Public Class frmCompositionVitrage
                         e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60)), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
                         e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 60)), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
 
-                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
+                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
                     End If
 
                 Else
                     If Ep_Air(i) <= 50 Then
-                        e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (1800))
-                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
+                        e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (1800))
+                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) / 2) - 10, ZoomFenetre * (3500))
 
                         'LastY au milieu 
                         penVitrage.Width = 36
@@ -414,8 +415,8 @@ Partial Public Class frmCompositionVitrage
                         e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 200 + penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (200) + penVitrage.Width / 2))
                         e.Graphics.DrawLine(penVitrage, CSng(ZoomFenetre * LastY) - 2, CSng(ZoomFenetre * 3200 - penVitrage.Width / 2), CSng(ZoomFenetre * (LastY + ObsWidth * Ep_Air(i) - 9) + 2 + 0.1), CSng(ZoomFenetre * (3200) - penVitrage.Width / 2))
                     Else
-                        e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * 50) / 2)) - 10, ZoomFenetre * (1800))
-                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, New SolidBrush(Text_color), ZoomFenetre * (LastY + ((ObsWidth * 50) / 2)) - 10, ZoomFenetre * (3500))
+                        e.Graphics.DrawString(Declarations.TradText006, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * 50) / 2)) - 10, ZoomFenetre * (1800))
+                        e.Graphics.DrawString(Ep_Air(i).ToString, Vitrage_font, TextBrush, ZoomFenetre * (LastY + ((ObsWidth * 50) / 2)) - 10, ZoomFenetre * (3500))
 
                         'LastY au milieu 
                         penVitrage.Width = 36
@@ -453,6 +454,7 @@ Partial Public Class frmCompositionVitrage
 
 
         End If
+        TextBrush.Dispose()
 
 
     End Sub
