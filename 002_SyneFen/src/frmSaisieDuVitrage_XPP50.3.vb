@@ -23,7 +23,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 		Dim AA As Short
 		Dim Retour As Integer
 		Dim Verre_unitaire As Vitrages
-		Dim Tab_Epaisseur() As Short
+		Dim Tab_Epaisseur() As Double
 		
         Try
             IndexFabriquant = frmXPP50.IndexFabricant_XPP50
@@ -126,7 +126,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
             ReDim Preserve TabVerre_FicUtil(19, m)
             If m > 1 Then
 
-                While (m > 2 And Verre_unitaire.Gamme < TabVerre_FicUtil(19, m - 1))
+                While (m > 2 And Verre_unitaire.Gamme < TabVerre_FicUtil(2, m - 1))
                     For j = 1 To 19
                         TabVerre_FicUtil(j, m) = TabVerre_FicUtil(j, m - 1)
                     Next j
@@ -134,7 +134,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
                 End While
 
 
-                If m = 2 And Verre_unitaire.Gamme < TabVerre_FicUtil(19, m - 1) Then
+                If m = 2 And Verre_unitaire.Gamme < TabVerre_FicUtil(2, m - 1) Then
                     For j = 1 To 19
                         TabVerre_FicUtil(j, m) = TabVerre_FicUtil(j, m - 1)
                     Next j
