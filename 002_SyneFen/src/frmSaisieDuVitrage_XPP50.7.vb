@@ -54,7 +54,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
             Dim i, posSrc, posDest, n As Short
             Dim Epaisseurglass As Short = 0
             Dim tab1, tab2 As Object
-            Dim tabEp(5) As Short
+            Dim tabEp(5) As Double
 
             Try
                 IndexFabriquant = frmXPP50.IndexFabricant_XPP50
@@ -131,13 +131,13 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
                         ' Shifts earlier columns right one at a time to open the slot. The loop
                         ' stops at column 2, and the check below handles column 1, so column 0 is
                         ' never read or written.
-                        Do While m > 2 And .Gamme < TabVerre_FicUtil(19, m - 1)
+                        Do While m > 2 And .Gamme < TabVerre_FicUtil(2, m - 1)
                             For n = 1 To 19
                                 TabVerre_FicUtil(n, m) = TabVerre_FicUtil(n, m - 1)
                             Next n
                             m = m - 1
                         Loop
-                        If m = 2 And .Gamme < TabVerre_FicUtil(19, m - 1) Then
+                        If m = 2 And .Gamme < TabVerre_FicUtil(2, m - 1) Then
                             For n = 1 To 19
                                 TabVerre_FicUtil(n, m) = TabVerre_FicUtil(n, m - 1)
                             Next n
