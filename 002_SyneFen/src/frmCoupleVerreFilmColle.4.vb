@@ -56,7 +56,7 @@ Partial Friend Class frmCoupleVerreFilmColle
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
 			Case 1
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant02.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
@@ -176,7 +176,7 @@ Partial Friend Class frmCoupleVerreFilmColle
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
 			Case 1
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant01.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
@@ -276,7 +276,7 @@ Partial Friend Class frmCoupleVerreFilmColle
                 frmChooseVerre.Show()
 			Case 1
 				
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant00.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
