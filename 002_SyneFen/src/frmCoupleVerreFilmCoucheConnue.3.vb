@@ -182,7 +182,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
             Case 1 'User
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant02.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025 '"VDA - Base de données Utilisateur - Verres & Vitrages"
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
@@ -292,7 +292,7 @@ Partial Friend Class frmCoupleVerreFilmCoucheConnue
                 frmChooseVerre.ControlVerre.CallForm = Me
                 frmChooseVerre.Show()
             Case 1 'User
-                frmRechercheVerre.Tag = cboFabricant03.Text
+                frmRechercheVerre.Tag = cboFabricant01.Text
                 frmRechercheVerre.Show()
                 frmRechercheVerre.Text = TradText025 '"VDA - Base de données Utilisateur - Verres & Vitrages"
                 frmRechercheVerre.lblRechercheVerre.Text = TradText026
