@@ -164,9 +164,9 @@ Partial Public Class FrmPrincipale
     Private Sub txtStore01_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtStore01.Leave
         Dim warning As String = TradText221
         checkInputTextbox(txtStore01)
-        ' This has no zero or IsNumeric guard, unlike the overall box's handler. When txtStore00
-        ' reads as 0, any positive entry here is replaced with getNum(txtStore00.Text).
-        If Val(getNum(txtStore00.Text)) < Val(getNum(txtStore01.Text)) Then
+        ' While txtStore00, the blind-glazing distance, reads as 0 (empty), the entry here is kept
+        ' as typed; it is checked when txtStore00 is entered.
+        If Val(getNum(txtStore00.Text)) > 0 AndAlso Val(getNum(txtStore00.Text)) < Val(getNum(txtStore01.Text)) Then
             txtStore01.Text = getNum(txtStore00.Text)
             lblStore26.Visible = True
             lblStore26.Text = warning
@@ -180,7 +180,7 @@ Partial Public Class FrmPrincipale
     Private Sub txtStore02_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtStore02.Leave
         Dim warning As String = TradText221
         checkInputTextbox(txtStore02)
-        If Val(getNum(txtStore00.Text)) < Val(getNum(txtStore02.Text)) Then
+        If Val(getNum(txtStore00.Text)) > 0 AndAlso Val(getNum(txtStore00.Text)) < Val(getNum(txtStore02.Text)) Then
             txtStore02.Text = getNum(txtStore00.Text)
             lblStore26.Visible = True
             lblStore26.Text = warning
@@ -192,7 +192,7 @@ Partial Public Class FrmPrincipale
     Private Sub txtStore03_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtStore03.Leave
         Dim warning As String = TradText221
         checkInputTextbox(txtStore03)
-        If Val(getNum(txtStore00.Text)) < Val(getNum(txtStore03.Text)) Then
+        If Val(getNum(txtStore00.Text)) > 0 AndAlso Val(getNum(txtStore00.Text)) < Val(getNum(txtStore03.Text)) Then
             txtStore03.Text = getNum(txtStore00.Text)
             lblStore26.Visible = True
             lblStore26.Text = warning
