@@ -78,4 +78,23 @@ Public Class BlindEntryTests
         Profile.Handler(s, "cmdSaisieDuStore00_Click", s.cmdSaisieDuStore00)
     End Sub
 
+    ' A peripheral space (top) typed while the blind-glazing distance is still empty stays as typed
+    ' when its box is left.
+    <Fact>
+    Public Sub PeripheralSpaceTypedBeforeTheBlindDistanceIsKept()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Profile.Handler(f, "No_Store_NodeClick", f.No_Store)
+        f.chkStore00.Checked = True
+        f.txtStore00.Text = ""
+        Assert.True(f.txtStore00.Focus())
+        Assert.True(f.txtStore01.Focus())
+        f.txtStore01.Text = "500"
+        Assert.True(f.txtStore02.Focus())
+        Application.DoEvents()
+
+        Assert.Equal("500", f.txtStore01.Text)
+        Assert.False(f.lblStore26.Visible)
+    End Sub
+
 End Class
