@@ -180,6 +180,7 @@ Partial Public Class FrmPrincipale
                         lblStore25.Text = TradText104 & txtStore00.Text & " mm"
                         txtStore00_TextChanged(txtStore00, New System.EventArgs())
                     ElseIf cboStore00.Items.Count = 3 Then
+                        lblStore25.Visible = False
                         txtStore00.Enabled = True
                     End If
                     If cboGaz01.SelectedIndex = 2 Then
@@ -201,6 +202,7 @@ Partial Public Class FrmPrincipale
                         lblStore25.Text = TradText104 & txtStore00.Text & " mm"
                         txtStore00_TextChanged(txtStore00, New System.EventArgs())
                     ElseIf cboStore00.Items.Count = 4 Then
+                        lblStore25.Visible = False
                         txtStore00.Enabled = True
                     End If
                     If cboGaz00.SelectedIndex = 2 Then
