@@ -63,22 +63,22 @@ Partial Public Class FrmPrincipale
                 If N_verre >= 4 Then
                     ' CInt rounds half to even before the comparison, so "30.5" becomes 30 and
                     ' does not count, while "30.6" becomes 31 and does. Empty or non-numeric text
-                    ' makes CInt throw, so this combo must hold a number whenever N_verre >= 4.
-                    If CInt(cboEpaisseurDeLame00.Text) > 30 Then
+                    ' is skipped.
+                    If IsNumeric(cboEpaisseurDeLame00.Text) AndAlso CInt(cboEpaisseurDeLame00.Text) > 30 Then
                         Msg_Rep_Less_30 = True
                     End If
                 End If
             ElseIf i = 1 Then
                 If N_verre >= 3 Then
                     ' Same rule for gap 01, which is read only when N_verre >= 3.
-                    If CInt(cboEpaisseurDeLame01.Text) > 30 Then
+                    If IsNumeric(cboEpaisseurDeLame01.Text) AndAlso CInt(cboEpaisseurDeLame01.Text) > 30 Then
                         Msg_Rep_Less_30 = True
                     End If
                 End If
             ElseIf i = 2 Then
                 If N_verre >= 2 Then
                     ' Same rule for gap 02, which is read only when N_verre >= 2.
-                    If CInt(cboEpaisseurDeLame02.Text) > 30 Then
+                    If IsNumeric(cboEpaisseurDeLame02.Text) AndAlso CInt(cboEpaisseurDeLame02.Text) > 30 Then
                         Msg_Rep_Less_30 = True
                     End If
                 End If
