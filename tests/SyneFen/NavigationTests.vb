@@ -18,4 +18,16 @@ Public Class NavigationTests
         Assert.False(f.TabControlPanel_imformations.Visible)
     End Sub
 
+    ' A gap left empty in the glazing step does not stop the installation step from opening.
+    <Fact>
+    Public Sub InstallationNodeOpensWithAnEmptiedGap()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboEpaisseurDeLame02.Text = ""
+
+        Profile.Handler(f, "No_Disposition_Miseenoeuvre_NodeClick", f.No_Disposition_Miseenoeuvre)
+
+        Assert.Same(f.Tap_dimensions, f.TabControl_header.SelectedTab)
+    End Sub
+
 End Class
