@@ -68,9 +68,9 @@ Partial Public Class FrmPrincipale
 
         ' Only the file name is given, so Windows resolves PlancherVerre.exe through its normal
         ' executable search order, not through My.Application.Info.DirectoryPath as the updater
-        ' launch does. AppWinStyle.Hide starts the tool's first window hidden. Shell returns the
-        ' new process ID without waiting for it to exit.
-        RetourRuninOrder = Shell("""PlancherVerre.exe""", AppWinStyle.Hide)
+        ' launch does. AppWinStyle.NormalFocus shows the tool's window with focus. Shell returns
+        ' the new process ID without waiting for it to exit.
+        RetourRuninOrder = Shell("""PlancherVerre.exe""", AppWinStyle.NormalFocus)
 
 
     End Sub
