@@ -37,7 +37,7 @@ Partial Public Class frmXPP50
 
         ' The side gap may not exceed the blind-to-glass distance. A larger value is replaced by
         ' that distance and the shared warning label is shown.
-        If Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_Lateraux.Text)) Then
+        If Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) > 0 AndAlso Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_Lateraux.Text)) Then
             txt_ProtectionMobile_Lateraux.Text = Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)
             lblStore26.Visible = True
             lblStore26.Text = MessageStoreCote
@@ -85,7 +85,7 @@ Partial Public Class frmXPP50
         If Not (Check_TextBoxValue_LessThanZero(txt_ProtectionMobile_Bas, Tab_ProtectionMobile)) Then Exit Sub
         Récup_Enregistrement_Params.checkInputTextbox(txt_ProtectionMobile_Bas)
 
-        If Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_Bas.Text)) Then
+        If Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) > 0 AndAlso Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < Val(Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_Bas.Text)) Then
             txt_ProtectionMobile_Bas.Text = Récup_Enregistrement_Params.getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)
             lblStore26.Visible = True
             lblStore26.Text = MessageStoreCote
