@@ -75,10 +75,9 @@ Partial Public Class frmXPP50
 
     Private Sub txt_ProtectionMobile_Haut_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txt_ProtectionMobile_Haut.Validating
         Dim TradText221 As String = Declarations.TradText221
-        ' Unlike the distance handler, this check also runs for a zero or blank distance, so any
-        ' positive gap is then cut to it. The shared label follows only this field's result, so
-        ' passing here clears a warning raised by another gap.
-        If VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < VB.Val(getNum(txt_ProtectionMobile_Haut.Text)) Then
+        ' A zero or blank distance cuts nothing. The shared label follows only this field's result,
+        ' so passing here clears a warning raised by another gap.
+        If VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) > 0 AndAlso VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < VB.Val(getNum(txt_ProtectionMobile_Haut.Text)) Then
             txt_ProtectionMobile_Haut.Text = CStr(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text))
             lblStore26.Visible = True
             lblStore26.Text = TradText221
@@ -90,7 +89,7 @@ Partial Public Class frmXPP50
 
     Private Sub txt_ProtectionMobile_Lateraux_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txt_ProtectionMobile_Lateraux.Validating
         Dim TradText221 As String = Declarations.TradText221
-        If VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < VB.Val(getNum(txt_ProtectionMobile_Lateraux.Text)) Then
+        If VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) > 0 AndAlso VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < VB.Val(getNum(txt_ProtectionMobile_Lateraux.Text)) Then
             txt_ProtectionMobile_Lateraux.Text = CStr(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text))
             lblStore26.Visible = True
             lblStore26.Text = TradText221
@@ -102,7 +101,7 @@ Partial Public Class frmXPP50
 
     Private Sub txt_ProtectionMobile_Bas_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles txt_ProtectionMobile_Bas.Validating
         Dim TradText221 As String = Declarations.TradText221
-        If VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < VB.Val(getNum(txt_ProtectionMobile_Bas.Text)) Then
+        If VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) > 0 AndAlso VB.Val(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text)) < VB.Val(getNum(txt_ProtectionMobile_Bas.Text)) Then
             txt_ProtectionMobile_Bas.Text = CStr(getNum(txt_ProtectionMobile_DistanceStoreVitrage.Text))
             lblStore26.Visible = True
             lblStore26.Text = TradText221
