@@ -46,12 +46,12 @@ Partial Friend Class frmPanComplexe_XPP50
         End If
     End Sub
 
-    ' Same sum as txtResistObstacle02_TextChanged, gated on the changed box being non-empty.
+    ' Same sum as txtResistObstacle02_TextChanged, skipping only the changed layer when its box is empty.
     Private Sub txtResistObstacle_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtResistObstacle00.TextChanged, txtResistObstacle01.TextChanged
         Dim Rs() As TextBox = {txtResistObstacle00, txtResistObstacle01, txtResistObstacle02, txtResistObstacle03, txtResistObstacle04}
         resistTotal = 0
         For i = 0 To nbCouches(O_tag) - 1
-            If CType(eventSender, TextBox).Text <> "" And i <= 4 Then resistTotal = resistTotal + Val(getNum(Rs(i).Text))
+            If i <= 4 AndAlso Not (Rs(i) Is eventSender And Rs(i).Text = "") Then resistTotal = resistTotal + Val(getNum(Rs(i).Text))
         Next i
         txtRTotale.Text = IIf(resistTotal < 0.01, "0.01", getNum(Format(resistTotal, "0.00")))
     End Sub
