@@ -32,6 +32,7 @@ Partial Public Class frmXPP50
             frmRechercheVerre_XPP50.btnViewSpectralGrid.Visible = False
             frmRechercheVerre_XPP50.lblRechercheVerre.Text = TradText026
             frmRechercheVerre_XPP50.lblRechercheVerre00.Text = TradText028
+            frmRechercheVerre_XPP50.ListRechercheBase.Items.Clear()
             Strg_1 = Dir(PATHTEMP + "\Base Utilisateur\Vitrages\*.vdd", FileAttribute.Normal)
             Do While Strg_1 <> ""
                 frmRechercheVerre_XPP50.ListRechercheBase.Items.Add(System.IO.Path.GetFileNameWithoutExtension(Strg_1))
