@@ -11,6 +11,7 @@ Friend Class frmDefinitionFeuillete
 	''' Loop counter shared by Load and cboNb_Glaces_SelectedIndexChanged.
 	''' </summary>
 	Dim i As Short
+	Private AncienneEpaisseur As String
 	
 	' chercher le nombre de glaces au niveau de la selezction
 	Private Function Nb_Glasse() As Byte
@@ -29,6 +30,11 @@ Friend Class frmDefinitionFeuillete
 
 	Private Sub fermer_fenetre()
 		Close()
+	End Sub
+
+	Private Sub frmDefinitionFeuillete_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+		If Not IsNothing(AncienneEpaisseur) Then frmSaisieDuVitrage.cboEpaisseur.Text = AncienneEpaisseur
+		AncienneEpaisseur = Nothing
 	End Sub
 	Private Sub cmdDefinitionFeuilleteOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDefinitionFeuilleteOk.Click
 		Dim Nb_Ep_Verre, EP_Totale As Double
@@ -100,6 +106,7 @@ Friend Class frmDefinitionFeuillete
 
                     ' Closing does not end this handler. The writes below still run, on the
                     ' default instances of the three entry forms.
+                    AncienneEpaisseur = Nothing
                     Me.Close()
 
                     frmSaisieDuVitrage.cboEpaisseur.Text = CStr(Nb_Ep_Verre)
@@ -173,8 +180,9 @@ Friend Class frmDefinitionFeuillete
 
     Private Sub frmDefinitionFeuillete_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-        ' The entry screen's thickness is replaced as soon as the dialog opens. Annuler leaves it
-        ' at this text, not at its earlier value.
+        ' The entry screen's thickness is replaced as soon as the dialog opens; closing the dialog
+        ' without OK puts its earlier value back.
+        AncienneEpaisseur = frmSaisieDuVitrage.cboEpaisseur.Text
         frmSaisieDuVitrage.cboEpaisseur.Text = TradText036
 
         For i = 2 To 4
@@ -334,9 +342,9 @@ bye:
 		Else
 			Select Case CDbl(cboNb_Glaces.Text)
 
-                Case Is > 5
+                Case Is > 4
                     erreur = MsgBox(TradText038, MsgBoxStyle.Exclamation, TradText034)
-                    cboNb_Glaces.Text = "5"
+                    cboNb_Glaces.Text = "4"
                     cboNb_Glaces_SelectedIndexChanged(cboNb_Glaces, New System.EventArgs())
 
                 Case Is < 2
