@@ -61,6 +61,19 @@ Public Module Profile
         Handler(controle, "cmdOkRecherche_Click", controle.cmdOkRecherche)
     End Sub
 
+    ' Sets two layers in a wall layers window (frmPanComplexe or its XP P50 twin), as the user does: Brique pleine
+    ' (0.84) 200 mm gives 0.24 and Laine de verre (0.04) 40 mm gives 1.00, so the total resistance shows 1.24.
+    Public Sub DeuxCouches(ByVal p As Form)
+        Dim c = Function(nom As String) p.Controls.Find(nom, True)(0)
+        Assert.True(p.Visible)
+        CType(c("UpDown1"), NumericUpDown).Value = 2
+        CType(c("CboNatureObstacle00"), ComboBox).SelectedItem = "Brique pleine"
+        c("txtEpaisseur00").Text = "200"
+        CType(c("CboNatureObstacle01"), ComboBox).SelectedItem = "Laine de verre"
+        c("txtEpaisseur01").Text = "40"
+        Assert.Equal("1.24", c("txtRTotale").Text)
+    End Sub
+
     ' Runs a window's event handler (most are Private), as a click on its control does.
     Public Sub Handler(ByVal window As Object, ByVal name As String, ByVal sender As Object)
         window.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {sender, EventArgs.Empty})

@@ -164,14 +164,7 @@ Public Class FormsTests
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         Profile.Handler(f, "cmdModifier_Resis_Term_Obstacle00_Click", f.cmdModifier_Resis_Term_Obstacle00)
         Dim p As SyneFen.frmPanComplexe = SyneFen.My.MyProject.Forms.frmPanComplexe
-        Assert.True(p.Visible)
-        p.UpDown1.Value = 2
-        ' Brique pleine (0.84) 200 mm gives 0.24; Laine de verre (0.04) 40 mm gives 1.00.
-        p.CboNatureObstacle00.SelectedItem = "Brique pleine"
-        p.txtEpaisseur00.Text = "200"
-        p.CboNatureObstacle01.SelectedItem = "Laine de verre"
-        p.txtEpaisseur01.Text = "40"
-        Assert.Equal("1.24", p.txtRTotale.Text)
+        Profile.DeuxCouches(p)
 
         p.txtEpaisseur01.Text = ""
 

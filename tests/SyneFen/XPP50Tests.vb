@@ -182,6 +182,22 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' Up of the opaque part calculated from its layers: the total resistance keeps layer 2 while layer 1's box is
+    ' emptied.
+    <Fact>
+    Public Sub WallLayerEmptiedLeavesTheOtherLayerInTheTotal()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        x.chk_ParoiOpaque_UpCalculer.Checked = True
+        Dim p As SyneFen.frmPanComplexe_XPP50 = SyneFen.My.MyProject.Forms.frmPanComplexe_XPP50
+        Profile.DeuxCouches(p)
+
+        p.txtEpaisseur00.Text = ""
+
+        Assert.Equal("1.00", p.txtRTotale.Text)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
     ' A study's two-line description, saved and opened twice (Ouvrir then Enregistrer): its lines stay as typed.
     <Fact>
     Public Sub DescriptionKeepsItsLinesThroughOpenAndSaveAgain()
