@@ -67,7 +67,7 @@ Partial Public Class FrmPrincipale
 
         Dim chemin_rec As String = My.Application.Info.DirectoryPath & "\DefaultTranslation"
 
-        ' Any exception from here on ends the remaining steps with no message. WriteFileLanguageEx
+        ' Any exception from here on ends the remaining steps with a message. WriteFileLanguageEx
         ' at the end then runs only if every earlier step succeeded.
         Try
             LoadTanslation(Me, culture)
@@ -310,6 +310,7 @@ Partial Public Class FrmPrincipale
                 FileClose(N_file_verre)
                 CarEner_sto = TeinteVerre
             Catch ex As Exception
+                FileClose(N_file_verre)
             End Try
 
             For iverre = 0 To UBound(TeinteVerre) - 1
@@ -343,6 +344,7 @@ Partial Public Class FrmPrincipale
             ReDim LigneMateriau(CptLigneStoreVerre)
 
             FileOpen(N_file_mat, FichierMateriau, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
+            Try
 
             Do While Not EOF(N_file_mat)
                 CptLigneMateriau = CptLigneMateriau + 1
@@ -359,7 +361,9 @@ Partial Public Class FrmPrincipale
                 LigneMateriau(CptLigneMateriau - 1) = Microsoft.VisualBasic.Right(ligneMat, Microsoft.VisualBasic.Len(ligneMat) - xstart)
 
             Loop
-            FileClose(N_file_mat)
+            Finally
+                FileClose(N_file_mat)
+            End Try
 
             For imat = 0 To UBound(materiau) - 1
                 ' The same material list is written into each of the five combos CboMateriau00 to
@@ -425,6 +429,7 @@ Partial Public Class FrmPrincipale
             ' Written last, and only when nothing above has thrown.
             WriteFileLanguageEx("Culture=fr-FR")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
 
