@@ -76,7 +76,7 @@ Partial Public Class FrmPrincipale
         Declarations.Langage = "Espagnol"
         ' Ecriture dans le fichier INI
         Section = "LangueUtilisee"
-        ' Any exception from here on ends the rest of the switch without a message. Steps already
+        ' Any exception from here on ends the rest of the switch with a message. Steps already
         ' done, including the INI write, stay applied.
         Try
             ' The choice is saved under [LangueUtilisee] LANGUE in Init\Coordonnees.INI below
@@ -356,7 +356,7 @@ Partial Public Class FrmPrincipale
                 ' below.
                 CarEner_sto = TabElt
             Catch ex As Exception
-
+                FileClose(intNumSource2)
             End Try
 
 
@@ -397,7 +397,7 @@ Partial Public Class FrmPrincipale
             ReDim Composant(IndexTeinte)
             Dim Msg2 As String
             FileOpen(intNumSource, Msg, OpenMode.Input) ' Ouvre le fichier à lire.
-
+            Try
 
             Do Until EOF(intNumSource) ' Boucle jusqu'au bout du texte.
 
@@ -417,7 +417,9 @@ Partial Public Class FrmPrincipale
                 intPosMat = intLenPosMat
                 Composant(IndexMat - 1) = Microsoft.VisualBasic.Right(Msg2, Len(Msg2) - intPosMat)
             Loop
-            FileClose(intNumSource)
+            Finally
+                FileClose(intNumSource)
+            End Try
 
 
             For i = 0 To UBound(TblMat) - 1
@@ -452,7 +454,7 @@ Partial Public Class FrmPrincipale
             frmCompositionVitrage.PictComp.Refresh()
             WriteFileLanguageEx("Culture=es-ES")
         Catch exLangue As Exception
-
+            MsgBox(exLangue.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
