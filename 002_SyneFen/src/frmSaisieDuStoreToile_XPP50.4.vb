@@ -59,9 +59,9 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
         Dim Fichier_user As String = PATHTEMP & "\Base Utilisateur\Stores\Toile\" & cboFilename.Text & ".vdd"
         ' The key fields are captured before the loop, and each line is matched on the trimmed
         ' maker, range and name.
-        Dim ST_fabVerif As String = cboFabricant.Text ' correction bug 038
-        Dim ST_GammeVerif As String = cboGamme.Text  ' correction bug 038
-        Dim ST_designationVerif As String = cboDesignation.Text  ' correction bug 038
+        Dim ST_fabVerif As String = cboFabricant.Text
+        Dim ST_GammeVerif As String = cboGamme.Text
+        Dim ST_designationVerif As String = cboDesignation.Text
         Try
             Dim lines = New List(Of String)(File.ReadAllLines(Fichier_user, System.Text.Encoding.Default))
             For i = 0 To lines.Count - 1

@@ -58,7 +58,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 	Private Sub btnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDelete.Click
 		Dim lineArray(22) As Object
 
-		' Check file Glass is exist in Base User (fix bug #261)
+		' Check file Glass is exist in Base User
 		If File.Exists(Filename) = False Then
 			MsgBox(TradText348, 0 + MsgBoxStyle.OkOnly, textVersion)
 			Exit Sub
