@@ -208,7 +208,7 @@ Partial Public Class frmCompositionVitrage
                 0, 0,
                 Me.Width - 28, Me.Height - 100,
                 destHDC,
-                0, CInt(30), SRCCOPY)
+                0, 30, SRCCOPY)
 
             ' Both HDCs must be released before either Graphics or the returned bitmap is used
             ' again, or GDI+ calls on them fail.

@@ -30,7 +30,7 @@ Partial Friend Class frmRechercheStore
                 MsgBox(TradText471, MsgBoxStyle.OkOnly, textVersion)
                 T_grdBaseStore.Rows.Clear()
                 ' Mode 1 rebuilds the base grid from the same catalogue file just rewritten.
-                MdlStore.RemplirTablefrmStore(idstore, CShort(1))
+                MdlStore.RemplirTablefrmStore(idstore, 1)
             End If
         Catch ex As Exception
         End Try
@@ -278,7 +278,7 @@ Partial Friend Class frmRechercheStore
         T_grdSelectionStore.Rows.Clear()
         ' Mode 2 fills the base grid from the file. The path stays empty when the combo index is
         ' neither 0 nor 1.
-        Call MdlStore.RemplirTablefrmStore(fileNameStore, CShort(2))
+        Call MdlStore.RemplirTablefrmStore(fileNameStore, 2)
     End Sub
 
     Private Sub ListRechercheDesignation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListRechercheDesignation.Click
@@ -294,7 +294,7 @@ Partial Friend Class frmRechercheStore
             fileNameStore = PATHTEMP & "\Base Utilisateur\Stores\Venitien\" & fileName2 & ".vdd"
         End If
         ' Mode 3 refills from the file selected by base, after both grids are cleared.
-        Call MdlStore.RemplirTablefrmStore(fileNameStore, CShort(3))
+        Call MdlStore.RemplirTablefrmStore(fileNameStore, 3)
     End Sub
 
 End Class

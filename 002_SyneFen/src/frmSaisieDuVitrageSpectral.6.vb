@@ -60,7 +60,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 
 		' Check file Glass is exist in Base User
 		If File.Exists(Filename) = False Then
-			MsgBox(TradText348, 0 + MsgBoxStyle.OkOnly, textVersion)
+			MsgBox(TradText348, MsgBoxStyle.OkOnly, textVersion)
 			Exit Sub
 		End If
 
@@ -102,7 +102,7 @@ Partial Public Class frmSaisieDuVitrageSpectral
 				txtSaisie_Vitrage09.Text = ""
 				txtSaisie_Vitrage11.Text = ""
 
-				MsgBox(TradText435, 0 + MsgBoxStyle.OkOnly, textVersion)
+				MsgBox(TradText435, MsgBoxStyle.OkOnly, textVersion)
 			End If
 		Catch ex As Exception
 
