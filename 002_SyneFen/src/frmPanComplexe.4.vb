@@ -26,7 +26,7 @@ Partial Friend Class frmPanComplexe
 			
 		Catch excep As Exception
 			' On any exception the result box keeps whatever it held before.
-			MsgBox(TradText007, 0, TradText008)
+			MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
 		End Try
 	End Sub
 	Private Sub txtLambda02_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtLambda02.TextChanged
@@ -43,7 +43,7 @@ Partial Friend Class frmPanComplexe
 			End If
 			
 		Catch excep As Exception
-			MsgBox(TradText007, 0, TradText008)
+			MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
 		End Try
 	End Sub
 	Private Sub txtLambda03_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtLambda03.TextChanged
@@ -60,7 +60,7 @@ Partial Friend Class frmPanComplexe
 			End If
 			
 		Catch excep As Exception
-			MsgBox(TradText007, 0, TradText008)
+			MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
 		End Try
 	End Sub
 	Private Sub txtLambda04_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtLambda04.TextChanged
@@ -77,7 +77,7 @@ Partial Friend Class frmPanComplexe
 			End If
 			
 		Catch excep As Exception
-			MsgBox(TradText007, 0, TradText008)
+			MsgBox(TradText007, MsgBoxStyle.OkOnly, TradText008)
 		End Try
 	End Sub
 	''' <summary>

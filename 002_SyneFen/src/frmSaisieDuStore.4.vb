@@ -88,12 +88,12 @@ Partial Class frmSaisieDuStore
                             ' always "0". CStr uses the current culture's decimal separator.
                             tmp(i) = SV_fab & vbTab & SV_gamme & vbTab & SV_designation & vbTab & SV_Teinte & vbTab & CStr(SV_TrE) & vbTab & CStr(SV_ReE_1) & vbTab & CStr(SV_EmnE_1) & vbTab & CStr(SV_ReE_2) & vbTab & CStr(SV_EmnE_2) & vbTab & CStr(SV_TrL) & vbTab & CStr(SV_ReL_1) & vbTab & CStr(SV_ReL_2) & vbTab & CStr(SV_Epaisseur) & vbTab & CStr(SV_Poids) & vbTab & CStr(SV_Ouv) & vbTab & SV_RAF & vbTab & SV_Certif & vbTab & SV_hexColor & vbTab & "0" & vbTab & "0"
                             System.IO.File.WriteAllLines(fileName, tmp.ToArray(), System.Text.Encoding.Default)
-                            MsgBox(TradText275, 0, textVersion)
+                            MsgBox(TradText275, MsgBoxStyle.OkOnly, textVersion)
                             Exit Sub
                         End If
                     Next
                 Catch ex As Exception
-                    MsgBox(ex.Message, 0, textVersion)
+                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
                 End Try
             End If
         Catch ex As Exception
@@ -180,7 +180,7 @@ Partial Class frmSaisieDuStore
         num = Val(getNum(Me.txtStore06.Text))
         ' Keeps this percentage within 0 to 100 and sends focus back to the field when it is not.
         If num < 0 Or num > 100 Then
-            MsgBox(TradText489, 0, TradText030)
+            MsgBox(TradText489, MsgBoxStyle.OkOnly, TradText030)
             Me.txtStore06.Focus()
         End If
 
@@ -191,7 +191,7 @@ Partial Class frmSaisieDuStore
         Dim num As Double
         num = Val(getNum(Me.txtStore09.Text))
         If num < 0 Or num > 100 Then
-            MsgBox(TradText489, 0, TradText030)
+            MsgBox(TradText489, MsgBoxStyle.OkOnly, TradText030)
             Me.txtStore09.Focus()
         End If
 

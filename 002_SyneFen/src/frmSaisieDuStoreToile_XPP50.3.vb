@@ -94,7 +94,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
             FileClose(NumFic_util)
         Catch ex As Exception
             FileClose(NumFic_util)
-            MsgBox(ex.Message, 0, "XP P50-777")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
         End Try
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
             FileClose(NumFic_util)
         Catch ex As Exception
             FileClose(NumFic_util)
-            MsgBox(ex.Message, 0, "XP P50-777")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
         End Try
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
 
         ' A value of "0" in Text1_01 is rejected before any other check.
         If Trim(Me.Text1_01.Text) = "0" Then
-            MsgBox(TradText454, 0, "XP P50-777")
+            MsgBox(TradText454, MsgBoxStyle.OkOnly, "XP P50-777")
             Exit Sub
         End If
         Try
@@ -202,20 +202,20 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
 
                 Else
                     Insert_Spectral_Glass_User_Text(0)
-                    MsgBox(TradText275, 0, "XP P50-777")
+                    MsgBox(TradText275, MsgBoxStyle.OkOnly, "XP P50-777")
 
                 End If
                 Exit Sub
             ElseIf checkInputData() = 2 Then
-                MsgBox(TradText428, 0, "XP P50-777")
+                MsgBox(TradText428, MsgBoxStyle.OkOnly, "XP P50-777")
                 Exit Sub
             Else
-                MsgBox(TradText440, 0, "XP P50-777")
+                MsgBox(TradText440, MsgBoxStyle.OkOnly, "XP P50-777")
                 Exit Sub
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, 0, "XP P50-777")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
         End Try
 
     End Sub

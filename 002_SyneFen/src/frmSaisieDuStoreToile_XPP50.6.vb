@@ -318,9 +318,8 @@ Partial Public Class frmSaisieDuStoreToile_XPP50
                 If Check_Store_Exist(MyPath) = False Then
                     ' Insert => Enregistre le verre dans la base utilisateur
                     Msg1 = MessageBox.Show(TradText470, "XP P50-777", MessageBoxButtons.YesNo)
-                    ' 6 is the Yes result.
-                    If Msg1 = 6 Then
-                        CType(cmdSaisieDuStore00, Control).Focus()
+                    If Msg1 = DialogResult.Yes Then
+                        cmdSaisieDuStore00.Focus()
                         cmdSaisieDuStore00_Click(sender, e)
                     End If
                     Exit Sub
