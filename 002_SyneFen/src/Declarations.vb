@@ -38,7 +38,7 @@ Public Module Declarations
     Public flagSpectra, flagSpectraGlobal, flagButtonSpectraGlobal As Boolean
     Public CompVerre_Des_Auto As Short
     Public boolOptLameDaire02 As Boolean
-    ' Set by the composition forms when they are dragged out or back (frmCompositionVitrage.15.vb, frmCompositionVitrage3D.vb).
+    ' Set by the composition forms when they are dragged out or back (frmCompositionVitrage.ZoomEtTranslation.vb, frmCompositionVitrage3D.vb).
     Public nFlag_CompositioonVitrage As Boolean
     ' True while the main window shows the 3D composition.
     Public nFlag_DarwCompositioonVitrage_3D As Boolean
@@ -106,7 +106,7 @@ Public Module Declarations
     Public Pos_Feuill_ini, Pos_Feuill_fin, Pos_Couche_Feuill_verre_supp As Short
 
     '------------------------- Drawing -------------------------
-    ' Initial colours are those of the "Default color" menu (frmCompositionVitrage.15.vb).
+    ' Initial colours are those of the "Default color" menu (frmCompositionVitrage.ZoomEtTranslation.vb).
     Public BackGround_color As Color = Color.FromArgb(255, 255, 255)
     Public Vitrage_color As Color = Color.FromArgb(255, 128, 0)
     Public Border_color As Color = Color.FromArgb(0, 128, 255)
