@@ -89,7 +89,7 @@ Module MdlRetourVerre
         Next i
         If TypeOf frm Is FrmPrincipale Then
             ' Spectral id and face flag of the pane, read by the spectral buttons
-            ' (FrmPrincipale.52.vb: pane 03 uses inverse slot 0). No list entry names the maker
+            ' (FrmPrincipale.CalculSpectralEtSortiesChamps.vb: pane 03 uses inverse slot 0). No list entry names the maker
             ' now, so a language switch puts its name back (index -1, as after a project load).
             Dim id As Double = Val(r.Cells(16).Value & "")
             Select Case n

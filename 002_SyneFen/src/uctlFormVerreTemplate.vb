@@ -190,7 +190,7 @@ Public Class uctlFormVerreTemplate
     End Sub
 
     Private Sub cmdViewSpectra_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdViewSpectra.Click
-        ' Same steps as the main window's spectral buttons (FrmPrincipale.52.vb).
+        ' Same steps as the main window's spectral buttons (FrmPrincipale.CalculSpectralEtSortiesChamps.vb).
         TradText406 = "Ref1"
         TradText407 = "Ref2"
         strNameTableSQL = "spectral_energy"

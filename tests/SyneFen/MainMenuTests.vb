@@ -11,7 +11,7 @@ Public Class MainMenuTests
         For Each nom As String In {a, b}
             f.txtInformations00.Text = Path.GetFileNameWithoutExtension(nom)
             SyneFen.MdlEnCours.SaveAllName(f, nom, False)
-            ' What Open does with the file its dialog gave (FrmPrincipale.30.vb:238-250).
+            ' What Open does with the file its dialog gave (FrmPrincipale.NouveauOuvrirQuitter.vb:238-250).
             SyneFen.MdlEnCours.LoadAllName(f, nom, True)
             f.GetType().GetMethod("Write_File_Log", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {SyneFen.Declarations.PATHTEMP & "\Temp\FileOpen_Log.txt", nom})
             f.Load_Menu_File_Opened()

@@ -17,7 +17,7 @@ Namespace My.Resources
 
         Friend Property Culture() As Global.System.Globalization.CultureInfo
 
-        ' FrmPrincipale.21.vb:522
+        ' FrmPrincipale.OrientationsMenusLogo.vb:522
         Friend ReadOnly Property Logo_Ginger() As Global.System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Logo_Ginger", Culture), Global.System.Drawing.Bitmap)

@@ -1,4 +1,4 @@
-' Fields for the objects the designer code (FrmPrincipale.14.designer.vb, FrmPrincipale.2.vb) creates,
+' Fields for the objects the designer code (FrmPrincipale.CreationControles.Designer.vb, FrmPrincipale.CreationControlesEtMenus.vb) creates,
 ' and for the counters and flags the constructor sets.
 Partial Public Class FrmPrincipale
 
