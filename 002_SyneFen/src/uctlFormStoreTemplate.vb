@@ -158,7 +158,7 @@ Public Class uctlFormStoreTemplate
     End Sub
 
     ''' <summary>
-    ''' Swaps the face values of the selected blind, as FrmRechercheStore.2.vb does.
+    ''' Swaps the face values of the selected blind, as frmRechercheStore.ChargementEtRecherche.vb does.
     ''' </summary>
     Private Sub cmdInverserlesfaces_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdInverserlesfaces.Click
         Dim paires(,) As Integer = {{6, 8}, {7, 9}, {11, 14}, {12, 15}, {13, 16}}
@@ -194,7 +194,7 @@ Public Class uctlFormStoreTemplate
             Catch ex As Exception
                 Return
             End Try
-            ' The rest of frmRechercheStore's double-click (FrmRechercheStore.2.vb:386).
+            ' The rest of frmRechercheStore's double-click (frmRechercheStore.ChargementEtRecherche.vb:386).
             If TypeOfStore = "Toile" Then str_StoreColor = T_grdSelectionStore.Rows(0).Cells(4).Value & ""
             If Flag_Spectral And Val(T_grdSelectionStore.Rows(0).Cells(20).Value & "") > 0 Then
                 id_spectral_store = Val(T_grdSelectionStore.Rows(0).Cells(21).Value & "")
@@ -214,7 +214,7 @@ Public Class uctlFormStoreTemplate
     End Sub
 
     Private Sub cmdViewSpectraStore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdViewSpectraStore.Click
-        ' Same steps as frmRechercheStore.3.vb.
+        ' Same steps as frmRechercheStore.ListeFournisseurs.vb.
         TradText406 = "Ref1"
         TradText407 = "Ref2"
         strNameTableSQL = "spectral_store"
