@@ -63,7 +63,7 @@ Module MdlRetourVerre
 
     ''' <summary>
     ''' Pane n of the main window or of frmXPP50, as frmSaisieDuVitrage.SuppressionValidationSorties.vb:123 and
-    ''' frmSaisieDuVitrage_XPP50.4.vb write it: labels of pane n, grid row 3 - n. cboFabricant0n
+    ''' frmSaisieDuVitrage_XPP50.SuppressionValidationSorties.vb write it: labels of pane n, grid row 3 - n. cboFabricant0n
     ''' takes the glass's maker (the row's maker cell) as SelectedText on an emptied box, as a
     ''' project load puts it (MdlEnCours.ChargementValeurs.vb): no list entry is selected, so no chooser reopens.
     ''' </summary>
