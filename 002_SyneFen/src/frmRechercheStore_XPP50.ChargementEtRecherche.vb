@@ -358,7 +358,7 @@ Partial Public Class frmRechercheStore_XPP50
     End Sub
     Private Sub T_grdBaseStore_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles T_grdBaseStore.CellMouseDoubleClick
 
-        ' If ReturnData throws, the dialog stays open; it closes only after a successful return.
+        ' ReturnData shows its own error and returns, so the dialog closes after it either way.
         Try
             ReturnData()
         Catch ex As Exception
