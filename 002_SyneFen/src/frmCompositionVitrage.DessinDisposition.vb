@@ -230,8 +230,6 @@ Partial Public Class frmCompositionVitrage
         ' This box is centred on the baseline start point, at (VitX1, VitY2 + widthArc + 20). The
         ' arc radius is therefore widthArc / 2, half the length of the two lines.
         Dim recta1 As Rectangle = New Rectangle(CInt(VitX1) - widthArc / 2, CInt(VitY2) + widthArc / 2 + 20, widthArc, widthArc)
-        Dim hlineargradientbrush As LinearGradientBrush = Nothing
-        If widthArc <> 0 Then hlineargradientbrush = New LinearGradientBrush(recta1, Color.Blue, Color.Red, LinearGradientMode.BackwardDiagonal)
         ' GDI+ sweeps clockwise with y pointing down, so the negative angle draws the arc and the
         ' sloped line upward. The label below negates it back to a positive figure.
         If widthArc <> 0 Then e.Graphics.DrawArc(Pen_Line, recta1, 0, angle)
@@ -282,7 +280,6 @@ Partial Public Class frmCompositionVitrage
         End If
         e.Graphics.DrawLine(Pen_Line, CSng(VitX1), CSng(VitY1), CSng(VitX2), CSng(VitY1))
 
-        If hlineargradientbrush IsNot Nothing Then hlineargradientbrush.Dispose()
         Pen_Line.Dispose()
 
     End Sub

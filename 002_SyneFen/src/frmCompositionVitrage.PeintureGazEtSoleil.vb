@@ -352,8 +352,6 @@ Partial Public Class frmCompositionVitrage
         Dim grpPath As Drawing2D.GraphicsPath
         Dim Srfc_Actuel_y, Srfc_Actuel_x As Integer
         Dim PathGBrush As Drawing2D.PathGradientBrush
-        Dim ptzero, ptDiagGauche, PtDiagLarge, PtHautLarge As System.Drawing.Point
-        Dim ptsCircle() As System.Drawing.Point
         Dim Positions_x, Positions_y As Integer
         Positions_x = 10
         Positions_y = 10
@@ -362,20 +360,8 @@ Partial Public Class frmCompositionVitrage
         Srfc_Actuel_x = Convert.ToInt32(facScale * 450) * 1.2
         Srfc_Actuel_y = Convert.ToInt32(facScale * 450) * 1.2
 
-        ptzero = New Point(Positions_x, Positions_y)
-        ptDiagGauche = New Point(Positions_x + Srfc_Actuel_x, Positions_y)
-        PtDiagLarge = New Point(Positions_x + Srfc_Actuel_x, Positions_y + Srfc_Actuel_y)
-        PtHautLarge = New Point(Positions_x, Positions_y + Srfc_Actuel_y)
-
-        ptsCircle = {ptzero, ptDiagGauche, PtDiagLarge, PtHautLarge}
-        PathGBrush = New Drawing2D.PathGradientBrush(ptsCircle)
-        PathGBrush.Dispose()
-
-        grpPath = New Drawing2D.GraphicsPath
-        grpPath.Dispose()
         grpPath = New Drawing2D.GraphicsPath
         grpPath.AddEllipse(Positions_x, Positions_y, Srfc_Actuel_x, Srfc_Actuel_y)
-        ' Only this ellipse-based brush is used for the fill.
         PathGBrush = New Drawing2D.PathGradientBrush(grpPath)
 
         PathGBrush.CenterColor = ColorSun
@@ -393,8 +379,6 @@ Partial Public Class frmCompositionVitrage
         Dim grpPath As Drawing2D.GraphicsPath
         Dim Srfc_Actuel_y, Srfc_Actuel_x As Integer
         Dim PathGBrush As Drawing2D.PathGradientBrush
-        Dim ptzero, ptDiagGauche, PtDiagLarge, PtHautLarge As System.Drawing.Point
-        Dim ptsCircle() As System.Drawing.Point
         Dim Positions_x, Positions_y As Integer
         Positions_x = 10
         Positions_y = 10
@@ -402,17 +386,6 @@ Partial Public Class frmCompositionVitrage
         Srfc_Actuel_x = Convert.ToInt32(facScale * 300) * 1.2
         Srfc_Actuel_y = Convert.ToInt32(facScale * 300) * 1.2
 
-        ptzero = New Point(Positions_x, Positions_y)
-        ptDiagGauche = New Point(Positions_x + Srfc_Actuel_x, Positions_y)
-        PtDiagLarge = New Point(Positions_x + Srfc_Actuel_x, Positions_y + Srfc_Actuel_y)
-        PtHautLarge = New Point(Positions_x, Positions_y + Srfc_Actuel_y)
-
-        ptsCircle = {ptzero, ptDiagGauche, PtDiagLarge, PtHautLarge}
-        PathGBrush = New Drawing2D.PathGradientBrush(ptsCircle)
-        PathGBrush.Dispose()
-
-        grpPath = New Drawing2D.GraphicsPath
-        grpPath.Dispose()
         grpPath = New Drawing2D.GraphicsPath
         grpPath.AddEllipse(Positions_x, Positions_y, Srfc_Actuel_x, Srfc_Actuel_y)
         PathGBrush = New Drawing2D.PathGradientBrush(grpPath)
