@@ -421,7 +421,6 @@ Public Class FrmSpectra
             Next
             txtAXisY.Location = New Point((WInterval * 2 + LastX_Spectra) * WSpace, (HInterval * 10 + LastX_Spectra + 10) * HSpace)
             txtAXisY.ForeColor = colorText
-            UpdateAxisFont()
 
             rtbTitleSpectra.Width = CSng((CSng(((Pict_Spectra_Width + LastX_Spectra - 2) * WSpace)) - CSng((LastX_Spectra * WSpace))))
             rtbTitleSpectra.Location = New Point(CSng((LastX_Spectra * WSpace)), CSng(CSng(50 * HSpace - 1.2 * HInterval) - CSng((12))))
@@ -450,7 +449,6 @@ Public Class FrmSpectra
 
             txtAXisY.Location = New Point((WInterval * 2 + LastX_Spectra) * WSpace, (HInterval * 10 + LastX_Spectra + 10) * HSpace)
             txtAXisY.ForeColor = colorText
-            UpdateAxisFont()
 
             rtbTitleSpectra.Width = CSng((CSng(((Pict_Spectra_Width + LastX_Spectra - 2) * WSpace)) - CSng((LastX_Spectra * WSpace))))
             rtbTitleSpectra.Location = New Point(CSng((LastX_Spectra * WSpace)), CSng(CSng(50 * HSpace - 1.2 * HInterval) - CSng((12))))
