@@ -206,9 +206,9 @@ Partial Public Class frmLameDAireVentile_XPP50
             End If
         Next i
 
-        ' When a gas combo is at index 2, the slot read is that of the edited gap,
-        ' 2 - Index_Lame_Ventile_XPP50, the same one cmdOk writes. If none match, the
-        ' globals keep their previous values.
+        ' Finds the slot of the gap whose gas combo is at index 2 (frmXPP50 lets only one gap be
+        ' ventilated, so it is the edited one). If none match, the globals keep their previous
+        ' values.
         If frmXPP50.cboGaz00.SelectedIndex = 2 Or frmXPP50.cboGaz01.SelectedIndex = 2 Or frmXPP50.cboGaz02.SelectedIndex = 2 Then
             For i = 0 To 2
                 If i = 0 Then
@@ -225,7 +225,6 @@ Partial Public Class frmLameDAireVentile_XPP50
                     End If
                 End If
             Next i
-            tmpint = 2 - Index_Lame_Ventile_XPP50
             LV_Forcee_XPP50 = LV_Tab_Forcee_XPP50(tmpint)
             LV_ForTemp_XPP50 = LV_Tab_ForTemp_XPP50(tmpint)
             LV_ForDebit_XPP50 = LV_Tab_ForDebit_XPP50(tmpint)
