@@ -223,8 +223,8 @@ Partial Public Class frmXPP50
                 If Dir(str_PathSave) <> "" Then
                     str_Backup = Path.GetTempFileName()
                     File.Copy(str_PathSave, str_Backup, True)
+                    Kill(str_PathSave)
                 End If
-                If Dir(str_PathSave) <> "" Then Kill(str_PathSave)
                 Try
                     SaveAllName_XPP50(Me, str_PathSave, True)
                 Catch
