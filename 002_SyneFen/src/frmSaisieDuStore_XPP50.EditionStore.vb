@@ -139,10 +139,7 @@ Partial Public Class frmSaisieDuStore_XPP50
                 Loop
                 FileClose(ff2)
             Catch ex As System.Exception
-                Try
-                    FileClose(ff2)
-                Catch
-                End Try
+                FileClose(ff2)
                 Return False
             End Try
 
