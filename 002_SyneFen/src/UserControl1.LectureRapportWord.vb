@@ -70,7 +70,7 @@ Partial Public Class UserControl1
         ' File.OpenText reads the file as UTF-8 and throws if it does not exist. Each section
         ' starts and ends with the same marker line. Lines outside a known marker pair are read by
         ' the outer loop and dropped.
-        Dim objReader As StreamReader = File.OpenText(Chemin_Fichier_Impression)
+        Using objReader As StreamReader = File.OpenText(Chemin_Fichier_Impression)
         StrInput = objReader.ReadLine()
 
         While (Not StrInput Is Nothing)
@@ -461,5 +461,6 @@ Partial Public Class UserControl1
             ' after it.
             StrInput = objReader.ReadLine()
         End While
+        End Using
     End Sub
 End Class

@@ -59,7 +59,7 @@ Partial Public Class UserControl1
 
         ' The chosen file must exist. OpenText raises FileNotFoundException otherwise, and this
         ' method does not catch it.
-        Dim strmreader As StreamReader = System.IO.File.OpenText(sPath)
+        Using strmreader As StreamReader = System.IO.File.OpenText(sPath)
 
         Dim InputLine As String
         InputLine = strmreader.ReadLine()
@@ -516,6 +516,7 @@ Partial Public Class UserControl1
             ' unhandled line.
             InputLine = strmreader.ReadLine()
         Loop
+        End Using
 
     End Sub
     Sub Write_text(ByVal Rbox As System.Windows.Forms.RichTextBox, ByVal Text As String, ByVal x As Short, ByVal y As Short, ByVal Text_color As Color, ByVal Text_font As System.Drawing.Font)
