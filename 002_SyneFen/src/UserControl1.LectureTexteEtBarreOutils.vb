@@ -527,10 +527,9 @@ Partial Public Class UserControl1
 
     End Sub
 
-    Sub Sort_Text(ByVal sInputLine As String)
+    Sub Sort_Text(ByVal sInputLine As String, ByVal strmreader As StreamReader)
 
         Dim i As Integer
-        Dim strmreader As StreamReader
         rtbDoc.Text = rtbDoc.Text & Chr(9) & sInputLine
 
         For i = 1 To 4
