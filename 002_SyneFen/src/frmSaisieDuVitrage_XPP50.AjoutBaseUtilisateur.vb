@@ -122,7 +122,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
             '--------------------------------------------------------
             '- 1/- Verifier la gamme et si c'est differente changer.
 
-            m = m + 1
+            m = l + 1
             ReDim Preserve TabVerre_FicUtil(19, m)
             If m > 1 Then
 

@@ -217,6 +217,33 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' A user base of one glazing: a glass of a later range added, then that glazing edited (light transmission 85):
+    ' its line in the file takes the edit, not the added glass.
+    <Fact>
+    Public Sub UserGlassAddedThenAnotherEditedKeepsTheEditedLine()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        Dim fichier As String = Path.Combine(SyneFen.Declarations.PATHTEMP, "Base Utilisateur", "Vitrages", "Base util2.vdd")
+        File.WriteAllLines(fichier, File.ReadAllLines(fichier).Where(Function(l) l.StartsWith("Float clair 5 mm")).ToArray())
+        x.cboFabricant02.SelectedIndex = x.cboFabricant02.Items.IndexOf(SyneFen.Declarations.TradText009)
+        Dim s As SyneFen.frmSaisieDuVitrage_XPP50 = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage_XPP50
+        Assert.True(s.Visible)
+        s.cboFilename.SelectedItem = "Base util2"
+        For Each verre As String() In {New String() {"Zeta", "Zeta 4 mm", "4", "01"}, New String() {"Float clair", "Float clair 5 mm", "5", "06"}}
+            s.cboFabricant.Text = "Utilisateur" : s.cboGamme.Text = verre(0) : s.cboDesignation.Text = verre(1)
+            s.cboEpaisseur.Text = verre(2) : s.txtComposition.Text = SyneFen.Declarations.TradText081
+            For Each c As String In {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11"}
+                s.Controls.Find("txtSaisie_Vitrage" & c, True)(0).Text = If(c = "07", "85", "8")
+            Next
+            Profile.Handler(s, "cmdSaisieDuVitrage" & verre(3) & "_Click", s.Controls.Find("cmdSaisieDuVitrage" & verre(3), True)(0))
+        Next
+
+        Dim lignes As String() = File.ReadAllLines(fichier)
+        Dim ligne As String() = lignes(0).Split(vbTab(0))
+        Assert.Equal({"Float clair 5 mm", "5", "85"}, {ligne(0), ligne(2), ligne(8)})
+        Assert.Equal({2, 0}, {lignes.Length, lignes(1).IndexOf("Zeta 4 mm" & vbTab)})
+        x.Close()
+    End Sub
+
     ' Opens the wizard from the main window's menu (Outils › XP P50) in a new profile.
     Private Function Ouvrir() As SyneFen.frmXPP50
         Profile.Fresh()
