@@ -62,11 +62,13 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 
 			NumFic_util = FreeFile()
 			' Calling Dir with a pattern restarts the search, so only the first .vdd file is
-			' counted. With no file, FileOpen throws, and the Catch skips sizing and translation.
+			' counted. With no file, the path names the folder itself, so nothing is opened and l
+			' stays 0.
 			fichier = PATHTEMP & "\Base Utilisateur\Vitrages\" & Dir(PATHTEMP & "\Base Utilisateur\Vitrages\*.vdd")
 
 
 			l = 0
+			If Not fichier.EndsWith("\") Then
 			FileOpen(NumFic_util, fichier, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
 			Do While Not EOF(NumFic_util)
 				b = LineInput(NumFic_util)
@@ -74,6 +76,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
 				l = l + 1
 			Loop
 			FileClose((NumFic_util))
+			End If
 
 			If l > 0 Then
 				' This allows 20 columns (0 to 19) and rows 0 to l, so a 12-line file gives (19,
