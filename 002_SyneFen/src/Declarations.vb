@@ -145,7 +145,7 @@ Public Module Declarations
 
     '------------------------- XP P50 ventilated gap -------------------------
     Public LV_Forcee_XPP50, LV_Naturelle_XPP50, LV_Respirant_XPP50, boolOptLameDaire02_XPP50 As Boolean
-    Public LV_Tab_Forcee_XPP50(2) As Boolean
+    Public LV_Tab_Forcee_XPP50(2), LV_Tab_Respirant_XPP50(2) As Boolean
     Public LV_NatRej_XPP50, LV_NatVent_XPP50 As Short
     Public LV_Tab_NatRej_XPP50(2), LV_Tab_NatVent_XPP50(2) As Short
     Public LV_Lat_XPP50, LV_Bas_XPP50, LV_Haut_XPP50, LV_ForDebit_XPP50, LV_ForTemp_XPP50, LV_ForRej_XPP50 As Double

@@ -226,6 +226,7 @@ Partial Public Class frmLameDAireVentile
             LV_Bas = LV_Tab_Bas(tmpint)
             LV_Haut = LV_Tab_Haut(tmpint)
             LV_Lat = LV_Tab_Lat(tmpint)
+            boolOptLameDaire02 = LV_Tab_Respirant(tmpint)
         End If
 
         If LV_Forcee Then
@@ -296,7 +297,7 @@ HandleError:
 
     ''' <summary>
     ''' A breathing gap reuses the natural frame, keeping only the bottom gap editable and greying
-    ''' the top and side boxes. The flag is remembered for the next Load.
+    ''' the top and side boxes. The flag goes into the project file; Load takes it from the gap's slot.
     ''' </summary>
     Private Sub optLameDaire02_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optLameDaire02.CheckedChanged
 

@@ -21,6 +21,7 @@ Partial Public Class frmLameDAireVentile_XPP50
         Else
             LV_Respirant_XPP50 = False
         End If
+        LV_Tab_Respirant_XPP50(2 - Index_Lame_Ventile_XPP50) = LV_Respirant_XPP50
 
 
         '-- Ventilation forcée
@@ -234,6 +235,7 @@ Partial Public Class frmLameDAireVentile_XPP50
             LV_Bas_XPP50 = LV_Tab_Bas_XPP50(tmpint)
             LV_Haut_XPP50 = LV_Tab_Haut_XPP50(tmpint)
             LV_Lat_XPP50 = LV_Tab_Lat_XPP50(tmpint)
+            boolOptLameDaire02_XPP50 = LV_Tab_Respirant_XPP50(tmpint)
         End If
 
         If LV_Forcee_XPP50 Then
@@ -304,7 +306,7 @@ HandleError:
 
     ''' <summary>
     ''' A breathing gap reuses the natural frame, keeping only the bottom gap editable and greying
-    ''' the top and side boxes. The flag is remembered for the next Load.
+    ''' the top and side boxes. The flag goes into the study file; Load takes it from the gap's slot.
     ''' </summary>
     Private Sub optLameDaire02_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optLameDaire02.CheckedChanged
 

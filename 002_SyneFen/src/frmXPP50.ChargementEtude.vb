@@ -356,6 +356,7 @@ Partial Public Class frmXPP50
 						LV_Tab_Haut_XPP50(l) = Val(ReadIniFile1(Filename, "VitVEntil", "LV_Tab_Haut_XPP50", LV_Tab_Haut_XPP50(l)))
 						LV_Tab_Lat_XPP50(l) = Val(ReadIniFile1(Filename, "VitVEntil", "LV_Tab_Lat_XPP50", LV_Tab_Lat_XPP50(l)))
 						boolOptLameDaire02_XPP50 = ReadIniFile1(Filename, "VitVEntil", "boolOptLameDaire02_XPP50", boolOptLameDaire02_XPP50)
+						LV_Tab_Respirant_XPP50(l) = boolOptLameDaire02_XPP50
 
 						' Only the natural-ventilation branch copies the slot into the current
 						' LV_Lat, LV_Haut and LV_Bas values.

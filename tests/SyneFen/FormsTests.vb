@@ -26,6 +26,31 @@ Public Class FormsTests
         Assert.Empty(Profile.Messages)
     End Sub
 
+    ' Gap 02 saved as breathing, then put back to air, and gap 01 of a triple glazing made ventilated: its dialog
+    ' opens on plain natural ventilation, not on the other gap's breathing choice.
+    <Fact>
+    Public Sub VentilatedGapOpensWithoutTheBreathingChoiceOfAnotherGap()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim choix = Sub(gaz As ComboBox, index As Integer)
+                        Appel(f, gaz.Name & "_MouseClick", gaz, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                        gaz.SelectedIndex = index
+                    End Sub
+        choix(f.cboGaz02, 2)
+        Dim v As SyneFen.frmLameDAireVentile = SyneFen.My.MyProject.Forms.frmLameDAireVentile
+        v.optLameDaire02.Checked = True
+        Profile.Handler(v, "cmdOk_Click", v.cmdOk)
+        choix(f.cboGaz02, 0)
+        f.cboNbVerre.Text = "3"
+
+        choix(f.cboGaz01, 2)
+
+        v = SyneFen.My.MyProject.Forms.frmLameDAireVentile
+        Assert.True(v.Visible)
+        Assert.True(v.optLameDaire01.Checked)
+        Assert.False(v.optLameDaire02.Checked)
+    End Sub
+
     <Fact>
     Public Sub CityChosenOnTheWorldMapFillsTheClimate()
         Profile.Fresh()

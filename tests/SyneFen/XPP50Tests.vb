@@ -244,6 +244,31 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' Gap 02 saved as breathing, then put back to air, and gap 01 of a triple glazing made ventilated: its dialog
+    ' opens on plain natural ventilation, not on the other gap's breathing choice.
+    <Fact>
+    Public Sub VentilatedGapOpensWithoutTheBreathingChoiceOfAnotherGap()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        Dim choix = Sub(gaz As ComboBox, index As Integer)
+                        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {gaz, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                        gaz.SelectedIndex = index
+                    End Sub
+        choix(x.cboGaz02, 2)
+        Dim v As SyneFen.frmLameDAireVentile_XPP50 = SyneFen.My.MyProject.Forms.frmLameDAireVentile_XPP50
+        v.optLameDaire02.Checked = True
+        Profile.Handler(v, "cmdOk_Click", v.cmdOk)
+        choix(x.cboGaz02, 0)
+        x.cbo_Vitrage_NombreDeVerres.SelectedIndex = 2
+
+        choix(x.cboGaz01, 2)
+
+        v = SyneFen.My.MyProject.Forms.frmLameDAireVentile_XPP50
+        Assert.True(v.Visible)
+        Assert.True(v.optLameDaire01.Checked)
+        Assert.False(v.optLameDaire02.Checked)
+        x.Close()
+    End Sub
+
     ' Opens the wizard from the main window's menu (Outils › XP P50) in a new profile.
     Private Function Ouvrir() As SyneFen.frmXPP50
         Profile.Fresh()
