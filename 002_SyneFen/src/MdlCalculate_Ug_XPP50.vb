@@ -1173,7 +1173,7 @@ CELANOUS:
                 'traitement special lorsqu'il y a ventilation mais que la ventilation est arretee 
                 ' et qu'il y a encore un store entre le verre de l'avant de la lame et le verre arriere 
                 H_conv = Coef_echange_convectif(Tam, DTam, EPAR(NV), INCLINAISON, Pourcentage_Arg(NV), Pourcentage_Kr(NV), Pourcentage_Xe(NV), Pourcentage_Air(NV))
-                DVE = HXI2 / 1.2 / EPAR(NV)
+                DVE = HXA / 1.2 / EPAR(NV)
                 H_conv = H_conv + 4.1 * DVE
             End If
 
