@@ -173,9 +173,9 @@ Friend Class frmDefinitionFeuillete
             Nb_Epaisseur_Intercalaire = SOMME_Epaisseur_vitrage + (Epaisseur_Intercalaire00 * Nb_Ep_Interc00) + (Epaisseur_Intercalaire01 * Nb_Ep_Interc01) + (Epaisseur_Intercalaire02 * Nb_Ep_Interc02)
 		End If
 		
-		' The pattern has no decimal places, so 8.76 is shown rounded to a whole number. OK later
-		' reads this displayed text, not the Double computed here.
-		txt_EPTotale_Verre.Text = Format(Nb_Epaisseur_Intercalaire, " # ##0")
+		' The pattern keeps up to two decimals, so 8.76 is shown as 8.76. OK later reads this
+		' displayed text, not the Double computed here.
+		txt_EPTotale_Verre.Text = Format(Nb_Epaisseur_Intercalaire, " # ##0.##")
 	End Sub
 
     Private Sub frmDefinitionFeuillete_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -160,9 +160,9 @@ Friend Class frmDefinitionFeuillete_XPP50
             Net = 0.38 * Val(Récup_Enregistrement_Params.getNum(txtNb_Epaisseur02.Text))
             ResultatInterimaire = ResultatInterimaire + Net
         End If
-        ' The pattern has no decimals, so the fraction is rounded away: 8.76 shows as 9. A count
-        ' text other than 2, 3 or 4 leaves the total at 0.
-        txt_EPTotale_Verre.Text = Format(ResultatInterimaire, " # ##0")
+        ' The pattern keeps up to two decimals, so 8.76 shows as 8.76. A count text other than
+        ' 2, 3 or 4 leaves the total at 0.
+        txt_EPTotale_Verre.Text = Format(ResultatInterimaire, " # ##0.##")
     End Sub
 
     Private Sub frmDefinitionFeuillete_XPP50_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

@@ -41,4 +41,26 @@ Public Class GlassEntryTests
         s.Close()
     End Sub
 
+    ' Laminated glass (first thickness entry): two 4 mm panes with two 0.38 interlayers give 8.76 mm, and OK puts
+    ' that thickness, not a rounded one, in the entry window.
+    <Fact>
+    Public Sub LaminateThicknessKeepsItsFraction()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        s.cboEpaisseur.SelectedIndex = 0
+        Dim d As SyneFen.frmDefinitionFeuillete = SyneFen.My.MyProject.Forms.frmDefinitionFeuillete
+        d.cboNb_Glaces.Text = "2"
+        d.cboEpaisseurVitrageFeuillete00.Text = "4" : d.cboEpaisseurVitrageFeuillete01.Text = "4"
+        d.txtNb_Epaisseur00.Text = "2"
+
+        Profile.Handler(d, "Command1_Click", d.Command1)
+        Profile.Handler(d, "cmdDefinitionFeuilleteOk_Click", d.cmdDefinitionFeuilleteOk)
+
+        Assert.Equal(8.76, Val(s.cboEpaisseur.Text.Replace(",", ".")))
+        Assert.Equal("4.4", s.txtComposition.Text)
+        s.Close()
+    End Sub
+
 End Class
