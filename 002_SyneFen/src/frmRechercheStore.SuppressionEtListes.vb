@@ -22,7 +22,7 @@ Partial Friend Class frmRechercheStore
             fileDB = PATHTEMP + "\Base Utilisateur\Vitrages\SpectralDB\VD_Spectral_User.db"
 
             ' The grids are cleared and refilled only after a successful removal. Any exception
-            ' ends the handler without a message and leaves the grids as they were.
+            ' ends the handler with its message and leaves the grids as they were.
             If RemoveAtLine(idstore, fileDB) Then
 
                 'clear spectral grid 
@@ -33,6 +33,7 @@ Partial Friend Class frmRechercheStore
                 MdlStore.RemplirTablefrmStore(idstore, 1)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
         End Try
 
     End Sub

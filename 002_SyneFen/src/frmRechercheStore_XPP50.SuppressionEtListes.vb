@@ -13,8 +13,8 @@ Partial Public Class frmRechercheStore_XPP50
         Dim removeOK As Boolean
         Try
             ' Cells(22) holds the path of the .vdd file the selected entry came from. If there is
-            ' no current row or the file cannot be read, the Catch below ignores the error and
-            ' shows no message.
+            ' no current row or the file cannot be read, the Catch below shows the error's
+            ' message.
             fileVDD = T_grdBaseStore.Rows.Item(T_grdBaseStore.CurrentRow.Index).Cells(22).Value
             ' Delete in text file
             fileSQLite = PATHTEMP & "\Base Utilisateur\Vitrages\SpectralDB\VD_Spectral_User.db"
@@ -30,7 +30,7 @@ Partial Public Class frmRechercheStore_XPP50
                 Call RemplirTableStore_frmXPP50(fileVDD, 1)
             End If
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -55,7 +55,7 @@ Partial Public Class frmRechercheStore_XPP50
 
         ' Cells(26) holds the entry's 1-based line number in the .vdd file. A value of 5 removes
         ' data(4), the fifth line. A value outside the file's lines throws, and the caller's Catch
-        ' ignores the exception.
+        ' shows its message.
         ind = T_grdBaseStore.Rows.Item(T_grdBaseStore.CurrentRow.Index).Cells(26).Value
         data.RemoveAt(ind - 1)
 

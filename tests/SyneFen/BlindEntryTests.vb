@@ -97,4 +97,21 @@ Public Class BlindEntryTests
         Assert.False(f.lblStore26.Visible)
     End Sub
 
+    ' Delete in the blind search before a blind is picked in its grid: the user is told why nothing was deleted.
+    <Fact>
+    Public Sub BlindSearchDeleteWithoutABlindSaysSo()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.chkStore00.Checked = True
+        f.cboStore02.SelectedIndex = 0
+        Dim r As SyneFen.frmRechercheStore = SyneFen.My.MyProject.Forms.frmRechercheStore
+        r.Show()
+        Profile.Messages.Clear()
+
+        Profile.Handler(r, "btnDeleteStore_Click", r.btnDeleteStore)
+
+        Assert.Single(Profile.Messages)
+        r.Close()
+    End Sub
+
 End Class
