@@ -44,7 +44,7 @@ Partial Public Class frmRechercheStore_XPP50
             MsgBox(TradText440, MsgBoxStyle.OkOnly, textVersion)
             Return False
         End If
-        data = New List(Of String)(IO.File.ReadAllLines(fileVDD))
+        data = New List(Of String)(IO.File.ReadAllLines(fileVDD, System.Text.Encoding.Default))
 
         ReDim dataRest(data.Count - 1)
         ind = 1
@@ -60,7 +60,7 @@ Partial Public Class frmRechercheStore_XPP50
         data.RemoveAt(ind - 1)
 
         ' The whole file is rewritten without the removed line; every other line keeps its order.
-        IO.File.WriteAllLines(fileVDD, data.ToArray(), System.Text.Encoding.ASCII)
+        IO.File.WriteAllLines(fileVDD, data.ToArray(), System.Text.Encoding.Default)
         Return True
     End Function
 

@@ -114,4 +114,34 @@ Public Class BlindEntryTests
         r.Close()
     End Sub
 
+    ' XP P50 blind search: deleting one blind of a user file leaves the other blinds' lines as they were, accents
+    ' included.
+    <Fact>
+    Public Sub DeletingABlindKeepsTheOtherLinesAccents()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim fichier As String = Path.Combine(profil, "Base Utilisateur", "Stores", "Toile", "Mes_stores.vdd")
+        Dim ligne As String = File.ReadAllLines(fichier, Text.Encoding.Default)(0).Replace("Screen 10% beige", "Screen 10% cr" & ChrW(232) & "me")
+        File.AppendAllText(fichier, ligne & vbCrLf, Text.Encoding.Default)
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        x.chk_ParoiVitree_ExistenceDunStore.Checked = True
+        x.cboStore02.SelectedIndex = 0
+        Dim r As SyneFen.frmRechercheStore_XPP50 = SyneFen.My.MyProject.Forms.frmRechercheStore_XPP50
+        r.Show()
+        r.ListRechercheBase.SelectedItem = "Mes_stores"
+        Profile.Handler(r, "ListRechercheBase_Click", r.ListRechercheBase)
+        r.listRechercheFournisseur.SelectedItem = "Utilisateur"
+        Profile.Handler(r, "listRechercheFournisseur_Click", r.listRechercheFournisseur)
+        r.T_grdBaseStore.CurrentCell = r.T_grdBaseStore.Rows(0).Cells(1)
+        Profile.Messages.Clear()
+
+        Profile.Handler(r, "btnDeleteStore_Click", r.btnDeleteStore)
+
+        Assert.Equal({SyneFen.Declarations.TradText471}, Profile.Messages)
+        Assert.Equal({ligne}, File.ReadAllLines(fichier, Text.Encoding.Default))
+        r.Close()
+        x.Close()
+    End Sub
+
 End Class
