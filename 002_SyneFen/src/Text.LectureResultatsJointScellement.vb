@@ -20,8 +20,10 @@ Partial Module Text
                     Do
                         ' Each block below ends holding the next unread line, and this ReadLine
                         ' replaces it. That line is therefore only tested as the end marker and
-                        ' never parsed. A section ends only at a repeat of its own marker line.
+                        ' never parsed. A section ends at a repeat of its own marker line, or at
+                        ' the end of the file.
                         ligne = sr.ReadLine
+                        If ligne Is Nothing Then Exit Do
                         If ligne <> "Mod_Joint_Scellm_Collage_VEC" Then
 
                             ' Column 0 keeps its header, and columns 1 onward take one line each,
@@ -156,6 +158,7 @@ Partial Module Text
                 If ligne = "Mod_Joint_scellmt" Then
                     Do
                         ligne = sr.ReadLine
+                        If ligne Is Nothing Then Exit Do
                         If ligne <> "Mod_Joint_scellmt" Then
                             ' This stripped copy is used only for the Data_Jointdescellement1
                             ' header test; the Data_Jointdescellement test uses the raw line.
@@ -272,6 +275,7 @@ Partial Module Text
                 If ligne = "Mod_Tmax" Then
                     Do
                         ligne = sr.ReadLine
+                        If ligne Is Nothing Then Exit Do
                         If ligne <> "Mod_Tmax" Then
                             Dim ligne_V As String = Replace(ligne, Chr(9), "", 1, 2)
 
@@ -334,11 +338,12 @@ Partial Module Text
                                 End If
 
                                 ' The frame subsection is read only when it directly follows the
-                                ' label lines. Every line up to the repeated marker is appended to
-                                ' Label_Resultats_Temperature1.
+                                ' label lines. Every line up to the repeated marker (or the end of
+                                ' the file) is appended to Label_Resultats_Temperature1.
                                 If ligne = "Existance_chassis_coul" Then
                                     Do
                                         ligne = sr.ReadLine
+                                        If ligne Is Nothing Then Exit Do
                                         If ligne <> "Existance_chassis_coul" Then
 
                                             ligne = Replace(ligne, Chr(9), "", 1, 2)
@@ -373,6 +378,7 @@ Partial Module Text
                 If ligne = "Mod_Fs_Baie" Then
                     Do
                         ligne = sr.ReadLine
+                        If ligne Is Nothing Then Exit Do
                         If ligne <> "Mod_Fs_Baie" Then
                             ' The matching line itself fills cell (0,0). Rows 0 to 3 take 3 cells
                             ' each, 12 lines in all, then rows 4 to 7 take 2 cells each, up to 8

@@ -77,8 +77,10 @@ Partial Public Class UserControl1
             If sContenu = "I_Carac_energ" Then
                 Do
                     sContenu = fs.ReadLine()
-                    ' The closing marker itself is not appended. Each opening marker must be
-                    ' followed later by the same line, which closes the section.
+                    If sContenu Is Nothing Then Exit Do
+                    ' The closing marker itself is not appended. Each opening marker is
+                    ' followed later by the same line, which closes the section; the end of
+                    ' the file ends it too.
                     If sContenu <> "I_Carac_energ" Then
                         Indice_I_Carac_energ += 1
                         If Indice_I_Carac_energ = 1 Or Indice_I_Carac_energ = 2 Then
@@ -98,6 +100,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Carac_lum" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Carac_lum" Then
                         Indice_Mod_Carac_lum += 1
                         If Indice_Mod_Carac_lum = 1 Or Indice_Mod_Carac_lum = 2 Then
@@ -113,6 +116,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Fs_Vit" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Fs_Vit" Then
                         Indice_Mod_Fs_Vit += 1
                         If Indice_Mod_Fs_Vit = 1 Then
@@ -126,6 +130,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Fs_Baie" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Fs_Baie" Then
                         If String_comparation(Array_FacteurSolairedeBaie, sContenu) = True Then
                             ' Copies 4 rows of 3 lines, then 4 rows of 2 lines: 20 lines starting
@@ -167,6 +172,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Coeff_U" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Coeff_U" Then
                         rtbDoc.Text += sContenu & vbCrLf
                     End If
@@ -175,6 +181,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Casse_Therm" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Casse_Therm" Then
                         ' cboNbVerre.Text is converted to a number for these comparisons, so it
                         ' must hold numeric text or the conversion throws.
@@ -266,6 +273,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Tmax" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Tmax" Then
                         ' A header row is recognised when the line equals the grid's column 1
                         ' header text; ColumnCount - 1 lines are copied starting from it.
@@ -306,6 +314,7 @@ Partial Public Class UserControl1
                             If sContenu = "Existance_chassis_coul" Then
                                 Do
                                     sContenu = fs.ReadLine()
+                                    If sContenu Is Nothing Then Exit Do
                                     If sContenu <> "Existance_chassis_coul" Then
                                         rtbDoc.Text += sContenu & vbCrLf
                                     End If
@@ -319,6 +328,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Joint_scellmt" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Joint_scellmt" Then
                         If frmPrincipale.Data_Jointdescellement.Columns(1).HeaderText = sContenu Then
                             For Caractere = 1 To frmPrincipale.Data_Jointdescellement.ColumnCount - 1
@@ -360,6 +370,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Joint_Scellm_Collage_VEC" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Joint_Scellm_Collage_VEC" Then
                         If frmPrincipale.Data_JointdescellementCollageVEC10.Columns(1).HeaderText = sContenu Then
                             For Caractere = 1 To frmPrincipale.Data_JointdescellementCollageVEC10.ColumnCount - 1
@@ -443,6 +454,7 @@ Partial Public Class UserControl1
             ElseIf sContenu = "Mod_Contr_Fleche" Then
                 Do
                     sContenu = fs.ReadLine()
+                    If sContenu Is Nothing Then Exit Do
                     If sContenu <> "Mod_Contr_Fleche" Then
                         ' These three tests are separate If statements, not ElseIf, so the line
                         ' left over after one block is checked in the same pass as the possible

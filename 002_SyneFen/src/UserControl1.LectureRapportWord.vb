@@ -78,6 +78,7 @@ Partial Public Class UserControl1
             If StrInput = "I_Carac_energ" Then
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     ' The first three sections are indented with a leading tab. The closing marker
                     ' itself is not written.
                     If StrInput <> "I_Carac_energ" Then rtbDoc.Text &= vbTab & StrInput & vbCrLf
@@ -86,12 +87,14 @@ Partial Public Class UserControl1
 
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     If StrInput <> "Mod_Carac_lum" Then rtbDoc.Text &= vbTab & StrInput & vbCrLf
                 Loop While StrInput <> "Mod_Carac_lum"
 
             ElseIf StrInput = "Mod_Fs_Vit" Then
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     If StrInput <> "Mod_Fs_Vit" Then rtbDoc.Text &= vbTab & StrInput & vbCrLf
                 Loop While StrInput <> "Mod_Fs_Vit"
             ElseIf StrInput = "Mod_Fs_Baie" Then
@@ -99,6 +102,7 @@ Partial Public Class UserControl1
 
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
 
                     If StrInput <> "Mod_Fs_Baie" Then
                         ' The line after a fixed-size block is only tested against the closing
@@ -168,6 +172,7 @@ Partial Public Class UserControl1
             ElseIf StrInput = "Mod_Coeff_U" Then
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     ' From here on, section lines are written without a leading tab.
                     If StrInput <> "Mod_Coeff_U" Then rtbDoc.Text &= StrInput & vbCrLf
                 Loop While StrInput <> "Mod_Coeff_U"
@@ -175,6 +180,7 @@ Partial Public Class UserControl1
 
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     If StrInput <> "Mod_Casse_Therm" Then
 
                         ' cboNbVerre.Text is converted to a number for this comparison, so it must
@@ -303,6 +309,7 @@ Partial Public Class UserControl1
             ElseIf StrInput = "Mod_Tmax" Then
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
 
                     If StrInput <> "Mod_Tmax" Then
 
@@ -364,6 +371,7 @@ Partial Public Class UserControl1
 
                                 Do
                                     StrInput = objReader.ReadLine()
+                                    If StrInput Is Nothing Then Exit Do
                                     If StrInput <> "Existance_chassis_coul" Then rtbDoc.Text &= StrInput & vbCrLf
                                 Loop While StrInput <> "Existance_chassis_coul"
 
@@ -376,6 +384,7 @@ Partial Public Class UserControl1
             ElseIf StrInput = "Mod_Joint_scellmt" Then
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
 
 
                     If StrInput <> "Mod_Joint_scellmt" Then
@@ -444,6 +453,7 @@ Partial Public Class UserControl1
 
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     If StrInput <> "Mod_Joint_Scellm_Collage_VEC" Then rtbDoc.Text &= StrInput & vbCrLf
                 Loop While StrInput <> "Mod_Joint_Scellm_Collage_VEC"
 
@@ -452,6 +462,7 @@ Partial Public Class UserControl1
 
                 Do
                     StrInput = objReader.ReadLine()
+                    If StrInput Is Nothing Then Exit Do
                     If StrInput <> "Mod_Contr_Fleche" Then rtbDoc.Text &= StrInput & vbCrLf
                 Loop While StrInput <> "Mod_Contr_Fleche"
 

@@ -140,6 +140,30 @@ Public Class RunTests
         Assert.DoesNotContain("neige", CStr(f.Data_ContraintesetflechesVN10.Rows(0).Cells(0).Value))
     End Sub
 
+    ' A glass added after a run, then Run stopped by its checks (no exposure ticked): the tables read the last
+    ' report, written for two glasses, whose sections end before the three-glass reading does.
+    <Fact>
+    Public Sub RunStoppedByItsChecksAfterAGlassIsAddedReturns()
+        ProfilPret()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.Check_Table.Checked = True
+        ' Stresses, sealing joint and bonded joint tables.
+        f.chkTypesDeCalculs09.Checked = True
+        f.chkTypesDeCalculs10.Checked = True
+        f.chkTypesDeCalculs11.Checked = True
+        Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        f.cboNbVerre.SelectedIndex = f.cboNbVerre.FindStringExact("3")
+        For Each c As DevComponents.DotNetBar.Controls.CheckBoxX In {f.chkThermique00, f.chkThermique01, f.chkThermique02, f.chkThermique03, f.chkThermique04, f.chkThermique05, f.chkThermique06, f.chkThermique07, f.chkThermique08}
+            c.Checked = False
+        Next
+        Profile.Messages.Clear()
+
+        Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+
+        Assert.Equal({SyneFen.Declarations.TradText217}, Profile.Messages)
+    End Sub
+
     ' Noues (valleys) on the N84 page at a 45° slope: the normal load is halved, as it is at 25°.
     <Fact>
     Public Sub ValleyRowOnA45DegreeSlopeHalvesTheNormalSnowLoad()
