@@ -205,7 +205,7 @@ Partial Module Text
         Dim Path As String = PATHTEMP & "\" & "Cdt_Clim_Specifiques"
         Dim NomFichier As String = Path & "\" & "Cdt_Clim_Ut.Tmp"
 
-        ' Any exception from here on is caught and ends the procedure with no message and no
+        ' Any exception from here on is caught and ends the procedure with its message and no
         ' result shown.
         Try
 
@@ -349,7 +349,7 @@ Partial Module Text
             FrmPrincipale.performStepbar(2)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, , TradText070)
         End Try
     End Sub
 

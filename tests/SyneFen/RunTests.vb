@@ -164,6 +164,25 @@ Public Class RunTests
         Assert.Equal({SyneFen.Declarations.TradText217}, Profile.Messages)
     End Sub
 
+    ' main.exe missing from the program folder: Run says why it shows no result.
+    <Fact>
+    Public Sub RunWithoutTheCalculationProgramSaysSo()
+        ProfilPret()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.Check_Table.Checked = True
+        Profile.Messages.Clear()
+        Dim main As String = Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), "main.exe")
+        File.Move(main, main & ".absent")
+        Try
+            Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+            Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        Finally
+            File.Move(main & ".absent", main)
+        End Try
+
+        Assert.Single(Profile.Messages)
+    End Sub
+
     ' Noues (valleys) on the N84 page at a 45° slope: the normal load is halved, as it is at 25°.
     <Fact>
     Public Sub ValleyRowOnA45DegreeSlopeHalvesTheNormalSnowLoad()
