@@ -250,7 +250,8 @@ Partial Module Text
             FrmPrincipale.performStepbar(15)
 
             ' The path is wrapped in quotes so a folder name with spaces still launches. Wait is
-            ' True with no timeout, so this blocks until main.exe exits.
+            ' True with no timeout, so this blocks until main.exe exits. A report still missing
+            ' after that will not be written, so the waits below stop the run with a message.
             ID_Princ = Shell(Chr(34) & Path_exe & Chr(34), AppWinStyle.NormalFocus, True)       ' PY : Module Princ
 
             FrmPrincipale.performStepbar(10)
@@ -273,6 +274,7 @@ Partial Module Text
                         Exit While
                     End If
                     Attente2 = Attente2 + 1
+                    Throw New FileNotFoundException(TradText304 & " " & chemin_PDF)
                 End While
 
             ElseIf (Option_ImpressionSynthese = 1) Then
@@ -287,6 +289,7 @@ Partial Module Text
                         Exit While
                     End If
                     Attente2 = Attente2 + 1
+                    Throw New FileNotFoundException(TradText304 & " " & chemin_PDF)
                 End While
 
             ElseIf (Option_ImpressionResultats = 1) Then
@@ -302,6 +305,7 @@ Partial Module Text
                         Exit While
                     End If
                     Attente2 = Attente2 + 1
+                    Throw New FileNotFoundException(TradText304 & " " & chemin_PDF)
                 End While
 
             Else
@@ -316,6 +320,7 @@ Partial Module Text
                         Exit While
                     End If
                     Attente2 = Attente2 + 1
+                    Throw New FileNotFoundException(TradText304 & " " & If(Dir(chemin_PDF) = "", chemin_PDF, chemin_PDF_Fichier))
                 End While
             End If
 

@@ -183,6 +183,36 @@ Public Class RunTests
         Assert.Single(Profile.Messages)
     End Sub
 
+    ' main.exe ends without writing its report (here a program that stops at once): Run says the report is missing.
+    <Fact>
+    Public Sub RunWhoseCalculationWritesNoReportSaysSo()
+        Dim profil As String = ProfilPret()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.Check_Table.Checked = True
+        Profile.Messages.Clear()
+        Dim main As String = Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), "main.exe")
+        Dim pdf As String = Path.Combine(profil, "Donnees_Resultats", "Donnees_et_Resultats_detail1.pdf")
+        ' Writes the report late, so that a run that would wait for it without end goes on instead.
+        Dim tard As New Timer With {.Interval = 5000}
+        AddHandler tard.Tick, Sub()
+                                  tard.Stop()
+                                  File.WriteAllText(pdf, "")
+                              End Sub
+        File.Move(main, main & ".kept")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), "Couple_Ver_Film.exe"), main)
+        Try
+            Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+            tard.Start()
+            Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+        Finally
+            tard.Dispose()
+            File.Delete(main)
+            File.Move(main & ".kept", main)
+        End Try
+
+        Assert.Equal({SyneFen.Declarations.TradText304 & " " & SyneFen.Declarations.PATHTEMP & "\Donnees_Resultats\Donnees_et_Resultats_detail1.pdf"}, Profile.Messages)
+    End Sub
+
     ' Noues (valleys) on the N84 page at a 45° slope: the normal load is halved, as it is at 25°.
     <Fact>
     Public Sub ValleyRowOnA45DegreeSlopeHalvesTheNormalSnowLoad()
