@@ -321,7 +321,7 @@ Module MdlCalculate_Ug_XPP50
         WriteLine(iv, "HXA", ARDEC)
 
         If frmXPP50.cboGaz00.SelectedIndex = 2 Or frmXPP50.cboGaz01.SelectedIndex = 2 Or frmXPP50.cboGaz02.SelectedIndex = 2 Then
-            WriteLine(iv, "HXVB", BID)
+            WriteLine(iv, "HXVB", RBID)
             WriteLine(iv, "Temperature de sortie", Temperature_de_sortie)
             WriteLine(iv, "Debit calorifique", Q)
 

@@ -112,6 +112,29 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' The gap of a 1.5 x 1.2 m double glazing vented naturally with room air through 10 mm openings, the air let back
+    ' into the room: its loss is counted with the flow of the gap's settled temperatures, the one the panes' balance
+    ' used, so Ug is about 4.9 (not 3.2, as with the flow of a 1 K difference).
+    <Fact>
+    Public Sub NaturallyVentedGapLetBackIntoTheRoomCountsItsSettledFlow()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        x.txt_ParoiVitree_Hauteur.Text = "1.2" : x.txt_ParoiVitree_Largeur.Text = "1.5"
+        Choisir(x.cboFabricant03, "Float clair 4 mm")
+        Choisir(x.cboFabricant02, "Float clair 4 mm")
+        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        x.cboGaz02.SelectedIndex = 2
+        Dim v As SyneFen.frmLameDAireVentile_XPP50 = SyneFen.My.MyProject.Forms.frmLameDAireVentile_XPP50
+        v.optLameDaire00.Checked = True : v.optLameDaire01.Checked = True
+        v.cmbLameDaire01.SelectedIndex = 0
+        v.TxtLameDaire00.Text = "10" : v.TxtLameDaire01.Text = "10" : v.TxtLameDaire02.Text = "10"
+
+        Profile.Handler(v, "cmdOk_Click", v.cmdOk)
+
+        Assert.InRange(Val(x.txt_Vitrage_CoefficientUgMoyen.Text), 4.6, 5.2)
+        Assert.Empty(Profile.Messages)
+        x.Close()
+    End Sub
+
     ' Air picked in a gap's list, then Nouveau: no gas dialog opens and the gaps hold the default gas again.
     <Fact>
     Public Sub NewStudyAfterAGasPickOpensNoGasDialog()
