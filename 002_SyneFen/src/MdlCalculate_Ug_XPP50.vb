@@ -1606,6 +1606,7 @@ CELANOUS:
         Input(NF, ENTET)
         Input(NF, Buff)
         nsto = Buff
+        position_du_store = 0
         If nsto <> 0 Then
             Input(NF, ENTET)
             Input(NF, Buff)
@@ -1761,6 +1762,7 @@ CELANOUS:
         Input(NF, ENTET)
         Input(NF, Buff)
         nsto = Buff
+        position_du_store = 0
         If nsto <> 0 Then
             Input(NF, ENTET)
             Input(NF, Buff)
