@@ -32,7 +32,7 @@ Partial Friend Class frmSaisieDuVitrage
 		End If
 		'-
 		Try
-			' CByte throws outside 0 to 255. Any exception in this block ends the handler with no
+			' CByte throws outside 0 to 255. Any exception in this block ends the handler with its
 			' message.
 			IndexFabriquant = CByte(FrmPrincipale.IndexFabricant)
 			'-
@@ -214,6 +214,7 @@ Partial Friend Class frmSaisieDuVitrage
 				MsgBox(TradText428, MsgBoxStyle.OkOnly, textVersion)
 			End If
 		Catch ex As Exception
+			MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
 		End Try
 		'-
 	End Sub

@@ -270,7 +270,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
             Exit Sub
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
         End Try
 
     End Sub

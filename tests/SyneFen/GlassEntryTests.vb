@@ -28,6 +28,33 @@ Public Class GlassEntryTests
         Assert.Equal("87", CStr(f.T_grdCarLum_Vitrages.Rows(0).Cells(0).Value))
     End Sub
 
+    ' The user glass folder gone while the entry windows are open: Add, in the glass entry window and in its XP P50
+    ' twin, shows why the glass was not saved instead of nothing.
+    <Fact>
+    Public Sub GlassAddWithoutUserFolderSaysWhy()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        Profile.Handler(f, "mnuSolarFactorXP50_Click", f.mnuSolarFactorXP50)
+        Dim x As SyneFen.frmXPP50 = SyneFen.My.MyProject.Forms.frmXPP50
+        x.cboFabricant02.SelectedIndex = x.cboFabricant02.Items.IndexOf(SyneFen.Declarations.TradText009)
+        Dim fenetres() As Form = {SyneFen.My.MyProject.Forms.frmSaisieDuVitrage, SyneFen.My.MyProject.Forms.frmSaisieDuVitrage_XPP50}
+        For Each s As Form In fenetres
+            Dim c = Function(nom As String) s.Controls.Find(nom, True)(0)
+            CType(c("cboFilename"), ComboBox).SelectedItem = "Base util2"
+            c("cboFabricant").Text = "Verrerie Test" : c("cboGamme").Text = "Clair" : c("cboDesignation").Text = "Clair 8" : c("cboEpaisseur").Text = "8"
+            For i As Integer = 0 To 11 : c("txtSaisie_Vitrage" & i.ToString("00")).Text = "8" : Next
+        Next
+        Directory.Delete(Path.Combine(profil, "Base Utilisateur", "Vitrages"), True)
+
+        For Each s As Form In fenetres
+            Profile.Messages.Clear()
+            Profile.Handler(s, "cmdSaisieDuVitrage01_Click", s.Controls.Find("cmdSaisieDuVitrage01", True)(0))
+            Assert.Contains("Base util2.vdd", Assert.Single(Profile.Messages))
+        Next
+        x.Close()
+    End Sub
+
     ' With no user glass file (the last glass deleted takes the file with it), the entry window still offers the
     ' glass workshop.
     <Fact>
