@@ -226,8 +226,8 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
                                 'on modifie le vitrage réecrire le fichier vitrage(.vdd) 
                                 ReDim valueList(22)
                                 ' Lines are not padded here as in Check_Glass_Exist. A line with
-                                ' fewer than 19 fields raises before any match, and the empty
-                                ' Catch then ends the update without writing.
+                                ' fewer than 19 fields raises before any match, and the Catch
+                                ' then ends the update without writing, with a message.
                                 valueList = Split(lines(intLoop), vbTab)
                                 ' Same key as Check_Glass_Exist: manufacturer in field 18,
                                 ' designation in 0, thickness in 2. They are compared as raw text,
@@ -245,6 +245,7 @@ Partial Friend Class frmSaisieDuVitrage_XPP50
                                 End If
                             Next intLoop
                         Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "XP P50-777")
                         End Try
                     Else
                         ' Answering No leaves the file untouched. Yes runs the add button's

@@ -267,6 +267,29 @@ Public Class XPP50Tests
         x.Close()
     End Sub
 
+    ' A user base whose first line is blank, then its glazing edited: the edit says why the file was not written
+    ' instead of nothing.
+    <Fact>
+    Public Sub UserGlassEditOfAFileWithAShortLineSaysWhy()
+        Dim x As SyneFen.frmXPP50 = Ouvrir()
+        Dim fichier As String = Path.Combine(SyneFen.Declarations.PATHTEMP, "Base Utilisateur", "Vitrages", "Base util2.vdd")
+        File.WriteAllLines(fichier, {""}.Concat(File.ReadAllLines(fichier).Where(Function(l) l.StartsWith("Float clair 5 mm"))).ToArray())
+        x.cboFabricant02.SelectedIndex = x.cboFabricant02.Items.IndexOf(SyneFen.Declarations.TradText009)
+        Dim s As SyneFen.frmSaisieDuVitrage_XPP50 = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage_XPP50
+        s.cboFilename.SelectedItem = "Base util2"
+        s.cboFabricant.Text = "Utilisateur" : s.cboGamme.Text = "Float clair" : s.cboDesignation.Text = "Float clair 5 mm"
+        s.cboEpaisseur.Text = "5" : s.txtComposition.Text = SyneFen.Declarations.TradText081
+        For Each c As String In {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11"}
+            s.Controls.Find("txtSaisie_Vitrage" & c, True)(0).Text = "8"
+        Next
+        Profile.Messages.Clear()
+
+        Profile.Handler(s, "cmdSaisieDuVitrage06_Click", s.cmdSaisieDuVitrage06)
+
+        Assert.NotEqual(SyneFen.Declarations.TradText154, Assert.Single(Profile.Messages))
+        x.Close()
+    End Sub
+
     ' Gap 02 saved as breathing, then put back to air, and gap 01 of a triple glazing made ventilated: its dialog
     ' opens on plain natural ventilation, not on the other gap's breathing choice.
     <Fact>
