@@ -108,6 +108,8 @@ Partial Friend Class frmImport_Util1
 			Me.Close()
 
 		Catch ex As Exception
+			FileClose(NumFic)
+			MsgBox(ex.Message, MsgBoxStyle.OkOnly, textVersion)
 		End Try
 	End Sub
 	

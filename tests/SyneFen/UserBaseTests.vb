@@ -1,5 +1,5 @@
 ' User base: the export wizard copies a user glass file, with a line of column titles, to a chosen folder; the import
-' wizard brings it back into the user base without that line.
+' wizard brings it back into the user base without that line, and shows the error of a file it cannot read (an empty one).
 Public Class UserBaseTests
 
     <Fact>
@@ -37,6 +37,30 @@ Public Class UserBaseTests
         Profile.Handler(im, "cmdImport00_Click", im.cmdImport00)
 
         Assert.Equal(original, File.ReadAllLines(fichier, Text.Encoding.Default).Where(Function(l) l <> ""))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyFileImportShowsItsErrorAndClosesTheCopy()
+        Dim profil As String = Profile.Fresh()
+        Profile.MainWindow()
+        Dim dossier As String = Directory.CreateDirectory(Path.Combine(profil, "Export")).FullName
+        File.WriteAllText(Path.Combine(dossier, "Vide.vdd"), "")
+        Dim im As SyneFen.frmImport_Util = SyneFen.My.MyProject.Forms.frmImport_Util
+        im.Show()
+        im.dirImport.Path = dossier
+        im.FilImport.SelectedItem = "Vide.vdd"
+        ' A step closed by an earlier test is only hidden (ShowDialog): a new one loads this profile's folders.
+        SyneFen.My.MyProject.Forms.frmImport_Util1 = Nothing
+        Dim im1 As SyneFen.frmImport_Util1 = SyneFen.My.MyProject.Forms.frmImport_Util1
+        AddHandler im1.Shown, Sub()
+                                 im1.dirImport2.SelectedItem = "Vitrages"
+                                 Profile.Handler(im1, "cmdImport1_01_Click", im1.cmdImport1_01)
+                             End Sub
+        Profile.Handler(im, "cmdImport00_Click", im.cmdImport00)
+
+        Assert.Contains("Input past end of file.", Profile.Messages)
+        ' The copy read for its header is closed again: it can be opened for writing alone.
+        File.Open(Path.Combine(profil, "Base Utilisateur", "Vitrages", "Vide.vdd"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
     End Sub
 
 End Class
