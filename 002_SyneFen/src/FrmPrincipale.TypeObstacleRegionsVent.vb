@@ -526,9 +526,9 @@ Partial Public Class FrmPrincipale
 				
 			End If
 		Catch ex As Exception
-			' Error numbers 0 and 75 are passed over silently. Any other failure shows the
-			' save-error message.
-			If Err.Number <> 75 And Err.Number <> 0 Then
+			' Error number 0 is passed over silently. Any other failure shows the save-error
+			' message.
+			If Err.Number <> 0 Then
 				reponse = MsgBox(TradText153, MsgBoxStyle.Critical, TradText070)
 			End If
 		End Try
