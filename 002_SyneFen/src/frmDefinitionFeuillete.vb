@@ -49,8 +49,8 @@ Friend Class frmDefinitionFeuillete
 
 		Dim objInputText As Object
 
-		' This reads the text left by the last Calcul press. If panes changed after that press,
-		' the older total is what gets sent back.
+		' Calcul runs first, so the total sent back is that of the panes shown now.
+		Command1_Click(Command1, New System.EventArgs())
 		Nb_Ep_Verre = Val(getNum(txt_EPTotale_Verre.Text))
 
 		' Only panes up to the chosen count are checked. A bad one is reset to 4 and OK stops, so

@@ -48,9 +48,9 @@ Friend Class frmDefinitionFeuillete_XPP50
 
         EP_Vitrage = cboEpaisseurVitrageFeuillete00.Text & "." & cboEpaisseurVitrageFeuillete01.Text
         ' ********Epaisseur total du vitrage*****
+        ' Calcul runs first, so the total sent back is that of the panes shown now.
+        Command1_Click(Command1, New System.EventArgs())
         ResObjet = Récup_Enregistrement_Params.getNum(txt_EPTotale_Verre.Text)
-        ' The total comes from the Calcul result, not from the panes, so Calcul must be run before
-        ' OK or the total is 0.
         Epaisseur = CDbl(Val(ResObjet))
         ' Only the panes currently in use are checked. A non-numeric thickness is reset to 4 and
         ' the click stops there.
@@ -91,8 +91,7 @@ Friend Class frmDefinitionFeuillete_XPP50
         ' Results go back only when this form's Tag equals the entry form's Tag and there are at
         ' least 2 panes; otherwise OK does nothing further and the form stays open.
         If Me.Tag = frmSaisieDuVitrage_XPP50.Tag And NbGlasse > 1 Then
-            ' A zero total means Calcul was not run or gave nothing, so the user is warned and the
-            ' form stays open.
+            ' A zero total means Calcul gave nothing, so the user is warned and the form stays open.
             If Val(Récup_Enregistrement_Params.getNum((txt_EPTotale_Verre.Text))) = 0 Then
                 Retour = MsgBox(TradText035, MsgBoxStyle.Exclamation, TradText034)
             Else

@@ -90,4 +90,27 @@ Public Class GlassEntryTests
         s.Close()
     End Sub
 
+    ' A pane changed after Calcul: OK sends the total of the panes it sends, 4 + 6 + 0.76 = 10.76, not the 8.76 shown
+    ' by the earlier Calcul.
+    <Fact>
+    Public Sub LaminateOkAfterPaneChangeSendsItsTotal()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        s.cboEpaisseur.SelectedIndex = 0
+        Dim d As SyneFen.frmDefinitionFeuillete = SyneFen.My.MyProject.Forms.frmDefinitionFeuillete
+        d.cboNb_Glaces.Text = "2"
+        d.cboEpaisseurVitrageFeuillete00.Text = "4" : d.cboEpaisseurVitrageFeuillete01.Text = "4"
+        d.txtNb_Epaisseur00.Text = "2"
+
+        Profile.Handler(d, "Command1_Click", d.Command1)
+        d.cboEpaisseurVitrageFeuillete01.Text = "6"
+        Profile.Handler(d, "cmdDefinitionFeuilleteOk_Click", d.cmdDefinitionFeuilleteOk)
+
+        Assert.Equal(10.76, Val(s.cboEpaisseur.Text.Replace(",", ".")))
+        Assert.Equal("4.6", s.txtComposition.Text)
+        s.Close()
+    End Sub
+
 End Class
