@@ -324,7 +324,7 @@ Partial Public Class FrmPrincipale
 
             Else
                 'Constitution des renforcements tigres
-                If Inclinaison_projet > 25 And Altitude_tot_projet < 500 Then
+                If Inclinaison_projet >= 25 And Altitude_tot_projet < 500 Then
                     Pn_tigre_normale = Pn_normale * 2
                     Pn_tigre_extreme = Pn_extreme * 2
                     Pn_tigre_accident = Pn_accidentelle * 2
@@ -340,7 +340,7 @@ Partial Public Class FrmPrincipale
                     For i = 0 To 3
                         T_grdMecanique01.Rows(1).Cells(i).Value = ""
                     Next i
-                ElseIf Altitude_tot_projet > 500 Then
+                ElseIf Altitude_tot_projet >= 500 Then
                     MsgBox(TradText139, MsgBoxStyle.OkOnly, textVersion)
                     chkMecanique07.CheckState = System.Windows.Forms.CheckState.Unchecked
                     For i = 0 To 3

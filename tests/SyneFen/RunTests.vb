@@ -229,6 +229,27 @@ Public Class RunTests
         Assert.Equal(SyneFen.Declarations.Pn_normale * 0.5, Val(Replace(CStr(noues.Cells(1).Value), " ", "")))
     End Sub
 
+    ' Tie rods at a slope of exactly 25° fill their T row (at least 25°); at exactly 500 m they are refused (below 500 m).
+    <Fact>
+    Public Sub TieRodsAtTheLimitsOf25DegreesAnd500Metres()
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.txtLocalisation00.Text = "100" : f.txtLocalisation01.Text = "0"
+        f.txtDisposition11.Text = "25"
+        f.chkTypesDeCalculs09.Checked = True
+        Profile.Handler(f, "chkTypesDeCalculs09_Click", f.chkTypesDeCalculs09)
+
+        f.chkMecanique07.Checked = True
+        Assert.Equal(2.0, Val(f.T_grdMecanique01.Rows(1).Cells(0).Value))
+        f.chkMecanique07.Checked = False
+        f.txtLocalisation00.Text = "500"
+        Profile.Messages.Clear()
+        f.chkMecanique07.Checked = True
+
+        Assert.Equal({SyneFen.Declarations.TradText139}, Profile.Messages)
+        Assert.False(f.chkMecanique07.Checked)
+    End Sub
+
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
     Private Function ProfilPret() As String
         Dim profil As String = Profile.Fresh()
