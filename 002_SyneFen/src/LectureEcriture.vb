@@ -973,6 +973,7 @@ Module LectureEcriture
 				Position = InStr(PositionPrec + 1, JunkString, Chr(34), False)
 			Next cpt
 			StrTmp = Replace(Right(JunkString, Len(JunkString) - Position), ",", "")
+            FrmPrincipale.txtLocalisation00.Text = StrTmp
 
 			' Eight flag lines, matched in order to chkThermique00 through chkThermique07.
 			For JunkInt = 0 To 7 Step 1
@@ -1082,7 +1083,7 @@ Module LectureEcriture
 			
 			StrTmp = Replace(Right(JunkString, Len(JunkString) - Position), ",", "")
 			StrTmp = Replace(StrTmp, Chr(34), "")
-            FrmPrincipale.lblDesignation01.Text = StrTmp
+            FrmPrincipale.lblCityCountry.Text = StrTmp
 			
 		End If
 		

@@ -26,6 +26,24 @@ Public Class ProjectTests
         Assert.Equal(0, f.cboGaz02.SelectedIndex)
     End Sub
 
+    ' A project with specific thermal conditions, saved by SaveAs and read back by Ouvrir_Fichier: its city goes
+    ' back to the city label, and pane 2's glass keeps its designation.
+    <Fact>
+    Public Sub ThermalProjectIsReadBackWithItsCity()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        Dim fichier As String = Path.Combine(profil, "VD.Tmp")
+        f.optThermique01.Checked = True
+        f.lblCityCountry.Text = "Lyon - France"
+        Dim verre As String = f.lblDesignation01.Text
+        SyneFen.LectureEcriture.SaveAs(fichier)
+
+        f.lblCityCountry.Text = ""
+        SyneFen.LectureEcriture.Ouvrir_Fichier(fichier)
+
+        Assert.Equal({"Lyon - France", verre}, {f.lblCityCountry.Text, f.lblDesignation01.Text})
+    End Sub
+
     <Fact>
     Public Sub RecentProjectReopenedIsTheOneEnregistrerWrites()
         Dim profil As String = Profile.Fresh()
