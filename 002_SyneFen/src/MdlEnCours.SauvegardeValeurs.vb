@@ -15,8 +15,9 @@ Partial Module MdlEnCours
 
         Dim nbvitrage As Short
 
-        ' The format tag is a fixed string written on every save, whatever the form holds.
-        WriteIniFile(Filename, "FrmPrincipale", "Version", "VD5.0")
+        ' The format tag is a fixed string written on every save, whatever the form holds. A file
+        ' that cannot be written raises a path/file access error (75) for the caller to show.
+        If WriteIniFile(Filename, "FrmPrincipale", "Version", "VD5.0") = 0 Then Err.Raise(75)
         WriteIniFile(Filename, "FrmPrincipale", "Langage", (Langage))
         ' A culture name is written only for these four language values. For any other Langage
         ' text, this routine writes no Culture key.

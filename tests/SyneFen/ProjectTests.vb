@@ -1,5 +1,5 @@
 ' Projects: the main window saved to a project file (SaveAllName, as Save does) and read back (LoadAllName, as Open does);
-' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window, and the bay sketch with a zero height; a project with an obstacle reopened with its presence ticked.
+' a recent project reopened from the File menu, then saved; a venetian blind project reopened without its blind forms; the glazing and its sketch in the main window, and the bay sketch with a zero height; a project with an obstacle reopened with its presence ticked; a save that cannot write its file says so.
 Public Class ProjectTests
 
     <Fact>
@@ -63,6 +63,16 @@ Public Class ProjectTests
 
         Assert.Contains("txtInformations00.Text=Projet B", File.ReadAllText(b))
         Assert.DoesNotContain("Projet B", File.ReadAllText(a))
+    End Sub
+
+    <Fact>
+    Public Sub EnregistrerThatCannotWriteSaysSo()
+        Dim profil As String = Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        SyneFen.Declarations.sPathSave = Path.Combine(profil, "Absent", "projet.sv")
+        f.mnuEnregistrer_Click(f.mnuEnregistrer, EventArgs.Empty)
+
+        Assert.Contains(SyneFen.Declarations.TradText153, Profile.Messages)
     End Sub
 
     <Fact>
