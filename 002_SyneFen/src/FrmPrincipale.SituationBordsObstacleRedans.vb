@@ -117,7 +117,7 @@ Partial Public Class FrmPrincipale
                 T_grdMecanique01.Rows(2).Cells(2).Value = VB6.Format(Pe_2010_E, "# ##0")
                 T_grdMecanique01.Rows(2).Cells(3).Value = VB6.Format(Pa_2010_E, "# ##0")
 
-            ElseIf Altitude_tot_projet < 500 Then
+            ElseIf Altitude_tot_projet <= 500 Then
                 MsgBox(TradText139, MsgBoxStyle.OkOnly, (textVersion))
                 chkMecanique00.CheckState = System.Windows.Forms.CheckState.Unchecked
 

@@ -229,7 +229,8 @@ Public Class RunTests
         Assert.Equal(SyneFen.Declarations.Pn_normale * 0.5, Val(Replace(CStr(noues.Cells(1).Value), " ", "")))
     End Sub
 
-    ' Tie rods at a slope of exactly 25° fill their T row (at least 25°); at exactly 500 m they are refused (below 500 m).
+    ' Tie rods at a slope of exactly 25° fill their T row (at least 25°); at exactly 500 m they are refused (below 500 m),
+    ' and so is the low-building option (above 500 m).
     <Fact>
     Public Sub TieRodsAtTheLimitsOf25DegreesAnd500Metres()
         Profile.Fresh()
@@ -248,6 +249,11 @@ Public Class RunTests
 
         Assert.Equal({SyneFen.Declarations.TradText139}, Profile.Messages)
         Assert.False(f.chkMecanique07.Checked)
+        ' The low-building option needs a site above 500 m: at exactly 500 m it is refused too.
+        Profile.Messages.Clear()
+        f.chkMecanique00.Checked = True
+        Assert.Equal({SyneFen.Declarations.TradText139}, Profile.Messages)
+        Assert.False(f.chkMecanique00.Checked)
     End Sub
 
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
