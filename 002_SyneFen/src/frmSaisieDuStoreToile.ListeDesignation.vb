@@ -164,6 +164,7 @@ Partial Friend Class frmSaisieDuStoreToile
 
         Catch ex As Exception
             FileClose(NumFic_util)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, textVersion)
         End Try
     End Sub
 

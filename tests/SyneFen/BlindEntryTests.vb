@@ -61,6 +61,34 @@ Public Class BlindEntryTests
         Assert.Equal({"Screen"}, s.cboGamme.Items.Cast(Of Object)().Select(Function(g) CStr(g)).ToArray())
     End Sub
 
+    ' Spectral fabric entry: picking the user file's blind while its spectral base is gone tells the user.
+    <Fact>
+    Public Sub FabricBlindWhoseSpectralBaseIsGoneSaysSo()
+        Dim profil As String = Profile.Fresh()
+        Dim s As SyneFen.frmSaisieDuStoreToile = ToileSpectrale(Profile.MainWindow())
+        File.Delete(Path.Combine(profil, "Base Utilisateur", "Vitrages", "SpectralDB", "VD_Spectral_User.db"))
+        s.cboFilename.SelectedItem = "Mes_stores"
+        s.cboFabricant.SelectedItem = "Utilisateur"
+        s.cboGamme.SelectedItem = "Screen 10%"
+        Profile.Messages.Clear()
+
+        s.cboDesignation.SelectedItem = "Screen 10% beige"
+
+        Assert.Single(Profile.Messages)
+    End Sub
+
+    ' Opens the fabric entry form of the main window with the blind's spectral box checked.
+    Private Function ToileSpectrale(ByVal f As SyneFen.FrmPrincipale) As SyneFen.frmSaisieDuStoreToile
+        f.chkTypesDeCalculs13.Checked = True
+        f.chkStore00.Checked = True
+        f.chkSpectralStore.Checked = True
+        f.cboStore02.SelectedIndex = 0
+        f.cboStore03.SelectedIndex = 0
+        Dim s As SyneFen.frmSaisieDuStoreToile = SyneFen.My.MyProject.Forms.frmSaisieDuStoreToile
+        Assert.True(s.btnCalcul.Enabled)
+        Return s
+    End Function
+
     ' Opens the fabric entry form of the main window (the blind's first list entry) and adds the Toiles Test
     ' blind to the user file Mes_stores with its Add button.
     Private Sub AjouterToile(ByVal f As SyneFen.FrmPrincipale)
