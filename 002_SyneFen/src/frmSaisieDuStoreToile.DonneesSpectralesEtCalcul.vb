@@ -185,7 +185,7 @@ Partial Friend Class frmSaisieDuStoreToile
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, textVersion)
         End Try
 
     End Sub

@@ -77,6 +77,26 @@ Public Class BlindEntryTests
         Assert.Single(Profile.Messages)
     End Sub
 
+    ' Spectral fabric entry: Calcul with Spectral_Module.exe missing from the program folder tells the user.
+    <Fact>
+    Public Sub FabricCalculationWithoutTheSpectralProgramSaysSo()
+        Profile.Fresh()
+        Dim s As SyneFen.frmSaisieDuStoreToile = ToileSpectrale(Profile.MainWindow())
+        For l As Integer = 300 To 2500 Step 200
+            s.dgvDesDataSpectral.Rows.Add(CStr(l), "80", "8", "9")
+        Next
+        Profile.Messages.Clear()
+        Dim programme As String = Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), "Spectral_Module.exe")
+        File.Move(programme, programme & ".absent")
+        Try
+            Profile.Handler(s, "btnCalcul_Click", s.btnCalcul)
+        Finally
+            File.Move(programme & ".absent", programme)
+        End Try
+
+        Assert.Single(Profile.Messages)
+    End Sub
+
     ' Opens the fabric entry form of the main window with the blind's spectral box checked.
     Private Function ToileSpectrale(ByVal f As SyneFen.FrmPrincipale) As SyneFen.frmSaisieDuStoreToile
         f.chkTypesDeCalculs13.Checked = True
