@@ -173,8 +173,8 @@ Partial Friend Class frmSaisieDuStoreToile
                     End If
                 End If
                 Call writeFile_Spectral_Energy(dgvDesDataSpectral, rbnMicromet)
-                ' Shell starts the tool with a hidden window and returns at once, without waiting
-                ' for it to exit. The quotes keep a path with spaces as one command.
+                ' Shell starts the tool with a hidden window and waits for it to exit. The quotes
+                ' keep a path with spaces as one command.
                 Call Shell(Chr(34) + Cam3d + Chr(34), 0, True)
                 Call InputEnergyLight()
 

@@ -142,7 +142,8 @@ Partial Friend Class frmSaisieDuStoreToile
                 FileClose(NumFic_util)
             End If
         Catch ex As Exception
-
+            FileClose(NumFic_util)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, textVersion)
         End Try
 
 
