@@ -343,8 +343,8 @@ Partial Public Class FrmPrincipale
 
 DefaultExist:
 
-        ' Error 75 (path/file access) and 0 pass silently; any other error shows TradText153.
-        If Err.Number <> 75 And Err.Number <> 0 Then
+        ' Error 0 passes silently; any other error shows TradText153.
+        If Err.Number <> 0 Then
             iRep = MsgBox(TradText153, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal + MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, TradText070)
         End If
 

@@ -399,9 +399,8 @@ Partial Public Class FrmPrincipale
         SaveAllName(Me, PATHTEMP & "\DefaultFiles\Default_user.sv", True)
         Exit Sub
 ErrorMsg:
-        ' Error 75 and a zero error number end the save silently. Any other error shows
-        ' TradText153.
-        If (Err.Number <> 75 And Err.Number <> 0) Then
+        ' A zero error number ends the save silently. Any other error shows TradText153.
+        If (Err.Number <> 0) Then
             Dim reponse As Short = MsgBox(TradText153, MsgBoxStyle.Critical, TradText070)
         End If
     End Sub

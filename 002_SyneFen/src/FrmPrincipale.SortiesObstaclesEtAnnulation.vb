@@ -202,9 +202,8 @@ Partial Public Class FrmPrincipale
 
         Catch ex As Exception
 
-            ' Errors numbered 75 and 0 (vbEmpty) pass without a message; any other failure shows
-            ' TradText153.
-            If Err().Number <> 75 And Err().Number <> vbEmpty Then
+            ' Error 0 (vbEmpty) passes without a message; any other failure shows TradText153.
+            If Err().Number <> vbEmpty Then
                 Dim rep_Inst As Short = MsgBox(TradText153, MsgBoxStyle.Critical, TradText070)
             End If
 

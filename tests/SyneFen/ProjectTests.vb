@@ -71,8 +71,15 @@ Public Class ProjectTests
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         SyneFen.Declarations.sPathSave = Path.Combine(profil, "Absent", "projet.sv")
         f.mnuEnregistrer_Click(f.mnuEnregistrer, EventArgs.Empty)
-
         Assert.Contains(SyneFen.Declarations.TradText153, Profile.Messages)
+
+        ' The default file too, where a folder stands in its place.
+        Profile.Messages.Clear()
+        Dim defaut As String = Path.Combine(profil, "DefaultFiles", "Default_user.sv")
+        File.Delete(defaut)
+        Directory.CreateDirectory(defaut)
+        f.mnuEnregistrerfichierpardefaut_Click(f.mnuEnregistrerFichierparDefaut, EventArgs.Empty)
+        Assert.Equal({SyneFen.Declarations.TradText153}, Profile.Messages)
     End Sub
 
     <Fact>
