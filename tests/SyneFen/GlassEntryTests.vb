@@ -72,17 +72,8 @@ Public Class GlassEntryTests
     ' that thickness, not a rounded one, in the entry window.
     <Fact>
     Public Sub LaminateThicknessKeepsItsFraction()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        f.cboFabricant03.SelectedIndex = 0
-        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
-        s.cboEpaisseur.SelectedIndex = 0
-        Dim d As SyneFen.frmDefinitionFeuillete = SyneFen.My.MyProject.Forms.frmDefinitionFeuillete
-        d.cboNb_Glaces.Text = "2"
-        d.cboEpaisseurVitrageFeuillete00.Text = "4" : d.cboEpaisseurVitrageFeuillete01.Text = "4"
-        d.txtNb_Epaisseur00.Text = "2"
-
-        Profile.Handler(d, "Command1_Click", d.Command1)
+        Dim s As SyneFen.frmSaisieDuVitrage = Nothing
+        Dim d As SyneFen.frmDefinitionFeuillete = FeuilleteCalcule(s)
         Profile.Handler(d, "cmdDefinitionFeuilleteOk_Click", d.cmdDefinitionFeuilleteOk)
 
         Assert.Equal(8.76, Val(s.cboEpaisseur.Text.Replace(",", ".")))
@@ -94,17 +85,8 @@ Public Class GlassEntryTests
     ' by the earlier Calcul.
     <Fact>
     Public Sub LaminateOkAfterPaneChangeSendsItsTotal()
-        Profile.Fresh()
-        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        f.cboFabricant03.SelectedIndex = 0
-        Dim s As SyneFen.frmSaisieDuVitrage = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
-        s.cboEpaisseur.SelectedIndex = 0
-        Dim d As SyneFen.frmDefinitionFeuillete = SyneFen.My.MyProject.Forms.frmDefinitionFeuillete
-        d.cboNb_Glaces.Text = "2"
-        d.cboEpaisseurVitrageFeuillete00.Text = "4" : d.cboEpaisseurVitrageFeuillete01.Text = "4"
-        d.txtNb_Epaisseur00.Text = "2"
-
-        Profile.Handler(d, "Command1_Click", d.Command1)
+        Dim s As SyneFen.frmSaisieDuVitrage = Nothing
+        Dim d As SyneFen.frmDefinitionFeuillete = FeuilleteCalcule(s)
         d.cboEpaisseurVitrageFeuillete01.Text = "6"
         Profile.Handler(d, "cmdDefinitionFeuilleteOk_Click", d.cmdDefinitionFeuilleteOk)
 
@@ -112,5 +94,21 @@ Public Class GlassEntryTests
         Assert.Equal("4.6", s.txtComposition.Text)
         s.Close()
     End Sub
+
+    ' Opens the laminate definition from the main window's first glass entry (first thickness entry), with two 4 mm
+    ' panes and two interlayers, and presses Calcul.
+    Private Function FeuilleteCalcule(ByRef s As SyneFen.frmSaisieDuVitrage) As SyneFen.frmDefinitionFeuillete
+        Profile.Fresh()
+        Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+        f.cboFabricant03.SelectedIndex = 0
+        s = SyneFen.My.MyProject.Forms.frmSaisieDuVitrage
+        s.cboEpaisseur.SelectedIndex = 0
+        Dim d As SyneFen.frmDefinitionFeuillete = SyneFen.My.MyProject.Forms.frmDefinitionFeuillete
+        d.cboNb_Glaces.Text = "2"
+        d.cboEpaisseurVitrageFeuillete00.Text = "4" : d.cboEpaisseurVitrageFeuillete01.Text = "4"
+        d.txtNb_Epaisseur00.Text = "2"
+        Profile.Handler(d, "Command1_Click", d.Command1)
+        Return d
+    End Function
 
 End Class

@@ -25,16 +25,7 @@ Public Class UserBaseTests
         Assert.Equal(SyneFen.tabmem1.ChargerLabelVit("") & ControlChars.Tab, exporte(0))
         File.Delete(fichier)
         ' Import: the user opens the export folder, picks the file, then the user base's Vitrages folder.
-        Dim im As SyneFen.frmImport_Util = SyneFen.My.MyProject.Forms.frmImport_Util
-        im.Show()
-        im.dirImport.Path = dossier
-        im.FilImport.SelectedItem = "Base util2.vdd"
-        Dim im1 As SyneFen.frmImport_Util1 = SyneFen.My.MyProject.Forms.frmImport_Util1
-        AddHandler im1.Shown, Sub()
-                                 im1.dirImport2.SelectedItem = "Vitrages"
-                                 Profile.Handler(im1, "cmdImport1_01_Click", im1.cmdImport1_01)
-                             End Sub
-        Profile.Handler(im, "cmdImport00_Click", im.cmdImport00)
+        Importer(dossier, "Base util2.vdd")
 
         Assert.Equal(original, File.ReadAllLines(fichier, Text.Encoding.Default).Where(Function(l) l <> ""))
     End Sub
@@ -45,10 +36,19 @@ Public Class UserBaseTests
         Profile.MainWindow()
         Dim dossier As String = Directory.CreateDirectory(Path.Combine(profil, "Export")).FullName
         File.WriteAllText(Path.Combine(dossier, "Vide.vdd"), "")
+        Importer(dossier, "Vide.vdd")
+
+        Assert.Contains("Input past end of file.", Profile.Messages)
+        ' The copy read for its header is closed again: it can be opened for writing alone.
+        File.Open(Path.Combine(profil, "Base Utilisateur", "Vitrages", "Vide.vdd"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+    End Sub
+
+    ' Import: the user opens the folder, picks the file, then the user base's Vitrages folder in the second step.
+    Private Sub Importer(ByVal dossier As String, ByVal fichier As String)
         Dim im As SyneFen.frmImport_Util = SyneFen.My.MyProject.Forms.frmImport_Util
         im.Show()
         im.dirImport.Path = dossier
-        im.FilImport.SelectedItem = "Vide.vdd"
+        im.FilImport.SelectedItem = fichier
         ' A step closed by an earlier test is only hidden (ShowDialog): a new one loads this profile's folders.
         SyneFen.My.MyProject.Forms.frmImport_Util1 = Nothing
         Dim im1 As SyneFen.frmImport_Util1 = SyneFen.My.MyProject.Forms.frmImport_Util1
@@ -57,10 +57,6 @@ Public Class UserBaseTests
                                  Profile.Handler(im1, "cmdImport1_01_Click", im1.cmdImport1_01)
                              End Sub
         Profile.Handler(im, "cmdImport00_Click", im.cmdImport00)
-
-        Assert.Contains("Input past end of file.", Profile.Messages)
-        ' The copy read for its header is closed again: it can be opened for writing alone.
-        File.Open(Path.Combine(profil, "Base Utilisateur", "Vitrages", "Vide.vdd"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
     End Sub
 
 End Class
