@@ -79,4 +79,24 @@ Public Module Profile
         window.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {sender, EventArgs.Empty})
     End Sub
 
+    ' Runs a handler whose event passes its own arguments (mouse, grid cell), also one a base class holds.
+    Public Sub Appel(ByVal window As Object, ByVal name As String, ByVal sender As Object, ByVal e As EventArgs)
+        Dim t As Type = window.GetType()
+        Do While t.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public) Is Nothing
+            t = t.BaseType
+        Loop
+        t.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {sender, e})
+    End Sub
+
+    ' Runs an action with one of the program's own files moved out of its folder, then puts it back.
+    Public Sub SansProgramme(ByVal nom As String, ByVal action As Action)
+        Dim programme As String = Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), nom)
+        File.Move(programme, programme & ".absent")
+        Try
+            action()
+        Finally
+            File.Move(programme & ".absent", programme)
+        End Try
+    End Sub
+
 End Module

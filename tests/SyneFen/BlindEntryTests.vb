@@ -86,13 +86,7 @@ Public Class BlindEntryTests
             s.dgvDesDataSpectral.Rows.Add(CStr(l), "80", "8", "9")
         Next
         Profile.Messages.Clear()
-        Dim programme As String = Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), "Spectral_Module.exe")
-        File.Move(programme, programme & ".absent")
-        Try
-            Profile.Handler(s, "btnCalcul_Click", s.btnCalcul)
-        Finally
-            File.Move(programme & ".absent", programme)
-        End Try
+        Profile.SansProgramme("Spectral_Module.exe", Sub() Profile.Handler(s, "btnCalcul_Click", s.btnCalcul))
 
         Assert.Single(Profile.Messages)
     End Sub

@@ -210,13 +210,4 @@ Public Class FormsTests
         Assert.False(c.Visible)
     End Sub
 
-    ' Runs a handler whose event passes its own arguments (mouse, grid cell), also one a base class holds.
-    Private Sub Appel(ByVal window As Object, ByVal name As String, ByVal sender As Object, ByVal e As EventArgs)
-        Dim t As Type = window.GetType()
-        Do While t.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public) Is Nothing
-            t = t.BaseType
-        Loop
-        t.GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(window, New Object() {sender, e})
-    End Sub
-
 End Class

@@ -171,14 +171,10 @@ Public Class RunTests
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         f.Check_Table.Checked = True
         Profile.Messages.Clear()
-        Dim main As String = Path.Combine(Path.GetDirectoryName(GetType(SyneFen.FrmPrincipale).Assembly.Location), "main.exe")
-        File.Move(main, main & ".absent")
-        Try
-            Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
-            Profile.Handler(f, "Button_Run_Click", f.Button_Run)
-        Finally
-            File.Move(main & ".absent", main)
-        End Try
+        Profile.SansProgramme("main.exe", Sub()
+                                              Profile.Handler(f, "Node_resultats_NodeClick", f.Node_resultats)
+                                              Profile.Handler(f, "Button_Run_Click", f.Button_Run)
+                                          End Sub)
 
         Assert.Single(Profile.Messages)
     End Sub

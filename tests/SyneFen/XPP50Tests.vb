@@ -101,7 +101,7 @@ Public Class XPP50Tests
         Profile.Handler(a, "cmdOk_Click", a.cmdOk)
         Choisir(x.cboFabricant03, "Float clair 4 mm")
         Choisir(x.cboFabricant02, "Float clair 4 mm")
-        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Profile.Appel(x, "cboGaz_MouseClick", x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         x.cboGaz02.SelectedIndex = 2
         Dim v As SyneFen.frmLameDAireVentile_XPP50 = SyneFen.My.MyProject.Forms.frmLameDAireVentile_XPP50
 
@@ -121,7 +121,7 @@ Public Class XPP50Tests
         x.txt_ParoiVitree_Hauteur.Text = "1.2" : x.txt_ParoiVitree_Largeur.Text = "1.5"
         Choisir(x.cboFabricant03, "Float clair 4 mm")
         Choisir(x.cboFabricant02, "Float clair 4 mm")
-        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Profile.Appel(x, "cboGaz_MouseClick", x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         x.cboGaz02.SelectedIndex = 2
         Dim v As SyneFen.frmLameDAireVentile_XPP50 = SyneFen.My.MyProject.Forms.frmLameDAireVentile_XPP50
         v.optLameDaire00.Checked = True : v.optLameDaire01.Checked = True
@@ -139,7 +139,7 @@ Public Class XPP50Tests
     <Fact>
     Public Sub NewStudyAfterAGasPickOpensNoGasDialog()
         Dim x As SyneFen.frmXPP50 = Ouvrir()
-        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Profile.Appel(x, "cboGaz_MouseClick", x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         x.cboGaz02.SelectedIndex = 0
 
         Profile.Handler(x, "Tbar02_Nouveau_Click", x.Tbar02_Nouveau)
@@ -191,7 +191,7 @@ Public Class XPP50Tests
     Public Sub GasFillWithAClearedBoxIsTakenAsZero()
         Dim x As SyneFen.frmXPP50 = Ouvrir()
         x.cboGaz02.SelectedIndex = 0
-        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Profile.Appel(x, "cboGaz_MouseClick", x.cboGaz02, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         x.cboGaz02.SelectedIndex = 1
         Dim g As SyneFen.frmRemplissageLameDAir_XPP50 = SyneFen.My.MyProject.Forms.frmRemplissageLameDAir_XPP50
         Assert.True(g.Visible)
@@ -296,7 +296,7 @@ Public Class XPP50Tests
     Public Sub VentilatedGapOpensWithoutTheBreathingChoiceOfAnotherGap()
         Dim x As SyneFen.frmXPP50 = Ouvrir()
         Dim choix = Sub(gaz As ComboBox, index As Integer)
-                        GetType(SyneFen.frmXPP50).GetMethod("cboGaz_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(x, New Object() {gaz, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                        Profile.Appel(x, "cboGaz_MouseClick", gaz, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                         gaz.SelectedIndex = index
                     End Sub
         choix(x.cboGaz02, 2)
