@@ -63,9 +63,9 @@ ByVal lParam As Integer) As Integer
         GetClassName(hWnd, windowClass, 255)
 
         If windowClass.Trim.Equals("SUMATRA_PDF_FRAME") Then
-            MsgBox(windowText)
-            MsgBox(windowClass)
-            MsgBox(hWnd)
+            Debug.Print(windowText)
+            Debug.Print(windowClass)
+            Debug.Print(hWnd)
         End If
         sumatraHWND = hWnd
         Return 0

@@ -51,6 +51,12 @@ Public Class RunTests
         Assert.Equal(1, f.cboResultat.Items.Count)
         Assert.Equal(0, f.cboResultat.SelectedIndex)
         Assert.Equal(Path.Combine(resultats, "Donnees_et_Resultats_detail1.pdf"), Path.GetFullPath(f.SumatraPDFControl.filePath.Replace("\", "/")))
+        ' A resize of the panel fits the viewer's window to it, without a message.
+        Dim viewer As New SUMATRA_PDF_FRAME
+        f.pdfSumatra.Controls.Add(viewer)
+        f.pdfSumatra.Size = New Drawing.Size(500, 400)
+        Assert.Empty(Profile.Messages)
+        Assert.Equal(f.pdfSumatra.ClientSize, viewer.Size)
         ' Stresses and deflections, current part of the wall: extreme wind (ELU) stresses pane 1, normal wind (ELS)
         ' bends it, at the region's normal pressure taken to the building's height and the site's Ks as the NV65 page
         ' takes them.
@@ -251,6 +257,11 @@ Public Class RunTests
         Assert.Equal({SyneFen.Declarations.TradText139}, Profile.Messages)
         Assert.False(f.chkMecanique00.Checked)
     End Sub
+
+    ' Stands for the viewer's window in the panel (its class name is the type name here).
+    Private Class SUMATRA_PDF_FRAME
+        Inherits Control
+    End Class
 
     ' A new profile with what Run first asks for (Check_Info_Image): the user's details and a logo.
     Private Function ProfilPret() As String
