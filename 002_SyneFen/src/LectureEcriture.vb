@@ -42,20 +42,20 @@ Module LectureEcriture
 		Dim NumeLigne As Short
 		Dim NumeLigneAire As Byte
 		
-		' These hold each grid value only between parsing and display. Because they are Byte,
-		' every energy and light value is limited to whole numbers from 0 to 255.
-		Dim EneCol1 As Byte
-		Dim EneCol2 As Byte
-		Dim EneCol3 As Byte
-		Dim EneCol4 As Byte
-		Dim EneCol5 As Byte
-		Dim EneCol6 As Byte
-		Dim EneCol7 As Byte
-		Dim LumCol0 As Byte
-		Dim LumCol1 As Byte
-		Dim LumCol2 As Byte
-		Dim LumCol3 As Byte
-		Dim LumCol4 As Byte
+		' These hold each grid value only between parsing and display. Because they are text,
+		' every energy and light value goes to the grid as written, decimals included.
+		Dim EneCol1 As String
+		Dim EneCol2 As String
+		Dim EneCol3 As String
+		Dim EneCol4 As String
+		Dim EneCol5 As String
+		Dim EneCol6 As String
+		Dim EneCol7 As String
+		Dim LumCol0 As String
+		Dim LumCol1 As String
+		Dim LumCol2 As String
+		Dim LumCol3 As String
+		Dim LumCol4 As String
 		
         Dim NumeFich As Short 'OUVERTURE DU FICHIER
         NumeFich = FreeFile()
@@ -353,9 +353,7 @@ Module LectureEcriture
 				' "Label",v1,v2,v3,v4,v5,v6,v7.
 				Position = InStr(PositionPrec + 1, JunkString, ",", False)
 			Next cpt
-			' Under Option Strict Off the text is converted to Byte implicitly. A number with a
-			' fraction is rounded to a whole number, a value outside 0 to 255 raises
-			' OverflowException, and an empty or non-numeric field raises InvalidCastException.
+			' The field is kept as text, so a number with a fraction keeps it.
 			EneCol1 = Replace(Mid(JunkString, PositionPrec, (Position - PositionPrec)), ",", "")
             ' Rows(JunkInt - 1) needs the grid to have at least NumeLigne rows already. Energy
             ' values fill columns 1 to 7, while the light values below fill columns 0 to 4.
@@ -390,7 +388,7 @@ Module LectureEcriture
             FrmPrincipale.T_grdCarEne_Vitrages.Rows(JunkInt - 1).Cells(6).Value = CStr(EneCol6)
 			
 			' The seventh value is the rest of the line after the last comma, so anything trailing
-			' it goes into the same conversion.
+			' it goes into the same cell.
 			EneCol7 = Right(JunkString, Len(JunkString) - Position)
             FrmPrincipale.T_grdCarEne_Vitrages.Rows(JunkInt - 1).Cells(7).Value = CStr(EneCol7)
 			
@@ -413,8 +411,8 @@ Module LectureEcriture
 				Position = InStr(PositionPrec + 1, JunkString, ",", False)
 			Next cpt
 			
-			' Light lines have the same layout with five values, LumCol0 to LumCol4, under the
-			' same Byte conversion rules.
+			' Light lines have the same layout with five values, LumCol0 to LumCol4, also kept
+			' as text.
 			LumCol0 = Replace(Mid(JunkString, PositionPrec, (Position - PositionPrec)), ",", "")
             FrmPrincipale.T_grdCarLum_Vitrages.Rows(JunkInt - 1).Cells(0).Value = CStr(LumCol0)
 			PositionPrec = Position

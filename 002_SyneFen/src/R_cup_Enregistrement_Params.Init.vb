@@ -242,10 +242,10 @@ Partial Module Récup_Enregistrement_Params
         Return Val(getNum(Texte))
     End Function
 
-    ''' <summary>Whole value (0 to 255) of a grid cell, as Ouvrir_Fichier reads it into a Byte.</summary>
-    Private Function Cel(ByVal Grille As DataGridView, ByVal Ligne As Integer, ByVal Colonne As Integer) As Integer
+    ''' <summary>Value of a grid cell, with a decimal comma taken as a point; empty text gives 0.</summary>
+    Private Function Cel(ByVal Grille As DataGridView, ByVal Ligne As Integer, ByVal Colonne As Integer) As Double
         If Ligne >= Grille.RowCount Or Colonne >= Grille.ColumnCount Then Return 0
-        Return CInt(Math.Min(255, Math.Max(0, Val(getNum(CStr(Grille.Rows(Ligne).Cells(Colonne).Value & ""))))))
+        Return Val(getNum(CStr(Grille.Rows(Ligne).Cells(Colonne).Value & "")))
     End Function
 
     ''' <summary>Text on one line, since every record takes exactly one line of the file.</summary>

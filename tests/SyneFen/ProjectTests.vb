@@ -27,21 +27,24 @@ Public Class ProjectTests
     End Sub
 
     ' A project with specific thermal conditions, saved by SaveAs and read back by Ouvrir_Fichier: its city goes
-    ' back to the city label, and pane 2's glass keeps its designation.
+    ' back to the city label, pane 2's glass keeps its designation, and pane 1's energy and light values keep their
+    ' decimals.
     <Fact>
-    Public Sub ThermalProjectIsReadBackWithItsCity()
+    Public Sub ThermalProjectIsReadBackWithItsCityAndGlassValues()
         Dim profil As String = Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
         Dim fichier As String = Path.Combine(profil, "VD.Tmp")
         f.optThermique01.Checked = True
         f.lblCityCountry.Text = "Lyon - France"
         Dim verre As String = f.lblDesignation01.Text
+        f.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value = "7.5"
+        f.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value = "7.5"
         SyneFen.LectureEcriture.SaveAs(fichier)
 
         f.lblCityCountry.Text = ""
         SyneFen.LectureEcriture.Ouvrir_Fichier(fichier)
 
-        Assert.Equal({"Lyon - France", verre}, {f.lblCityCountry.Text, f.lblDesignation01.Text})
+        Assert.Equal({"Lyon - France", verre, "7.5", "7.5"}, {f.lblCityCountry.Text, f.lblDesignation01.Text, CStr(f.T_grdCarEne_Vitrages.Rows(0).Cells(2).Value), CStr(f.T_grdCarLum_Vitrages.Rows(0).Cells(1).Value)})
     End Sub
 
     <Fact>
