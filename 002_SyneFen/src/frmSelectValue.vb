@@ -129,14 +129,14 @@ Public Class frmSelectValue
                 'Tmax
                 For col = 0 To 11      ' Numéro de colonne
                     Dim saveValue As Double
-                    saveValue = dgvTempSelectValue.Rows(row).Cells(3).Value
+                    saveValue = Val(Récup_Enregistrement_Params.getNum(dgvTempSelectValue.Rows(row).Cells(3).Value))
                     If saveValue > Tmax Then Tmax = saveValue
                 Next
 
                 'Tmin
                 For col = 0 To 11      ' Numéro de colonne
                     Dim saveValueMin As Double
-                    saveValueMin = dgvTempSelectValue.Rows(row).Cells(4).Value
+                    saveValueMin = Val(Récup_Enregistrement_Params.getNum(dgvTempSelectValue.Rows(row).Cells(4).Value))
                     If saveValueMin < Tmin Then Tmin = saveValueMin
                 Next
             Next
@@ -165,12 +165,12 @@ Public Class frmSelectValue
         Dim arrayEcart(11) As Double
 
         For i = 0 To 11
-            arrayTemp_Moyenne(i) = dgvTempSelectValue.Rows(i).Cells(1).Value
+            arrayTemp_Moyenne(i) = Val(Récup_Enregistrement_Params.getNum(dgvTempSelectValue.Rows(i).Cells(1).Value))
             arrayTemp_Moyenne(i) = arrayTemp_Moyenne(i)
         Next
 
         For i = 0 To 11
-            arrayTemp_Mini_Moyenne(i) = dgvTempSelectValue.Rows(i).Cells(2).Value
+            arrayTemp_Mini_Moyenne(i) = Val(Récup_Enregistrement_Params.getNum(dgvTempSelectValue.Rows(i).Cells(2).Value))
             arrayTemp_Mini_Moyenne(i) = arrayTemp_Mini_Moyenne(i)
             arrayEcart(i) = arrayTemp_Moyenne(i) - arrayTemp_Mini_Moyenne(i)
         Next
@@ -256,7 +256,7 @@ Public Class frmSelectValue
         ' writes 0, and text that is not numeric throws. Altitude is taken from the box, as at
         ' the second writer below.
         WriteLine(FichierNum, "Latitude", CDbl(txtLatitude.Tag))
-        WriteLine(FichierNum, "Altitude", CDbl(txtAltitude.Text))
+        WriteLine(FichierNum, "Altitude", Val(Récup_Enregistrement_Params.getNum(txtAltitude.Text)))
         ' Both combo codes are 1-based. Climate: Maritime 1 to Désertique 4. Urban zone: oui 1,
         ' non 2. If nothing is selected, 0 is written.
         WriteLine(FichierNum, "Climat", cboClimate.SelectedIndex + 1)
@@ -737,9 +737,9 @@ Public Class frmSelectValue
         FileOpen(FichierNum, path, OpenMode.Output)
         WriteLine(FichierNum, "Titre", lblNameTitre.Text)
         WriteLine(FichierNum, "Latitude", CDbl(txtLatitude.Tag))
-        ' As in btnOk_Click, Altitude comes from the box text. An empty or non-numeric text
-        ' makes CDbl throw before the file is complete.
-        WriteLine(FichierNum, "Altitude", CDbl(txtAltitude.Text))
+        ' As in btnOk_Click, Altitude comes from the box text, with a dot or a comma whatever the
+        ' culture. An empty text is written as 0.
+        WriteLine(FichierNum, "Altitude", Val(Récup_Enregistrement_Params.getNum(txtAltitude.Text)))
         WriteLine(FichierNum, "Climat", cboClimate.SelectedIndex + 1)
         WriteLine(FichierNum, "Zone urbane", cboZoneUrbaine.SelectedIndex + 1)
         WriteLine(FichierNum, "Tmax", Val(txtTmax.Text))

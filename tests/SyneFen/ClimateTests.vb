@@ -31,6 +31,36 @@ Public Class ClimateTests
     End Sub
 
     <Fact>
+    Public Sub TheCityDialogReadsADecimalWithADotOrACommaWhateverTheCulture()
+        ' The start sets en-US, where "45,5" gave 455; under Mono the thread keeps the user's culture (LANG),
+        ' where "45.5" and an altitude of 35.5 threw.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Dim profil As String = Profile.Fresh()
+            Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
+            Profile.Handler(f, "cmdThermiqueToDifine_Click", f.cmdThermiqueToDifine)
+            Dim carte As SyneFen.frmMapWorld = SyneFen.My.MyProject.Forms.frmMapWorld
+            carte.lstContinent.SelectedItem = "Europe"
+            carte.lstCountry.SelectedItem = "France"
+            carte.cboSearchState.SelectedItem = "Auvergne-Rhône-Alpes"
+            carte.cboSearchCity.SelectedItem = "Lyon"
+            Profile.Handler(carte, "btnOk_Click", carte.btnOk)
+            Dim choix As SyneFen.frmSelectValue = SyneFen.My.MyProject.Forms.frmSelectValue
+            For Each saisie In {"en-US 45,5", "fr-FR 45.5"}
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(saisie.Split(" "c)(0))
+                choix.dgvTempSelectValue.Rows(0).Cells(3).Value = saisie.Split(" "c)(1)
+                Profile.Handler(choix, "btnValidate_Click", choix.btnValidate)
+                Assert.Equal(45.5, CDbl(choix.txtTmax.Text))
+            Next
+            choix.txtAltitude.Text = "35.5"
+            choix.btnOk_Click(choix.btnOk, EventArgs.Empty)
+            Assert.Contains("""Altitude"",35.5", File.ReadAllLines(Path.Combine(profil, "Temp", "Climato.txt")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SnowLoadsFollowTheDepartmentAndTheCanton()
         Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
