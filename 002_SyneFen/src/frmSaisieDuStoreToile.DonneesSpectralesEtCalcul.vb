@@ -254,10 +254,10 @@ Partial Friend Class frmSaisieDuStoreToile
                                 ' closed.
                                 If li_Énergie.Count = 4 Then
 
-                                    If Not IsNumeric((li_Énergie(0)).Trim) Or _
-                                        Not IsNumeric((li_Énergie(1)).Trim) Or _
-                                        Not IsNumeric((li_Énergie(2)).Trim) Or _
-                                        Not IsNumeric((li_Énergie(3)).Trim) Then
+                                    If Not IsNumeric(Replace((li_Énergie(0)).Trim, ".", ",")) Or _
+                                        Not IsNumeric(Replace((li_Énergie(1)).Trim, ".", ",")) Or _
+                                        Not IsNumeric(Replace((li_Énergie(2)).Trim, ".", ",")) Or _
+                                        Not IsNumeric(Replace((li_Énergie(3)).Trim, ".", ",")) Then
 
                                         dgvDesDataSpectral.Rows.Clear()
                                         MsgBox(TradText440)

@@ -91,6 +91,41 @@ Public Class BlindEntryTests
         Assert.Single(Profile.Messages)
     End Sub
 
+    ' Spectral fabric entry: a spectral file written with decimal points loads into the grid under a
+    ' comma-decimal culture (fr-FR) too, as read and without a message.
+    <Fact>
+    Public Sub DotDecimalSpectralFileLoadsUnderACommaCulture()
+        Dim profil As String = Profile.Fresh()
+        Dim s As SyneFen.frmSaisieDuStoreToile = ToileSpectrale(Profile.MainWindow())
+        Dim fichier As String = Path.Combine(profil, "Toile.txt")
+        File.WriteAllLines(fichier, Enumerable.Range(0, 12).Select(Function(i) (300 + 200 * i) & vbTab & "42.5" & vbTab & "8.25" & vbTab & "9.5"))
+        ' The user types the file in the dialog and clicks Open; the watch, which would cancel the dialog, waits.
+        Dim watch As Timer = GetType(Profile).GetField("_Watch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        watch.Stop()
+        Dim champ As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim choisir As EventHandler = Sub(o, e)
+                                          For Each d As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "DialogForm").ToArray()
+                                              Dim dialogue As FileDialog = d.GetType().GetField("owner", champ).GetValue(d)
+                                              CType(GetType(FileDialog).GetField("fileNameComboBox", champ).GetValue(dialogue), ComboBox).Text = fichier
+                                              watch.Start()
+                                              CType(GetType(FileDialog).GetField("openSaveButton", champ).GetValue(dialogue), Button).PerformClick()
+                                          Next
+                                      End Sub
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        AddHandler Application.Idle, choisir
+        Try
+            Profile.Handler(s, "cdmBrowseDB_Click", s.cdmBrowseDB)
+        Finally
+            RemoveHandler Application.Idle, choisir
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+
+        Assert.Empty(Profile.Messages)
+        Assert.Equal({"300", "42.5", "8.25", "9.5"}, s.dgvDesDataSpectral.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray())
+        Assert.Equal("2500", CStr(s.dgvDesDataSpectral.Rows(11).Cells(0).Value))
+    End Sub
+
     ' Opens the fabric entry form of the main window with the blind's spectral box checked.
     Private Function ToileSpectrale(ByVal f As SyneFen.FrmPrincipale) As SyneFen.frmSaisieDuStoreToile
         f.chkTypesDeCalculs13.Checked = True
