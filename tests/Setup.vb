@@ -99,4 +99,25 @@ Public Module Profile
         End Try
     End Sub
 
+    ' Runs an action whose file dialog the user answers by typing fichier and clicking Open; the watch, which
+    ' would cancel the dialog, waits until then.
+    Public Sub DansLeDialogue(ByVal fichier As String, ByVal action As Action)
+        Watch.Stop()
+        Dim champ As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim choisir As EventHandler = Sub(s, e)
+                                          For Each d As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "DialogForm").ToArray()
+                                              Dim dialogue As FileDialog = d.GetType().GetField("owner", champ).GetValue(d)
+                                              CType(GetType(FileDialog).GetField("fileNameComboBox", champ).GetValue(dialogue), ComboBox).Text = fichier
+                                              Watch.Start()
+                                              CType(GetType(FileDialog).GetField("openSaveButton", champ).GetValue(dialogue), Button).PerformClick()
+                                          Next
+                                      End Sub
+        AddHandler Application.Idle, choisir
+        Try
+            action()
+        Finally
+            RemoveHandler Application.Idle, choisir
+        End Try
+    End Sub
+
 End Module

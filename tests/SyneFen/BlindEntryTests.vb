@@ -99,25 +99,11 @@ Public Class BlindEntryTests
         Dim s As SyneFen.frmSaisieDuStoreToile = ToileSpectrale(Profile.MainWindow())
         Dim fichier As String = Path.Combine(profil, "Toile.txt")
         File.WriteAllLines(fichier, Enumerable.Range(0, 12).Select(Function(i) (300 + 200 * i) & vbTab & "42.5" & vbTab & "8.25" & vbTab & "9.5"))
-        ' The user types the file in the dialog and clicks Open; the watch, which would cancel the dialog, waits.
-        Dim watch As Timer = GetType(Profile).GetField("_Watch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        watch.Stop()
-        Dim champ As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim choisir As EventHandler = Sub(o, e)
-                                          For Each d As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "DialogForm").ToArray()
-                                              Dim dialogue As FileDialog = d.GetType().GetField("owner", champ).GetValue(d)
-                                              CType(GetType(FileDialog).GetField("fileNameComboBox", champ).GetValue(dialogue), ComboBox).Text = fichier
-                                              watch.Start()
-                                              CType(GetType(FileDialog).GetField("openSaveButton", champ).GetValue(dialogue), Button).PerformClick()
-                                          Next
-                                      End Sub
         Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
-        AddHandler Application.Idle, choisir
         Try
-            Profile.Handler(s, "cdmBrowseDB_Click", s.cdmBrowseDB)
+            Profile.DansLeDialogue(fichier, Sub() Profile.Handler(s, "cdmBrowseDB_Click", s.cdmBrowseDB))
         Finally
-            RemoveHandler Application.Idle, choisir
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
 

@@ -35,23 +35,8 @@ Public Class OptionsTests
             End Using
             b.Save(logo, Drawing.Imaging.ImageFormat.Jpeg)
         End Using
-        ' The user types the path in the file dialog and clicks Open; the watch, which would cancel the dialog, waits.
-        Dim watch As Timer = GetType(Profile).GetField("_Watch", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        watch.Stop()
-        Dim champ As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim choisir As EventHandler = Sub(s, e)
-                                          For Each d As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                              If d.GetType().Name <> "DialogForm" Then Continue For
-                                              Dim dialogue As FileDialog = d.GetType().GetField("owner", champ).GetValue(d)
-                                              CType(GetType(FileDialog).GetField("fileNameComboBox", champ).GetValue(dialogue), ComboBox).Text = logo
-                                              watch.Start()
-                                              CType(GetType(FileDialog).GetField("openSaveButton", champ).GetValue(dialogue), Button).PerformClick()
-                                          Next
-                                      End Sub
-        AddHandler Application.Idle, choisir
-
-        f.mnuEnregistrerlogo_Click(f.mnuEnregistrerLogo, EventArgs.Empty)
-        RemoveHandler Application.Idle, choisir
+        ' The user types the path in the file dialog and clicks Open.
+        Profile.DansLeDialogue(logo, Sub() f.mnuEnregistrerlogo_Click(f.mnuEnregistrerLogo, EventArgs.Empty))
 
         Assert.Contains(SyneFen.Declarations.TradText154, Profile.Messages)
         Assert.Equal(logo, File.ReadAllText(Path.Combine(profil, "Enregistrer_Logo.txt")).Trim())
