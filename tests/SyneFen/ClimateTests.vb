@@ -7,14 +7,7 @@ Public Class ClimateTests
     Public Sub CityOfTheMapGivesTheConditionsOfClimato()
         Dim profil As String = Profile.Fresh()
         Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-        Profile.Handler(f, "cmdThermiqueToDifine_Click", f.cmdThermiqueToDifine)
-        Dim carte As SyneFen.frmMapWorld = SyneFen.My.MyProject.Forms.frmMapWorld
-        carte.lstContinent.SelectedItem = "Europe"
-        carte.lstCountry.SelectedItem = "France"
-        carte.cboSearchState.SelectedItem = "Auvergne-Rhône-Alpes"
-        carte.cboSearchCity.SelectedItem = "Lyon"
-        Profile.Handler(carte, "btnOk_Click", carte.btnOk)
-        Dim choix As SyneFen.frmSelectValue = SyneFen.My.MyProject.Forms.frmSelectValue
+        Dim choix As SyneFen.frmSelectValue = Lyon(f)
         Assert.Equal("45.76", choix.txtLatitude.Tag.ToString().Replace(",", "."))
         Profile.Messages.Clear()
 
@@ -38,14 +31,7 @@ Public Class ClimateTests
         Try
             Dim profil As String = Profile.Fresh()
             Dim f As SyneFen.FrmPrincipale = Profile.MainWindow()
-            Profile.Handler(f, "cmdThermiqueToDifine_Click", f.cmdThermiqueToDifine)
-            Dim carte As SyneFen.frmMapWorld = SyneFen.My.MyProject.Forms.frmMapWorld
-            carte.lstContinent.SelectedItem = "Europe"
-            carte.lstCountry.SelectedItem = "France"
-            carte.cboSearchState.SelectedItem = "Auvergne-Rhône-Alpes"
-            carte.cboSearchCity.SelectedItem = "Lyon"
-            Profile.Handler(carte, "btnOk_Click", carte.btnOk)
-            Dim choix As SyneFen.frmSelectValue = SyneFen.My.MyProject.Forms.frmSelectValue
+            Dim choix As SyneFen.frmSelectValue = Lyon(f)
             For Each saisie In {"en-US 45,5", "fr-FR 45.5"}
                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(saisie.Split(" "c)(0))
                 choix.dgvTempSelectValue.Rows(0).Cells(3).Value = saisie.Split(" "c)(1)
@@ -87,5 +73,17 @@ Public Class ClimateTests
         Dim flux = Function(premier As Integer) Enumerable.Range(premier, 3).Select(Function(i) CStr(f.T_MSFlexGridCondition.Rows(i).Cells(3).Value)).ToArray()
         Assert.Equal(flux(49), flux(73))
     End Sub
+
+    ' Lyon picked on the map opened from the Thermique page, as the user does; gives the city dialog it opens.
+    Private Function Lyon(ByVal f As SyneFen.FrmPrincipale) As SyneFen.frmSelectValue
+        Profile.Handler(f, "cmdThermiqueToDifine_Click", f.cmdThermiqueToDifine)
+        Dim carte As SyneFen.frmMapWorld = SyneFen.My.MyProject.Forms.frmMapWorld
+        carte.lstContinent.SelectedItem = "Europe"
+        carte.lstCountry.SelectedItem = "France"
+        carte.cboSearchState.SelectedItem = "Auvergne-Rhône-Alpes"
+        carte.cboSearchCity.SelectedItem = "Lyon"
+        Profile.Handler(carte, "btnOk_Click", carte.btnOk)
+        Return SyneFen.My.MyProject.Forms.frmSelectValue
+    End Function
 
 End Class
